@@ -1,0 +1,6 @@
+Partial Class dsAnalVtasMensual
+
+    Partial Public Class Cab_Ven1DataTable
+    End Class
+
+End Class

@@ -1,0 +1,6 @@
+Partial Class dsCompras
+    Partial Class CONTROLDataTable
+
+    End Class
+
+End Class

@@ -1,0 +1,6 @@
+Partial Class dsCtasxPagar
+    Partial Class tmpCTAPAGDataTable
+
+    End Class
+
+End Class

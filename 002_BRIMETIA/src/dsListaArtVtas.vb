@@ -1,0 +1,6 @@
+Partial Class dsListaArtVtas
+Partial Public Class Cab_ArtiDataTable
+
+End Class
+
+End Class

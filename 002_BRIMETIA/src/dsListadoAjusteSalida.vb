@@ -1,0 +1,6 @@
+Partial Class dsListadoAjusteSalida
+    Partial Class AJUSTEMDataTable
+
+    End Class
+
+End Class

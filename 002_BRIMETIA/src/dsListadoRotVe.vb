@@ -1,0 +1,2 @@
+Partial Class dsListadoRotVe
+End Class

@@ -1,0 +1,4 @@
+Partial Class frmConfgurarSistema
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,49 @@
+Partial Class frmMenu
+    Inherits DevExpress.XtraBars.Ribbon.RibbonForm
+
+    Friend WithEvents RibbonControl As DevExpress.XtraBars.Ribbon.RibbonControl
+    Friend WithEvents rbVentas As DevExpress.XtraBars.Ribbon.RibbonPage
+    Friend WithEvents RibbonPageGroup1 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents RibbonStatusBar As DevExpress.XtraBars.Ribbon.RibbonStatusBar
+    Friend WithEvents rbtClientes As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rbtVendedor As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents XtraTabbedMdiManager1 As DevExpress.XtraTabbedMdi.XtraTabbedMdiManager
+    Friend WithEvents DefaultLookAndFeel1 As DevExpress.LookAndFeel.DefaultLookAndFeel
+    Friend WithEvents ClientPanel As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents rbtOrdenes As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rbtFacturar As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rbtPresupuesto As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rbtproveedor As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rbCompras As DevExpress.XtraBars.Ribbon.RibbonPage
+    Friend WithEvents RibbonPageGroup3 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents rbtVender As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rbtMercancia As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rbtServicio As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rbtOtras As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RibbonPageGroup4 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents RibbonPageGroup5 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents rbtNCFactura As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rbtNCAbono As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rbtDesincNE As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rbtDevOren As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents rbdReintegro As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RibbonPageGroup6 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents rbtEnviLabora As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rbtReceLabora As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rbtNCProvee As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rbtDevProvee As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RibbonPageGroup8 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents rbtTasaDia As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rbCtaCobrar As DevExpress.XtraBars.Ribbon.RibbonPage
+    Friend WithEvents RibbonPageGroup9 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents rbtEdoCta As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rbtIngreso As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rbtDetalle As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RibbonPageGroup10 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents rbtCierreDia As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rbtCierreMes As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RibbonPageGroup11 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents rbtProducto As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rbtMarca As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rbtAlmacen As DevExpress.XtraBars.BarButtonItem
+End Class

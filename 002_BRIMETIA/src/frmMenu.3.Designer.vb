@@ -1,0 +1,49 @@
+Partial Class frmMenu
+    Inherits DevExpress.XtraBars.Ribbon.RibbonForm
+
+    Friend WithEvents rbInventario As DevExpress.XtraBars.Ribbon.RibbonPage
+    Friend WithEvents RibbonPageGroup12 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents rbtPrecio As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RibbonPageGroup13 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents rbtSalidas As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rbtAjustes As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rbtConInv As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RibbonPageGroup14 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents rbtConsPrecio As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rbtEtiqueta As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RibbonPageGroup15 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents rbtCPagos As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rbtCEgreso As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rbCtaPagar As DevExpress.XtraBars.Ribbon.RibbonPage
+    Friend WithEvents RibbonPageGroup16 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents RibbonPageGroup17 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents rbtEgreso As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rbtOPago As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rbtEdoCtaPagar As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rbtAcuCompr As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rbtTxTProve As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rbtXLMProve As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rbtRepIVA As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rbtRetIVA As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rbtRetISLR As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RibbonPageGroup19 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents RibbonPageGroup18 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents rbtRepISLR As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rbtBanco As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rbtCtaBancaria As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rbtTarjeta As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rbtCheque As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RibbonPage1 As DevExpress.XtraBars.Ribbon.RibbonPage
+    Friend WithEvents RibbonPageGroup20 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents RibbonPageGroup21 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents rbtTrasaccion As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rbtConciliacion As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rbtOperaciones As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rbtRelaCheque As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rbtRelaTransf As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rbtReporteX As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rbtReporteZ As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RibbonPageGroup22 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents RibbonPageGroup23 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents rbtRepArticulo As DevExpress.XtraBars.BarButtonItem
+End Class

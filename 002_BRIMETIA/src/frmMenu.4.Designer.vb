@@ -1,0 +1,53 @@
+Partial Class frmMenu
+    Inherits DevExpress.XtraBars.Ribbon.RibbonForm
+
+    Friend WithEvents rbtRepValor As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rbtRepMovi As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rbtRepReserva As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rbtLibroINV As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rbtRepConso As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RibbonPage3 As DevExpress.XtraBars.Ribbon.RibbonPage
+    Friend WithEvents rbtCosto As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rbtCostoVta As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rbtDetalleVta As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rbtLibroCOM As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rbtComision As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rbtFacOrd As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rbtOrdenPen As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rbtLibroVEN As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RibbonPageGroup24 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents rbtLisAjusINV As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rbtIGTF As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rbtEstComp As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RibbonPage2 As DevExpress.XtraBars.Ribbon.RibbonPage
+    Friend WithEvents BarHeaderItem1 As DevExpress.XtraBars.BarHeaderItem
+    Friend WithEvents RepositoryItemTextEdit1 As DevExpress.XtraEditors.Repository.RepositoryItemTextEdit
+    Friend WithEvents rbtDepositos As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rbtTipoPro As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RibbonPageGroup27 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents rbtComi As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RibbonPageGroup28 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents rbtHisVetas As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rbtPrintFiscal As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RibbonPageGroup29 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents Timer1 As System.Windows.Forms.Timer
+    Friend WithEvents Timer2 As System.Windows.Forms.Timer
+    Friend WithEvents RibbonPageGroup30 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents RibbonPageGroup31 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents RibbonPageGroup32 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents rbtPerfiles As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rbtCambioClave As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rbtAjusteReservas As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rbtMantArch As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rbtRespaldo As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rbtConfiguracion As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RibbonPageGroup25 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents RibbonPageGroup26 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents RibbonPageGroup33 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents RepositoryItemTextEdit2 As DevExpress.XtraEditors.Repository.RepositoryItemTextEdit
+    Friend WithEvents txtPeriodo As DevExpress.XtraBars.BarStaticItem
+    Friend WithEvents txtFecha As DevExpress.XtraBars.BarHeaderItem
+    Friend WithEvents BarHeaderItem3 As DevExpress.XtraBars.BarHeaderItem
+    Friend WithEvents WorkspaceManager1 As DevExpress.Utils.WorkspaceManager
+    Friend WithEvents rbtCargorEmpl As DevExpress.XtraBars.BarButtonItem
+End Class

@@ -1,0 +1,53 @@
+Partial Class frmMenu
+    Inherits DevExpress.XtraBars.Ribbon.RibbonForm
+
+    Friend WithEvents rbtControlAsistencia As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rbtConsultaAsistencia As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents Twiter32 As System.Windows.Forms.PictureBox
+    Friend WithEvents Twiter64 As System.Windows.Forms.PictureBox
+    Friend WithEvents Facebook64 As System.Windows.Forms.PictureBox
+    Friend WithEvents Facebook32 As System.Windows.Forms.PictureBox
+    Friend WithEvents instagram32 As System.Windows.Forms.PictureBox
+    Friend WithEvents instagram64 As System.Windows.Forms.PictureBox
+    Friend WithEvents tiktok32 As System.Windows.Forms.PictureBox
+    Friend WithEvents tiktok64 As System.Windows.Forms.PictureBox
+    Friend WithEvents youtube32 As System.Windows.Forms.PictureBox
+    Friend WithEvents youtube64 As System.Windows.Forms.PictureBox
+    Friend WithEvents whatsapp64 As System.Windows.Forms.PictureBox
+    Friend WithEvents whatsapp32 As System.Windows.Forms.PictureBox
+    Friend WithEvents Panel2 As System.Windows.Forms.Panel
+    Friend WithEvents telegram32 As System.Windows.Forms.PictureBox
+    Friend WithEvents telegram64 As System.Windows.Forms.PictureBox
+    Friend WithEvents Panel3 As System.Windows.Forms.Panel
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents Label20 As System.Windows.Forms.Label
+    Friend WithEvents Label21 As System.Windows.Forms.Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Picture2 As System.Windows.Forms.PictureBox
+    Friend WithEvents txtNomUser As DevExpress.XtraBars.BarStaticItem
+    Friend WithEvents txtValorDivisa As DevExpress.XtraBars.BarStaticItem
+    Friend WithEvents PictureBox2 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents BarButtonItem1 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItem2 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItem3 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Frame4 As System.Windows.Forms.Panel
+    Friend WithEvents Text2 As System.Windows.Forms.TextBox
+    Friend WithEvents Label51 As System.Windows.Forms.Label
+    Friend WithEvents ProgressBar1 As System.Windows.Forms.ProgressBar
+    Friend WithEvents rbtRepEntrada As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rbtRepSalidas As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rbtRepProVen As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rbtRepProSinRota As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItem4 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rbtOrdenDes As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rbtRepProveedo As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RibbonPageGroup2 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents rbtRepDpto As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rbtFiscal As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RibbonPage4 As DevExpress.XtraBars.Ribbon.RibbonPage
+    Friend WithEvents RibbonPageGroup35 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+End Class

@@ -1,0 +1,211 @@
+Imports ADODB
+Partial Public Class frmPedidoTaller
+    Inherits System.Windows.Forms.Form
+
+
+    Public Sub GrabaRegBD()
+        If TabControl1.SelectedIndex = 1 Then
+            Dim IncompletoSiniestro As Boolean = False
+            For Each Row As DataGridViewRow In DataGridView1.Rows
+                Dim valor As String = Convert.ToString(Row.Cells(0).Value)
+                If valor <> Nothing Or valor <> "" Then IncompletoSiniestro = True
+            Next
+            If IncompletoSiniestro = False Then Exit Sub
+        End If
+        DataGridView1.Focus()
+        Dim currentCell = DataGridView1.CurrentCell
+        Dim columna = currentCell.ColumnIndex
+        Dim fila = currentCell.RowIndex
+
+        Dim accion As Boolean = False
+        'Opción para validar último Nro. de Orden
+        If Not Modifica Then ValidUltOrden()
+
+        Try
+            Dim MonVenta, DesVenta, ImpVenta As Double
+            Dim mCodigo, mEstatus As String
+            Dim mBasImp, mImpArti, mBasDesc, mDescArti As Double
+            Dim mTipoImp As String
+            Dim mPvpNeto As Double
+            Dim mCant, ImpArti, TotDesItem, BaseDesc As Double
+            Dim mCantTxt As String
+            Dim mTipoArti As Integer
+            Dim Rs As Recordset
+
+            MonVenta = Convert.ToDouble(txtTotal.Text)
+            DesVenta = Convert.ToDouble(txtDescuento.Text)
+            ImpVenta = Convert.ToDouble(txtImpuesto.Text)
+
+            Rs = ConexionesBD.Rs
+            'Grabar registro en tabla SUORD
+            Rs.Open("SELECT *FROM SUORD WHERE NRO_ORDEN = '" & SqlText(lblUlt_Orden.Text) & "' and CEDULA = '" & txtCedula.Text.Replace("'", "''") & "'", ConexionesBD.Cn)
+            If Rs.EOF Then
+                If PrivINC = "Y" Then
+                    Cn.Execute("INSERT INTO SUORD (COD_SUC,NRO_ORDEN,TIPO_ORDEN,FEC_ORDEN,FEC_OFREC,T_CLIENTE,NOM_CLIE,CEDULA,MON_VEN,DES_VEN,IMPUESTO,SALDO,COD_EMP,COD_OPT,CON_VENT,NRO_CARGA,STATUS_VTAS,CLIENTE) Values ('" _
+                & SqlText(innCod_Suc) & "','" & SqlText(lblUlt_Orden.Text) & "','" & xTpoLente & "','" & Today() & "','" & DateTimePicker1.Value & "','" & SqlText(xTpoClient) & "','" & SqlText(xNombrePac _
+                & " " & xApelliPac) & "','" & txtCedula.Text.Replace("'", "''") & "','" & MonVenta & "','" & DesVenta & "','" & ImpVenta & "','" & MonVenta & "','" & SqlText(xCodVended) & "','" & SqlText(xCodMedico) & "','" & "A" _
+                & "','" & 0 & "','" & "A" & "','" & SqlText(xCodClient) & "')")
+
+                    Cn.Execute("INSERT INTO AUDITORIA (PROCESO,ACCION,TIPO,NRO_TRANSACCION,NRO_VENTA,NRO_FACTURA,MONTO,IMPUESTO,TOTAL,FEC_ING,HOR_ING,USUARIO) " _
+                & "VALUES ('" & SqlText(Text) & "','" & "REGISTRO NUEVO" & "','" & "Pedido" & "','" & SqlText(lblUlt_Orden.Text) & "',null,null,'" & Convert.ToDouble(txtGravable.Text) + Convert.ToDouble(txtExento.Text) & "','" _
+                & Convert.ToDouble(txtImpuesto.Text) & "','" & Convert.ToDouble(txtTotal.Text) & "', '" & Today.ToShortDateString & "', '" & TimeOfDay.ToString("HH:mm:ss") & "', '" _
+                & SqlText(innCod_Usu & "-" & innNom_Usu) & "')")
+
+                    Cn.Execute("INSERT INTO AUDITORIA (PROCESO,ACCION,TIPO,NRO_TRANSACCION,NRO_VENTA,NRO_FACTURA,MONTO,IMPUESTO,TOTAL,FEC_ING,HOR_ING,USUARIO) " _
+                & "VALUES ('" & ".:. Cuentas por Cobrar .:." & "','" & "REGISTRO NUEVO" & "','" & "Pedido" & "','" & SqlText(lblUlt_Orden.Text) & "',null,null,'" & Convert.ToDouble(txtGravable.Text) + Convert.ToDouble(txtExento.Text) & "','" _
+                & Convert.ToDouble(txtImpuesto.Text) & "','" & Convert.ToDouble(txtTotal.Text) & "', '" & Today.ToShortDateString & "', '" & TimeOfDay.ToString("HH:mm:ss") & "', '" _
+                & SqlText(innCod_Usu & "-" & innNom_Usu) & "')")
+
+                    If Modifica = False Then
+                        Cn.Execute("Update Control set Ult_Orden = '" & SqlText(lblUlt_Orden.Text) & "' where Cod_Suc = '" & SqlText(innCod_Suc) & "'")
+                    End If
+                    If accion = False Then accion = True
+                ElseIf PrivINC = "N" Then
+                    MsgBox("Acción denegada, usuario sin privilegio, comuníquese con el administrador del sistema...", vbInformation)
+                End If
+            ElseIf Not Rs.EOF Then
+                Dim MonVend, DesVend, ImpVend, SalMone As Double
+                MonVend = FormatNumber(txtTotal.Text, 2)
+                DesVend = FormatNumber(txtDescuento.Text, 2)
+                ImpVend = FormatNumber(txtImpuesto.Text, 2)
+                SalMone = FormatNumber(txtTotal.Text, 2) - xSaldoOrd
+
+                If PrivMOD = "Y" Then
+                    Cn.Execute("Update SUORD SET COD_EMP = '" & SqlText(xCodVended) & "', COD_OPT = '" & SqlText(xCodMedico) & "', TIPO_ORDEN = '" & xTpoLente & "', FEC_OFREC = '" & DateTimePicker1.Value _
+                & "', T_CLIENTE = '" & SqlText(xTpoClient) & "', MON_VEN = '" & MonVend & "', DES_VEN = '" & DesVend & "', IMPUESTO = '" & ImpVend & "', SALDO = '" & SalMone _
+                & "', CLIENTE = '" & SqlText(xCodClient) & "', USU_MODIFICA = '" & SqlText(innCod_Usu) & "' WHERE NRO_ORDEN = '" & SqlText(lblUlt_Orden.Text) & "' and CEDULA = '" & txtCedula.Text.Replace("'", "''") & "'")
+
+                    Cn.Execute("INSERT INTO AUDITORIA (PROCESO,ACCION,TIPO,NRO_TRANSACCION,NRO_VENTA,NRO_FACTURA,MONTO,IMPUESTO,TOTAL,FEC_ING,HOR_ING,USUARIO) " _
+                & "VALUES ('" & SqlText(Text) & "','" & "REGISTRO MODIFICADO" & "','" & "Pedido" & "','" & SqlText(lblUlt_Orden.Text) & "',null,null,'" & Convert.ToDouble(txtGravable.Text) + Convert.ToDouble(txtExento.Text) & "','" _
+                & Convert.ToDouble(txtImpuesto.Text) & "','" & Convert.ToDouble(txtTotal.Text) & "', '" & Today.ToShortDateString & "', '" & TimeOfDay.ToString("HH:mm:ss") & "', '" _
+                & SqlText(innCod_Usu & "-" & innNom_Usu) & "')")
+
+                    If accion = False Then accion = True
+                ElseIf PrivMOD = "N" Then
+                    MsgBox("Acción denegada, usuario sin privilegio, comuníquese con el administrador del sistema...", vbInformation)
+                End If
+            End If
+            Rs.Close()
+            Rs = Nothing
+
+            'Grabar registro en tabla SUORD_1
+            Dim CantRese As Double
+            For Each Row As DataGridViewRow In DataGridView1.Rows
+                mCodigo = Convert.ToString(Row.Cells(0).Value).Replace("'", "''")
+                If mCodigo <> Nothing Then
+                    mEstatus = Convert.ToString(Row.Cells(2).Value).Replace("'", "''")
+                    mCantTxt = CStr(Convert.ToDouble(Row.Cells(3).Value))
+                    mPvpNeto = Convert.ToDouble(Row.Cells(4).Value)
+                    mBasImp = Convert.ToDouble(Row.Cells(6).Value)
+                    mImpArti = Convert.ToDouble(Row.Cells(8).Value)
+                    mTipoArti = Convert.ToInt32(Row.Cells(9).Value)
+                    If mTipoArti = "8" Then mTipoImp = "A" Else mTipoImp = "N"
+
+                    ImpArti = mPvpNeto * CDbl(mCantTxt)
+                    If mBasImp <> Nothing Then
+                        mDescArti = ImpArti * mBasImp / 100 'Monto por concepto de descuento
+                    Else : mDescArti = 0
+                    End If
+
+                    If mImpArti <> Nothing Then
+                        BaseDesc = ImpArti - mDescArti
+                        mBasDesc = BaseDesc * mImpArti / 100 'Monto por concepto de impuesto
+                    Else : mBasDesc = 0
+                    End If
+                    TotDesItem = ImpArti - mDescArti + mBasDesc
+
+                    mPvpNeto = FormatNumber(mPvpNeto, 2, TriState.False)
+                    mDescArti = FormatNumber(mDescArti, 2, TriState.False)
+                    mBasImp = FormatNumber(mBasImp, 2, TriState.False)
+                    mBasDesc = FormatNumber(mBasDesc, 2, TriState.False)
+                    mImpArti = FormatNumber(mImpArti, 2, TriState.False)
+                    ImpArti = FormatNumber(ImpArti, 2, TriState.False)
+                    TotDesItem = FormatNumber(TotDesItem, 2, TriState.False)
+
+
+                    Rs = ConexionesBD.Rs
+                    Rs.Open("SELECT *FROM SUORD_1 WHERE NRO_ORDEN = '" & SqlText(lblUlt_Orden.Text) & "' and COD_ARTI = '" & mCodigo & "'", ConexionesBD.Cn)
+                    If Rs.EOF Then
+                        If PrivINC = "Y" Then
+                            mCant = Convert.ToDouble(mCantTxt)
+                            Cn.Execute("INSERT INTO SUORD_1 (COD_SUC,TIPO_ORDEN,NRO_ORDEN,COD_ARTI,CAN_ARTI,TIP_ARTI,PVP_ARTI,P_IMPUESTO,B_IMPUESTO,TIPO_DESC,B_DESC,P_DESC,PVP_BRUTO,PVP_NETO,TIPO_PRO,DES_ARTI,TIPO_DIVI,TASA_CAMB) Values ('" _
+                            & SqlText(innCod_Suc) & "','" & xTpoLente & "','" & SqlText(lblUlt_Orden.Text) & "','" & mCodigo & "','" & mCant & "','" & mTipoImp & "','" & mPvpNeto _
+                            & "','" & mImpArti & "','" & mBasDesc & "','" & 0 & "','" & mDescArti & "','" & mBasImp & "','" & ImpArti & "','" & TotDesItem & "','" & mTipoArti & "','" & mEstatus _
+                            & "','" & SqlText(xCodDivisa) & "','" & xTasaVigen & "')")
+                            If accion = False Then accion = True
+                        ElseIf PrivINC = "N" Then
+                            MsgBox("Acción denegada, usuario sin privilegio, comuníquese con el administrador del sistema...", vbInformation)
+                        End If
+                    ElseIf Not Rs.EOF Then
+                        If PrivMOD = "Y" Then
+                            If mEstatus = "Eliminando" Then
+                                Cn.Execute("DELETE FROM SUORD_1 WHERE NRO_ORDEN = '" & SqlText(lblUlt_Orden.Text) & "' and COD_ARTI = '" & mCodigo & "'")
+                                If accion = False Then accion = True
+                            Else
+                                Cn.Execute("Update SUORD_1 SET CAN_ARTI = '" & Convert.ToDouble(mCantTxt) _
+                        & "', PVP_ARTI = '" & mPvpNeto & "', P_IMPUESTO = '" & mImpArti & "', B_IMPUESTO = '" & mBasDesc & "', B_DESC = '" & mDescArti _
+                        & "', P_DESC = '" & mBasImp & "', PVP_BRUTO = '" & ImpArti & "', PVP_NETO = '" & TotDesItem & "' WHERE NRO_ORDEN = '" & SqlText(lblUlt_Orden.Text) _
+                        & "' and COD_ARTI = '" & mCodigo & "'")
+                                If accion = False Then accion = True
+                            End If
+                        ElseIf PrivMOD = "N" Then
+                            MsgBox("Acción denegada, usuario sin privilegio, comuníquese con el administrador del sistema...", vbInformation)
+                        End If
+                    End If
+                    Rs.Close()
+                    Rs = Nothing
+
+                    If PrivMOD = "Y" Or PrivINC = "Y" Then
+                        Dim SqlCantR As String = "SELECT *FROM PRODUCTO WHERE COD_ARTI = '" & mCodigo & "' and INVENTARIO = 'I'"
+                        Rs = ConexionesBD.Rs
+                        Rs.Open(SqlCantR, ConexionesBD.Cn)
+                        If Not Rs.EOF Then
+                            If Not IsDBNull(Rs.Fields("CAN_RESE").Value) Then
+                                CantRese = Rs.Fields("CAN_RESE").Value
+                            Else : CantRese = 0
+                            End If
+                            Cn.Execute("Update Producto set CAN_RESE = '" & CantRese + mCant & "' WHERE COD_ARTI = '" & mCodigo & "'")
+                        End If
+                        Rs.Close()
+                        Rs = Nothing
+                    End If
+
+                    mCant = Nothing
+                    mCantTxt = Nothing
+                    mPvpNeto = Nothing
+                    mDescArti = Nothing
+                    mBasImp = Nothing
+                    mBasDesc = Nothing
+                    mImpArti = Nothing
+                    mTipoArti = Nothing
+                    ImpArti = Nothing
+                    TotDesItem = Nothing
+                    CantRese = Nothing
+                End If
+            Next
+
+            GrabaSiniestro()
+
+            If xIrDesglose = True Then
+                IraForm1()
+            ElseIf xIrDesglose = False Then
+                If accion = True Then
+                    If Modifica = False Then
+                        RepOrden()
+                    ElseIf Modifica = True Then
+                        MsgBox("Orden Actualizada satisfactoriamente", vbInformation)
+                    End If
+                End If
+            End If
+
+        Catch ex As Exception
+            MessageBox.Show(Err.Description)
+        End Try
+
+    End Sub
+
+    Private Shared Function SqlText(ByVal value As Object) As String
+        Return Convert.ToString(value).Replace("'", "''")
+    End Function
+
+End Class

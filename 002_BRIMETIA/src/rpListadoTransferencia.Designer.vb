@@ -1,0 +1,77 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class rpListadoTransferencia
+    Inherits System.Windows.Forms.Form
+
+    'Form reemplaza a Dispose para limpiar la lista de componentes.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Requerido por el Diseñador de Windows Forms
+    Private components As System.ComponentModel.IContainer
+
+    'NOTA: el Diseñador de Windows Forms necesita el siguiente procedimiento
+    'Se puede modificar usando el Diseñador.
+    'No lo modifique con el editor de código.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+        Dim ReportDataSource1 As Microsoft.Reporting.WinForms.ReportDataSource = New Microsoft.Reporting.WinForms.ReportDataSource()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(rpListadoTransferencia))
+        Me.ReportViewer1 = New Microsoft.Reporting.WinForms.ReportViewer()
+        Me.dsListadoChequera = New BRIMETIA.dsListadoChequera()
+        Me.TeEdoP_1BindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        CType(Me.dsListadoChequera, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.TeEdoP_1BindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'ReportViewer1
+        '
+        Me.ReportViewer1.Dock = System.Windows.Forms.DockStyle.Fill
+        ReportDataSource1.Name = "DataSet1"
+        ReportDataSource1.Value = Me.TeEdoP_1BindingSource
+        Me.ReportViewer1.LocalReport.DataSources.Add(ReportDataSource1)
+        Me.ReportViewer1.LocalReport.ReportEmbeddedResource = "BRIMETIA.ListadoTransferencia.rdlc"
+        Me.ReportViewer1.Location = New System.Drawing.Point(0, 0)
+        Me.ReportViewer1.Name = "ReportViewer1"
+        Me.ReportViewer1.Size = New System.Drawing.Size(651, 280)
+        Me.ReportViewer1.TabIndex = 0
+        '
+        'dsListadoChequera
+        '
+        Me.dsListadoChequera.DataSetName = "dsListadoChequera"
+        Me.dsListadoChequera.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
+        '
+        'TeEdoP_1BindingSource
+        '
+        Me.TeEdoP_1BindingSource.DataMember = "TeEdoP_1"
+        Me.TeEdoP_1BindingSource.DataSource = Me.dsListadoChequera
+        '
+        'rpListadoTransferencia
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(651, 280)
+        Me.Controls.Add(Me.ReportViewer1)
+        Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
+        Me.KeyPreview = True
+        Me.Name = "rpListadoTransferencia"
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.Text = ".:. Relación de Transferencia .:."
+        Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
+        CType(Me.dsListadoChequera, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.TeEdoP_1BindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+
+    End Sub
+    Friend WithEvents ReportViewer1 As Microsoft.Reporting.WinForms.ReportViewer
+    Friend WithEvents TeEdoP_1BindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents dsListadoChequera As BRIMETIA.dsListadoChequera
+End Class
