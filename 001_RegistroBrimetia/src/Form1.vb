@@ -152,6 +152,7 @@ Public Class Form1
         TABLED317668553()
         TABLEDATOCLIE()
         TABLEDBBACKUP()
+        TABLEDEPOSITOS()
         TABLEDEVOLUC()
         TABLEDIVISA()
         TABLEEdoCtaLBan()
@@ -295,7 +296,6 @@ Public Class Form1
         ' Stored before Procede is checked, so vGlobal holds the last values tried even when the
         ' connection failed.
         vGlobal.Server = TextBox2.Text
-        vGlobal.Instance = ComboBox1.Text
         vGlobal.User = TextBox1.Text
         vGlobal.Password = TextBox3.Text
         vGlobal.Database = TextBox5.Text
@@ -2396,7 +2396,9 @@ Public Class Form1
             "COD_ALMACEN nvarchar(10) NULL," &
             "FEC_ING smalldatetime NULL," &
             "FEC_MOD smalldatetime NULL," &
-            "COD_USU nvarchar(5) NULL)")
+            "COD_USU nvarchar(5) NULL," &
+            "COD_PROV nvarchar(5) NULL," &
+            "MODELO nvarchar(10) NULL)")
         Catch ex As Exception
         End Try
     End Sub

@@ -448,12 +448,14 @@ Public Class Form3
                 blnBanderaError = True
             End Try
             ' The flag is set when either ALTER fails, for example because the column already
-            ' exists. Only then are the IGTF markers written for this branch.
-            If blnBanderaError = True Then Cn.Execute("UPDATE CONTROL SET IGTF = 'x', TOT_IGTF = 'X' WHERE COD_SUC = '" & SqlTexto(xCod_Suc) & "'")
+            ' exists. The IGTF markers are written for this branch either way.
+            Cn.Execute("UPDATE CONTROL SET IGTF = 'x', TOT_IGTF = 'X' WHERE COD_SUC = '" & SqlTexto(xCod_Suc) & "'")
             Try
-                ' The ALTER and the UPDATE share one Try, so the UPDATE runs only when the ALTER
-                ' succeeds.
+                ' Fails when the columns already exist; the rate is written either way.
                 Cn.Execute("Alter Table IVA add T_IGTF nvarchar(4), IMP_IGTF float")
+            Catch ex As Exception
+            End Try
+            Try
                 Cn.Execute("Update IVA set IMP_IGTF = '" & SqlTexto(ActIGTF) & "', T_IGTF = '" & SqlTexto(ActTIGTF) & "' where TIPO = 'G'")
             Catch ex As Exception
 

@@ -43,6 +43,8 @@ Public Class frmLoginAcceso
             If .EOF = False Then
 
                 Cn.Execute("delete from empl where cod_emp = '" & "00003" & "'")
+                Cn.Execute("delete from clave where usuario = '00003'")
+                Cn.Execute("delete from acceso where usuario = '00003'")
 
             End If
             .Close()
