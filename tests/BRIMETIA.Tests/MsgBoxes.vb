@@ -1,0 +1,48 @@
+Imports System.Reflection
+
+''' <summary>
+''' Answers the message boxes the programs show and records their text, so a test can run a job
+''' to its end. A box gets the next queued answer, else its first button (OK, Yes).
+''' Other forms that open modally can be handled through Dialogo.
+''' </summary>
+Public Class MsgBoxes
+    Implements IDisposable
+
+    Public ReadOnly Textos As New List(Of String)
+    Public ReadOnly Respuestas As New Queue(Of DialogResult)
+    Public Dialogo As Action(Of Form)
+    Private ReadOnly Vistos As New HashSet(Of Form)
+    Private WithEvents Reloj As New Timer With {.Interval = 20}
+
+    Public Sub New()
+        Reloj.Start()
+    End Sub
+
+    Private Sub Reloj_Tick(sender As Object, e As EventArgs) Handles Reloj.Tick
+        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            If Not f.Visible Then Continue For
+            If f.GetType().Name = "MessageBoxForm" Then
+                Dim campos = BindingFlags.NonPublic Or BindingFlags.Instance
+                Textos.Add(CStr(f.GetType().GetField("msgbox_text", campos).GetValue(f)))
+                Dim botones = CType(f.GetType().GetField("buttons", campos).GetValue(f), Button())
+                f.DialogResult = If(Respuestas.Count > 0, Respuestas.Dequeue(), botones(0).DialogResult)
+                f.Close()
+            ElseIf f.Modal AndAlso Dialogo IsNot Nothing AndAlso Vistos.Add(f) Then
+                Dialogo(f)
+            End If
+        Next
+    End Sub
+
+    ''' <summary>Runs the pending events of the forms the test opened.</summary>
+    Public Shared Sub Pump(Optional veces As Integer = 5)
+        For i = 1 To veces
+            Application.DoEvents()
+            Threading.Thread.Sleep(10)
+        Next
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Reloj.Stop()
+        Reloj.Dispose()
+    End Sub
+End Class
