@@ -1,25 +1,7 @@
 Partial Public Class frmDevVtas
     Inherits System.Windows.Forms.Form
 
-    Dim Ult_Sob, Nro_Docu, Ult_Fac As Integer,
-        Valic_Fac, Valic_Ord As Boolean,
-        TPO, T_Cliente, Direccion, Aten, Entr,
-        Opto, Emp1, Emp2, Emp3 As String,
-        FecFact As Date,
-        xContVtas As String,
-        VAL_ULT_PAGO As Boolean,
-        ValiNroDoc As String,
-        Act_InvVa As Boolean,
-        BusMoneda As String,
-        BusMonLoc As Boolean,
-        Opc_Mot As Integer,
-        BusSerImp As String,
-        Nro_Ref_Con As Double,
-        Loc_Fec As String,
-        Ult_Cred As Integer,
-        sIMP_TIGTF As String,
-        sIMP_IGTF, sPagosDiv, mIGTF, BaseIGTF As Double,
-        xCelAlter As Boolean
+    Dim Ult_Sob As Integer
 
 
     ''' <summary>

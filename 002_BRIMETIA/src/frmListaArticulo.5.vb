@@ -453,13 +453,4 @@ Partial Public Class frmListaArticulo
         End Try
     End Sub
 
-    ''' <summary>
-    ''' Doubles every single quote so the value stays inside its quoted SQL literal; for example,
-    ''' A'B becomes A''B. Convert.ToString turns Nothing and DBNull into an empty string, so null
-    ''' fields are written as ''.
-    ''' </summary>
-    Private Function SqlTexto(ByVal valor As Object) As String
-        Return Replace(Convert.ToString(valor), "'", "''")
-    End Function
-
 End Class
