@@ -205,8 +205,7 @@ Namespace DevExpress.XtraBars.Ribbon
         Private Sub ShowItems()
             Dim left = ItemLinks.Where(Function(l) Not IsRight(l.Item))
             Dim right = ItemLinks.Where(Function(l) IsRight(l.Item))
-            RibbonControl.ShowLinks(Me, left.Concat(right).ToList(),
-                                    Function() New ToolStripStatusLabel() With {.BorderSides = ToolStripStatusLabelBorderSides.Right})
+            RibbonControl.ShowLinks(Me, left.Concat(right).ToList(), Function() New ToolStripStatusLabel())
             Items.Insert(left.Count(), New ToolStripStatusLabel() With {.Spring = True})
         End Sub
 

@@ -111,12 +111,12 @@ Namespace DevExpress.XtraBars
         End Sub
 
         Private Sub Show(ByVal tsi As ToolStripItem)
-            ' A ribbon button puts its caption on two lines, as the ribbon does with large buttons.
+            ' A large ribbon button puts its caption on two lines, as the ribbon does.
             If TypeOf tsi.Owner Is Ribbon.RibbonPageStrip AndAlso _largeGlyph IsNot Nothing Then
                 Dim text = _caption.Trim()
                 Dim cut = text.IndexOf(" "c, text.Length \ 2)
                 If cut < 0 Then cut = text.LastIndexOf(" "c)
-                tsi.Text = If(cut < 0, text, text.Substring(0, cut) & vbLf & text.Substring(cut + 1))
+                tsi.Text = If(cut < 0, text & vbLf & " ", text.Substring(0, cut) & vbLf & text.Substring(cut + 1))
                 tsi.Image = _largeGlyph
             Else
                 tsi.Text = _caption

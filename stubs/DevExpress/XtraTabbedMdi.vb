@@ -80,9 +80,9 @@ Namespace DevExpress.XtraTabbedMdi
             client = found
             AddHandler client.ControlAdded, Sub(s, e) AddPage(CType(e.Control, Form))
             AddHandler client.ControlRemoved, Sub(s, e) RemovePage(CType(e.Control, Form))
-            ' The tab row sits on top of the client area.
+            ' The tab row is docked last, so it sits under the other bars, on top of the client area.
             _mdiParent.Controls.Add(strip)
-            _mdiParent.Controls.SetChildIndex(strip, _mdiParent.Controls.GetChildIndex(client))
+            _mdiParent.Controls.SetChildIndex(strip, 0)
         End Sub
 
         Private Sub AddPage(ByVal child As Form)
