@@ -1,0 +1,6 @@
+' Stand-in for FacturaElectronicaHKA (The Factory HKA's electronic-invoice library): Form1.11 only imports
+' FacturaElectronicaHKA.HKADemoFE and calls nothing in it.
+Namespace FacturaElectronicaHKA.HKADemoFE
+    Friend Module Importado
+    End Module
+End Namespace
