@@ -9,10 +9,9 @@ Partial Public Class frmMenu
 
     ''' <summary>
     ''' The fiscal printer fields below are declared with Dim, so at class level they are Private to
-    ''' this form. They start as Nothing, so Impresora must be assigned before any report code calls
-    ''' through it.
+    ''' this form. Impresora is created with the form, like the other forms' printer objects.
     ''' </summary>
-    Dim Impresora As Tfhka
+    Dim Impresora As New Tfhka
     ''' <summary>
     ''' A Boolean field starts as False, so a check made before any printer call has run reads as a
     ''' failed response.
