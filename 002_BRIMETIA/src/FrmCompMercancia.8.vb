@@ -440,4 +440,83 @@ Partial Public Class frmCompMercancia
     Private Sub txtCodProv_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtCodProv.TextChanged
 
     End Sub
+#Region "Pre-Carga"
+    ''' <summary>
+    ''' Saves the receipt being entered in SIPEDPRE so it can be loaded later. A new pre-load takes
+    ''' the next receipt number and reserves it in CONTROL, as Guardar skips both for a pre-load.
+    ''' </summary>
+    Private Sub btPreCarga_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btPreCarga.Click
+        If xPedidoProvienePrecarga = False Then Bus_Ult_Recp()
+        Bus_Fac_Proc()
+        ValidarCarga()
+        If txtCodProv.Text = vbNullString Or txtFactura.Text = vbNullString Or txtControl.Text = vbNullString Then
+            MsgBox("Existen errores de carga, favor verifique los iconos en rojo", MsgBoxStyle.Information)
+        ElseIf Procede = True Then
+            Try
+                CrearComando("DELETE FROM SIPEDPRE WHERE NRO_PEDI = ?", lblUlt_Recep.Text).Execute()
+                For Each row As DataGridViewRow In DataGridView1.Rows
+                    If Convert.ToString(row.Cells(0).Value) <> vbNullString Then
+                        Dim Cos_Tot As Double = Math.Round(Convert.ToDouble(row.Cells(4).Value) * Convert.ToDouble(row.Cells(3).Value), 2)
+                        CrearComando("INSERT INTO SIPEDPRE (COD_SUC,NRO_PEDI,COD_ARTI,DES_ARTI,CAN_ARTI,COST_UNI,COST_TOT,P_IMPUESTO,B_IMPUESTO,COD_PROV,NRO_FACT,NRO_ORDEN,FECHA," &
+                                     "TIPO_DIVI,TASA_CAMB,CONTROL,NOM_PROV,P_DESC,B_DESC,CD_PAGO,USUARIO,STA_ENTRADA,FECHA_FACT) VALUES (?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?)",
+                                     innCod_Suc, lblUlt_Recep.Text, row.Cells(0).Value, Mid(Convert.ToString(row.Cells(2).Value), 1, 250), Convert.ToDouble(row.Cells(3).Value),
+                                     Convert.ToDouble(row.Cells(4).Value), Cos_Tot, Convert.ToDouble(row.Cells(8).Value), Math.Round(Cos_Tot * Convert.ToDouble(row.Cells(8).Value) / 100, 2),
+                                     txtCodProv.Text, txtFactura.Text, txtOrden.Text, Today, xCodDivisa, xTasaVigen, txtControl.Text, txtProveedor.Text,
+                                     Convert.ToDouble(row.Cells(6).Value), Math.Round(Cos_Tot * Convert.ToDouble(row.Cells(6).Value) / 100, 2), Convert.ToDouble(txtDiaVence.Text),
+                                     innCod_Usu, Sta_Entra, DateTimePicker1.Value.Date).Execute()
+                    End If
+                Next
+                If xPedidoProvienePrecarga = False Then CrearComando("Update Control set Ult_N_Rece = ? where Cod_Suc = ?", Ult_Rece, innCod_Suc).Execute()
+                CrearComando("DELETE FROM SIPEDC WHERE Cod_Prov = ? and nro_fact = ?", txtCodProv.Text, txtFactura.Text).Execute()
+                MsgBox("Pre-Carga ingresada de forma satisfactoria", vbInformation)
+                xStatuPreCarga = "A"
+                xPrinter()
+                Limpiar()
+            Catch ex As Exception
+                MessageBox.Show(Err.Description)
+            End Try
+        End If
+    End Sub
+
+    Private Sub DataGridView3_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView3.CellClick
+        If e.RowIndex >= 0 Then xPedidoPrecarga = Convert.ToString(DataGridView3.Rows(e.RowIndex).Cells(0).Value)
+    End Sub
+
+    Private Sub DataGridView3_CellDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView3.CellDoubleClick
+        If e.RowIndex < 0 Then Exit Sub
+        xPedidoPrecarga = Convert.ToString(DataGridView3.Rows(e.RowIndex).Cells(0).Value)
+        ' The report reads a loaded pre-load from SIPEDPRE until Guardar turns it into a receipt.
+        xStatuPreCarga = "A"
+        DataGridView1.Rows.Clear()
+        Bus_PreCarga()
+    End Sub
+
+    Private Sub btEliminaPreCarga_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btEliminaPreCarga.Click
+        ' Only the user's own pre-loads are deleted; the list is then read again.
+        If MessageBox.Show("ADVERTENCIA... Estas seguro de eliminar la Pre-Carga Nro. " & xPedidoPrecarga & "? ", " Eliminando registro", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
+            CrearComando("DELETE FROM SIPEDPRE WHERE COD_PROV = ? AND NRO_PEDI = ? AND USUARIO = ?", txtCodProv.Text, xPedidoPrecarga, innCod_Usu).Execute()
+            SelPreCarga()
+        End If
+    End Sub
+
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        Panel7.Visible = False
+        txtFactura.Focus()
+    End Sub
+
+    ''' <summary>
+    ''' Binds each value as a text parameter, in the order of the ? marks.
+    ''' </summary>
+    Private Function CrearComando(ByVal sql As String, ByVal ParamArray valores() As Object) As ADODB.Command
+        Dim cmd As New ADODB.Command
+        cmd.ActiveConnection = Cn
+        cmd.CommandType = ADODB.CommandTypeEnum.adCmdText
+        cmd.CommandText = sql
+        For Each v As Object In valores
+            Dim s As String = If(v Is Nothing, "", CStr(v))
+            cmd.Parameters.Append(cmd.CreateParameter("", ADODB.DataTypeEnum.adVarWChar, ADODB.ParameterDirectionEnum.adParamInput, Math.Max(1, s.Length), s))
+        Next
+        Return cmd
+    End Function
+#End Region
 End Class

@@ -208,4 +208,158 @@ Partial Public Class frmPedidoTaller
         Return Convert.ToString(value).Replace("'", "''")
     End Function
 
+    ''' <summary>
+    ''' Saves the insurance claim of the order in SUASEG, one row per order, when an insurer or a
+    ''' vehicle was entered on the second tab. The customer is stored as beneficiary.
+    ''' </summary>
+    Sub GrabaSiniestro()
+        If txtCodSeguro.Text = Nothing And txtCodPlaca.Text = Nothing Then Exit Sub
+        CreaComando("DELETE FROM SUASEG WHERE NRO_ORDEN = ?", lblUlt_Orden.Text).Execute()
+        CreaComando("INSERT INTO SUASEG (COD_SEG,PLACA,BENEFICIARIO,POLIZA,SINIESTRO,INFORME,NRO_ORDEN) VALUES (?,?,?,?,?,?,?)", _
+                    txtCodSeguro.Text, txtCodPlaca.Text, xNombrePac & " " & xApelliPac, txtpoliza.Text, txtSiniestro.Text, RichTextBox1.Text, lblUlt_Orden.Text).Execute()
+    End Sub
+
+    ''' <summary>
+    ''' Removes each grid row's quantity from the article's reserved stock.
+    ''' </summary>
+    Sub DevuelveRese()
+        Dim xCanti As Double
+        Dim xCodigo As String
+        Dim Can_Rese As Double
+        DataGridView1.Focus()
+        Try
+            For Each row As DataGridViewRow In DataGridView1.Rows
+                xCodigo = Convert.ToString(row.Cells(0).Value)
+                xCanti = Convert.ToDouble(row.Cells(3).Value)
+                Rs.Open(CreaComando("SELECT *from Producto where Cod_Arti = ? and INVENTARIO = 'I'", xCodigo))
+                If Not Rs.EOF Then
+                    If Not IsDBNull(Rs.Fields("CAN_RESE").Value) Then Can_Rese = Rs.Fields("CAN_RESE").Value Else Can_Rese = 0
+                    CreaComando("Update Producto set CAN_RESE = ? WHERE COD_ARTI = ?", Can_Rese - xCanti, xCodigo).Execute()
+                End If
+                Rs.Close()
+            Next row
+            xDevueRes = False
+        Catch ex As Exception
+            MessageBox.Show(Err.Description)
+        End Try
+    End Sub 'DevuelveRese
+
+    ''' <summary>
+    ''' Every value is bound as a text parameter, in the same order as the "?" marks.
+    ''' </summary>
+    Private Function CreaComando(ByVal sql As String, ByVal ParamArray valores() As Object) As ADODB.Command
+        Dim cmd As New ADODB.Command
+        cmd.ActiveConnection = Cn
+        cmd.CommandType = CommandTypeEnum.adCmdText
+        cmd.CommandText = sql
+        For Each v As Object In valores
+            Dim s As String = If(v Is Nothing, "", CStr(v))
+            cmd.Parameters.Append(cmd.CreateParameter("", DataTypeEnum.adVarWChar, ParameterDirectionEnum.adParamInput, Math.Max(1, s.Length), s))
+        Next
+        Return cmd
+    End Function
+
+    Sub RepOrden()
+        Dim hayOrdenes As Boolean = True
+        Try
+            Rs.Open(CreaComando("SELECT *FROM SUORD WHERE NRO_ORDEN = ?", lblUlt_Orden.Text))
+            If Not Rs.EOF Then
+                If Not (Rs.Fields("TIPO_ORDEN").Value = xTpoLente) Then hayOrdenes = False
+            Else
+                MsgBox("Pedido no existe, , guarde los cambios previos a imprimir", MsgBoxStyle.Information)
+                hayOrdenes = False
+            End If
+            Rs.Close()
+
+            If hayOrdenes Then
+                With rpOrdenes
+                    .txtNroOrden.Text = lblUlt_Orden.Text
+                    .txtCodSuc.Text = Globalvariables.innCod_Suc
+                    .txtCedula.Text = txtCedula.Text
+                    .txtCodVend.Text = xCodVended
+                    .ShowDialog()
+                End With 'Rpt
+            End If
+        Catch ex As Exception
+            MessageBox.Show(Err.Description)
+        End Try
+    End Sub 'RepOrden
+
+    Sub IraForm1()
+        ' Payment is blocked unless the exchange rate was changed today.
+        If Not FecCambioTasa = Today Then
+            MsgBox("Favor actualiza tasa de cambio para preceder", MsgBoxStyle.Information)
+            Return
+        End If
+        With Form1
+            .Cedula.Text = txtCedula.Text
+            .Label3.Text = lblUlt_Orden.Text
+            ' Only the unpaid part is passed on; "PP" for a new order, "OP" for a modified one.
+            .Pago.Text = txtTotal.Text - xSaldoOrd
+            If Modifica = False Then .ConVta.Text = "PP" Else .ConVta.Text = "OP"
+            .txtDscto.Text = txtDescuento.Text
+            .txtExen.Text = txtExento.Text
+            .txtGrab.Text = txtGravable.Text
+            .txtImpu.Text = txtImpuesto.Text
+            .txtTotal.Text = txtTotal.Text
+            .ShowDialog()
+        End With 'Form1
+        Limpiar()
+    End Sub
+
+    Private Sub frmPedidoTaller_KeyUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyUp
+        Dim cellRowIndex As Integer
+        Try
+            If e.KeyCode = Keys.Escape Then
+                Me.Close()
+            ElseIf e.KeyCode = Keys.F2 Then 'Refrescar
+                Limpiar()
+            ElseIf e.KeyCode = Keys.F3 Then 'Consulta
+                bTF3()
+            ElseIf e.KeyCode = Keys.F4 Then 'Cliente
+                bTF4()
+            ElseIf e.KeyCode = Keys.F8 Then 'Cambiar precio
+                Panel5.Visible = True
+                Panel5.Left = 704
+                Panel5.Top = 35
+                txtClave.Focus()
+            ElseIf e.KeyCode = Keys.F9 Then 'Facturar
+                bTF9()
+            ElseIf e.KeyCode = Keys.F10 Then 'Guardar
+                bTf10()
+            ElseIf e.KeyCode = Keys.F11 Then 'Imprimir
+                RepOrden()
+            ElseIf e.KeyCode = Keys.Delete Then 'Eliminar articulo
+                cellRowIndex = DataGridView1.CurrentCell.RowIndex
+                If Modifica = False Then
+                    DataGridView1.Rows.Remove(DataGridView1.CurrentRow)
+                Else
+                    DataGridView1.Rows(cellRowIndex).Cells(2).Value = "Eliminando"
+                    DataGridView1.Rows(cellRowIndex).Cells(3).Value = 0
+                    DataGridView1.Rows(cellRowIndex).Cells(4).Value = 0
+                    DataGridView1.Rows(cellRowIndex).Cells(6).Value = 0
+                    DataGridView1.Rows(cellRowIndex).Cells(7).Value = 0
+                End If
+                CalTotaliza()
+            End If
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    Private Sub frmPedidoTaller_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ConectADO()
+        RadioButton1.Checked = False
+        Limpiar()
+    End Sub
+
+    Private Sub DataGridView1_EditingControlShowing(sender As System.Object, e As System.Windows.Forms.DataGridViewEditingControlShowingEventArgs) Handles DataGridView1.EditingControlShowing
+        ' Column 0 (the article code) is typed in upper case; the editor is reused between cells.
+        Dim tb As TextBox = CType(e.Control, TextBox)
+        If DataGridView1.CurrentCellAddress.X = 0 Then
+            tb.CharacterCasing = CharacterCasing.Upper
+        Else
+            tb.CharacterCasing = CharacterCasing.Normal
+        End If
+    End Sub
+
 End Class

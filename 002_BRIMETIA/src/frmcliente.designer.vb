@@ -1138,6 +1138,7 @@ Partial Class frmcliente
         Me.Controls.Add(Me.Panel1)
         Me.Controls.Add(Me.TextBox1)
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
+        Me.KeyPreview = True
         Me.MinimumSize = New System.Drawing.Size(1013, 600)
         Me.Name = "frmcliente"
         Me.Text = ".:. Clientes .:."

@@ -484,7 +484,20 @@ Public Class frmcliente
     End Sub
 
     Private Sub frmcliente_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyUp
-
+        ' The keys shown on the buttons run the same actions.
+        If e.KeyCode = Keys.Escape Then
+            btSalir_Click(sender, e)
+        ElseIf e.KeyCode = Keys.F2 Then
+            btNuevo_Click(sender, e)
+        ElseIf e.KeyCode = Keys.F3 Then
+            btBusClie_Click(sender, e)
+        ElseIf e.KeyCode = Keys.F8 Then
+            btEliminar_Click(sender, e)
+        ElseIf e.KeyCode = Keys.F11 Then
+            btImprime_Click(sender, e)
+        ElseIf e.KeyCode = Keys.F12 Then
+            btGuarda_Click(sender, e)
+        End If
     End Sub
 
     Private Sub frmcliente_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load

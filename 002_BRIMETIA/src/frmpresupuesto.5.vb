@@ -442,6 +442,30 @@ Partial Public Class frmpresupuesto
         ' The salesperson code is taken as the first five characters of the combo text.
         xCodVended = Mid(cmdVendedor.Text, 1, 5)
     End Sub
+    Private Sub cmbMoneda_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles cmbMoneda.SelectedIndexChanged
+        Try
+            ' Moneda seleccionada: code, symbol and local flag, then the rate of that currency.
+            Dim cmdMoneda As New ADODB.Command
+            cmdMoneda.ActiveConnection = Cn
+            cmdMoneda.CommandText = "Select *from SUMON Where Tip_Moneda = ?"
+            cmdMoneda.Parameters.Append(cmdMoneda.CreateParameter("TIP_MONEDA", ADODB.DataTypeEnum.adVarWChar, ADODB.ParameterDirectionEnum.adParamInput, Math.Max(Len(cmbMoneda.Text), 1), cmbMoneda.Text))
+            Rc.Open(cmdMoneda)
+            If Not Rc.EOF Then
+                xCodDivisa = Rc.Fields("Codigo").Value
+                xSimbolo = Rc.Fields("SIMBOLO").Value
+                If Not IsDBNull(Rc.Fields("MONEDA_LOCAL").Value) Then xTipoMenda = Rc.Fields("MONEDA_LOCAL").Value Else xTipoMenda = Nothing
+            End If
+            Rc.Close()
+            Label11.Text = "Descuento " & xSimbolo
+            Label10.Text = "Exento " & xSimbolo
+            Label9.Text = "Gravable " & xSimbolo
+            Label7.Text = "Impuesto " & xSimbolo
+            Label12.Text = "Total " & xSimbolo
+            Mostrar_Tasa()
+        Catch ex As Exception
+            MessageBox.Show(Err.Description)
+        End Try
+    End Sub
     Private Sub btBusClie_Click(sender As Object, e As EventArgs) Handles btBusClie.Click
         Limpiar()
         Globalvariables.FormAct = 1
