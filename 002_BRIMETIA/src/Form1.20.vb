@@ -126,8 +126,8 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub Frame3_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Frame3.MouseMove
-        ' Leaving the icon for Frame3 hides the payment list and restores Int16.
+    Private Sub Frame3_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Frame3.MouseMove, Me.MouseMove
+        ' Leaving the icon for Frame3 or the form hides the payment list and restores Int16.
         If sIGTF = "x" Then
             Frame6.Visible = False
             Int16.Visible = True
@@ -167,6 +167,105 @@ Partial Public Class Form1
                     DataGridView2.Rows(y).Cells(1).Value = "$" & FormatNumber(.Fields("MON_PAGO").Value, 2)
                     .MoveNext()
                 End While
+                .Close()
+            End With
+        Catch ex As Exception
+            MessageBox.Show(Err.Description)
+        End Try
+    End Sub
+
+    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Try
+            ' The caller fills Label3 (document number), ConVta (condition) and Pago (amount to
+            ' pay), and sets Tpo_Vta, before ShowDialog.
+            Nro_Docu = Label3.Text
+            Con_Doc = ConVta.Text
+            Mon_Pag = Pago.Text
+            ' The detail, progress and divisa-payment panels lie outside the designer's client
+            ' area. They are brought in hidden, and the routines that use them show them.
+            Frame5.Location = New Point(22, 140) : Frame5.Visible = False
+            Frame4.Location = New Point(93, 200) : Frame4.Visible = False
+            Frame6.Location = New Point(269, 280) : Frame6.Visible = False
+            Int24.Visible = False
+            ' The delivery note ([F8] Nota) is offered only when the branch has it enabled.
+            btzcmdNotaEntr.Visible = (xNENTREGA = "x")
+            Bus_Doc()
+            Bus_Corr()
+            Valid_Rif()
+            ' Forma libre takes the next control number read by Bus_Corr. A fiscal printer is
+            ' asked for its state, which Actualiza checks before printing.
+            If Tpo_Imp = "N" Then Control.Text = Nro_Ref_Con
+            If Tpo_Imp = "F" Then
+                If CONFIG_IMP = "PF220" Or CONFIG_IMP = "PF300" Then StaPNP() Else StaHKA()
+            End If
+        Catch ex As Exception
+            MessageBox.Show(Err.Description)
+        End Try
+    End Sub
+
+    Private Sub Form1_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyUp
+        ' A hidden or disabled button ignores its key, so Esc does nothing while a payment posts.
+        If e.KeyCode = Keys.Escape Then Salir.PerformClick()
+        If e.KeyCode = Keys.F8 Then btzcmdNotaEntr.PerformClick()
+    End Sub
+
+    Private Sub Salir_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Salir.Click
+        limpiar()
+        Close()
+    End Sub
+
+    Private Sub Button2_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button2.Click
+        Command2()
+    End Sub
+
+    Private Sub btInsChe_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btInsChe.Click
+        InsChe()
+    End Sub
+
+    Private Sub btInsTar_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btInsTar.Click
+        InsTar()
+    End Sub
+
+    Private Sub btInsDep_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btInsDep.Click
+        InsDep()
+    End Sub
+
+    Private Sub btInsDiv_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btInsDiv.Click
+        InsDiv()
+    End Sub
+
+    Private Sub btInsNot_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btInsNot.Click
+        InsNot()
+    End Sub
+
+    Private Sub btInsRet_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btInsRet.Click
+        InsRet()
+    End Sub
+
+    Private Sub Combo3_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Combo3.KeyPress
+        func.enter(e)
+    End Sub
+
+    Private Sub Combo3_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Combo3.SelectedIndexChanged
+        ' In the retention panel the chosen operation gives the code: IVA is 16, ISLR is 17.
+        If Cod_Pago = "16" Or Cod_Pago = "17" Then
+            If Combo3.Text = "RETENCION ISLR" Then Cod_Pago = "17" Else Cod_Pago = "16"
+        End If
+    End Sub
+
+    Private Sub Combo10_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Combo10.SelectedIndexChanged
+        Try
+            ' The chosen currency gives its symbol and its latest rate. Without a TASACAM row the
+            ' rate stays as it was, as in Bus_Doc.
+            With Rc
+                .Open(CrearComando("Select *from SUMON Where TIP_MONEDA = ?", Combo10.Text))
+                If Not .EOF Then
+                    xSimbolo = .Fields("SIMBOLO").Value
+                    Label23.Text = "Monto " & xSimbolo & ". " & txtDiv.Text
+                    Rx.Open(CrearComando("Select *from TASACAM Where MONEDA_DE = ? ORDER BY ID DESC", .Fields("CODIGO").Value))
+                    If Not Rx.EOF Then xTasaVigen = Rx.Fields("Divisor").Value
+                    Rx.Close()
+                End If
                 .Close()
             End With
         Catch ex As Exception
