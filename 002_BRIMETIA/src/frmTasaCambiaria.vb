@@ -84,6 +84,8 @@ Public Class frmTasaCambiaria
     Private Sub frmTasaCambiaria_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyUp
         If e.KeyCode = Keys.Escape Then
             Close()
+        ElseIf e.KeyCode = Keys.F10 Then
+            btGuarda.PerformClick()
         End If
     End Sub
 
