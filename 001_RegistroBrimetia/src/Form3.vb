@@ -430,6 +430,42 @@ Public Class Form3
         If Len(xT_ImpG) = 3 Then xT_ImpG = xT_ImpG + "0"
         If Len(xT_ImpG) = 2 Then xT_ImpG = xT_ImpG + "00"
         If Len(xT_ImpG) = 1 Then xT_ImpG = "0" & xT_ImpG & "00"
+        ' All writes are keyed by the branch code read in Inicio. FirmVer takes Firmware, which
+        ' only a Combo3 selection sets.
+        Cn.Execute("UPDATE CONTROL SET ULT_CREABO = '" & SqlTexto(TextBox4.Text) & "', IMPRESORA = '" & Tpo_Imp & "', CONFIG_IMP = '" & CONFIG_IMP & "', FirmVer = '" & SqlTexto(Firmware) & "', IMPUESTO = '" & SqlTexto(xConfigImpG) & "' WHERE COD_SUC = '" & SqlTexto(xCod_Suc) & "'")
+        With Rs
+            ' Inserts the free-form numbering for this branch if it has no row, otherwise updates
+            ' it.
+            .Open("SELECT *FROM configfiscal WHERE COD_SUC = '" & SqlTexto(xCod_Suc) & "'", Cn)
+            If .EOF = True Then
+                Cn.Execute("INSERT INTO configfiscal (COD_SUC,forma_serie,control_desde,control_hasta,control_inicial) values ('" & SqlTexto(xCod_Suc) & "','" & SqlTexto(TextBox1.Text) & "', '" & SqlTexto(TextBox2.Text) & "', '" & SqlTexto(TextBox3.Text) & "', '" & SqlTexto(TextBox4.Text) & "')")
+            ElseIf .EOF = False Then
+                Cn.Execute("UPDATE configfiscal SET forma_serie = '" & SqlTexto(TextBox1.Text) & "', control_desde = '" & SqlTexto(TextBox2.Text) & "', control_hasta = '" & SqlTexto(TextBox3.Text) & "', control_inicial = '" & SqlTexto(TextBox4.Text) & "' WHERE COD_SUC = '" & SqlTexto(xCod_Suc) & "'")
+            End If
+            .Close()
+        End With
+        ' Every save resets this branch's paper forms, margins, header lines and logo id to fixed
+        ' defaults, replacing earlier print layout settings.
+        Cn.Execute("UPDATE configfiscal SET forma_papel = 'V', tipo_papel = 'Carta', forma_papelN = 'V', tipo_papelN = 'Carta', " & _
+                   "forma_papelP = 'V', tipo_papelP = 'Carta', forma_papelA = 'V', tipo_papelA = 'Carta', " & _
+                   "margen_IZQ = 0, margen_DER = 0, margen_SUP = 0, margen_INF = 0, " & _
+                   "margen_IZQN = 0, margen_DERN = 0, margen_SUPN = 0, margen_INFN = 0, " & _
+                   "margen_IZQP = 0, margen_DERP = 0, margen_SUPP = 0, margen_INFP = 0, " & _
+                   "margen_IZQA = 0, margen_DERA = 0, margen_SUPA = 0, margen_INFA = 0, Linea1 = '', Linea2 = '', Linea3 = '', Linea4 = '', " & _
+                   "Linea5 = '', Linea6 = '', Linea7 = '', Linea8 = '', id_logo = '' WHERE COD_SUC = '" & SqlTexto(xCod_Suc) & "'")
+        With Rs
+            .Open("SELECT *FROM IVA WHERE TIPO = 'G'", Cn)
+            If Not .EOF Then
+                Cn.Execute("Update IVA set IMPUESTO = '" & SqlTexto(xConfigImpG) & "', T_IMP = '" & SqlTexto(xT_ImpG) & "' where TIPO = 'G'")
+            ElseIf .EOF Then
+                ' A new general VAT row gets FACTOR 1, POR_RETE 75 and today's date. The date is
+                ' written as text in the current culture's format, so the server must be able to
+                ' read that format.
+                Cn.Execute("INSERT INTO IVA (IMPUESTO,FACTOR,T_IMP,POR_RETE,FEC_VIGPROV,TIPO) values ('" & SqlTexto(xConfigImpG) & "','" & 1 & "', '" & SqlTexto(xT_ImpG) & "', '" & 75 & "', '" & Today & "', 'G')")
+            End If
+            .Close()
+        End With
+        ' Runs once the general VAT row exists, so the IGTF rate lands on it on a first save too.
         If CheckBox1.Checked = True Then
             ActIGTF = Replace(Me.TextBox5.Text, "%", "")
             ' Pads the IGTF rate for T_IGTF: "3" becomes "0300" and "10" becomes "1000". A value
@@ -470,41 +506,6 @@ Public Class Form3
 
             End Try
         End If
-        ' All writes are keyed by the branch code read in Inicio. FirmVer takes Firmware, which
-        ' only a Combo3 selection sets.
-        Cn.Execute("UPDATE CONTROL SET ULT_CREABO = '" & SqlTexto(TextBox4.Text) & "', IMPRESORA = '" & Tpo_Imp & "', CONFIG_IMP = '" & CONFIG_IMP & "', FirmVer = '" & SqlTexto(Firmware) & "', IMPUESTO = '" & SqlTexto(xConfigImpG) & "' WHERE COD_SUC = '" & SqlTexto(xCod_Suc) & "'")
-        With Rs
-            ' Inserts the free-form numbering for this branch if it has no row, otherwise updates
-            ' it.
-            .Open("SELECT *FROM configfiscal WHERE COD_SUC = '" & SqlTexto(xCod_Suc) & "'", Cn)
-            If .EOF = True Then
-                Cn.Execute("INSERT INTO configfiscal (COD_SUC,forma_serie,control_desde,control_hasta,control_inicial) values ('" & SqlTexto(xCod_Suc) & "','" & SqlTexto(TextBox1.Text) & "', '" & SqlTexto(TextBox2.Text) & "', '" & SqlTexto(TextBox3.Text) & "', '" & SqlTexto(TextBox4.Text) & "')")
-            ElseIf .EOF = False Then
-                Cn.Execute("UPDATE configfiscal SET forma_serie = '" & SqlTexto(TextBox1.Text) & "', control_desde = '" & SqlTexto(TextBox2.Text) & "', control_hasta = '" & SqlTexto(TextBox3.Text) & "', control_inicial = '" & SqlTexto(TextBox4.Text) & "' WHERE COD_SUC = '" & SqlTexto(xCod_Suc) & "'")
-            End If
-            .Close()
-        End With
-        ' Every save resets this branch's paper forms, margins, header lines and logo id to fixed
-        ' defaults, replacing earlier print layout settings.
-        Cn.Execute("UPDATE configfiscal SET forma_papel = 'V', tipo_papel = 'Carta', forma_papelN = 'V', tipo_papelN = 'Carta', " & _
-                   "forma_papelP = 'V', tipo_papelP = 'Carta', forma_papelA = 'V', tipo_papelA = 'Carta', " & _
-                   "margen_IZQ = 0, margen_DER = 0, margen_SUP = 0, margen_INF = 0, " & _
-                   "margen_IZQN = 0, margen_DERN = 0, margen_SUPN = 0, margen_INFN = 0, " & _
-                   "margen_IZQP = 0, margen_DERP = 0, margen_SUPP = 0, margen_INFP = 0, " & _
-                   "margen_IZQA = 0, margen_DERA = 0, margen_SUPA = 0, margen_INFA = 0, Linea1 = '', Linea2 = '', Linea3 = '', Linea4 = '', " & _
-                   "Linea5 = '', Linea6 = '', Linea7 = '', Linea8 = '', id_logo = '' WHERE COD_SUC = '" & SqlTexto(xCod_Suc) & "'")
-        With Rs
-            .Open("SELECT *FROM IVA WHERE TIPO = 'G'", Cn)
-            If Not .EOF Then
-                Cn.Execute("Update IVA set IMPUESTO = '" & SqlTexto(xConfigImpG) & "', T_IMP = '" & SqlTexto(xT_ImpG) & "' where TIPO = 'G'")
-            ElseIf .EOF Then
-                ' A new general VAT row gets FACTOR 1, POR_RETE 75 and today's date. The date is
-                ' written as text in the current culture's format, so the server must be able to
-                ' read that format.
-                Cn.Execute("INSERT INTO IVA (IMPUESTO,FACTOR,T_IMP,POR_RETE,FEC_VIGPROV,TIPO) values ('" & SqlTexto(xConfigImpG) & "','" & 1 & "', '" & SqlTexto(xT_ImpG) & "', '" & 75 & "', '" & Today & "', 'G')")
-            End If
-            .Close()
-        End With
         Try
             ' CREATE PROC fails if MODIFICA_LOGO already exists. The error is shown and the save
             ' goes on.

@@ -58,7 +58,7 @@ Public Module Instalacion
         Dim f3 = RegistroBrimetia.My.MyProject.Forms.Form3
         f3.RadioButton1.Checked = True : f3.Combo2.Text = "Impresora fiscal HKA HKA 80"
         f3.TextBox6.Text = "16"
-        If args.Contains("igtf") Then f3.CheckBox1.Checked = True : f3.TextBox5.Text = "3"
+        f3.CheckBox1.Checked = args.Contains("igtf") : f3.TextBox5.Text = If(f3.CheckBox1.Checked, "3", "")
         f3.Button1.PerformClick()
         Console.Error.WriteLine(String.Join(" | ", cajas.Textos))
         Return 3
