@@ -2,7 +2,7 @@ Imports System.Reflection
 
 ''' <summary>
 ''' Answers the message boxes the programs show and records their text, so a test can run a job
-''' to its end. A box gets the next queued answer, else its first button (OK, Yes).
+''' to its end. A box gets the next queued answer, else Yes or OK.
 ''' Other forms that open modally can be handled through Dialogo.
 ''' </summary>
 Public Class MsgBoxes
@@ -25,7 +25,8 @@ Public Class MsgBoxes
                 Dim campos = BindingFlags.NonPublic Or BindingFlags.Instance
                 Textos.Add(CStr(f.GetType().GetField("msgbox_text", campos).GetValue(f)))
                 Dim botones = CType(f.GetType().GetField("buttons", campos).GetValue(f), Button())
-                f.DialogResult = If(Respuestas.Count > 0, Respuestas.Dequeue(), botones(0).DialogResult)
+                Dim porDefecto = If(botones.Any(Function(b) b.DialogResult = DialogResult.Yes), DialogResult.Yes, botones(0).DialogResult)
+                f.DialogResult = If(Respuestas.Count > 0, Respuestas.Dequeue(), porDefecto)
                 f.Close()
             ElseIf f.Modal AndAlso Dialogo IsNot Nothing AndAlso Vistos.Add(f) Then
                 Dialogo(f)
