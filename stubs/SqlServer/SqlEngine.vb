@@ -84,6 +84,37 @@ Namespace SqlServerStandIn
             dt.AcceptChanges()
             Return dt
         End Function
+
+        ''' <summary>
+        ''' Loads the rows into a (typed or plain) DataTable as DbDataAdapter.Fill does: result columns go to the
+        ''' table's columns of the same name (case-insensitive), missing columns are added, the table's column
+        ''' types convert the values. Returns the number of rows.
+        ''' </summary>
+        Public Function FillTable(table As DataTable) As Integer
+            Dim map(Columns.Count - 1) As Integer
+            For c = 0 To Columns.Count - 1
+                Dim col = table.Columns(Columns(c))
+                If col Is Nothing Then
+                    Dim sample As Object = Nothing
+                    If Rows.Count > 0 Then sample = Rows(0)(c)
+                    col = table.Columns.Add(Columns(c), SqlValues.ClrType(DeclTypes(c), sample))
+                End If
+                map(c) = col.Ordinal
+            Next
+            table.BeginLoadData()
+            Try
+                For Each r In Rows
+                    Dim values(table.Columns.Count - 1) As Object
+                    For c = 0 To Columns.Count - 1
+                        values(map(c)) = r(c)
+                    Next
+                    table.LoadDataRow(values, True)
+                Next
+            Finally
+                table.EndLoadData()
+            End Try
+            Return Rows.Count
+        End Function
     End Class
 
     ''' <summary>The SQL Server stand-in: databases, connections, and a small API the tests can read rows with.</summary>
