@@ -402,6 +402,8 @@ Namespace SqlServerStandIn
             Finally
                 If attached Then Exec("DETACH DATABASE " & SqlRewriter.AttachAlias)
             End Try
+            If p.Verb = "CREATE TRIGGER" Then RememberTrigger(p)
+            If p.Verb = "CREATE TABLE" OrElse p.Verb = "ALTER ADD" OrElse p.Verb = "ALTER DROP" Then RefreshTriggers(p.Target)
             If p.ResetIdentity IsNot Nothing Then
                 Try
                     Exec("DELETE FROM sqlite_sequence WHERE name = " & SqlValues.SqlLiteral(p.ResetIdentity) & " COLLATE NOCASE")
@@ -450,6 +452,10 @@ Namespace SqlServerStandIn
             End If
             m = Text.RegularExpressions.Regex.Match(msg, "^no such column: (?:\w+\.)?(.+)$")
             If m.Success Then Return "Invalid column name '" & m.Groups(1).Value & "'."
+            m = Text.RegularExpressions.Regex.Match(msg, "^table \S+ has no column named (.+)$")
+            If m.Success Then Return "Invalid column name '" & m.Groups(1).Value & "'."
+            m = Text.RegularExpressions.Regex.Match(msg, "^NOT NULL constraint failed: (\w+)\.(\w+)")
+            If m.Success Then Return "Cannot insert the value NULL into column '" & m.Groups(2).Value & "', table '" & Database & ".dbo." & m.Groups(1).Value & "'; column does not allow nulls. INSERT fails."
             m = Text.RegularExpressions.Regex.Match(msg, "^(?:table|trigger|index|view) ""?([^""]+)""? already exists")
             If m.Success Then Return "There is already an object named '" & m.Groups(1).Value & "' in the database."
             m = Text.RegularExpressions.Regex.Match(msg, "^no such trigger: (?:\w+\.)?(.+)$")
@@ -460,6 +466,74 @@ Namespace SqlServerStandIn
             If msg.Contains("incomplete input") Then Return "Incorrect syntax near the end of the statement."
             Return msg
         End Function
+
+        ' ---- triggers ----
+        ' SQL Server resolves the names in a trigger body when it fires; the SQLite trigger is written with the
+        ' column types known when it is created. The T-SQL is kept, and the trigger written again when a table
+        ' it names is created or altered.
+
+        Private Sub RememberTrigger(p As SqlPlan)
+            Exec("CREATE TABLE IF NOT EXISTS __ss_triggers (name TEXT PRIMARY KEY COLLATE NOCASE, tsql TEXT)")
+            Using cmd = _cn.CreateCommand()
+                cmd.CommandText = "INSERT OR REPLACE INTO __ss_triggers (name, tsql) VALUES (?, ?)"
+                cmd.Parameters.Add(New SqliteParameter() With {.Value = p.Target})
+                cmd.Parameters.Add(New SqliteParameter() With {.Value = p.Source})
+                cmd.ExecuteNonQuery()
+            End Using
+        End Sub
+
+        Private Sub RefreshTriggers(table As String)
+            Dim kept As New List(Of String())
+            Using cmd = _cn.CreateCommand()
+                cmd.CommandText = "SELECT name, tsql FROM __ss_triggers"
+                Try
+                    Using rd = cmd.ExecuteReader()
+                        While rd.Read()
+                            kept.Add({rd.GetString(0), rd.GetString(1)})
+                        End While
+                    End Using
+                Catch ex As SqliteException
+                    Return
+                End Try
+            End Using
+            For Each tr In kept
+                If Not Text.RegularExpressions.Regex.IsMatch(tr(1), "\b" & Text.RegularExpressions.Regex.Escape(table) & "\b", Text.RegularExpressions.RegexOptions.IgnoreCase) Then Continue For
+                Dim existing As New List(Of String)
+                Using cmd = _cn.CreateCommand()
+                    cmd.CommandText = "SELECT name FROM sqlite_master WHERE type = 'trigger' AND (name = ? COLLATE NOCASE OR name LIKE ? ESCAPE '!')"
+                    cmd.Parameters.Add(New SqliteParameter() With {.Value = tr(0)})
+                    cmd.Parameters.Add(New SqliteParameter() With {.Value = tr(0).Replace("!", "!!").Replace("_", "!_").Replace("%", "!%") & "!_%"})
+                    Using rd = cmd.ExecuteReader()
+                        While rd.Read()
+                            existing.Add(rd.GetString(0))
+                        End While
+                    End Using
+                End Using
+                If existing.Count = 0 Then
+                    Using cmd = _cn.CreateCommand()
+                        cmd.CommandText = "DELETE FROM __ss_triggers WHERE name = ?"
+                        cmd.Parameters.Add(New SqliteParameter() With {.Value = tr(0)})
+                        cmd.ExecuteNonQuery()
+                    End Using
+                    Continue For
+                End If
+                CheckSchema()
+                Dim p = SqlRewriter.Plan(tr(1), Me)
+                Using tx = _cn.BeginTransaction()
+                    Try
+                        For Each n In existing
+                            Exec("DROP TRIGGER """ & n.Replace("""", """""") & """")
+                        Next
+                        For Each st In p.Steps
+                            Exec(st.Sql)
+                        Next
+                        tx.Commit()
+                    Catch ex As SqliteException
+                        tx.Rollback()
+                    End Try
+                End Using
+            Next
+        End Sub
 
         ' ---- stored procedures ----
 

@@ -105,6 +105,7 @@ Namespace SqlServerStandIn
         Public ProcParams As New List(Of KeyValuePair(Of String, String))
         Public ProcBody As String
         Public ResetIdentity As String
+        Public Source As String
         Public AddColumns As New List(Of String)
         Public DropColumns As New List(Of String)
     End Class
@@ -290,7 +291,7 @@ Namespace SqlServerStandIn
                 t.RemoveAt(t.Count - 1)
                 t = Trimmed(t)
             End While
-            Dim p As New SqlPlan()
+            Dim p As New SqlPlan() With {.Source = sql}
             If t.Count = 0 Then p.Kind = PlanKind.Noop : Return p
             Dim w0 = t(0).Text.ToUpperInvariant()
             Dim i1 = NextNs(t, 0)
@@ -644,8 +645,10 @@ Namespace SqlServerStandIn
                 While a <= b AndAlso t(a).Kind = TK.Space : a += 1 : End While
                 While b >= a AndAlso t(b).Kind = TK.Space : b -= 1 : End While
                 If a > b Then Continue For
-                If a = b Then
-                    If IsValueTok(t(a)) Then ConvertOperand(t, a, decl)
+                If a = b AndAlso IsValueTok(t(a)) Then
+                    ConvertOperand(t, a, decl)
+                ElseIf a = b AndAlso t(a).IsWord("NULL") Then
+                    Continue For
                 ElseIf SqlValues.KindOf(decl) <> SqlKind.None Then
                     t.Insert(b + 1, New Tok(TK.Other, ")"))
                     t.Insert(a, New Tok(TK.Other, "ss_store('" & decl.Replace("'", "''") & "', "))
