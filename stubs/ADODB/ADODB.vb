@@ -118,7 +118,8 @@ Namespace ADODB
     End Class
 
     ''' <summary>
-    ''' A column of the current row. ADO's Field is live: it reads the recordset's current row.
+    ''' A column of the row that was current when the Field was taken (Rs!X, Rs.Fields("X")); it keeps that
+    ''' value after MoveNext or Close, so a Field put in a list (Items.Add(Rs!X)) still shows its text.
     ''' Used as a value (Text = Rs!X, Tot + Rs!X, Rs!X = "R") it behaves as its Value, as ADO's default member
     ''' does, through IConvertible. Rs!X itself is never DBNull, so IsDBNull(Rs!X) is False as with ADO's Field
     ''' object; IsDBNull(Rs!X.Value) tells a NULL.
@@ -126,22 +127,26 @@ Namespace ADODB
     Public Class Field
         Implements IConvertible
 
-        Private ReadOnly _rs As Recordset
+        Private ReadOnly _row As Object()
         Private ReadOnly _ordinal As Integer
+        Private ReadOnly _name As String
 
         Friend Sub New(rs As Recordset, ordinal As Integer)
-            _rs = rs : _ordinal = ordinal
+            _ordinal = ordinal
+            _name = rs.ColumnName(ordinal)
+            _row = rs.CurrentRow()
         End Sub
 
         Public ReadOnly Property Name As String
             Get
-                Return _rs.ColumnName(_ordinal)
+                Return _name
             End Get
         End Property
 
         Public ReadOnly Property Value As Object
             Get
-                Return _rs.CurrentValue(_ordinal)
+                If _row Is Nothing Then Throw AdoError.NoCurrentRecord()
+                Return _row(_ordinal)
             End Get
         End Property
 
@@ -516,10 +521,11 @@ Namespace ADODB
             Return n
         End Function
 
-        Friend Function CurrentValue(ordinal As Integer) As Object
+        ''' <summary>Values of the current row; Nothing at EOF.</summary>
+        Friend Function CurrentRow() As Object()
             If Not _open Then Throw AdoError.Closed()
-            If _pos >= _result.Rows.Count Then Throw AdoError.NoCurrentRecord()
-            Return _result.Rows(_pos)(ordinal)
+            If _pos >= _result.Rows.Count Then Return Nothing
+            Return _result.Rows(_pos)
         End Function
     End Class
 

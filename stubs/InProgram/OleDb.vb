@@ -69,10 +69,17 @@ Namespace Global.System.Data.OleDb
             Me.Connection = connection
         End Sub
 
-        ''' <summary>Runs the command: ? markers take the parameters in order (their names do not count).</summary>
+        ''' <summary>Runs the command: ? markers take the parameters in order (their names do not count).
+        ''' A closed connection is opened for the call and closed again, as Fill does.</summary>
         Friend Function Run() As SqlResult
-            If Connection Is Nothing OrElse Connection.State <> ConnectionState.Open Then Throw New InvalidOperationException("Fill: SelectCommand.Connection property has not been initialized.")
-            Return Connection.Session.Run(CommandText, Parameters.ConvertAll(Function(p) p.Value))
+            If Connection Is Nothing Then Throw New InvalidOperationException("Fill: SelectCommand.Connection property has not been initialized.")
+            Dim opened = Connection.State <> ConnectionState.Open
+            If opened Then Connection.Open()
+            Try
+                Return Connection.Session.Run(CommandText, Parameters.ConvertAll(Function(p) p.Value))
+            Finally
+                If opened Then Connection.Close()
+            End Try
         End Function
     End Class
 

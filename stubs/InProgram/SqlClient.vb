@@ -83,8 +83,17 @@ Namespace Global.System.Data.SqlClient
             Me.Connection = connection
         End Sub
 
-        Friend Function Run() As SqlResult
-            If Connection Is Nothing OrElse Connection.State <> ConnectionState.Open Then Throw New InvalidOperationException("ExecuteNonQuery requires an open and available Connection. The connection's current state is closed.")
+        Friend Function Run(Optional openIfClosed As Boolean = False) As SqlResult
+            If Connection Is Nothing Then Throw New InvalidOperationException("ExecuteNonQuery: Connection property has not been initialized.")
+            If Connection.State <> ConnectionState.Open Then
+                If Not openIfClosed Then Throw New InvalidOperationException("ExecuteNonQuery requires an open and available Connection. The connection's current state is closed.")
+                Connection.Open()
+                Try
+                    Return Run()
+                Finally
+                    Connection.Close()
+                End Try
+            End If
             Dim named As New Dictionary(Of String, Object)(StringComparer.OrdinalIgnoreCase)
             For Each p In Parameters
                 named(p.ParameterName) = p.Value
@@ -112,7 +121,7 @@ Namespace Global.System.Data.SqlClient
         End Sub
 
         Public Function Fill(dataTable As DataTable) As Integer
-            Return SelectCommand.Run().FillTable(dataTable)
+            Return SelectCommand.Run(openIfClosed:=True).FillTable(dataTable)
         End Function
 
         Public Sub Dispose() Implements IDisposable.Dispose
