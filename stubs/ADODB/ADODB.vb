@@ -125,7 +125,7 @@ Namespace ADODB
     ''' object; IsDBNull(Rs!X.Value) tells a NULL.
     ''' </summary>
     Public Class Field
-        Implements IConvertible
+        Implements IConvertible, IFormattable
 
         Private ReadOnly _row As Object()
         Private ReadOnly _ordinal As Integer
@@ -152,6 +152,12 @@ Namespace ADODB
 
         Public Overrides Function ToString() As String
             Return Convert.ToString(Value)
+        End Function
+
+        Public Overloads Function ToString(format As String, formatProvider As IFormatProvider) As String Implements IFormattable.ToString
+            Dim v = Value
+            If TypeOf v Is IFormattable Then Return DirectCast(v, IFormattable).ToString(format, formatProvider)
+            Return Convert.ToString(v, formatProvider)
         End Function
 
         ' Late-bound operators (Tot + Rs!X, Rs!X = "F") reach a Field through its operators: each works on Value.
