@@ -1,4 +1,4 @@
-' Stand-in for Microsoft SQL Server (part 3 of 4): the server. Each database is one SQLite file
+' Stand-in for Microsoft SQL Server (part 3 of 3): the server. Each database is one SQLite file
 ' (Mono.Data.Sqlite) named <database>.sqlite in the folder given by the environment variable SQLSERVER_DATA
 ' (default: a "sqlserver" folder beside the executables). master always exists; CREATE DATABASE makes a new
 ' file; opening a database that does not exist fails as SQL Server does. Host, instance and credentials in

@@ -1,4 +1,4 @@
-' Stand-in for Microsoft SQL Server (part 2 of 4): the T-SQL the two programs send, rewritten for SQLite.
+' Stand-in for Microsoft SQL Server (part 2 of 3): the T-SQL the two programs send, rewritten for SQLite.
 ' Only what the programs use: TOP n, DatePart, dbo., IDENTITY, varchar(MAX), TRUNCATE TABLE, multi-column
 ' ALTER TABLE ADD/DROP COLUMN, + joining strings, GETDATE(), CREATE TRIGGER on inserted/deleted, CREATE PROC,
 ' CREATE DATABASE, [db].sys.tables; and the literals and ? parameters given for date/float/int columns,

@@ -1,4 +1,4 @@
-' Stand-in for Microsoft SQL Server (part 1 of 4): how SQL Server types its values. The engine keeps each
+' Stand-in for Microsoft SQL Server (part 1 of 3): how SQL Server types its values. The engine keeps each
 ' database in a SQLite file; this file turns the text the programs send (dates in the client's short date
 ' format, numbers in quotes, '' for empty) into what SQL Server would store, and the stored values back into
 ' the .NET types ADO and ADO.NET hand out for each declared column type.
