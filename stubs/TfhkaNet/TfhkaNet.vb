@@ -84,7 +84,7 @@ Namespace TfhkaNet.[IF].VE
             Return True
         End Function
 
-        Public Const Serial As String = "STANDIN0001"
+        Private Const Serial As String = "STANDIN0001"
 
         Private Shared ReadOnly Carpeta As String = AppDomain.CurrentDomain.BaseDirectory
 
