@@ -38,7 +38,7 @@ Namespace DevExpress.XtraBars.Ribbon
         Implements ISupportInitialize
 
         Private ReadOnly tabs As New TabControl With {.Dock = DockStyle.Fill}
-        Private ReadOnly header As New ToolStrip With {.GripStyle = ToolStripGripStyle.Hidden, .Dock = DockStyle.None, .AutoSize = True}
+        Private ReadOnly header As New ToolStrip With {.GripStyle = ToolStripGripStyle.Hidden, .Dock = DockStyle.None, .AutoSize = True, .Font = Control.DefaultFont}
 
         Public Sub New()
             Dock = DockStyle.Top
@@ -117,15 +117,18 @@ Namespace DevExpress.XtraBars.Ribbon
         End Sub
     End Class
 
-    ' The strip of large buttons on a ribbon page.
+    ' The strip of large buttons on a ribbon page, as wide as its buttons: the page scrolls when it is wider.
     Friend Class RibbonPageStrip
         Inherits ToolStrip
 
         Public Sub New()
             MyBase.New()
-            Dock = DockStyle.Fill
+            Dock = DockStyle.None
+            AutoSize = False
+            CanOverflow = False
             GripStyle = ToolStripGripStyle.Hidden
             ImageScalingSize = New Size(32, 32)
+            Font = Control.DefaultFont
         End Sub
     End Class
 
@@ -136,6 +139,7 @@ Namespace DevExpress.XtraBars.Ribbon
 
         Public Sub New()
             Groups = New RibbonPageGroupCollection(Me)
+            AutoScroll = True
             Controls.Add(strip)
         End Sub
 
@@ -152,6 +156,14 @@ Namespace DevExpress.XtraBars.Ribbon
                 Next
             Next
             RibbonControl.ShowLinks(strip, links, Function() New ToolStripButton() With {.TextImageRelation = TextImageRelation.ImageAboveText})
+            PerformLayout()
+        End Sub
+
+        Protected Overrides Sub OnLayout(ByVal levent As LayoutEventArgs)
+            MyBase.OnLayout(levent)
+            ' As wide as its buttons; the full height, less the scroll bar when the buttons are wider than the page.
+            strip.Width = strip.PreferredSize.Width
+            strip.Height = ClientSize.Height - If(strip.Width > ClientSize.Width, SystemInformation.HorizontalScrollBarHeight, 0)
         End Sub
     End Class
 

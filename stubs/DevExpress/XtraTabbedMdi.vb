@@ -50,7 +50,7 @@ Namespace DevExpress.XtraTabbedMdi
 
         Private _mdiParent As Form
         Private client As MdiClient
-        Private ReadOnly strip As New ToolStrip With {.GripStyle = ToolStripGripStyle.Hidden, .Dock = DockStyle.Top, .Visible = False}
+        Private ReadOnly strip As New ToolStrip With {.GripStyle = ToolStripGripStyle.Hidden, .Dock = DockStyle.Top, .Visible = False, .Font = Control.DefaultFont}
 
         Public Sub New(ByVal container As IContainer)
             container.Add(Me)
