@@ -347,7 +347,8 @@ Partial Public Class frmConfgurarSistema
         txtRif.Text = Nothing
         txtContacto.Text = Nothing
         RichTextBox2.Text = Nothing
-        txtTeleLocal.Text = Nothing
+        ' A MaskedTextBox takes "" (under Mono it fails on Nothing).
+        txtTeleLocal.Text = ""
         txtCiudad.Text = Nothing
     End Sub
 

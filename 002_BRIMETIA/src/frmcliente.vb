@@ -475,7 +475,8 @@ Public Class frmcliente
         ' Label24 holds the branch code, which is saved as COD_SUC on insert.
         Label24.Text = Globalvariables.innCod_Suc
         txtCedula.Text = Nothing : txtNombre.Text = Nothing : txtApellido.Text = Nothing : cmbGenero.Text = Nothing
-        txtOcupacion.Text = Nothing : txtTelefono.Text = Nothing : txtFax.Text = Nothing : txtCorreo.Text = Nothing
+        ' The masked phone boxes take "" (a MaskedTextBox under Mono fails on Nothing).
+        txtOcupacion.Text = Nothing : txtTelefono.Text = "" : txtFax.Text = "" : txtCorreo.Text = Nothing
         txtRif.Text = Nothing : txtEmpresa.Text = Nothing : txtDireccion.Text = Nothing
         txtDiacred.Text = 0 : txtIva.Text = 0 : txtIslr.Text = 0 : txtLimitecred.Text = 0 : txtCanDetal.Text = 0
         txtCanCred.Text = 0 : txtVtaDetal.Text = FormatNumber(0, 2) : txtVtaCred.Text = FormatNumber(0, 2)
