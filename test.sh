@@ -5,7 +5,7 @@ cd "$(dirname "$0")"
 dotnet build BRIMETIA.slnx -nologo -v q || exit 1
 cp ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/* bin/
 cd bin
-MONO_IOMAP=all PATH="$PWD/stubs-path:$PATH" xvfb-run -a -s "-screen 0 1280x1024x24" \
+LANG=es_VE.UTF-8 MONO_IOMAP=all PATH="$PWD/stubs-path:$PATH" xvfb-run -a -s "-screen 0 1280x1024x24" \
   mono xunit.console.exe BRIMETIA.Tests.exe -noshadow -xml tests.xml
 rc=$?
 python3 - <<'PY'

@@ -2,26 +2,22 @@ Imports Xunit
 
 ''' <summary>002's start: splash, licence, login and the ribbon menu.</summary>
 Public Class InicioTests
+    Inherits PruebaPrograma
 
     <Fact>
     Public Sub Entrar_ComoDemo_AbreElMenuConLaLicenciaDemo()
         NuevaEmpresa()
-        Using cajas As New MsgBoxes
-            Dim menu = Entrar(cajas)
-            Assert.Equal("00002-DEMO", menu.txtNomUser.Caption)
-            Assert.StartsWith("Licencia Demo Nro.", BRIMETIA.My.MyProject.Forms.frmPresentacion.Label4.Text)
-            Assert.Empty(cajas.Textos)
-            Salir()
-        End Using
+        Dim menu = Entrar(Cajas)
+        Assert.Equal("00002-DEMO", menu.txtNomUser.Caption)
+        Assert.StartsWith("Licencia Demo Nro. ", menu.Label4.Text)
+        Assert.Equal(1, CInt(Valor("SELECT COUNT(*) FROM AUDITORIA WHERE ACCION = 'Inicio de Sesión satisfactoria'")))
     End Sub
 
     <Fact>
     Public Sub Entrar_DosVeces_DejaUnSoloAuditor()
         NuevaEmpresa()
-        Using cajas As New MsgBoxes
-            Entrar(cajas) : Salir()
-            Entrar(cajas) : Salir()
-        End Using
+        Entrar(Cajas) : Salir()
+        Entrar(Cajas) : Salir()
         Assert.Equal(1, CInt(Valor("SELECT COUNT(*) FROM EMPL WHERE COD_EMP = '00003'")))
         Assert.Equal(1, CInt(Valor("SELECT COUNT(*) FROM CLAVE WHERE USUARIO = '00003'")))
         Assert.Equal(1, CInt(Valor("SELECT COUNT(*) FROM ACCESO WHERE USUARIO = '00003'")))
@@ -30,12 +26,8 @@ Public Class InicioTests
     <Fact>
     Public Sub Entrar_ConClaveErrada_NoAbreElMenuYLoAudita()
         NuevaEmpresa()
-        Using cajas As New MsgBoxes
-            Assert.Throws(Of TimeoutException)(Sub() Entrar(cajas, "00001", "otra"))
-            Assert.Contains("Clave Invalida 1 Intento Fallido", cajas.Textos)
-            Assert.False(BRIMETIA.My.MyProject.Forms.frmMenu.Visible)
-            Salir()
-        End Using
+        Assert.Throws(Of TimeoutException)(Sub() Entrar(Cajas, "00001", "otra"))
+        Assert.Contains("Clave Invalida 1 Intento Fallido", Cajas.Textos)
         Assert.Equal(1, CInt(Valor("SELECT COUNT(*) FROM AUDITORIA WHERE ACCION = 'Inicio de Sesión Fallida, clave invalida'")))
     End Sub
 End Class

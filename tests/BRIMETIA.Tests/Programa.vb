@@ -3,10 +3,10 @@
 ''' lets the user in and the ribbon menu opens.
 ''' </summary>
 Public Module Programa
-    ''' <summary>Starts 002 on the current data folder and logs in; returns the menu.</summary>
     Private Mensajes As New List(Of String)
 
-    Public Function Entrar(cajas As MsgBoxes, Optional usuario As String = "00002", Optional clave As String = Nothing) As BRIMETIA.frmMenu
+    ''' <summary>Starts 002 on the current data folder and logs in (the login offers DEMO); returns the menu.</summary>
+    Public Function Entrar(cajas As MsgBoxes, Optional usuario As String = Nothing, Optional clave As String = Nothing) As BRIMETIA.frmMenu
         Mensajes = cajas.Textos
         Dim splash = BRIMETIA.My.MyProject.Forms.frmPresentacion
         splash.Show()
@@ -43,3 +43,17 @@ Public Module Programa
         Next
     End Sub
 End Module
+
+''' <summary>
+''' A test of 002: answers its message boxes and, at the end, closes every form it left open.
+''' </summary>
+Public MustInherit Class PruebaPrograma
+    Implements IDisposable
+
+    Protected ReadOnly Cajas As New MsgBoxes
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Salir()
+        Cajas.Dispose()
+    End Sub
+End Class
