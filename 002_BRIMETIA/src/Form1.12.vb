@@ -111,9 +111,9 @@ Partial Public Class Form1
             Tipodoc1 = Nothing
             Nro_Nota = Nothing
             DataGridView1.Focus()
-            With DataGridView1.CurrentCell 'uso de selección
-                Col = .ColumnIndex
-                Row = .RowIndex
+            With DataGridView1.CurrentCellAddress 'uso de selección
+                Col = .X
+                Row = .Y
             End With
             ' An empty amount becomes 0, so the conversions below do not fail and the checks
             ' further on stop processing.

@@ -74,6 +74,7 @@ Partial Public Class Form1
         BaseIGTF = 0
         dllBaseIGTF = 0
         MontoDiviFis = Nothing
+        ArVal_Efe = False : ArVal_Div = False : Val_CodGen = False
 
     End Sub
 

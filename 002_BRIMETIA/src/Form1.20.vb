@@ -141,9 +141,8 @@ Partial Public Class Form1
 
             Frame6.Visible = True
             DataGridView2.Focus()
-            Dim selCell As DataGridViewCell = Me.DataGridView2.CurrentCell
-            X = selCell.ColumnIndex
-            y = selCell.RowIndex
+            X = Me.DataGridView2.CurrentCellAddress.X
+            y = Me.DataGridView2.CurrentCellAddress.Y
             DataGridView2.Rows.Clear()
             With Rs
                 ' Single quotes in Tpo_Vta are doubled so the SQL literal stays closed. Nro_Docu

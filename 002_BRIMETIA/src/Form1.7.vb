@@ -112,6 +112,7 @@ Partial Public Class Form1
     Sub zcmdNotaEntr()
         Try
             If Not (Combo2.Text = "Facturar" And Tpo_Vta = "OT") Then Exit Sub
+            Cal_Dif()
             btActualiza.Enabled = False
             Salir.Enabled = False
             Frame4.Visible = True
