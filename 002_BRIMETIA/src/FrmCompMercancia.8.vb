@@ -488,6 +488,8 @@ Partial Public Class frmCompMercancia
         ' The report reads a loaded pre-load from SIPEDPRE until Guardar turns it into a receipt.
         xStatuPreCarga = "A"
         DataGridView1.Rows.Clear()
+        ' Bus_PreCarga starts from the grid's current cell.
+        DataGridView1.CurrentCell = DataGridView1.Rows(0).Cells(0)
         Bus_PreCarga()
     End Sub
 
