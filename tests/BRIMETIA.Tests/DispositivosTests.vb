@@ -1,0 +1,71 @@
+Imports System.IO
+Imports Xunit
+
+''' <summary>002's devices and outside programs: fiscal printers (X and Z reports), backups, printing, the Excel template.</summary>
+Public Class DispositivosTests
+    Inherits PruebaPrograma
+
+    ''' <summary>A click on a ribbon item, through the button the ribbon shows for it.</summary>
+    Private Shared Sub Clic(menu As BRIMETIA.frmMenu, item As DevExpress.XtraBars.BarItem)
+        Dim Boton = Botones(menu).First(Function(b) b.Tag Is item)
+        Boton.PerformClick()
+    End Sub
+
+    Private Shared Iterator Function Botones(c As Control) As IEnumerable(Of ToolStripItem)
+        If TypeOf c Is ToolStrip Then
+            For Each b As ToolStripItem In CType(c, ToolStrip).Items
+                Yield b
+            Next
+        End If
+        For Each h As Control In c.Controls
+            For Each b In Botones(h)
+                Yield b
+            Next
+        Next
+    End Function
+
+    Private Shared Sub Ejecutar(sql As String)
+        Dim cn As New ADODB.Connection With {.ConnectionString = "driver={SQL Server};server=" & Environment.MachineName & "\" & Instancia & ";uid=sa;pwd=clave;database=RALLELIA"}
+        cn.Open()
+        cn.Execute(sql)
+        cn.Close()
+    End Sub
+
+    Private Shared Function Memoria(archivo As String, clave As String) As Integer
+        Dim Ruta = Path.Combine(Bin, archivo)
+        If Not File.Exists(Ruta) Then Return 0
+        Return CInt(File.ReadAllLines(Ruta).Where(Function(l) l.StartsWith(clave & "=")).Select(Function(l) l.Split("="c)(1)).DefaultIfEmpty("0").First())
+    End Function
+
+    Private Shared Function Bitacora(archivo As String) As String
+        Dim Ruta = Path.Combine(Bin, archivo)
+        Return If(File.Exists(Ruta), File.ReadAllText(Ruta), "")
+    End Function
+
+    <Theory>
+    <InlineData("Impresora fiscal HKA HKA 80", "Tfhka.log", "Tfhka.mem", "PrintXReport", "PrintZReport")>
+    <InlineData("Impresora fiscal PNP PF-220", "StPNPDLL.log", "StPNPDLL.mem", "PFrepx", "PFrepz")>
+    Public Sub ReportesXyZ_DelMenu_LleganALaImpresoraAuditanYSellanLasVentasDelDia(modelo As String, log As String, mem As String, x As String, z As String)
+        NuevaEmpresa()
+        Dim menu = Entrar(Cajas)
+        Clic(menu, menu.rbtPrintFiscal)
+        Dim config = BRIMETIA.My.MyProject.Forms.frmConfigPrint
+        config.Combo2.Text = modelo
+        config.Combo1.Text = "COM3"
+        config.Close()
+        Ejecutar("INSERT INTO VENHIS (COD_SUC, NRO_FAC, FEC_FAC) VALUES ('001', 1, '" & Today.ToShortDateString & "')")
+        Dim antes = Bitacora(log).Length
+
+        Cajas.Respuestas.Enqueue(DialogResult.Yes)
+        Clic(menu, menu.rbtReporteX)
+        Esperar(Function() Bitacora(log).Substring(antes).Contains(x))
+        Cajas.Respuestas.Enqueue(DialogResult.Yes)
+        Clic(menu, menu.rbtReporteZ)
+        Esperar(Function() Cajas.Textos.Contains("Reporte generado satisfactoriamente"))
+
+        Assert.Contains(z, Bitacora(log).Substring(antes))
+        Assert.Contains("COM3", Bitacora(log).Substring(antes))
+        Assert.Equal(2, CInt(Valor("SELECT COUNT(*) FROM AUDITORIA WHERE PROCESO = '.:. REPORTE FISCAL' AND TIPO = 'Ok'")))
+        Assert.Equal(Memoria(mem, "Z"), CInt(Valor("SELECT NROZ FROM VENHIS WHERE NRO_FAC = 1")))
+    End Sub
+End Class
