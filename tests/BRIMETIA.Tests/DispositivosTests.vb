@@ -68,4 +68,49 @@ Public Class DispositivosTests
         Assert.Equal(2, CInt(Valor("SELECT COUNT(*) FROM AUDITORIA WHERE PROCESO = '.:. REPORTE FISCAL' AND TIPO = 'Ok'")))
         Assert.Equal(Memoria(mem, "Z"), CInt(Valor("SELECT NROZ FROM VENHIS WHERE NRO_FAC = 1")))
     End Sub
+    <Fact>
+    Public Sub Respaldos_ArrancaElProgramaDeRespaldoYLoAudita()
+        NuevaEmpresa()
+        Dim menu = Entrar(Cajas)
+        Dim antes = Bitacora("RESPTOVEN.log").Length
+        Clic(menu, menu.rbtRespaldo)
+        Esperar(Function() Bitacora("RESPTOVEN.log").Length > antes)
+        Assert.Equal(1, CInt(Valor("SELECT COUNT(*) FROM AUDITORIA WHERE PROCESO = 'Respaldo' AND ACCION = 'Utilidades'")))
+    End Sub
+
+    ''' <summary>Each table of a SQLite file with its row count; Nothing while the file cannot be read whole.</summary>
+    Private Shared Function Contenido(archivo As String) As String
+        Try
+            Using cn As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & archivo & ";Read Only=True;Pooling=False")
+                cn.Open()
+                Dim Tablas As New List(Of String)
+                Using cmd As New Mono.Data.Sqlite.SqliteCommand("SELECT name FROM sqlite_master WHERE type = 'table' ORDER BY name", cn), lector = cmd.ExecuteReader()
+                    While lector.Read()
+                        Tablas.Add(lector.GetString(0))
+                    End While
+                End Using
+                Return String.Join(" ", Tablas.Select(Function(t) t & "=" & CStr(New Mono.Data.Sqlite.SqliteCommand("SELECT COUNT(*) FROM [" & t & "]", cn).ExecuteScalar())))
+            End Using
+        Catch ex As Exception
+            Return Nothing
+        End Try
+    End Function
+
+    <Fact>
+    Public Sub RespaldoProgramado_VencidoDejaUnaCopiaDeLaBaseYCorreLaFecha()
+        Dim datos = NuevaEmpresa()
+        Dim carpeta = Path.Combine(datos, "respaldos")
+        Directory.CreateDirectory(carpeta)
+        ' The schedule as Configuración del sistema saves it: daily, started yesterday, due today.
+        Ejecutar("ALTER TABLE DBBACKUP ADD FEC_INI_PROGRAMA smalldatetime")
+        Ejecutar("ALTER TABLE DBBACKUP ADD PROGRAMA NVARCHAR(10)")
+        Ejecutar("UPDATE DBBACKUP SET DIR_BACKUP = '" & carpeta & "', FEC_BACKUP = '" & Today.ToShortDateString & "', FEC_INI_PROGRAMA = '" & Today.AddDays(-1).ToShortDateString & "', PROGRAMA = 'diario'")
+        Entrar(Cajas)
+        Assert.Equal(Today.AddDays(1), CDate(Valor("SELECT FEC_BACKUP FROM DBBACKUP")))
+        Dim copia As String = Nothing
+        Esperar(Function()
+                    copia = Directory.GetFiles(carpeta, "RALLELIA-*.bak").FirstOrDefault()
+                    Return copia IsNot Nothing AndAlso Contenido(copia) IsNot Nothing AndAlso Contenido(copia) = Contenido(SqlServerStandIn.SqlEngine.DatabaseFile("RALLELIA"))
+                End Function)
+    End Sub
 End Class
