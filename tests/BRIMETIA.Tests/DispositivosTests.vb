@@ -113,4 +113,31 @@ Public Class DispositivosTests
                     Return copia IsNot Nothing AndAlso Contenido(copia) IsNot Nothing AndAlso Contenido(copia) = Contenido(SqlServerStandIn.SqlEngine.DatabaseFile("RALLELIA"))
                 End Function)
     End Sub
+    ''' <summary>The PDF files the cups-pdf printer (this machine's default) has left.</summary>
+    Private Shared Function Impresos() As String()
+        Dim Carpeta = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
+        Return If(Directory.Exists(Carpeta), Directory.GetFiles(Carpeta, "*.pdf"), {})
+    End Function
+
+    <Theory>
+    <InlineData("M")>
+    <InlineData("Z")>
+    Public Sub Etiquetar_ImprimeLasEtiquetasEnLaImpresoraElegida(tipo As String)
+        NuevaEmpresa()
+        Ejecutar("INSERT INTO PRODUCTO (COD_ARTI, TIPO_PRO, DES_ARTI, PVP_ARTI, CAN_EXIS, IMPUESTO, INVENTARIO, VTAS_GRAV, FABRI_CASA) VALUES ('0000001', 1, 'LENTE DE SOL', 100, 2, 16, 'I', 'S', '01')")
+        Dim menu = Entrar(Cajas)
+        Clic(menu, menu.rbtPrintFiscal)
+        Dim config = BRIMETIA.My.MyProject.Forms.frmConfigPrint
+        If tipo = "M" Then config.OPC_Eti1.Checked = True Else config.OPC_Eti2.Checked = True
+        config.Close()
+        Dim antes = Impresos()
+
+        Clic(menu, menu.rbtEtiqueta)
+        Dim etiquetas = BRIMETIA.My.MyProject.Forms.frmEtiquetar
+        Assert.Equal(1, etiquetas.Datalista.Rows.Cast(Of DataGridViewRow).Count(Function(f) Not f.IsNewRow))
+        etiquetas.btEtiquetar.PerformClick()
+
+        Esperar(Function() Impresos().Except(antes).Any())
+        If tipo = "Z" Then Assert.Equal(2, File.ReadAllLines(Path.Combine(Bin, "Etiq.txt")).Count(Function(l) l = "P1"))
+    End Sub
 End Class
