@@ -140,4 +140,55 @@ Public Class DispositivosTests
         Esperar(Function() Impresos().Except(antes).Any())
         If tipo = "Z" Then Assert.Equal(2, File.ReadAllLines(Path.Combine(Bin, "Etiq.txt")).Count(Function(l) l = "P1"))
     End Sub
+    Private Shared Iterator Function Controles(c As Control) As IEnumerable(Of Control)
+        For Each h As Control In c.Controls
+            Yield h
+            For Each n In Controles(h)
+                Yield n
+            Next
+        Next
+    End Function
+
+    <Fact>
+    Public Sub Plantilla_GuardaUnLibroConLosOchoEncabezados()
+        NuevaEmpresa()
+        Dim archivo = Path.Combine(Path.GetTempPath(), "plantilla-" & Guid.NewGuid().ToString("N") & ".xlsx")
+        Cajas.Dialogo = Sub(f)
+                            Controles(f).OfType(Of ComboBox)().First(Function(c) c.Text = "Registros").Text = archivo
+                            Controles(f).OfType(Of Button)().First(Function(b) b.Text = "Save").PerformClick()
+                        End Sub
+        Dim menu = Entrar(Cajas)
+        Clic(menu, menu.rbtMercancia)
+        BRIMETIA.My.MyProject.Forms.frmCompMercancia.btPlantilla.PerformClick()
+
+        Using libro As New ClosedXML.Excel.XLWorkbook(archivo)
+            Assert.Equal({"Código", "Descripción", "Cantidad", "Costo", "Exp (G/E)", "Impuesto", "Descuento", "Total"},
+                         Enumerable.Range(1, 8).Select(Function(c) libro.Worksheet(1).Cell(1, c).GetString()))
+        End Using
+        File.Delete(archivo)
+    End Sub
+
+    ''' <summary>The lines the panel's ShapeContainers draw in their line colour.</summary>
+    Private Shared Function LineasDibujadas(panel As Control) As Integer
+        For Each lienzo In Controles(panel).OfType(Of Microsoft.VisualBasic.PowerPacks.ShapeContainer)().Where(Function(c) c.Visible)
+            Using imagen As New Bitmap(lienzo.Width, lienzo.Height)
+                lienzo.DrawToBitmap(imagen, New Rectangle(Point.Empty, lienzo.Size))
+                LineasDibujadas += lienzo.Shapes.OfType(Of Microsoft.VisualBasic.PowerPacks.LineShape)().Count(
+                    Function(l) imagen.GetPixel((l.X1 + l.X2) \ 2, (l.Y1 + l.Y2) \ 2).ToArgb() = l.BorderColor.ToArgb())
+            End Using
+        Next
+    End Function
+
+    <Fact>
+    Public Sub CuentasBancarias_MuestraSuLinea()
+        NuevaEmpresa()
+        Dim lineas = 0
+        Cajas.Dialogo = Sub(f)
+                            lineas = LineasDibujadas(CType(f, BRIMETIA.frmActCuentasBancarias).Panel2)
+                            f.Close()
+                        End Sub
+        Dim menu = Entrar(Cajas)
+        Clic(menu, menu.rbtCtaBancaria)
+        Assert.Equal(1, lineas)
+    End Sub
 End Class
