@@ -1,25 +1,21 @@
 Imports System.IO
 Imports Xunit
 
-''' <summary>002's devices and outside programs: fiscal printers (X and Z reports), backups, printing, the Excel template.</summary>
+''' <summary>002's devices and outside programs: fiscal printers (X and Z reports), backups, printing, the Excel
+''' template and the PowerPacks lines.</summary>
 Public Class DispositivosTests
     Inherits PruebaPrograma
 
     ''' <summary>A click on a ribbon item, through the button the ribbon shows for it.</summary>
     Private Shared Sub Clic(menu As BRIMETIA.frmMenu, item As DevExpress.XtraBars.BarItem)
-        Dim Boton = Botones(menu).First(Function(b) b.Tag Is item)
-        Boton.PerformClick()
+        Controles(menu).OfType(Of ToolStrip)().SelectMany(Function(t) t.Items.Cast(Of ToolStripItem)()).First(Function(b) b.Tag Is item).PerformClick()
     End Sub
 
-    Private Shared Iterator Function Botones(c As Control) As IEnumerable(Of ToolStripItem)
-        If TypeOf c Is ToolStrip Then
-            For Each b As ToolStripItem In CType(c, ToolStrip).Items
-                Yield b
-            Next
-        End If
+    Private Shared Iterator Function Controles(c As Control) As IEnumerable(Of Control)
         For Each h As Control In c.Controls
-            For Each b In Botones(h)
-                Yield b
+            Yield h
+            For Each n In Controles(h)
+                Yield n
             Next
         Next
     End Function
@@ -31,52 +27,17 @@ Public Class DispositivosTests
         cn.Close()
     End Sub
 
-    Private Shared Function Memoria(archivo As String, clave As String) As Integer
-        Dim Ruta = Path.Combine(Bin, archivo)
-        If Not File.Exists(Ruta) Then Return 0
-        Return CInt(File.ReadAllLines(Ruta).Where(Function(l) l.StartsWith(clave & "=")).Select(Function(l) l.Split("="c)(1)).DefaultIfEmpty("0").First())
-    End Function
-
+    ''' <summary>A file beside the program ("" while there is none).</summary>
     Private Shared Function Bitacora(archivo As String) As String
         Dim Ruta = Path.Combine(Bin, archivo)
         Return If(File.Exists(Ruta), File.ReadAllText(Ruta), "")
     End Function
 
-    <Theory>
-    <InlineData("Impresora fiscal HKA HKA 80", "Tfhka.log", "Tfhka.mem", "PrintXReport", "PrintZReport")>
-    <InlineData("Impresora fiscal PNP PF-220", "StPNPDLL.log", "StPNPDLL.mem", "PFrepx", "PFrepz")>
-    Public Sub ReportesXyZ_DelMenu_LleganALaImpresoraAuditanYSellanLasVentasDelDia(modelo As String, log As String, mem As String, x As String, z As String)
-        NuevaEmpresa()
-        Dim menu = Entrar(Cajas)
-        Clic(menu, menu.rbtPrintFiscal)
-        Dim config = BRIMETIA.My.MyProject.Forms.frmConfigPrint
-        config.Combo2.Text = modelo
-        config.Combo1.Text = "COM3"
-        config.Close()
-        Ejecutar("INSERT INTO VENHIS (COD_SUC, NRO_FAC, FEC_FAC) VALUES ('001', 1, '" & Today.ToShortDateString & "')")
-        Dim antes = Bitacora(log).Length
-
-        Cajas.Respuestas.Enqueue(DialogResult.Yes)
-        Clic(menu, menu.rbtReporteX)
-        Esperar(Function() Bitacora(log).Substring(antes).Contains(x))
-        Cajas.Respuestas.Enqueue(DialogResult.Yes)
-        Clic(menu, menu.rbtReporteZ)
-        Esperar(Function() Cajas.Textos.Contains("Reporte generado satisfactoriamente"))
-
-        Assert.Contains(z, Bitacora(log).Substring(antes))
-        Assert.Contains("COM3", Bitacora(log).Substring(antes))
-        Assert.Equal(2, CInt(Valor("SELECT COUNT(*) FROM AUDITORIA WHERE PROCESO = '.:. REPORTE FISCAL' AND TIPO = 'Ok'")))
-        Assert.Equal(Memoria(mem, "Z"), CInt(Valor("SELECT NROZ FROM VENHIS WHERE NRO_FAC = 1")))
-    End Sub
-    <Fact>
-    Public Sub Respaldos_ArrancaElProgramaDeRespaldoYLoAudita()
-        NuevaEmpresa()
-        Dim menu = Entrar(Cajas)
-        Dim antes = Bitacora("RESPTOVEN.log").Length
-        Clic(menu, menu.rbtRespaldo)
-        Esperar(Function() Bitacora("RESPTOVEN.log").Length > antes)
-        Assert.Equal(1, CInt(Valor("SELECT COUNT(*) FROM AUDITORIA WHERE PROCESO = 'Respaldo' AND ACCION = 'Utilidades'")))
-    End Sub
+    ''' <summary>The PDF files the cups-pdf printer (this machine's default) has left.</summary>
+    Private Shared Function Impresos() As String()
+        Dim Carpeta = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
+        Return If(Directory.Exists(Carpeta), Directory.GetFiles(Carpeta, "*.pdf"), {})
+    End Function
 
     ''' <summary>Each table of a SQLite file with its row count; Nothing while the file cannot be read whole.</summary>
     Private Shared Function Contenido(archivo As String) As String
@@ -96,10 +57,59 @@ Public Class DispositivosTests
         End Try
     End Function
 
+    ''' <summary>The lines the panel's ShapeContainers draw in their line colour.</summary>
+    Private Shared Function LineasDibujadas(panel As Control) As Integer
+        For Each lienzo In Controles(panel).OfType(Of Microsoft.VisualBasic.PowerPacks.ShapeContainer)().Where(Function(c) c.Visible)
+            Using imagen As New Bitmap(lienzo.Width, lienzo.Height)
+                lienzo.DrawToBitmap(imagen, New Rectangle(Point.Empty, lienzo.Size))
+                LineasDibujadas += lienzo.Shapes.OfType(Of Microsoft.VisualBasic.PowerPacks.LineShape)().Count(
+                    Function(l) imagen.GetPixel((l.X1 + l.X2) \ 2, (l.Y1 + l.Y2) \ 2).ToArgb() = l.BorderColor.ToArgb())
+            End Using
+        Next
+    End Function
+
+    <Theory>
+    <InlineData("Impresora fiscal HKA HKA 80", "Tfhka.log", "Tfhka.mem", "PrintXReport", "PrintZReport")>
+    <InlineData("Impresora fiscal PNP PF-220", "StPNPDLL.log", "StPNPDLL.mem", "PFrepx", "PFrepz")>
+    Public Sub ReportesXyZ_LleganALaImpresoraAuditanYSellanLasVentasDelDia(modelo As String, log As String, mem As String, x As String, z As String)
+        NuevaEmpresa()
+        Dim menu = Entrar(Cajas)
+        Clic(menu, menu.rbtPrintFiscal)
+        Dim config = BRIMETIA.My.MyProject.Forms.frmConfigPrint
+        config.Combo2.Text = modelo
+        config.Combo1.Text = "COM3"
+        config.Close()
+        Ejecutar("INSERT INTO VENHIS (COD_SUC, NRO_FAC, FEC_FAC) VALUES ('001', 1, '" & Today.ToShortDateString & "')")
+        Dim antes = Bitacora(log).Length
+
+        Cajas.Respuestas.Enqueue(DialogResult.Yes)
+        Clic(menu, menu.rbtReporteX)
+        Esperar(Function() Bitacora(log).Substring(antes).Contains(x))
+        Cajas.Respuestas.Enqueue(DialogResult.Yes)
+        Clic(menu, menu.rbtReporteZ)
+        Esperar(Function() Cajas.Textos.Contains("Reporte generado satisfactoriamente"))
+
+        Dim recibido = Bitacora(log).Substring(antes)
+        Assert.Contains(z, recibido)
+        Assert.Contains("COM3", recibido)
+        Assert.Equal(2, CInt(Valor("SELECT COUNT(*) FROM AUDITORIA WHERE PROCESO = '.:. REPORTE FISCAL' AND TIPO = 'Ok'")))
+        ' The sale of the day carries the number of the Z just printed, which the printer's memory now holds.
+        Assert.Contains("Z=" & CStr(Valor("SELECT NROZ FROM VENHIS WHERE NRO_FAC = 1")), File.ReadAllLines(Path.Combine(Bin, mem)))
+    End Sub
+
+    <Fact>
+    Public Sub Respaldos_ArrancaElProgramaDeRespaldoYLoAudita()
+        NuevaEmpresa()
+        Dim menu = Entrar(Cajas)
+        Dim antes = Bitacora("RESPTOVEN.log").Length
+        Clic(menu, menu.rbtRespaldo)
+        Esperar(Function() Bitacora("RESPTOVEN.log").Length > antes)
+        Assert.Equal(1, CInt(Valor("SELECT COUNT(*) FROM AUDITORIA WHERE PROCESO = 'Respaldo' AND ACCION = 'Utilidades'")))
+    End Sub
+
     <Fact>
     Public Sub RespaldoProgramado_VencidoDejaUnaCopiaDeLaBaseYCorreLaFecha()
-        Dim datos = NuevaEmpresa()
-        Dim carpeta = Path.Combine(datos, "respaldos")
+        Dim carpeta = Path.Combine(NuevaEmpresa(), "respaldos")
         Directory.CreateDirectory(carpeta)
         ' The schedule as Configuración del sistema saves it: daily, started yesterday, due today.
         Ejecutar("ALTER TABLE DBBACKUP ADD FEC_INI_PROGRAMA smalldatetime")
@@ -107,17 +117,11 @@ Public Class DispositivosTests
         Ejecutar("UPDATE DBBACKUP SET DIR_BACKUP = '" & carpeta & "', FEC_BACKUP = '" & Today.ToShortDateString & "', FEC_INI_PROGRAMA = '" & Today.AddDays(-1).ToShortDateString & "', PROGRAMA = 'diario'")
         Entrar(Cajas)
         Assert.Equal(Today.AddDays(1), CDate(Valor("SELECT FEC_BACKUP FROM DBBACKUP")))
-        Dim copia As String = Nothing
         Esperar(Function()
-                    copia = Directory.GetFiles(carpeta, "RALLELIA-*.bak").FirstOrDefault()
+                    Dim copia = Directory.GetFiles(carpeta, "RALLELIA-*.bak").FirstOrDefault()
                     Return copia IsNot Nothing AndAlso Contenido(copia) IsNot Nothing AndAlso Contenido(copia) = Contenido(SqlServerStandIn.SqlEngine.DatabaseFile("RALLELIA"))
                 End Function)
     End Sub
-    ''' <summary>The PDF files the cups-pdf printer (this machine's default) has left.</summary>
-    Private Shared Function Impresos() As String()
-        Dim Carpeta = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
-        Return If(Directory.Exists(Carpeta), Directory.GetFiles(Carpeta, "*.pdf"), {})
-    End Function
 
     <Theory>
     <InlineData("M")>
@@ -140,14 +144,6 @@ Public Class DispositivosTests
         Esperar(Function() Impresos().Except(antes).Any())
         If tipo = "Z" Then Assert.Equal(2, File.ReadAllLines(Path.Combine(Bin, "Etiq.txt")).Count(Function(l) l = "P1"))
     End Sub
-    Private Shared Iterator Function Controles(c As Control) As IEnumerable(Of Control)
-        For Each h As Control In c.Controls
-            Yield h
-            For Each n In Controles(h)
-                Yield n
-            Next
-        Next
-    End Function
 
     <Fact>
     Public Sub Plantilla_GuardaUnLibroConLosOchoEncabezados()
@@ -167,17 +163,6 @@ Public Class DispositivosTests
         End Using
         File.Delete(archivo)
     End Sub
-
-    ''' <summary>The lines the panel's ShapeContainers draw in their line colour.</summary>
-    Private Shared Function LineasDibujadas(panel As Control) As Integer
-        For Each lienzo In Controles(panel).OfType(Of Microsoft.VisualBasic.PowerPacks.ShapeContainer)().Where(Function(c) c.Visible)
-            Using imagen As New Bitmap(lienzo.Width, lienzo.Height)
-                lienzo.DrawToBitmap(imagen, New Rectangle(Point.Empty, lienzo.Size))
-                LineasDibujadas += lienzo.Shapes.OfType(Of Microsoft.VisualBasic.PowerPacks.LineShape)().Count(
-                    Function(l) imagen.GetPixel((l.X1 + l.X2) \ 2, (l.Y1 + l.Y2) \ 2).ToArgb() = l.BorderColor.ToArgb())
-            End Using
-        Next
-    End Function
 
     <Fact>
     Public Sub CuentasBancarias_MuestraSuLinea()
