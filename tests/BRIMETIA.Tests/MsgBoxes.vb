@@ -24,8 +24,8 @@ Public Class MsgBoxes
             If f.GetType().Name = "MessageBoxForm" Then
                 Dim campos = BindingFlags.NonPublic Or BindingFlags.Instance
                 Textos.Add(CStr(f.GetType().GetField("msgbox_text", campos).GetValue(f)))
-                Dim botones = CType(f.GetType().GetField("buttons", campos).GetValue(f), Button()).Where(Function(b) b IsNot Nothing).ToList()
-                Dim porDefecto = If(botones.Any(Function(b) b.DialogResult = DialogResult.Yes), DialogResult.Yes, botones(0).DialogResult)
+                Dim tipo = CType(f.GetType().GetField("msgbox_buttons", campos).GetValue(f), MessageBoxButtons)
+                Dim porDefecto = If(tipo = MessageBoxButtons.YesNo OrElse tipo = MessageBoxButtons.YesNoCancel, DialogResult.Yes, DialogResult.OK)
                 f.DialogResult = If(Respuestas.Count > 0, Respuestas.Dequeue(), porDefecto)
                 f.Close()
             ElseIf f.Modal AndAlso Dialogo IsNot Nothing AndAlso Vistos.Add(f) Then

@@ -9,6 +9,8 @@ Public Class RegistroTests
         NuevaEmpresa()
         Assert.True(CInt(Valor("SELECT COUNT(*) AS tTable from [RALLELIA].sys.tables", "master")) > 80)
         Assert.Equal("D", Valor("SELECT xsersta FROM spt_fallback_dbs", "master"))
+        Dim red = Net.NetworkInformation.NetworkInterface.GetAllNetworkInterfaces().Last(Function(n) n.NetworkInterfaceType <> Net.NetworkInformation.NetworkInterfaceType.Loopback AndAlso n.OperationalStatus = Net.NetworkInformation.OperationalStatus.Up)
+        Assert.Equal(red.GetPhysicalAddress().ToString(), Valor("SELECT xserlic FROM spt_fallback_dbs", "master"))
         Assert.Equal("ÓPTICA DEMO C.A.", Valor("SELECT NOM_SUC FROM CONTROL"))
         Assert.Equal("DEMO", Valor("SELECT NOMBRE FROM EMPL WHERE COD_EMP = '00002'"))
         Assert.Equal("HKA80", Valor("SELECT CONFIG_IMP FROM CONTROL"))
