@@ -2019,6 +2019,7 @@ Public Class Form1
             "IMPUESTO float NULL," &
             "COD_EMP nvarchar(5) NULL," &
             "hor_fec nVARCHAR(14) NULL," &
+            "Taller nvarchar(15) NULL," &
             "TIPO_SUC nvarchar(1) NULL)")
         Catch ex As Exception
             MessageBox.Show(ex.Message)
