@@ -9,7 +9,7 @@ Partial Public Class frmActualizaPrecio
     Friend WithEvents Label29 As System.Windows.Forms.Label
 
     Private CnOleDB As OleDbConnection
-    Private dv As DataView
+    Private dv As New DataView
 #Region "LIMPIAR"
     ''' <summary>
     ''' Resets all inputs, panels and the grid, refills the product-type list, and then calls
