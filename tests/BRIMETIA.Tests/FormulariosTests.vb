@@ -1,0 +1,342 @@
+Imports System.Reflection
+Imports Xunit
+Imports BRIMETIA
+
+''' <summary>
+''' The forms of issues 13 and 14: exchange rate, refund, cheque layout, bank reconciliation,
+''' cheque and transfer listings, card and supplier-invoice lookups, inventory book, commission
+''' and write-off listings, quotation lookup, Excel import and the licence form, each opened from
+''' the ribbon the way a user does.
+''' </summary>
+Public Class FormulariosTests
+    Inherits PruebaPrograma
+
+    Private Const Cuenta As String = "01020001000000000001"
+
+    ''' <summary>Clicks a ribbon item: the DevExpress stand-in shows it as a ToolStrip item whose Tag is the item.</summary>
+    Private Shared Sub Clic(menu As Form, item As DevExpress.XtraBars.BarItem)
+        Botones(menu.Controls).First(Function(b) b.Tag Is item).PerformClick()
+    End Sub
+
+    Private Shared Iterator Function Botones(controles As Control.ControlCollection) As IEnumerable(Of ToolStripItem)
+        For Each c As Control In controles
+            If TypeOf c Is ToolStrip Then
+                For Each i In Elementos(CType(c, ToolStrip).Items)
+                    Yield i
+                Next
+            End If
+            For Each i In Botones(c.Controls)
+                Yield i
+            Next
+        Next
+    End Function
+
+    Private Shared Iterator Function Elementos(items As ToolStripItemCollection) As IEnumerable(Of ToolStripItem)
+        For Each i As ToolStripItem In items
+            Yield i
+            If TypeOf i Is ToolStripDropDownItem Then
+                For Each j In Elementos(CType(i, ToolStripDropDownItem).DropDownItems)
+                    Yield j
+                Next
+            End If
+        Next
+    End Function
+
+    ''' <summary>A key typed in a control, as the keyboard raises it.</summary>
+    Private Shared Sub Tecla(control As Control, tecla As Char)
+        control.GetType().GetMethod("OnKeyPress", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(control, {New KeyPressEventArgs(tecla)})
+    End Sub
+
+    ''' <summary>A double-click on a row of a lookup grid.</summary>
+    Private Shared Sub DobleClic(grilla As DataGridView, fila As Integer)
+        grilla.CurrentCell = grilla.Rows(fila).Cells(0)
+        GetType(DataGridView).GetMethod("OnCellDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grilla, {New DataGridViewCellEventArgs(0, fila)})
+    End Sub
+
+    ''' <summary>Test data the user would have entered through forms outside this area.</summary>
+    Private Shared Sub Datos(ParamArray sql() As String)
+        Dim cn As New ADODB.Connection With {.ConnectionString = "driver={SQL Server};server=" & Environment.MachineName & "\" & Instancia & ";uid=sa;pwd=clave;database=RALLELIA"}
+        cn.Open()
+        For Each s In sql
+            cn.Execute(s)
+        Next
+        cn.Close()
+    End Sub
+
+    Private Shared Sub BancoYCuenta()
+        Datos("INSERT INTO SUBAN (COD_BANC,NRO_CTA,NOM_BANC) VALUES ('001','0102','BANCO DE VENEZUELA')",
+              "INSERT INTO SUCTA (COD_CTA,COD_BANC,NRO_CTA,COD_EMP,SAL_INI,SAL_FIN,FECHA,STATUS) VALUES ('001','001','" & Cuenta & "','001',1000,1000,GETDATE(),NULL)")
+    End Sub
+
+    ''' <summary>
+    ''' Works a modal form once its timer tick has returned, so the message boxes and dialogs the
+    ''' work opens are answered in turn.
+    ''' </summary>
+    Private Sub AlAbrir(trabajo As Action(Of Form))
+        Cajas.Dialogo = Sub(f) f.BeginInvoke(New MethodInvoker(Sub() trabajo(f)))
+    End Sub
+
+    ''' <summary>Closes each modal form the job opens (report viewers) and remembers its name.</summary>
+    Private Function Reportes() As List(Of String)
+        Dim vistos As New List(Of String)
+        AlAbrir(Sub(f)
+                            vistos.Add(f.Name)
+                            f.Close()
+                        End Sub)
+        Return vistos
+    End Function
+
+    <Fact>
+    Public Sub TasaCambiaria_GuardaLaTasaDelDia()
+        NuevaEmpresa()
+        Dim menu = Entrar(Cajas)
+        Clic(menu, menu.rbtTasaDia)
+        Dim f = BRIMETIA.My.MyProject.Forms.frmTasaCambiaria
+        Assert.Equal("USD - DOLAR", f.cmbMoneda.Text)
+        f.Text1.Text = "36.5"
+        f.btGuarda.PerformClick()
+        Assert.Contains("Registro actualizado satisfactoriamente", Cajas.Textos)
+        Assert.Equal(36.5, CDbl(Valor("SELECT DIVISOR FROM TASACAM ORDER BY ID DESC")))
+        Assert.Equal(Today, CDate(Valor("SELECT FEC_CAMBIO FROM TASACAM ORDER BY ID DESC")).Date)
+        Assert.Equal("VEB", Valor("SELECT MONEDA_A FROM TASACAM ORDER BY ID DESC"))
+    End Sub
+
+    <Fact>
+    Public Sub Reintegro_DevuelveParteDeLaNotaYLaImprime()
+        NuevaEmpresa()
+        Dim menu = Entrar(Cajas)
+        Datos("INSERT INTO SUNOC (NRO_NOTA,NRO_FAC,MON_CRED,MON_DISP,FEC_NOTA,CEDULA,NOM_CLIE,COD_SUC,NRO_DOC,TIPODOC) VALUES (7,5,100,100,GETDATE(),'V12345678','CLIENTE PRUEBA','001',5,'FA')")
+        Dim vistos = Reportes()
+        Clic(menu, menu.rbdReintegro)
+        Dim f = BRIMETIA.My.MyProject.Forms.frmReintegroClie
+        f.txtNota.Text = "7"
+        f.btBuscar.PerformClick()
+        Assert.Equal(100.0, CDbl(f.lblMonDisp.Text))
+        f.txtMonto.Text = "40"
+        f.btGuarda.PerformClick()
+        Assert.Contains("Reintegro registrado satisfactoriamente", Cajas.Textos)
+        Assert.Equal({"rpReintegro"}, vistos)
+        Assert.Equal(60.0, CDbl(Valor("SELECT MON_DISP FROM SUNOC WHERE NRO_NOTA = 7")))
+        Assert.Equal(40.0, CDbl(Valor("SELECT MONTO FROM SUCONNOC WHERE NRO_NOTA = 7")))
+        Assert.Equal(-40.0, CDbl(Valor("SELECT MON_PAGO FROM PAGOS WHERE TIPO_VENTA = 'NC' AND NRO_DOCU = '7'")))
+    End Sub
+
+    <Fact>
+    Public Sub Cheque_GuardaElFormatoDelBanco()
+        NuevaEmpresa()
+        BancoYCuenta()
+        Dim menu = Entrar(Cajas)
+        AlAbrir(Sub(f)
+                            Dim c = CType(f, frmCheque)
+                            c.cmbBanco.SelectedIndex = 0
+                            c.txtMonX.Text = "600"
+                            c.btGuarda.PerformClick()
+                            c.Close()
+                        End Sub)
+        Clic(menu, menu.rbtCheque)
+        Assert.Contains("Registro actualizado satisfactoriamente", Cajas.Textos)
+        Assert.Equal(600.0, CDbl(Valor("SELECT COR_MON_X FROM PARCHEQ WHERE COD_BANCO = '001'")))
+        Assert.Equal(40.0, CDbl(Valor("SELECT COR_MON_Y FROM PARCHEQ WHERE COD_BANCO = '001'")))
+    End Sub
+
+    <Fact>
+    Public Sub Conciliacion_CuadraConElBancoEImprime()
+        NuevaEmpresa()
+        BancoYCuenta()
+        Datos("INSERT INTO ITTRANS (ID,FECHA,COD_EMPR,NRO_CTA,TTRANSA,TIPO,REF,Monto) VALUES (1,GETDATE(),'001','" & Cuenta & "','Débitos','DEPOSITO','111',500)",
+              "INSERT INTO ITTRANS (ID,FECHA,COD_EMPR,NRO_CTA,TTRANSA,TIPO,REF,Monto) VALUES (2,GETDATE(),'001','" & Cuenta & "','Créditos','COMISION','222',200)")
+        Dim menu = Entrar(Cajas)
+        Dim vistos = Reportes()
+        Clic(menu, menu.rbtConciliacion)
+        Dim f = BRIMETIA.My.MyProject.Forms.frmConciliacionBancaria
+        f.cmbCuenta.SelectedIndex = 0
+        f.btProcesar.PerformClick()
+        Assert.Equal(2, f.DataGridView1.Rows.Count)
+        Assert.Equal(1300.0, CDbl(f.lblSaldoLib.Text))
+        f.DataGridView1.Rows(0).Cells(0).Value = True
+        f.txtSaldoBan.Text = "1500"
+        Assert.Equal(0.0, CDbl(f.lblDiferencia.Text))
+        f.btImprimir.PerformClick()
+        Assert.Equal({"rpConciliacion"}, vistos)
+        Assert.Equal(2, CInt(Valor("SELECT COUNT(*) FROM TempConB")))
+        Assert.Equal("SI", Valor("SELECT Conciliado FROM TempConB WHERE Referencia = '111'"))
+        Assert.Equal(1300.0, CDbl(Valor("SELECT SaldoLib FROM EdoCtaLBan")))
+    End Sub
+
+    <Fact>
+    Public Sub RelacionDeChequesYTransferencias_LlenanTeEdoP()
+        NuevaEmpresa()
+        BancoYCuenta()
+        Dim menu = Entrar(Cajas)
+        Datos("INSERT INTO SUCTA_1 (COD_CTA,NRO_CHE,ESTADO,FECHA,MONTO,BENEFICIARIO,MOTIVO) VALUES ('001','00000001','EMITIDO',GETDATE(),250,'PROVEEDOR UNO','PAGO')",
+              "INSERT INTO SUCTA_1 (COD_CTA,NRO_CHE,ESTADO,FECHA,MONTO) VALUES ('001','00000002','PENDIENTE',NULL,NULL)",
+              "INSERT INTO PROVEEDO (COD_PROV,NOM_PROV) VALUES ('00001','LENTES DEL SUR')",
+              "INSERT INTO CTAPAG (ID,FECHA,COD_PRO,FACTURA) VALUES (1,GETDATE(),'00001','F-100')",
+              "INSERT INTO CTAPAG_1 (ID,FECHA,FACTURA,REF_PAGO,NCTA_BANC,TIPO_PAGO,NRO_PAGO,MONTO,PAGO,SALDO) VALUES (1,GETDATE(),'F-100','TR-9','" & Cuenta & "',3,1,400,400,0)")
+        Dim vistos As New List(Of String)
+        AlAbrir(Sub(f)
+                            vistos.Add(f.Name)
+                            If TypeOf f Is frmListadoChequera Then
+                                Dim l = CType(f, frmListadoChequera)
+                                l.cmbCuenta.SelectedIndex = 0
+                                l.btImprimir.PerformClick()
+                            End If
+                            f.Close()
+                        End Sub)
+        Clic(menu, menu.rbtRelaCheque)
+        Assert.Equal(2, CInt(Valor("SELECT COUNT(*) FROM TeEdoP_1")))
+        Assert.Equal(250.0, CDbl(Valor("SELECT Monto FROM TeEdoP_1 WHERE NroCheq = '00000001'")))
+        BRIMETIA.My.MyProject.Forms.frmListadoChequera.Dispose()
+        Clic(menu, menu.rbtRelaTransf)
+        Assert.Equal("LENTES DEL SUR", Valor("SELECT Benefic FROM TeEdoP_1"))
+        Assert.Equal(1, CInt(Valor("SELECT COUNT(*) FROM TeEdoP_1")))
+        Assert.Equal({"frmListadoChequera", "rpListadoChequera", "frmListadoChequera", "rpListadoTransferencia"}, vistos)
+    End Sub
+
+    <Fact>
+    Public Sub ConsultaDeTarjeta_CargaLaTarjetaElegida()
+        NuevaEmpresa()
+        Datos("INSERT INTO SUTAR (NOM_TARJ,NOM_BANCO,POR_RETENC,POR_IMPUES,COD_SUC) VALUES ('MAESTRO','BANCO MERCANTIL',1,2,'001')",
+              "INSERT INTO SUTAR (NOM_TARJ,NOM_BANCO,POR_RETENC,POR_IMPUES,COD_SUC) VALUES ('VISA','BANESCO',3,4,'001')")
+        Dim menu = Entrar(Cajas)
+        Dim tarjeta As String = Nothing, banco As String = Nothing
+        AlAbrir(Sub(f)
+                            If TypeOf f Is frmConsTarjeta Then
+                                Dim c = CType(f, frmConsTarjeta)
+                                c.TextBox1.Text = "VI"
+                                DobleClic(c.Datalista, 0)
+                            Else
+                                Dim t = CType(f, frmActTarjetas)
+                                Tecla(t.txtCodigo, ChrW(13))
+                                tarjeta = t.txtCodigo.Text : banco = t.txtBanco.Text
+                                t.Close()
+                            End If
+                        End Sub)
+        Clic(menu, menu.rbtTarjeta)
+        Assert.Equal("VISA", tarjeta)
+        Assert.Equal("BANESCO", banco)
+    End Sub
+
+    <Fact>
+    Public Sub LibroDeInventario_MuestraElMesCerrado()
+        NuevaEmpresa()
+        Datos("INSERT INTO INVHIS (COD_SUC,COD_ARTI,DES_ARTI,TIPO_PRO,CAN_INICI,CAN_ENTRA,CAN_SALE,CAN_FINAL,COST_PROM,FECHA,COS_PRO_IN) VALUES ('001','0000001','MONTURA ACETATO','1',10,5,-3,12,20,GETDATE(),18)")
+        Dim menu = Entrar(Cajas)
+        Dim vistos As New List(Of String)
+        AlAbrir(Sub(f)
+                            vistos.Add(f.Name)
+                            If TypeOf f Is frmLibroINV Then CType(f, frmLibroINV).btImprimir.PerformClick()
+                            f.Close()
+                        End Sub)
+        Clic(menu, menu.rbtLibroINV)
+        Assert.Equal({"frmLibroINV", "rpLibroINV"}, vistos)
+        Assert.Equal(3.0, CDbl(Valor("SELECT Can_Sali FROM LibrInv WHERE Cod_arti = '0000001'")))
+        Assert.Equal(12.0, CDbl(Valor("SELECT Can_Fina FROM LibrInv WHERE Cod_arti = '0000001'")))
+    End Sub
+
+    <Fact>
+    Public Sub ListadoDeComisiones_MuestraLasDelDia()
+        NuevaEmpresa()
+        Datos("INSERT INTO COMISION (COD_SUC,COD_EMP,NOMBRE,COD_CAR,STATUS,NRO_FAC,NRO_ORDEN,MON_VEN,ATENDIDO,EXAMEN,FEC_CAN) VALUES ('001','00001','VENDEDOR UNO','001','A',1,1,300,15,5,GETDATE())")
+        Dim menu = Entrar(Cajas)
+        Dim vistos As New List(Of String)
+        AlAbrir(Sub(f)
+                            vistos.Add(f.Name)
+                            If TypeOf f Is frmListadoComision Then CType(f, frmListadoComision).btImprimir.PerformClick()
+                            f.Close()
+                        End Sub)
+        Clic(menu, menu.rbtComision)
+        Assert.Equal({"frmListadoComision", "rpListadoComision"}, vistos)
+        Assert.Equal(15.0, CDbl(Valor("SELECT Mon_Atend FROM TempComi WHERE Cod_Emple = '00001'")))
+    End Sub
+
+    <Fact>
+    Public Sub ListadoDeDesincorporadas_MuestraLasOrdenes()
+        NuevaEmpresa()
+        Datos("INSERT INTO SUDESSOB (NRO_ORDEN,FEC_ORDEN,NOM_CLIE,MON_VEN,DES_VEN,ABO_VEN1,ABO_VEN2,FEC_DES) VALUES (12,GETDATE(),'CLIENTE PRUEBA',200,20,50,0,GETDATE())",
+              "INSERT INTO SUDESSO1 (NRO_ORDEN,COD_ARTI,DES_ARTI,CAN_ARTI) VALUES (12,'0000001','MONTURA ACETATO',1)",
+              "INSERT INTO SUDESSO1 (NRO_ORDEN,COD_ARTI,DES_ARTI,CAN_ARTI) VALUES (12,'0000002','CRISTAL',2)")
+        Dim menu = Entrar(Cajas)
+        Dim vistos = Reportes()
+        Clic(menu, menu.rbtOrdenDes)
+        BRIMETIA.My.MyProject.Forms.frmListadoOrdDesincor.btImprimir.PerformClick()
+        Assert.Equal({"rpListadoDesincorpora"}, vistos)
+        Assert.Equal(2, CInt(Valor("SELECT COUNT(*) FROM Desin WHERE Orden = '12'")))
+        Assert.Equal(150.0, CDbl(Valor("SELECT Sald_Venta FROM Desin WHERE Cod_Arti = '0000002'")))
+    End Sub
+
+    <Fact>
+    Public Sub ConsultaDeFacturaDeProveedor_LlenaLaFilaDeLaDevolucion()
+        NuevaEmpresa()
+        Datos("INSERT INTO PROVEEDO (COD_PROV,NOM_PROV) VALUES ('00001','LENTES DEL SUR')",
+              "INSERT INTO SIPED (COD_SUC,NRO_PEDI,COD_ARTI,DES_ARTI,CAN_ARTI,COST_UNI,P_IMPUESTO,COD_PROV,NRO_FACT,NRO_ORDEN,CONTROL,STATUS) VALUES ('001','0000001','0000001','MONTURA ACETATO',4,20,16,'00001','F-100','1','00-1',NULL)")
+        Dim menu = Entrar(Cajas)
+        Dim fila As Object() = Nothing
+        AlAbrir(Sub(f)
+                            Dim d = CType(f, frmDevolucionProv)
+                            d.txtCodProv.Text = "00001"
+                            Tecla(d.txtCodProv, ChrW(13))
+                            d.txtFactura.Text = "F-100"
+                            Tecla(d.txtFactura, ChrW(13))
+                            d.DataGridView1.CurrentCell = d.DataGridView1.Rows(0).Cells(1)
+                            GetType(DataGridView).GetMethod("OnCellClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(d.DataGridView1, {New DataGridViewCellEventArgs(1, 0)})
+                            Dim c = BRIMETIA.My.MyProject.Forms.frmConsultaFacProv
+                            DobleClic(c.Datalista, 0)
+                            fila = d.DataGridView1.Rows(0).Cells.Cast(Of DataGridViewCell)().Select(Function(x) x.Value).ToArray()
+                            d.Close()
+                        End Sub)
+        Clic(menu, menu.rbtDevProvee)
+        Assert.Equal("0000001", fila(0))
+        Assert.Equal("MONTURA ACETATO", fila(2))
+        Assert.Equal(4.0, CDbl(fila(3)))
+        Assert.Equal(16.0, CDbl(fila(8)))
+    End Sub
+
+    <Fact>
+    Public Sub Licencia_MuestraLosNumerosYRechazaElCodigo()
+        NuevaEmpresa()
+        Dim menu = Entrar(Cajas)
+        Cajas.Textos.Clear()
+        Clic(menu, menu.BarButtonItem2)
+        Dim f = BRIMETIA.My.MyProject.Forms.ActivaLicencia
+        Assert.Equal(CStr(Valor("SELECT xserlic FROM spt_fallback_dbs", "master")), f.lblLicencia.Text)
+        Assert.Equal(CStr(Valor("SELECT xsereg FROM spt_fallback_dbs", "master")), f.lblRegistro.Text)
+        Assert.Equal("Demo", f.lblEstado.Text)
+        f.btActivar.PerformClick()
+        f.txtCodigo.Text = "ABCD-1234-EFGH"
+        f.btActivar.PerformClick()
+        Assert.Equal({"Ingrese código de activación", "Código de activación rechazado, comuníquese con su proveedor"}, Cajas.Textos)
+        Assert.Equal("D", Valor("SELECT xsersta FROM spt_fallback_dbs", "master"))
+    End Sub
+
+    <Fact>
+    Public Sub Formularios_SinDatosAvisan()
+        NuevaEmpresa()
+        Dim menu = Entrar(Cajas)
+        Cajas.Textos.Clear()
+        AlAbrir(Sub(f)
+                            If TypeOf f Is frmCheque Then CType(f, frmCheque).btGuarda.PerformClick()
+                            If TypeOf f Is frmListadoChequera Then CType(f, frmListadoChequera).btImprimir.PerformClick()
+                            If TypeOf f Is frmLibroINV Then CType(f, frmLibroINV).btImprimir.PerformClick()
+                            If TypeOf f Is frmListadoComision Then CType(f, frmListadoComision).btImprimir.PerformClick()
+                            f.Close()
+                        End Sub)
+        Clic(menu, menu.rbtTasaDia)
+        BRIMETIA.My.MyProject.Forms.frmTasaCambiaria.btGuarda.PerformClick()
+        Clic(menu, menu.rbdReintegro)
+        BRIMETIA.My.MyProject.Forms.frmReintegroClie.txtNota.Text = "99"
+        BRIMETIA.My.MyProject.Forms.frmReintegroClie.btBuscar.PerformClick()
+        Clic(menu, menu.rbtCheque)
+        Clic(menu, menu.rbtConciliacion)
+        BRIMETIA.My.MyProject.Forms.frmConciliacionBancaria.btProcesar.PerformClick()
+        Clic(menu, menu.rbtRelaCheque)
+        Clic(menu, menu.rbtLibroINV)
+        Clic(menu, menu.rbtComision)
+        Clic(menu, menu.rbtOrdenDes)
+        BRIMETIA.My.MyProject.Forms.frmListadoOrdDesincor.btImprimir.PerformClick()
+        Assert.Equal({"Ingrese tasa de cambio del día", "Nota de crédito no existe", "Seleccione banco", "Seleccione cuenta bancaria", "Seleccione cuenta bancaria",
+                      "No existe inventario cerrado para el período, verifique cierre de mes",
+                      "No existen comisiones para el período, las comisiones se calculan en el cierre de día",
+                      "No existen órdenes desincorporadas para el período seleccionado"}, Cajas.Textos)
+    End Sub
+End Class
