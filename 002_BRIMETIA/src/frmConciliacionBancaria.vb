@@ -210,7 +210,8 @@ Public Class frmConciliacionBancaria
             Exit Sub
         End If
         Try
-            Procesar()
+            ' The ticks are the user's: the movements are read again only when none are listed.
+            If DataGridView1.Rows.Count = 0 Then Procesar()
             ArchTemporal()
             ' rpConciliacion reads both tables whole, so only this reconciliation may be in them.
             Cn.Execute("DELETE FROM TempConB")
