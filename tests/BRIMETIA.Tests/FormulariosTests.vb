@@ -67,6 +67,16 @@ Public Class FormulariosTests
         GetType(DataGridView).GetMethod("OnCellDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grilla, {New DataGridViewCellEventArgs(0, fila)})
     End Sub
 
+    ''' <summary>
+    ''' Types a full path in Mono's file dialog (the form it shows) and presses Save/Open.
+    ''' </summary>
+    Private Shared Sub Elegir(f As Form, ruta As String)
+        Dim campos = BindingFlags.NonPublic Or BindingFlags.Instance
+        Dim dialogo = f.GetType().GetField("owner", campos).GetValue(f)
+        CType(GetType(FileDialog).GetField("fileNameComboBox", campos).GetValue(dialogo), ComboBox).Text = ruta
+        CType(GetType(FileDialog).GetField("openSaveButton", campos).GetValue(dialogo), Button).PerformClick()
+    End Sub
+
     ''' <summary>Test data the user would have entered through forms outside this area.</summary>
     Private Shared Sub Datos(ParamArray sql() As String)
         Dim cn As New ADODB.Connection With {.ConnectionString = "driver={SQL Server};server=" & Environment.MachineName & "\" & Instancia & ";uid=sa;pwd=clave;database=RALLELIA"}
@@ -307,6 +317,45 @@ Public Class FormulariosTests
         Assert.Equal("MONTURA ACETATO", fila(2))
         Assert.Equal(4.0, CDbl(fila(3)))
         Assert.Equal(16.0, CDbl(fila(8)))
+    End Sub
+
+    <Fact>
+    Public Sub ConsultaDePresupuesto_CargaElElegido()
+        NuevaEmpresa()
+        Dim menu = Entrar(Cajas)
+        Datos("INSERT INTO SUPRE (COD_SUC,NRO_PRE,FEC_PRE,T_CLIENTE,CEDULA,NOM_CLIE,DIRECCION,TELEFONO,MON_VEN,COD_EMP) VALUES ('001',5,GETDATE(),'N','V12345678','CLIENTE PRUEBA','LA CANDELARIA','0212-5551111',120,'00001')",
+              "INSERT INTO SUPRE_1 (COD_SUC,NRO_PRE,COD_ARTI,CAN_ARTI,PRE_ARTI,P_IMPUESTO,DES_ARTI) VALUES ('001',5,'0000001',2,60,16,'MONTURA ACETATO')")
+        AlAbrir(Sub(f) DobleClic(CType(f, ConsultaPresupuesto).Datalista, 0))
+        Clic(menu, menu.rbtPresupuesto)
+        Dim p = BRIMETIA.My.MyProject.Forms.frmpresupuesto
+        ' btConsPresu shows this search panel after clearing the grid; on focus .NET makes the grid's
+        ' first cell current and Mono does not, so the panel is shown and the cell made current here.
+        p.Panel6.Visible = True
+        p.DataGridView1.CurrentCell = p.DataGridView1.Rows(0).Cells(0)
+        p.Button4.PerformClick()
+        Assert.Equal("V12345678 CLIENTE PRUEBA", p.lblCliente.Text)
+        Assert.Contains("MONTURA ACETATO", p.DataGridView1.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells(2).Value)))
+    End Sub
+
+    <Fact>
+    Public Sub Importar_CargaLaPlantillaLlenaEnLaEntrada()
+        NuevaEmpresa()
+        Dim menu = Entrar(Cajas)
+        Dim ruta = IO.Path.Combine(IO.Path.GetTempPath(), "plantilla-" & Guid.NewGuid().ToString("N") & ".xlsx")
+        AlAbrir(Sub(f) Elegir(f, ruta))
+        Clic(menu, menu.rbtMercancia)
+        Dim c = BRIMETIA.My.MyProject.Forms.frmCompMercancia
+        c.btPlantilla.PerformClick()
+        Using libro As New ClosedXML.Excel.XLWorkbook(ruta)
+            Dim hoja = libro.Worksheet(1)
+            hoja.Cell(2, 1).Value = "LEN-01" : hoja.Cell(2, 2).Value = "LENTE DE SOL" : hoja.Cell(2, 3).Value = 2 : hoja.Cell(2, 4).Value = 12.5
+            hoja.Cell(2, 5).Value = "G" : hoja.Cell(2, 6).Value = 16 : hoja.Cell(2, 7).Value = 0 : hoja.Cell(2, 8).Value = 25
+            libro.Save()
+        End Using
+        c.btImportXML.PerformClick()
+        Assert.Contains("Se ha cargado la importacion correctamente para un total de 1 filas", Cajas.Textos)
+        Assert.Equal("LENTE DE SOL", c.DataGridView1.Rows(0).Cells(2).Value)
+        Assert.Equal(12.5, CDbl(c.DataGridView1.Rows(0).Cells(4).Value))
     End Sub
 
     <Fact>
