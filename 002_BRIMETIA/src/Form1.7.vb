@@ -104,10 +104,10 @@ Partial Public Class Form1
 
     ''' <summary>
     ''' [F8] Nota: closes an order being invoiced with a delivery note instead of an invoice. The
-    ''' note takes the next CONTROL.ULT_N_ENV number. With xNotaEntre set, Val_FPago skips the
-    ''' invoice checks, Act_Comi files the lines in VENCOM under the note number and Rep_Docum
-    ''' prints the note. No VENHIS row is written, and CON_PAGO = 1 marks the order as delivered by
-    ''' note.
+    ''' note takes the next reference number (CONTROL.ULT_FACT) as an invoice would, so the VENCOM
+    ''' rows Act_Comi marks with P_RETE = 1 share their number with no invoice. With xNotaEntre set,
+    ''' Val_FPago skips the invoice checks and Rep_Docum prints the note. No VENHIS row is written,
+    ''' and CON_PAGO = 1 marks the order as delivered by note.
     ''' </summary>
     Sub zcmdNotaEntr()
         Try
@@ -121,7 +121,7 @@ Partial Public Class Form1
 
             Rs.Open(CrearComando("Select *FROM CONTROL Where COD_SUC = ?", innCod_Suc))
             If Rs.EOF = False Then
-                If IsDBNull(Rs.Fields("Ult_N_Env").Value) = False Then Nro_Ref_Not = Rs.Fields("Ult_N_Env").Value + 1 Else Nro_Ref_Not = 1
+                If IsDBNull(Rs.Fields("Ult_Fact").Value) = False Then Nro_Ref_Not = Rs.Fields("Ult_Fact").Value + 1 Else Nro_Ref_Not = 1
             End If
             Rs.Close()
             Nro_Ref_Fac = Nro_Ref_Not
@@ -139,7 +139,7 @@ Partial Public Class Form1
             Call Act_Pagos()
             Dim xSaldo As Double = FormatNumber(Saldo.Text - Pago.Text, 2)
             CrearComando("Update SUORD set Control = ?, STATUS_VTAS = ?, STATUS = ?, fec_fact = ?, hor_fec = ?, Nro_Fact = ?, COD_EMP2 = ?, saldo = ?, CON_PAGO = 1 where Nro_Orden = ?", Nro_Ref_Not, If(xSaldo <= 0, "C", "A"), If(xSaldo <= 0, "ENTREGADO", ""), Today, TimeOfDay.ToString("HH:mm:ss"), Nro_Ref_Not, Bus_Ent, xSaldo, Nro_Docu).Execute()
-            CrearComando("Update CONTROL set ULT_N_ENV = ? where Cod_Suc = ?", Nro_Ref_Not, innCod_Suc).Execute()
+            CrearComando("Update CONTROL set ULT_FACT = ? where Cod_Suc = ?", Nro_Ref_Not, innCod_Suc).Execute()
             Saldo.Text = xSaldo
             ' Act_Inv moves the stock of a closed order and runs Act_Comi.
             Call Act_Inv()
