@@ -1,0 +1,81 @@
+Imports Xunit
+Imports DevExpress.XtraBars
+
+''' <summary>
+''' Report jobs: a report form opened the way the program opens it fills its typed DataSet from
+''' the rows the program wrote, and the report viewer shows them; the logo save of the settings.
+''' </summary>
+Public Class ReportesTests
+    Inherits PruebaPrograma
+
+    ''' <summary>Clicks an item's button on the ribbon, on its page, as a user does.</summary>
+    Private Shared Sub Pulsar(menu As BRIMETIA.frmMenu, item As BarItem)
+        Dim boton = Tiras(menu.RibbonControl).SelectMany(Function(t) t.Items.Cast(Of ToolStripItem)()).First(Function(b) b.Tag Is item)
+        Dim pagina = boton.Owner.Parent
+        While pagina IsNot Nothing AndAlso TypeOf pagina IsNot TabPage
+            pagina = pagina.Parent
+        End While
+        If pagina IsNot Nothing Then CType(pagina.Parent, TabControl).SelectedTab = CType(pagina, TabPage)
+        boton.PerformClick()
+        MsgBoxes.Pump()
+    End Sub
+
+    Private Shared Function Tiras(c As Control) As IEnumerable(Of ToolStrip)
+        Dim propias = If(TypeOf c Is ToolStrip, {CType(c, ToolStrip)}, New ToolStrip() {})
+        Return propias.Concat(c.Controls.Cast(Of Control)().SelectMany(AddressOf Tiras))
+    End Function
+
+    Private Shared Sub Ejecutar(sql As String)
+        Dim cn As New ADODB.Connection With {.ConnectionString = "driver={SQL Server};server=" & Environment.MachineName & "\" & Instancia & ";uid=sa;pwd=clave;database=RALLELIA"}
+        cn.Open()
+        cn.Execute(sql)
+        cn.Close()
+    End Sub
+
+    ''' <summary>What the report viewer of a report form shows: tab title → rows of its grid.</summary>
+    Private Shared Function Mostrado(visor As Microsoft.Reporting.WinForms.ReportViewer) As Dictionary(Of String, Integer)
+        Dim pestanas = visor.Controls.OfType(Of TabControl)().Single()
+        Dim filas As New Dictionary(Of String, Integer)
+        For Each p As TabPage In pestanas.TabPages
+            pestanas.SelectedTab = p
+            MsgBoxes.Pump(2)
+            filas(p.Text) = p.Controls.OfType(Of DataGridView)().Single().Rows.Count
+        Next
+        Return filas
+    End Function
+
+    ''' <summary>Waits for a modal form of type T to open, hands it to the check and closes it.</summary>
+    Private Function AlAbrir(Of T As Form)(revisar As Action(Of T)) As Func(Of Boolean)
+        Dim hecho = False
+        Cajas.Dialogo = Sub(f As Form)
+                            If TypeOf f Is T Then
+                                Try
+                                    revisar(CType(f, T))
+                                Finally
+                                    hecho = True
+                                    f.Close()
+                                End Try
+                            End If
+                        End Sub
+        Return Function() hecho
+    End Function
+
+    <Fact>
+    Public Sub ListadoDepartamentos_DesdeElMenuMuestraLosDepartamentosDe001()
+        NuevaEmpresa()
+        Dim menu = Entrar(Cajas)
+        Dim tipos As New List(Of String), empresa As String = Nothing, vista As Dictionary(Of String, Integer) = Nothing
+        Dim listo = AlAbrir(Of BRIMETIA.rpListadoDepartamento)(
+            Sub(rp)
+                tipos = rp.dsListadoDepartamento.TIPOPRO.Select(Function(r) CStr(r("DESCRIPCIO"))).ToList()
+                empresa = CStr(rp.dsListadoDepartamento.control(0)("NOM_SUC"))
+                vista = Mostrado(rp.ReportViewer1)
+            End Sub)
+        Pulsar(menu, menu.rbtRepDpto)
+        Esperar(listo)
+        Assert.Contains("ALMACEN", tipos)
+        Assert.Equal(CInt(Valor("SELECT COUNT(*) FROM TIPOPRO")), tipos.Count)
+        Assert.Equal("ÓPTICA DEMO C.A.", empresa)
+        Assert.Equal(tipos.Count, vista("DataSet2 - TIPOPRO"))
+    End Sub
+End Class
