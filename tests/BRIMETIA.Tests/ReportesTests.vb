@@ -78,4 +78,36 @@ Public Class ReportesTests
         Assert.Equal("ÓPTICA DEMO C.A.", empresa)
         Assert.Equal(tipos.Count, vista("DataSet2 - TIPOPRO"))
     End Sub
+
+    <Fact>
+    Public Sub LibroDeVentas_DelMesLlevaLaFacturaAlLibro()
+        NuevaEmpresa()
+        Ejecutar("INSERT INTO VENHIS (COD_SUC, NRO_DOC, NRO_FAC, TRANSAC, FEC_FAC, COD_ARTI, DES_ARTI, CAN_ARTI, PVP_BRUTO, B_DESC, P_IMPUESTO, B_IMPUESTO, PVP_NETO, CEDULA, NOM_CLIE, CONTROL) " &
+                 "VALUES ('001', 7, 15, 201, '" & Today.ToString("yyyyMMdd") & "', 'P0001', 'LENTE', 1, 100, 0, 16, 100, 116, 'V-1234567', 'PEDRO PEREZ', 15)")
+        Dim menu = Entrar(Cajas)
+        Dim libro As DataTable = Nothing, cabecera As DataTable = Nothing, vista As Dictionary(Of String, Integer) = Nothing
+        Dim hecho = False
+        Cajas.Dialogo = Sub(f As Form)
+                            If TypeOf f Is BRIMETIA.frmLibroVEN Then
+                                f.BeginInvoke(Sub()
+                                                  CType(f, BRIMETIA.frmLibroVEN).btImprimir.PerformClick()
+                                                  f.Close()
+                                              End Sub)
+                            ElseIf TypeOf f Is BRIMETIA.rpLibroVEN Then
+                                Dim rp = CType(f, BRIMETIA.rpLibroVEN)
+                                libro = rp.dsLibros.LibrVen.Copy() : cabecera = rp.dsLibros.Cabecera.Copy()
+                                vista = Mostrado(rp.ReportViewer1)
+                                hecho = True
+                                rp.Close()
+                            End If
+                        End Sub
+        Pulsar(menu, menu.rbtLibroVEN)
+        Esperar(Function() hecho)
+        Dim fila = libro.Rows.Cast(Of DataRow)().Single()
+        Assert.Equal("15", fila("Nro_Fac"))
+        Assert.Equal("PEDRO PEREZ", fila("Cliente"))
+        Assert.Equal(116.0, CDbl(fila("Net_Arti")))
+        Assert.Equal("ÓPTICA DEMO C.A.", cabecera.Rows(0)("Nom_Suc"))
+        Assert.Equal(1, vista("DataSet2 - LibrVen"))
+    End Sub
 End Class
