@@ -60,6 +60,31 @@ Public Class ReportesTests
         Return Function() hecho
     End Function
 
+    ''' <summary>
+    ''' Opens the listing form F from the menu, lets the user's choices be made, clicks its print button
+    ''' and hands the report form R it opens to the check; then both close.
+    ''' </summary>
+    Private Sub Imprimir(Of F As Form, R As Form)(menu As BRIMETIA.frmMenu, item As BarItem, elegir As Func(Of F, Button), revisar As Action(Of R))
+        Dim hecho = False
+        Cajas.Dialogo = Sub(forma As Form)
+                            If TypeOf forma Is F Then
+                                forma.BeginInvoke(Sub()
+                                                      elegir(CType(forma, F)).PerformClick()
+                                                      forma.Close()
+                                                  End Sub)
+                            ElseIf TypeOf forma Is R Then
+                                Try
+                                    revisar(CType(forma, R))
+                                Finally
+                                    hecho = True
+                                    forma.Close()
+                                End Try
+                            End If
+                        End Sub
+        Pulsar(menu, item)
+        Esperar(Function() hecho)
+    End Sub
+
     <Fact>
     Public Sub ListadoDepartamentos_DesdeElMenuMuestraLosDepartamentosDe001()
         NuevaEmpresa()
@@ -86,28 +111,44 @@ Public Class ReportesTests
                  "VALUES ('001', 7, 15, 201, '" & Today.ToString("yyyyMMdd") & "', 'P0001', 'LENTE', 1, 100, 0, 16, 100, 116, 'V-1234567', 'PEDRO PEREZ', 15)")
         Dim menu = Entrar(Cajas)
         Dim libro As DataTable = Nothing, cabecera As DataTable = Nothing, vista As Dictionary(Of String, Integer) = Nothing
-        Dim hecho = False
-        Cajas.Dialogo = Sub(f As Form)
-                            If TypeOf f Is BRIMETIA.frmLibroVEN Then
-                                f.BeginInvoke(Sub()
-                                                  CType(f, BRIMETIA.frmLibroVEN).btImprimir.PerformClick()
-                                                  f.Close()
-                                              End Sub)
-                            ElseIf TypeOf f Is BRIMETIA.rpLibroVEN Then
-                                Dim rp = CType(f, BRIMETIA.rpLibroVEN)
-                                libro = rp.dsLibros.LibrVen.Copy() : cabecera = rp.dsLibros.Cabecera.Copy()
-                                vista = Mostrado(rp.ReportViewer1)
-                                hecho = True
-                                rp.Close()
-                            End If
-                        End Sub
-        Pulsar(menu, menu.rbtLibroVEN)
-        Esperar(Function() hecho)
+        Imprimir(Of BRIMETIA.frmLibroVEN, BRIMETIA.rpLibroVEN)(menu, menu.rbtLibroVEN,
+            Function(f) f.btImprimir,
+            Sub(rp)
+                libro = rp.dsLibros.LibrVen.Copy() : cabecera = rp.dsLibros.Cabecera.Copy()
+                vista = Mostrado(rp.ReportViewer1)
+            End Sub)
         Dim fila = libro.Rows.Cast(Of DataRow)().Single()
         Assert.Equal("15", fila("Nro_Fac"))
         Assert.Equal("PEDRO PEREZ", fila("Cliente"))
         Assert.Equal(116.0, CDbl(fila("Net_Arti")))
         Assert.Equal("ÓPTICA DEMO C.A.", cabecera.Rows(0)("Nom_Suc"))
         Assert.Equal(1, vista("DataSet2 - LibrVen"))
+    End Sub
+
+    <Fact>
+    Public Sub DetalleDeVentasPorTransaccion_ListaLaVentaDelDia()
+        NuevaEmpresa()
+        Ejecutar("INSERT INTO VENCOM (COD_SUC, NRO_DOC, NRO_FAC, TRANSAC, FEC_FAC, TIPO_PRO, COD_ARTI, DES_ARTI, CAN_ARTI, COD_EMP, CEDULA, NOM_CLIE) " &
+                 "VALUES ('001', 7, 15, 201, '" & Today.ToString("yyyyMMdd") & "', 1, 'P0001', 'LENTE', 2, '00001', 'V-1234567', 'PEDRO PEREZ')")
+        Ejecutar("INSERT INTO SUFAC_1 (COD_SUC, NRO_FAC, COD_ARTI, DES_ARTI, CAN_ARTI, PRE_ARTI, PVP_BRUTO, P_DESC, B_DESC, P_IMPUESTO, B_IMPUESTO, PVP_NETO) " &
+                 "VALUES ('001', 7, 'P0001', 'LENTE', 2, 50, 100, 0, 0, 16, 100, 116)")
+        Dim menu = Entrar(Cajas)
+        Dim ventas As DataTable = Nothing, cabecera As DataTable = Nothing, vista As Dictionary(Of String, Integer) = Nothing
+        Imprimir(Of BRIMETIA.frmListadoDetalleVentas, BRIMETIA.rpListadoVentaPro)(menu, menu.rbtDetalleVta,
+            Function(f)
+                f.cmbPresenta.SelectedIndex = 1
+                f.Combo1.SelectedIndex = 0
+                Return f.btImprimir
+            End Function,
+            Sub(rp)
+                ventas = rp.dsListadoVentas.VENTAPRO.Copy() : cabecera = rp.dsListadoVentas.Cab_Arti.Copy()
+                vista = Mostrado(rp.ReportViewer1)
+            End Sub)
+        Dim fila = ventas.Rows.Cast(Of DataRow)().Single()
+        Assert.Equal("Transacción ...   VENTA DIRECTA", fila("Grupo"))
+        Assert.Equal("P0001", fila("Cod_Arti"))
+        Assert.Equal(116.0, CDbl(fila("Net_Arti")))
+        Assert.Equal("ÓPTICA DEMO C.A.", cabecera.Rows.Cast(Of DataRow)().Single()("Nom_Suc"))
+        Assert.Equal(1, vista("DataSet2 - VENTAPRO"))
     End Sub
 End Class
