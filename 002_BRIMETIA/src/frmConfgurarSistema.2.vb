@@ -124,7 +124,7 @@ Partial Public Class frmConfgurarSistema
                 Rs.Close()
 
             Catch EX As Exception
-
+                If Rs.State = 1 Then Rs.Close()
             End Try
 
             sTaller = Nothing

@@ -151,4 +151,53 @@ Public Class ReportesTests
         Assert.Equal("ÓPTICA DEMO C.A.", cabecera.Rows.Cast(Of DataRow)().Single()("Nom_Suc"))
         Assert.Equal(1, vista("DataSet2 - VENTAPRO"))
     End Sub
+
+    <Fact>
+    Public Sub Configuracion_GuardaElLogoEnFotoConModificaLogo()
+        NuevaEmpresa()
+        Dim grande = Jpg(200, 60), archivo = Jpg(120, 60)
+        Dim menu = Entrar(Cajas)
+        Pulsar(menu, menu.rbtConfiguracion)
+        Dim config = Application.OpenForms.OfType(Of BRIMETIA.frmConfgurarSistema)().Single()
+        ' The logo is on another tab of the settings; the file dialog gets the file name and Open.
+        Dim elegido = grande
+        Cajas.Dialogo = Sub(f As Form)
+                            Controles(f).OfType(Of ComboBox)().First(Function(c) c.Text = "").Text = elegido
+                            Controles(f).OfType(Of Button)().First(Function(b) b.Text = "Open").PerformClick()
+                        End Sub
+        Dim pagina As Control = config.btCargaImagen
+        Do Until pagina Is Nothing
+            If TypeOf pagina Is TabPage Then CType(pagina.Parent, TabControl).SelectedTab = CType(pagina, TabPage)
+            pagina = pagina.Parent
+        Loop
+        MsgBoxes.Pump()
+        config.btCargaImagen.PerformClick()
+        Assert.Contains("Tamaño de imagen no puede excederse de 173x102 pixeles", Cajas.Textos)
+        Assert.Null(config.PictureBox1.Image)
+        elegido = archivo
+        config.btCargaImagen.PerformClick()
+        Assert.Equal(120, config.PictureBox1.Image.Width)
+        ' Mono's message box buttons carry no DialogResult, so the Yes is queued.
+        Cajas.Respuestas.Enqueue(DialogResult.Yes)
+        config.btGuarda.PerformClick()
+        Assert.Contains("Actualización finalizada", Cajas.Textos)
+        Dim foto = CType(Valor("SELECT FOTO FROM CONFIGFISCAL WHERE COD_SUC = '001'"), Byte())
+        Using guardada = Drawing.Image.FromStream(New IO.MemoryStream(foto))
+            Assert.Equal(New Drawing.Size(120, 60), guardada.Size)
+        End Using
+    End Sub
+
+    ''' <summary>A plain JPEG file of the given size, as a user's logo.</summary>
+    Private Shared Function Jpg(ancho As Integer, alto As Integer) As String
+        Dim archivo = IO.Path.Combine(IO.Path.GetTempPath(), "logo-" & Guid.NewGuid().ToString("N") & ".jpg")
+        Using logo As New Drawing.Bitmap(ancho, alto)
+            Drawing.Graphics.FromImage(logo).Clear(Drawing.Color.Teal)
+            logo.Save(archivo, Drawing.Imaging.ImageFormat.Jpeg)
+        End Using
+        Return archivo
+    End Function
+
+    Private Shared Function Controles(c As Control) As IEnumerable(Of Control)
+        Return c.Controls.Cast(Of Control)().SelectMany(Function(h) {h}.Concat(Controles(h)))
+    End Function
 End Class
