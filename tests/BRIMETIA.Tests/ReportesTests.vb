@@ -153,6 +153,44 @@ Public Class ReportesTests
     End Sub
 
     <Fact>
+    Public Sub ReciboDeUnPedido_DesdeElHistoricoDeVentasLlevaElPagoAlRecibo()
+        NuevaEmpresa()
+        ' AUDITORIA, which the triggers on SUORD and PAGOS write, is made by 002's start.
+        Dim menu = Entrar(Cajas)
+        Dim hoy = "'" & Today.ToString("yyyyMMdd") & "'"
+        Ejecutar("INSERT INTO DATOCLIE (COD_SUC, CODIGO, CED_CLIE, NOMB_CLIE, APEL_CLIE, TIPO_CLIE) VALUES ('001', 'C0001', 'V-1234567', 'PEDRO', 'PEREZ', 'N')")
+        Ejecutar("INSERT INTO SUORD (COD_SUC, NRO_ORDEN, FEC_ORDEN, CEDULA, NOM_CLIE, MON_VEN, DES_VEN, IMPUESTO, SALDO, NRO_FACT, FEC_FACT, CONTROL, CON_PAGO, COD_EMP) " &
+                 "VALUES ('001', 7, " & hoy & ", 'V-1234567', 'PEDRO PEREZ', 100, 0, 16, 0, 15, " & hoy & ", 15, 0, '00001')")
+        Ejecutar("INSERT INTO SUORD_1 (COD_SUC, NRO_ORDEN, COD_ARTI, DES_ARTI, CAN_ARTI, PVP_ARTI, PVP_BRUTO, P_DESC, B_DESC, P_IMPUESTO, B_IMPUESTO, PVP_NETO, TIPO_DIVI, TASA_CAMB) " &
+                 "VALUES ('001', 7, 'P0001', 'LENTE', 1, 100, 100, 0, 0, 16, 16, 116, 'VEB', 1)")
+        Ejecutar("INSERT INTO PAGOS (COD_SUC, TIPO_VENTA, NRO_DOCU, NRO_PAGO, MONT_VENTA, MON_PAGO, SALDO, FEC_PAGO, COD_PAGO, CED_CLIE, COD_EMP) " &
+                 "VALUES ('001', 'OT', 7, 1, 116, 116, 0, " & hoy & ", '1', 'V-1234567', '00001')")
+        Ejecutar("INSERT INTO VENHIS (COD_SUC, NRO_DOC, NRO_FAC, TRANSAC, FEC_FAC, COD_ARTI, CAN_ARTI, PVP_BRUTO, B_DESC, B_IMPUESTO, PVP_NETO, CEDULA, NOM_CLIE, CONTROL) " &
+                 "VALUES ('001', 7, 15, 211, " & hoy & ", 'P0001', 1, 100, 0, 16, 116, 'V-1234567', 'PEDRO PEREZ', 15)")
+        Pulsar(menu, menu.rbtHisVetas)
+        Dim historico = Application.OpenForms.OfType(Of BRIMETIA.frmHistoricoVentas)().Single()
+        historico.Datalista.CurrentCell = historico.Datalista.Rows(0).Cells(0)
+        GetType(DataGridView).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(historico.Datalista, {EventArgs.Empty})
+        historico.btVentas.PerformClick()
+        Dim detalle = Application.OpenForms.OfType(Of BRIMETIA.frmDetalleVentas)().Single()
+        Dim ds As BRIMETIA.dsAbonos = Nothing, vista As Dictionary(Of String, Integer) = Nothing
+        Dim listo = AlAbrir(Of BRIMETIA.rpAbonos)(
+            Sub(rp)
+                ds = CType(rp.dsAbonos.Copy(), BRIMETIA.dsAbonos)
+                vista = Mostrado(rp.ReportViewer1)
+            End Sub)
+        detalle.btImprimirRec.PerformClick()
+        Esperar(listo)
+        Assert.Equal(116.0, CDbl(ds.PAGOS.Rows.Cast(Of DataRow)().Single()("MON_PAGO")))
+        Assert.Equal("PEREZ", ds.DATOCLIE.Rows.Cast(Of DataRow)().Single()("APEL_CLIE"))
+        Assert.Equal("LENTE", ds.SUORD_1.Rows.Cast(Of DataRow)().Single()("DES_ARTI"))
+        Assert.Equal(15.0, CDbl(ds.SUORD.Rows.Cast(Of DataRow)().Single()("NRO_FACT")))
+        Assert.Equal("Administrador", ds.EMPL.Rows.Cast(Of DataRow)().Single()("NOMBRE"))
+        Assert.Equal("Bs.", ds.SUMON.Rows.Cast(Of DataRow)().Single()("SIMBOLO"))
+        Assert.Equal(1, vista("DataSet5 - PAGOS"))
+    End Sub
+
+    <Fact>
     Public Sub Configuracion_GuardaElLogoEnFotoConModificaLogo()
         NuevaEmpresa()
         Dim grande = Jpg(200, 60), archivo = Jpg(120, 60)
