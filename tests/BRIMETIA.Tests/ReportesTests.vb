@@ -1,0 +1,241 @@
+Imports Xunit
+Imports DevExpress.XtraBars
+
+''' <summary>
+''' Report jobs: a report form opened the way the program opens it fills its typed DataSet from
+''' the rows the program wrote, and the report viewer shows them; the logo save of the settings.
+''' </summary>
+Public Class ReportesTests
+    Inherits PruebaPrograma
+
+    ''' <summary>Clicks an item's button on the ribbon, on its page, as a user does.</summary>
+    Private Shared Sub Pulsar(menu As BRIMETIA.frmMenu, item As BarItem)
+        Dim boton = Tiras(menu.RibbonControl).SelectMany(Function(t) t.Items.Cast(Of ToolStripItem)()).First(Function(b) b.Tag Is item)
+        Dim pagina = boton.Owner.Parent
+        While pagina IsNot Nothing AndAlso TypeOf pagina IsNot TabPage
+            pagina = pagina.Parent
+        End While
+        If pagina IsNot Nothing Then CType(pagina.Parent, TabControl).SelectedTab = CType(pagina, TabPage)
+        boton.PerformClick()
+        MsgBoxes.Pump()
+    End Sub
+
+    Private Shared Function Tiras(c As Control) As IEnumerable(Of ToolStrip)
+        Dim propias = If(TypeOf c Is ToolStrip, {CType(c, ToolStrip)}, New ToolStrip() {})
+        Return propias.Concat(c.Controls.Cast(Of Control)().SelectMany(AddressOf Tiras))
+    End Function
+
+    Private Shared Sub Ejecutar(sql As String)
+        Dim cn As New ADODB.Connection With {.ConnectionString = "driver={SQL Server};server=" & Environment.MachineName & "\" & Instancia & ";uid=sa;pwd=clave;database=RALLELIA"}
+        cn.Open()
+        cn.Execute(sql)
+        cn.Close()
+    End Sub
+
+    ''' <summary>What the report viewer of a report form shows: tab title → rows of its grid.</summary>
+    Private Shared Function Mostrado(visor As Microsoft.Reporting.WinForms.ReportViewer) As Dictionary(Of String, Integer)
+        Dim pestanas = visor.Controls.OfType(Of TabControl)().Single()
+        Dim filas As New Dictionary(Of String, Integer)
+        For Each p As TabPage In pestanas.TabPages
+            pestanas.SelectedTab = p
+            MsgBoxes.Pump(2)
+            filas(p.Text) = p.Controls.OfType(Of DataGridView)().Single().Rows.Count
+        Next
+        Return filas
+    End Function
+
+    ''' <summary>Waits for a modal form of type T to open, hands it to the check and closes it.</summary>
+    Private Function AlAbrir(Of T As Form)(revisar As Action(Of T)) As Func(Of Boolean)
+        Dim hecho = False
+        Cajas.Dialogo = Sub(f As Form)
+                            If TypeOf f Is T Then
+                                Try
+                                    revisar(CType(f, T))
+                                Finally
+                                    hecho = True
+                                    f.Close()
+                                End Try
+                            End If
+                        End Sub
+        Return Function() hecho
+    End Function
+
+    ''' <summary>
+    ''' Opens the listing form F from the menu, lets the user's choices be made, clicks its print button
+    ''' and hands the report form R it opens to the check; then both close.
+    ''' </summary>
+    Private Sub Imprimir(Of F As Form, R As Form)(menu As BRIMETIA.frmMenu, item As BarItem, elegir As Func(Of F, Button), revisar As Action(Of R))
+        Dim hecho = False
+        Cajas.Dialogo = Sub(forma As Form)
+                            If TypeOf forma Is F Then
+                                forma.BeginInvoke(Sub()
+                                                      elegir(CType(forma, F)).PerformClick()
+                                                      forma.Close()
+                                                  End Sub)
+                            ElseIf TypeOf forma Is R Then
+                                Try
+                                    revisar(CType(forma, R))
+                                Finally
+                                    hecho = True
+                                    forma.Close()
+                                End Try
+                            End If
+                        End Sub
+        Pulsar(menu, item)
+        Esperar(Function() hecho)
+    End Sub
+
+    <Fact>
+    Public Sub ListadoDepartamentos_DesdeElMenuMuestraLosDepartamentosDe001()
+        NuevaEmpresa()
+        Dim menu = Entrar(Cajas)
+        Dim tipos As New List(Of String), empresa As String = Nothing, vista As Dictionary(Of String, Integer) = Nothing
+        Dim listo = AlAbrir(Of BRIMETIA.rpListadoDepartamento)(
+            Sub(rp)
+                tipos = rp.dsListadoDepartamento.TIPOPRO.Select(Function(r) CStr(r("DESCRIPCIO"))).ToList()
+                empresa = CStr(rp.dsListadoDepartamento.control(0)("NOM_SUC"))
+                vista = Mostrado(rp.ReportViewer1)
+            End Sub)
+        Pulsar(menu, menu.rbtRepDpto)
+        Esperar(listo)
+        Assert.Contains("ALMACEN", tipos)
+        Assert.Equal(CInt(Valor("SELECT COUNT(*) FROM TIPOPRO")), tipos.Count)
+        Assert.Equal("ÓPTICA DEMO C.A.", empresa)
+        Assert.Equal(tipos.Count, vista("DataSet2 - TIPOPRO"))
+    End Sub
+
+    <Fact>
+    Public Sub LibroDeVentas_DelMesLlevaLaFacturaAlLibro()
+        NuevaEmpresa()
+        Ejecutar("INSERT INTO VENHIS (COD_SUC, NRO_DOC, NRO_FAC, TRANSAC, FEC_FAC, COD_ARTI, DES_ARTI, CAN_ARTI, PVP_BRUTO, B_DESC, P_IMPUESTO, B_IMPUESTO, PVP_NETO, CEDULA, NOM_CLIE, CONTROL) " &
+                 "VALUES ('001', 7, 15, 201, '" & Today.ToString("yyyyMMdd") & "', 'P0001', 'LENTE', 1, 100, 0, 16, 100, 116, 'V-1234567', 'PEDRO PEREZ', 15)")
+        Dim menu = Entrar(Cajas)
+        Dim libro As DataTable = Nothing, cabecera As DataTable = Nothing, vista As Dictionary(Of String, Integer) = Nothing
+        Imprimir(Of BRIMETIA.frmLibroVEN, BRIMETIA.rpLibroVEN)(menu, menu.rbtLibroVEN,
+            Function(f) f.btImprimir,
+            Sub(rp)
+                libro = rp.dsLibros.LibrVen.Copy() : cabecera = rp.dsLibros.Cabecera.Copy()
+                vista = Mostrado(rp.ReportViewer1)
+            End Sub)
+        Dim fila = libro.Rows.Cast(Of DataRow)().Single()
+        Assert.Equal("15", fila("Nro_Fac"))
+        Assert.Equal("PEDRO PEREZ", fila("Cliente"))
+        Assert.Equal(116.0, CDbl(fila("Net_Arti")))
+        Assert.Equal("ÓPTICA DEMO C.A.", cabecera.Rows(0)("Nom_Suc"))
+        Assert.Equal(1, vista("DataSet2 - LibrVen"))
+    End Sub
+
+    <Fact>
+    Public Sub DetalleDeVentasPorTransaccion_ListaLaVentaDelDia()
+        NuevaEmpresa()
+        Ejecutar("INSERT INTO VENCOM (COD_SUC, NRO_DOC, NRO_FAC, TRANSAC, FEC_FAC, TIPO_PRO, COD_ARTI, DES_ARTI, CAN_ARTI, COD_EMP, CEDULA, NOM_CLIE) " &
+                 "VALUES ('001', 7, 15, 201, '" & Today.ToString("yyyyMMdd") & "', 1, 'P0001', 'LENTE', 2, '00001', 'V-1234567', 'PEDRO PEREZ')")
+        Ejecutar("INSERT INTO SUFAC_1 (COD_SUC, NRO_FAC, COD_ARTI, DES_ARTI, CAN_ARTI, PRE_ARTI, PVP_BRUTO, P_DESC, B_DESC, P_IMPUESTO, B_IMPUESTO, PVP_NETO) " &
+                 "VALUES ('001', 7, 'P0001', 'LENTE', 2, 50, 100, 0, 0, 16, 100, 116)")
+        Dim menu = Entrar(Cajas)
+        Dim ventas As DataTable = Nothing, cabecera As DataTable = Nothing, vista As Dictionary(Of String, Integer) = Nothing
+        Imprimir(Of BRIMETIA.frmListadoDetalleVentas, BRIMETIA.rpListadoVentaPro)(menu, menu.rbtDetalleVta,
+            Function(f)
+                f.cmbPresenta.SelectedIndex = 1
+                f.Combo1.SelectedIndex = 0
+                Return f.btImprimir
+            End Function,
+            Sub(rp)
+                ventas = rp.dsListadoVentas.VENTAPRO.Copy() : cabecera = rp.dsListadoVentas.Cab_Arti.Copy()
+                vista = Mostrado(rp.ReportViewer1)
+            End Sub)
+        Dim fila = ventas.Rows.Cast(Of DataRow)().Single()
+        Assert.Equal("Transacción ...   VENTA DIRECTA", fila("Grupo"))
+        Assert.Equal("P0001", fila("Cod_Arti"))
+        Assert.Equal(116.0, CDbl(fila("Net_Arti")))
+        Assert.Equal("ÓPTICA DEMO C.A.", cabecera.Rows.Cast(Of DataRow)().Single()("Nom_Suc"))
+        Assert.Equal(1, vista("DataSet2 - VENTAPRO"))
+    End Sub
+
+    <Fact>
+    Public Sub ReciboDeUnPedido_DesdeElHistoricoDeVentasLlevaElPagoAlRecibo()
+        NuevaEmpresa()
+        ' AUDITORIA, which the triggers on SUORD and PAGOS write, is made by 002's start.
+        Dim menu = Entrar(Cajas)
+        Dim hoy = "'" & Today.ToString("yyyyMMdd") & "'"
+        Ejecutar("INSERT INTO DATOCLIE (COD_SUC, CODIGO, CED_CLIE, NOMB_CLIE, APEL_CLIE, TIPO_CLIE) VALUES ('001', 'C0001', 'V-1234567', 'PEDRO', 'PEREZ', 'N')")
+        Ejecutar("INSERT INTO SUORD (COD_SUC, NRO_ORDEN, FEC_ORDEN, CEDULA, NOM_CLIE, MON_VEN, DES_VEN, IMPUESTO, SALDO, NRO_FACT, FEC_FACT, CONTROL, CON_PAGO, COD_EMP) " &
+                 "VALUES ('001', 7, " & hoy & ", 'V-1234567', 'PEDRO PEREZ', 100, 0, 16, 0, 15, " & hoy & ", 15, 0, '00001')")
+        Ejecutar("INSERT INTO SUORD_1 (COD_SUC, NRO_ORDEN, COD_ARTI, DES_ARTI, CAN_ARTI, PVP_ARTI, PVP_BRUTO, P_DESC, B_DESC, P_IMPUESTO, B_IMPUESTO, PVP_NETO, TIPO_DIVI, TASA_CAMB) " &
+                 "VALUES ('001', 7, 'P0001', 'LENTE', 1, 100, 100, 0, 0, 16, 16, 116, 'VEB', 1)")
+        Ejecutar("INSERT INTO PAGOS (COD_SUC, TIPO_VENTA, NRO_DOCU, NRO_PAGO, MONT_VENTA, MON_PAGO, SALDO, FEC_PAGO, COD_PAGO, CED_CLIE, COD_EMP) " &
+                 "VALUES ('001', 'OT', 7, 1, 116, 116, 0, " & hoy & ", '1', 'V-1234567', '00001')")
+        Ejecutar("INSERT INTO VENHIS (COD_SUC, NRO_DOC, NRO_FAC, TRANSAC, FEC_FAC, COD_ARTI, CAN_ARTI, PVP_BRUTO, B_DESC, B_IMPUESTO, PVP_NETO, CEDULA, NOM_CLIE, CONTROL) " &
+                 "VALUES ('001', 7, 15, 211, " & hoy & ", 'P0001', 1, 100, 0, 16, 116, 'V-1234567', 'PEDRO PEREZ', 15)")
+        Pulsar(menu, menu.rbtHisVetas)
+        Dim historico = Application.OpenForms.OfType(Of BRIMETIA.frmHistoricoVentas)().Single()
+        historico.Datalista.CurrentCell = historico.Datalista.Rows(0).Cells(0)
+        GetType(DataGridView).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(historico.Datalista, {EventArgs.Empty})
+        historico.btVentas.PerformClick()
+        Dim detalle = Application.OpenForms.OfType(Of BRIMETIA.frmDetalleVentas)().Single()
+        Dim ds As BRIMETIA.dsAbonos = Nothing, vista As Dictionary(Of String, Integer) = Nothing
+        Dim listo = AlAbrir(Of BRIMETIA.rpAbonos)(
+            Sub(rp)
+                ds = CType(rp.dsAbonos.Copy(), BRIMETIA.dsAbonos)
+                vista = Mostrado(rp.ReportViewer1)
+            End Sub)
+        detalle.btImprimirRec.PerformClick()
+        Esperar(listo)
+        Assert.Equal(116.0, CDbl(ds.PAGOS.Rows.Cast(Of DataRow)().Single()("MON_PAGO")))
+        Assert.Equal("PEREZ", ds.DATOCLIE.Rows.Cast(Of DataRow)().Single()("APEL_CLIE"))
+        Assert.Equal("LENTE", ds.SUORD_1.Rows.Cast(Of DataRow)().Single()("DES_ARTI"))
+        Assert.Equal(15.0, CDbl(ds.SUORD.Rows.Cast(Of DataRow)().Single()("NRO_FACT")))
+        Assert.Equal("Administrador", ds.EMPL.Rows.Cast(Of DataRow)().Single()("NOMBRE"))
+        Assert.Equal("Bs.", ds.SUMON.Rows.Cast(Of DataRow)().Single()("SIMBOLO"))
+        Assert.Equal(1, vista("DataSet5 - PAGOS"))
+    End Sub
+
+    <Fact>
+    Public Sub Configuracion_GuardaElLogoEnFotoConModificaLogo()
+        NuevaEmpresa()
+        Dim grande = Jpg(200, 60), archivo = Jpg(120, 60)
+        Dim menu = Entrar(Cajas)
+        Pulsar(menu, menu.rbtConfiguracion)
+        Dim config = Application.OpenForms.OfType(Of BRIMETIA.frmConfgurarSistema)().Single()
+        ' The logo is on another tab of the settings; the file dialog gets the file name and Open.
+        Dim elegido = grande
+        Cajas.Dialogo = Sub(f As Form)
+                            Controles(f).OfType(Of ComboBox)().First(Function(c) c.Text = "").Text = elegido
+                            Controles(f).OfType(Of Button)().First(Function(b) b.Text = "Open").PerformClick()
+                        End Sub
+        Dim pagina As Control = config.btCargaImagen
+        Do Until pagina Is Nothing
+            If TypeOf pagina Is TabPage Then CType(pagina.Parent, TabControl).SelectedTab = CType(pagina, TabPage)
+            pagina = pagina.Parent
+        Loop
+        MsgBoxes.Pump()
+        config.btCargaImagen.PerformClick()
+        Assert.Contains("Tamaño de imagen no puede excederse de 173x102 pixeles", Cajas.Textos)
+        Assert.Null(config.PictureBox1.Image)
+        elegido = archivo
+        config.btCargaImagen.PerformClick()
+        Assert.Equal(120, config.PictureBox1.Image.Width)
+        ' Mono's message box buttons carry no DialogResult, so the Yes is queued.
+        Cajas.Respuestas.Enqueue(DialogResult.Yes)
+        config.btGuarda.PerformClick()
+        Assert.Contains("Actualización finalizada", Cajas.Textos)
+        Dim foto = CType(Valor("SELECT FOTO FROM CONFIGFISCAL WHERE COD_SUC = '001'"), Byte())
+        Using guardada = Drawing.Image.FromStream(New IO.MemoryStream(foto))
+            Assert.Equal(New Drawing.Size(120, 60), guardada.Size)
+        End Using
+    End Sub
+
+    ''' <summary>A plain JPEG file of the given size, as a user's logo.</summary>
+    Private Shared Function Jpg(ancho As Integer, alto As Integer) As String
+        Dim archivo = IO.Path.Combine(IO.Path.GetTempPath(), "logo-" & Guid.NewGuid().ToString("N") & ".jpg")
+        Using logo As New Drawing.Bitmap(ancho, alto)
+            Drawing.Graphics.FromImage(logo).Clear(Drawing.Color.Teal)
+            logo.Save(archivo, Drawing.Imaging.ImageFormat.Jpeg)
+        End Using
+        Return archivo
+    End Function
+
+    Private Shared Function Controles(c As Control) As IEnumerable(Of Control)
+        Return c.Controls.Cast(Of Control)().SelectMany(Function(h) {h}.Concat(Controles(h)))
+    End Function
+End Class
