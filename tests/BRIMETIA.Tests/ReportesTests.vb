@@ -61,22 +61,25 @@ Public Class ReportesTests
     End Function
 
     ''' <summary>
-    ''' Opens the listing form F from the menu, lets the user's choices be made, clicks its print button
-    ''' and hands the report form R it opens to the check; then both close.
+    ''' Opens the listing form F from the menu and lets the user work it (choices, print button) until it
+    ''' closes; each report form it opens goes to the check, then closes.
     ''' </summary>
-    Private Sub Imprimir(Of F As Form, R As Form)(menu As BRIMETIA.frmMenu, item As BarItem, elegir As Func(Of F, Button), revisar As Action(Of R))
+    Private Sub Imprimir(Of F As Form)(menu As BRIMETIA.frmMenu, item As BarItem, usar As Action(Of F), revisar As Action(Of Form))
         Dim hecho = False
         Cajas.Dialogo = Sub(forma As Form)
                             If TypeOf forma Is F Then
                                 forma.BeginInvoke(Sub()
-                                                      elegir(CType(forma, F)).PerformClick()
-                                                      forma.Close()
+                                                      Try
+                                                          usar(CType(forma, F))
+                                                      Finally
+                                                          forma.Close()
+                                                          hecho = True
+                                                      End Try
                                                   End Sub)
-                            ElseIf TypeOf forma Is R Then
+                            Else
                                 Try
-                                    revisar(CType(forma, R))
+                                    revisar(forma)
                                 Finally
-                                    hecho = True
                                     forma.Close()
                                 End Try
                             End If
@@ -111,11 +114,12 @@ Public Class ReportesTests
                  "VALUES ('001', 7, 15, 201, '" & Today.ToString("yyyyMMdd") & "', 'P0001', 'LENTE', 1, 100, 0, 16, 100, 116, 'V-1234567', 'PEDRO PEREZ', 15)")
         Dim menu = Entrar(Cajas)
         Dim libro As DataTable = Nothing, cabecera As DataTable = Nothing, vista As Dictionary(Of String, Integer) = Nothing
-        Imprimir(Of BRIMETIA.frmLibroVEN, BRIMETIA.rpLibroVEN)(menu, menu.rbtLibroVEN,
-            Function(f) f.btImprimir,
+        Imprimir(Of BRIMETIA.frmLibroVEN)(menu, menu.rbtLibroVEN,
+            Sub(f) f.btImprimir.PerformClick(),
             Sub(rp)
-                libro = rp.dsLibros.LibrVen.Copy() : cabecera = rp.dsLibros.Cabecera.Copy()
-                vista = Mostrado(rp.ReportViewer1)
+                Dim libroVen = CType(rp, BRIMETIA.rpLibroVEN)
+                libro = libroVen.dsLibros.LibrVen.Copy() : cabecera = libroVen.dsLibros.Cabecera.Copy()
+                vista = Mostrado(libroVen.ReportViewer1)
             End Sub)
         Dim fila = libro.Rows.Cast(Of DataRow)().Single()
         Assert.Equal("15", fila("Nro_Fac"))
@@ -126,23 +130,35 @@ Public Class ReportesTests
     End Sub
 
     <Fact>
-    Public Sub DetalleDeVentasPorTransaccion_ListaLaVentaDelDia()
+    Public Sub DetalleDeVentas_PorTransaccionYCostoDeVenta_ListanLaVentaDelDia()
         NuevaEmpresa()
         Ejecutar("INSERT INTO VENCOM (COD_SUC, NRO_DOC, NRO_FAC, TRANSAC, FEC_FAC, TIPO_PRO, COD_ARTI, DES_ARTI, CAN_ARTI, COD_EMP, CEDULA, NOM_CLIE) " &
                  "VALUES ('001', 7, 15, 201, '" & Today.ToString("yyyyMMdd") & "', 1, 'P0001', 'LENTE', 2, '00001', 'V-1234567', 'PEDRO PEREZ')")
         Ejecutar("INSERT INTO SUFAC_1 (COD_SUC, NRO_FAC, COD_ARTI, DES_ARTI, CAN_ARTI, PRE_ARTI, PVP_BRUTO, P_DESC, B_DESC, P_IMPUESTO, B_IMPUESTO, PVP_NETO) " &
                  "VALUES ('001', 7, 'P0001', 'LENTE', 2, 50, 100, 0, 0, 16, 100, 116)")
+        Ejecutar("INSERT INTO VENHIS (COD_SUC, NRO_DOC, NRO_FAC, TRANSAC, FEC_FAC, TIPO_PRO, COD_ARTI, DES_ARTI, CAN_ARTI, COS_ARTI, PVP_BRUTO, B_DESC, P_IMPUESTO, B_IMPUESTO, PVP_NETO, CONTROL) " &
+                 "VALUES ('001', 7, 15, 201, '" & Today.ToString("yyyyMMdd") & "', 1, 'P0001', 'LENTE', 2, 60, 100, 0, 16, 16, 116, 15)")
         Dim menu = Entrar(Cajas)
         Dim ventas As DataTable = Nothing, cabecera As DataTable = Nothing, vista As Dictionary(Of String, Integer) = Nothing
-        Imprimir(Of BRIMETIA.frmListadoDetalleVentas, BRIMETIA.rpListadoVentaPro)(menu, menu.rbtDetalleVta,
-            Function(f)
+        Dim costos As DataTable = Nothing, vistaCostos As Dictionary(Of String, Integer) = Nothing
+        Imprimir(Of BRIMETIA.frmListadoDetalleVentas)(menu, menu.rbtDetalleVta,
+            Sub(f)
                 f.cmbPresenta.SelectedIndex = 1
                 f.Combo1.SelectedIndex = 0
-                Return f.btImprimir
-            End Function,
+                f.btImprimir.PerformClick()
+                f.cmbPresenta.SelectedIndex = 0
+                f.btImprimir.PerformClick()
+            End Sub,
             Sub(rp)
-                ventas = rp.dsListadoVentas.VENTAPRO.Copy() : cabecera = rp.dsListadoVentas.Cab_Arti.Copy()
-                vista = Mostrado(rp.ReportViewer1)
+                If TypeOf rp Is BRIMETIA.rpListadoVentaPro Then
+                    Dim porTransaccion = CType(rp, BRIMETIA.rpListadoVentaPro)
+                    ventas = porTransaccion.dsListadoVentas.VENTAPRO.Copy() : cabecera = porTransaccion.dsListadoVentas.Cab_Arti.Copy()
+                    vista = Mostrado(porTransaccion.ReportViewer1)
+                Else
+                    Dim costoVenta = CType(rp, BRIMETIA.rpListadoCostoVenta)
+                    costos = costoVenta.dsListadoVentas.CostoVe1.Copy()
+                    vistaCostos = Mostrado(costoVenta.ReportViewer1)
+                End If
             End Sub)
         Dim fila = ventas.Rows.Cast(Of DataRow)().Single()
         Assert.Equal("Transacción ...   VENTA DIRECTA", fila("Grupo"))
@@ -150,6 +166,10 @@ Public Class ReportesTests
         Assert.Equal(116.0, CDbl(fila("Net_Arti")))
         Assert.Equal("ÓPTICA DEMO C.A.", cabecera.Rows.Cast(Of DataRow)().Single()("Nom_Suc"))
         Assert.Equal(1, vista("DataSet2 - VENTAPRO"))
+        Dim costo = costos.Rows.Cast(Of DataRow)().Single()
+        Assert.Equal("LENTE", costo("Des_Arti"))
+        Assert.Equal(60.0, CDbl(costo("Cos_Arti")))
+        Assert.Equal(1, vistaCostos("DataSet2 - CostoVe1"))
     End Sub
 
     <Fact>
