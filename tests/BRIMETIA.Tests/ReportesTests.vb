@@ -130,6 +130,30 @@ Public Class ReportesTests
     End Sub
 
     <Fact>
+    Public Sub LibroDeCompras_DelMesLlevaLaFacturaDelProveedorAlLibro()
+        NuevaEmpresa()
+        Dim menu = Entrar(Cajas)
+        Dim hoy = "'" & Today.ToString("yyyyMMdd") & "'"
+        Ejecutar("INSERT INTO GEMPRESA (COD_EMP, NOM_EMP, RIF_EMP, COD_SUC) VALUES ('00001', 'ÓPTICA DEMO C.A.', 'J-12345678-9', '001')")
+        Ejecutar("INSERT INTO PROVEEDO (COD_PROV, NOM_PROV, NRO_RIF) VALUES ('P0001', 'LENTES DEL SUR', 'J-99999999-0')")
+        Ejecutar("INSERT INTO CTAPAG (ID, FECHA, COD_EMP, COD_PRO, COND, FACTURA, CONTROL, EXENTO, MONTO, IMPUESTO, IVA, NETO, FEC_FACT, Status) " &
+                 "VALUES (1, " & hoy & ", '00001', 'P0001', 'C', 'F-100', '00-100', 0, 200, 32, 16, 232, " & hoy & ", 'A')")
+        Dim compras As DataTable = Nothing, vista As Dictionary(Of String, Integer) = Nothing
+        Imprimir(Of BRIMETIA.frmLibroCOM)(menu, menu.rbtLibroCOM,
+            Sub(f) f.btImprimir.PerformClick(),
+            Sub(rp)
+                Dim libroCom = CType(rp, BRIMETIA.rpLibroCOM)
+                compras = libroCom.dsLibros.SIPTEMP.Copy()
+                vista = Mostrado(libroCom.ReportViewer1)
+            End Sub)
+        Dim fila = compras.Rows.Cast(Of DataRow)().Single()
+        Assert.Equal("LENTES DEL SUR", fila("NOM_PROV"))
+        Assert.Equal("F-100", fila("NRO_FACT"))
+        Assert.Equal(232.0, CDbl(fila("MONTO")))
+        Assert.Equal(1, vista("DataSet2 - SIPTEMP"))
+    End Sub
+
+    <Fact>
     Public Sub DetalleDeVentas_PorTransaccionYCostoDeVenta_ListanLaVentaDelDia()
         NuevaEmpresa()
         Ejecutar("INSERT INTO VENCOM (COD_SUC, NRO_DOC, NRO_FAC, TRANSAC, FEC_FAC, TIPO_PRO, COD_ARTI, DES_ARTI, CAN_ARTI, COD_EMP, CEDULA, NOM_CLIE) " &
