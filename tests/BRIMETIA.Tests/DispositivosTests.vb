@@ -1,0 +1,179 @@
+Imports System.IO
+Imports Xunit
+
+''' <summary>002's devices and outside programs: fiscal printers (X and Z reports), backups, printing, the Excel
+''' template and the PowerPacks lines.</summary>
+Public Class DispositivosTests
+    Inherits PruebaPrograma
+
+    ''' <summary>A click on a ribbon item, through the button the ribbon shows for it.</summary>
+    Private Shared Sub Clic(menu As BRIMETIA.frmMenu, item As DevExpress.XtraBars.BarItem)
+        Controles(menu).OfType(Of ToolStrip)().SelectMany(Function(t) t.Items.Cast(Of ToolStripItem)()).First(Function(b) b.Tag Is item).PerformClick()
+    End Sub
+
+    Private Shared Iterator Function Controles(c As Control) As IEnumerable(Of Control)
+        For Each h As Control In c.Controls
+            Yield h
+            For Each n In Controles(h)
+                Yield n
+            Next
+        Next
+    End Function
+
+    Private Shared Sub Ejecutar(sql As String)
+        Dim cn As New ADODB.Connection With {.ConnectionString = "driver={SQL Server};server=" & Environment.MachineName & "\" & Instancia & ";uid=sa;pwd=clave;database=RALLELIA"}
+        cn.Open()
+        cn.Execute(sql)
+        cn.Close()
+    End Sub
+
+    ''' <summary>A file beside the program ("" while there is none).</summary>
+    Private Shared Function Bitacora(archivo As String) As String
+        Dim Ruta = Path.Combine(Bin, archivo)
+        Return If(File.Exists(Ruta), File.ReadAllText(Ruta), "")
+    End Function
+
+    ''' <summary>The PDF files the cups-pdf printer (this machine's default) has left.</summary>
+    Private Shared Function Impresos() As String()
+        Dim Carpeta = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
+        Return If(Directory.Exists(Carpeta), Directory.GetFiles(Carpeta, "*.pdf"), {})
+    End Function
+
+    ''' <summary>Each table of a SQLite file with its row count; Nothing while the file cannot be read whole.</summary>
+    Private Shared Function Contenido(archivo As String) As String
+        Try
+            Using cn As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & archivo & ";Read Only=True;Pooling=False")
+                cn.Open()
+                Dim Tablas As New List(Of String)
+                Using cmd As New Mono.Data.Sqlite.SqliteCommand("SELECT name FROM sqlite_master WHERE type = 'table' ORDER BY name", cn), lector = cmd.ExecuteReader()
+                    While lector.Read()
+                        Tablas.Add(lector.GetString(0))
+                    End While
+                End Using
+                Return String.Join(" ", Tablas.Select(Function(t) t & "=" & CStr(New Mono.Data.Sqlite.SqliteCommand("SELECT COUNT(*) FROM [" & t & "]", cn).ExecuteScalar())))
+            End Using
+        Catch ex As Exception
+            Return Nothing
+        End Try
+    End Function
+
+    ''' <summary>The lines the panel's ShapeContainers draw in their line colour.</summary>
+    Private Shared Function LineasDibujadas(panel As Control) As Integer
+        For Each lienzo In Controles(panel).OfType(Of Microsoft.VisualBasic.PowerPacks.ShapeContainer)().Where(Function(c) c.Visible)
+            Using imagen As New Bitmap(lienzo.Width, lienzo.Height)
+                lienzo.DrawToBitmap(imagen, New Rectangle(Point.Empty, lienzo.Size))
+                LineasDibujadas += lienzo.Shapes.OfType(Of Microsoft.VisualBasic.PowerPacks.LineShape)().Count(
+                    Function(l) imagen.GetPixel((l.X1 + l.X2) \ 2, (l.Y1 + l.Y2) \ 2).ToArgb() = l.BorderColor.ToArgb())
+            End Using
+        Next
+    End Function
+
+    <Theory>
+    <InlineData("Impresora fiscal HKA HKA 80", "Tfhka.log", "Tfhka.mem", "PrintXReport", "PrintZReport")>
+    <InlineData("Impresora fiscal PNP PF-220", "StPNPDLL.log", "StPNPDLL.mem", "PFrepx", "PFrepz")>
+    Public Sub ReportesXyZ_LleganALaImpresoraAuditanYSellanLasVentasDelDia(modelo As String, log As String, mem As String, x As String, z As String)
+        NuevaEmpresa()
+        Dim menu = Entrar(Cajas)
+        Clic(menu, menu.rbtPrintFiscal)
+        Dim config = BRIMETIA.My.MyProject.Forms.frmConfigPrint
+        config.Combo2.Text = modelo
+        config.Combo1.Text = "COM3"
+        config.Close()
+        Ejecutar("INSERT INTO VENHIS (COD_SUC, NRO_FAC, FEC_FAC) VALUES ('001', 1, '" & Today.ToShortDateString & "')")
+        Dim antes = Bitacora(log).Length
+
+        Cajas.Respuestas.Enqueue(DialogResult.Yes)
+        Clic(menu, menu.rbtReporteX)
+        Esperar(Function() Bitacora(log).Substring(antes).Contains(x))
+        Cajas.Respuestas.Enqueue(DialogResult.Yes)
+        Clic(menu, menu.rbtReporteZ)
+        Esperar(Function() Cajas.Textos.Contains("Reporte generado satisfactoriamente"))
+
+        Dim recibido = Bitacora(log).Substring(antes)
+        Assert.Contains(z, recibido)
+        Assert.Contains("COM3", recibido)
+        Assert.Equal(2, CInt(Valor("SELECT COUNT(*) FROM AUDITORIA WHERE PROCESO = '.:. REPORTE FISCAL' AND TIPO = 'Ok'")))
+        ' The sale of the day carries the number of the Z just printed, which the printer's memory now holds.
+        Assert.Contains("Z=" & CStr(Valor("SELECT NROZ FROM VENHIS WHERE NRO_FAC = 1")), File.ReadAllLines(Path.Combine(Bin, mem)))
+    End Sub
+
+    <Fact>
+    Public Sub Respaldos_ArrancaElProgramaDeRespaldoYLoAudita()
+        NuevaEmpresa()
+        Dim menu = Entrar(Cajas)
+        Dim antes = Bitacora("RESPTOVEN.log").Length
+        Clic(menu, menu.rbtRespaldo)
+        Esperar(Function() Bitacora("RESPTOVEN.log").Length > antes)
+        Assert.Equal(1, CInt(Valor("SELECT COUNT(*) FROM AUDITORIA WHERE PROCESO = 'Respaldo' AND ACCION = 'Utilidades'")))
+    End Sub
+
+    <Fact>
+    Public Sub RespaldoProgramado_VencidoDejaUnaCopiaDeLaBaseYCorreLaFecha()
+        Dim carpeta = Path.Combine(NuevaEmpresa(), "respaldos")
+        Directory.CreateDirectory(carpeta)
+        ' The schedule as Configuración del sistema saves it: daily, started yesterday, due today.
+        Ejecutar("ALTER TABLE DBBACKUP ADD FEC_INI_PROGRAMA smalldatetime")
+        Ejecutar("ALTER TABLE DBBACKUP ADD PROGRAMA NVARCHAR(10)")
+        Ejecutar("UPDATE DBBACKUP SET DIR_BACKUP = '" & carpeta & "', FEC_BACKUP = '" & Today.ToShortDateString & "', FEC_INI_PROGRAMA = '" & Today.AddDays(-1).ToShortDateString & "', PROGRAMA = 'diario'")
+        Entrar(Cajas)
+        Assert.Equal(Today.AddDays(1), CDate(Valor("SELECT FEC_BACKUP FROM DBBACKUP")))
+        Esperar(Function()
+                    Dim copia = Directory.GetFiles(carpeta, "RALLELIA-*.bak").FirstOrDefault()
+                    Return copia IsNot Nothing AndAlso Contenido(copia) IsNot Nothing AndAlso Contenido(copia) = Contenido(SqlServerStandIn.SqlEngine.DatabaseFile("RALLELIA"))
+                End Function)
+    End Sub
+
+    <Theory>
+    <InlineData("M")>
+    <InlineData("Z")>
+    Public Sub Etiquetar_ImprimeLasEtiquetasEnLaImpresoraElegida(tipo As String)
+        NuevaEmpresa()
+        Ejecutar("INSERT INTO PRODUCTO (COD_ARTI, TIPO_PRO, DES_ARTI, PVP_ARTI, CAN_EXIS, IMPUESTO, INVENTARIO, VTAS_GRAV, FABRI_CASA) VALUES ('0000001', 1, 'LENTE DE SOL', 100, 2, 16, 'I', 'S', '01')")
+        Dim menu = Entrar(Cajas)
+        Clic(menu, menu.rbtPrintFiscal)
+        Dim config = BRIMETIA.My.MyProject.Forms.frmConfigPrint
+        If tipo = "M" Then config.OPC_Eti1.Checked = True Else config.OPC_Eti2.Checked = True
+        config.Close()
+        Dim antes = Impresos()
+
+        Clic(menu, menu.rbtEtiqueta)
+        Dim etiquetas = BRIMETIA.My.MyProject.Forms.frmEtiquetar
+        Assert.Equal(1, etiquetas.Datalista.Rows.Cast(Of DataGridViewRow).Count(Function(f) Not f.IsNewRow))
+        etiquetas.btEtiquetar.PerformClick()
+
+        Esperar(Function() Impresos().Except(antes).Any())
+        If tipo = "Z" Then Assert.Equal(2, File.ReadAllLines(Path.Combine(Bin, "Etiq.txt")).Count(Function(l) l = "P1"))
+    End Sub
+
+    <Fact>
+    Public Sub Plantilla_GuardaUnLibroConLosOchoEncabezados()
+        NuevaEmpresa()
+        Dim archivo = Path.Combine(Path.GetTempPath(), "plantilla-" & Guid.NewGuid().ToString("N") & ".xlsx")
+        Cajas.Dialogo = Sub(f)
+                            Controles(f).OfType(Of ComboBox)().First(Function(c) c.Text = "Registros").Text = archivo
+                            Controles(f).OfType(Of Button)().First(Function(b) b.Text = "Save").PerformClick()
+                        End Sub
+        Dim menu = Entrar(Cajas)
+        Clic(menu, menu.rbtMercancia)
+        BRIMETIA.My.MyProject.Forms.frmCompMercancia.btPlantilla.PerformClick()
+
+        Using libro As New ClosedXML.Excel.XLWorkbook(archivo)
+            Assert.Equal({"Código", "Descripción", "Cantidad", "Costo", "Exp (G/E)", "Impuesto", "Descuento", "Total"},
+                         Enumerable.Range(1, 8).Select(Function(c) libro.Worksheet(1).Cell(1, c).GetString()))
+        End Using
+        File.Delete(archivo)
+    End Sub
+
+    <Fact>
+    Public Sub CuentasBancarias_MuestraSuLinea()
+        NuevaEmpresa()
+        Dim lineas = 0
+        Cajas.Dialogo = Sub(f)
+                            lineas = LineasDibujadas(CType(f, BRIMETIA.frmActCuentasBancarias).Panel2)
+                            f.Close()
+                        End Sub
+        Dim menu = Entrar(Cajas)
+        Clic(menu, menu.rbtCtaBancaria)
+        Assert.Equal(1, lineas)
+    End Sub
+End Class
