@@ -259,8 +259,6 @@ Public Class ReportesTests
         elegido = archivo
         config.btCargaImagen.PerformClick()
         Assert.Equal(120, config.PictureBox1.Image.Width)
-        ' Mono's message box buttons carry no DialogResult, so the Yes is queued.
-        Cajas.Respuestas.Enqueue(DialogResult.Yes)
         config.btGuarda.PerformClick()
         Assert.Contains("Actualización finalizada", Cajas.Textos)
         Dim foto = CType(Valor("SELECT FOTO FROM CONFIGFISCAL WHERE COD_SUC = '001'"), Byte())
