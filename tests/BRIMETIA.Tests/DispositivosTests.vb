@@ -6,27 +6,6 @@ Imports Xunit
 Public Class DispositivosTests
     Inherits PruebaPrograma
 
-    ''' <summary>A click on a ribbon item, through the button the ribbon shows for it.</summary>
-    Private Shared Sub Clic(menu As BRIMETIA.frmMenu, item As DevExpress.XtraBars.BarItem)
-        Controles(menu).OfType(Of ToolStrip)().SelectMany(Function(t) t.Items.Cast(Of ToolStripItem)()).First(Function(b) b.Tag Is item).PerformClick()
-    End Sub
-
-    Private Shared Iterator Function Controles(c As Control) As IEnumerable(Of Control)
-        For Each h As Control In c.Controls
-            Yield h
-            For Each n In Controles(h)
-                Yield n
-            Next
-        Next
-    End Function
-
-    Private Shared Sub Ejecutar(sql As String)
-        Dim cn As New ADODB.Connection With {.ConnectionString = "driver={SQL Server};server=" & Environment.MachineName & "\" & Instancia & ";uid=sa;pwd=clave;database=RALLELIA"}
-        cn.Open()
-        cn.Execute(sql)
-        cn.Close()
-    End Sub
-
     ''' <summary>A file beside the program ("" while there is none).</summary>
     Private Shared Function Bitacora(archivo As String) As String
         Dim Ruta = Path.Combine(Bin, archivo)
@@ -74,7 +53,7 @@ Public Class DispositivosTests
     Public Sub ReportesXyZ_LleganALaImpresoraAuditanYSellanLasVentasDelDia(modelo As String, log As String, mem As String, x As String, z As String)
         NuevaEmpresa()
         Dim menu = Entrar(Cajas)
-        Clic(menu, menu.rbtPrintFiscal)
+        Clic(menu.rbtPrintFiscal)
         Dim config = BRIMETIA.My.MyProject.Forms.frmConfigPrint
         config.Combo2.Text = modelo
         config.Combo1.Text = "COM3"
@@ -83,10 +62,10 @@ Public Class DispositivosTests
         Dim antes = Bitacora(log).Length
 
         Cajas.Respuestas.Enqueue(DialogResult.Yes)
-        Clic(menu, menu.rbtReporteX)
+        Clic(menu.rbtReporteX)
         Esperar(Function() Bitacora(log).Substring(antes).Contains(x))
         Cajas.Respuestas.Enqueue(DialogResult.Yes)
-        Clic(menu, menu.rbtReporteZ)
+        Clic(menu.rbtReporteZ)
         Esperar(Function() Cajas.Textos.Contains("Reporte generado satisfactoriamente"))
 
         Dim recibido = Bitacora(log).Substring(antes)
@@ -102,7 +81,7 @@ Public Class DispositivosTests
         NuevaEmpresa()
         Dim menu = Entrar(Cajas)
         Dim antes = Bitacora("RESPTOVEN.log").Length
-        Clic(menu, menu.rbtRespaldo)
+        Clic(menu.rbtRespaldo)
         Esperar(Function() Bitacora("RESPTOVEN.log").Length > antes)
         Assert.Equal(1, CInt(Valor("SELECT COUNT(*) FROM AUDITORIA WHERE PROCESO = 'Respaldo' AND ACCION = 'Utilidades'")))
     End Sub
@@ -130,13 +109,13 @@ Public Class DispositivosTests
         NuevaEmpresa()
         Ejecutar("INSERT INTO PRODUCTO (COD_ARTI, TIPO_PRO, DES_ARTI, PVP_ARTI, CAN_EXIS, IMPUESTO, INVENTARIO, VTAS_GRAV, FABRI_CASA) VALUES ('0000001', 1, 'LENTE DE SOL', 100, 2, 16, 'I', 'S', '01')")
         Dim menu = Entrar(Cajas)
-        Clic(menu, menu.rbtPrintFiscal)
+        Clic(menu.rbtPrintFiscal)
         Dim config = BRIMETIA.My.MyProject.Forms.frmConfigPrint
         If tipo = "M" Then config.OPC_Eti1.Checked = True Else config.OPC_Eti2.Checked = True
         config.Close()
         Dim antes = Impresos()
 
-        Clic(menu, menu.rbtEtiqueta)
+        Clic(menu.rbtEtiqueta)
         Dim etiquetas = BRIMETIA.My.MyProject.Forms.frmEtiquetar
         Assert.Equal(1, etiquetas.Datalista.Rows.Cast(Of DataGridViewRow).Count(Function(f) Not f.IsNewRow))
         etiquetas.btEtiquetar.PerformClick()
@@ -154,7 +133,7 @@ Public Class DispositivosTests
                             Controles(f).OfType(Of Button)().First(Function(b) b.Text = "Save").PerformClick()
                         End Sub
         Dim menu = Entrar(Cajas)
-        Clic(menu, menu.rbtMercancia)
+        Clic(menu.rbtMercancia)
         BRIMETIA.My.MyProject.Forms.frmCompMercancia.btPlantilla.PerformClick()
 
         Using libro As New ClosedXML.Excel.XLWorkbook(archivo)
@@ -173,7 +152,7 @@ Public Class DispositivosTests
                             f.Close()
                         End Sub
         Dim menu = Entrar(Cajas)
-        Clic(menu, menu.rbtCtaBancaria)
+        Clic(menu.rbtCtaBancaria)
         Assert.Equal(1, lineas)
     End Sub
 End Class

@@ -27,35 +27,6 @@ Public Class FormulariosTests
 
     Private Const Cuenta As String = "01020001000000000001"
 
-    ''' <summary>Clicks a ribbon item: the DevExpress stand-in shows it as a ToolStrip item whose Tag is the item.</summary>
-    Private Shared Sub Clic(menu As Form, item As DevExpress.XtraBars.BarItem)
-        Botones(menu.Controls).First(Function(b) b.Tag Is item).PerformClick()
-    End Sub
-
-    Private Shared Iterator Function Botones(controles As Control.ControlCollection) As IEnumerable(Of ToolStripItem)
-        For Each c As Control In controles
-            If TypeOf c Is ToolStrip Then
-                For Each i In Elementos(CType(c, ToolStrip).Items)
-                    Yield i
-                Next
-            End If
-            For Each i In Botones(c.Controls)
-                Yield i
-            Next
-        Next
-    End Function
-
-    Private Shared Iterator Function Elementos(items As ToolStripItemCollection) As IEnumerable(Of ToolStripItem)
-        For Each i As ToolStripItem In items
-            Yield i
-            If TypeOf i Is ToolStripDropDownItem Then
-                For Each j In Elementos(CType(i, ToolStripDropDownItem).DropDownItems)
-                    Yield j
-                Next
-            End If
-        Next
-    End Function
-
     ''' <summary>A key typed in a control, as the keyboard raises it.</summary>
     Private Shared Sub Tecla(control As Control, tecla As Char)
         control.GetType().GetMethod("OnKeyPress", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(control, {New KeyPressEventArgs(tecla)})
@@ -77,18 +48,8 @@ Public Class FormulariosTests
         CType(GetType(FileDialog).GetField("openSaveButton", campos).GetValue(dialogo), Button).PerformClick()
     End Sub
 
-    ''' <summary>Test data the user would have entered through forms outside this area.</summary>
-    Private Shared Sub Datos(ParamArray sql() As String)
-        Dim cn As New ADODB.Connection With {.ConnectionString = "driver={SQL Server};server=" & Environment.MachineName & "\" & Instancia & ";uid=sa;pwd=clave;database=RALLELIA"}
-        cn.Open()
-        For Each s In sql
-            cn.Execute(s)
-        Next
-        cn.Close()
-    End Sub
-
     Private Shared Sub BancoYCuenta()
-        Datos("INSERT INTO SUBAN (COD_BANC,NRO_CTA,NOM_BANC) VALUES ('001','0102','BANCO DE VENEZUELA')",
+        Ejecutar("INSERT INTO SUBAN (COD_BANC,NRO_CTA,NOM_BANC) VALUES ('001','0102','BANCO DE VENEZUELA')",
               "INSERT INTO SUCTA (COD_CTA,COD_BANC,NRO_CTA,COD_EMP,SAL_INI,SAL_FIN,FECHA,STATUS) VALUES ('001','001','" & Cuenta & "','001',1000,1000,GETDATE(),NULL)")
     End Sub
 
@@ -117,7 +78,7 @@ Public Class FormulariosTests
     Public Sub TasaCambiaria_GuardaLaTasaDelDia()
         NuevaEmpresa()
         Dim menu = Entrar(Cajas)
-        Clic(menu, menu.rbtTasaDia)
+        Clic(menu.rbtTasaDia)
         Dim f = BRIMETIA.My.MyProject.Forms.frmTasaCambiaria
         Assert.Equal("USD - DOLAR", f.cmbMoneda.Text)
         f.Text1.Text = "36.5"
@@ -132,9 +93,9 @@ Public Class FormulariosTests
     Public Sub Reintegro_DevuelveParteDeLaNotaYLaImprime()
         NuevaEmpresa()
         Dim menu = Entrar(Cajas)
-        Datos("INSERT INTO SUNOC (NRO_NOTA,NRO_FAC,MON_CRED,MON_DISP,FEC_NOTA,CEDULA,NOM_CLIE,COD_SUC,NRO_DOC,TIPODOC) VALUES (7,5,100,100,GETDATE(),'V12345678','CLIENTE PRUEBA','001',5,'FA')")
+        Ejecutar("INSERT INTO SUNOC (NRO_NOTA,NRO_FAC,MON_CRED,MON_DISP,FEC_NOTA,CEDULA,NOM_CLIE,COD_SUC,NRO_DOC,TIPODOC) VALUES (7,5,100,100,GETDATE(),'V12345678','CLIENTE PRUEBA','001',5,'FA')")
         Dim vistos = Reportes()
-        Clic(menu, menu.rbdReintegro)
+        Clic(menu.rbdReintegro)
         Dim f = BRIMETIA.My.MyProject.Forms.frmReintegroClie
         f.txtNota.Text = "7"
         f.btBuscar.PerformClick()
@@ -160,7 +121,7 @@ Public Class FormulariosTests
                             c.btGuarda.PerformClick()
                             c.Close()
                         End Sub)
-        Clic(menu, menu.rbtCheque)
+        Clic(menu.rbtCheque)
         Assert.Contains("Registro actualizado satisfactoriamente", Cajas.Textos)
         Assert.Equal(600.0, CDbl(Valor("SELECT COR_MON_X FROM PARCHEQ WHERE COD_BANCO = '001'")))
         Assert.Equal(40.0, CDbl(Valor("SELECT COR_MON_Y FROM PARCHEQ WHERE COD_BANCO = '001'")))
@@ -170,11 +131,11 @@ Public Class FormulariosTests
     Public Sub Conciliacion_CuadraConElBancoEImprime()
         NuevaEmpresa()
         BancoYCuenta()
-        Datos("INSERT INTO ITTRANS (ID,FECHA,COD_EMPR,NRO_CTA,TTRANSA,TIPO,REF,Monto) VALUES (1,GETDATE(),'001','" & Cuenta & "','Débitos','DEPOSITO','111',500)",
+        Ejecutar("INSERT INTO ITTRANS (ID,FECHA,COD_EMPR,NRO_CTA,TTRANSA,TIPO,REF,Monto) VALUES (1,GETDATE(),'001','" & Cuenta & "','Débitos','DEPOSITO','111',500)",
               "INSERT INTO ITTRANS (ID,FECHA,COD_EMPR,NRO_CTA,TTRANSA,TIPO,REF,Monto) VALUES (2,GETDATE(),'001','" & Cuenta & "','Créditos','COMISION','222',200)")
         Dim menu = Entrar(Cajas)
         Dim vistos = Reportes()
-        Clic(menu, menu.rbtConciliacion)
+        Clic(menu.rbtConciliacion)
         Dim f = BRIMETIA.My.MyProject.Forms.frmConciliacionBancaria
         f.cmbCuenta.SelectedIndex = 0
         f.btProcesar.PerformClick()
@@ -195,7 +156,7 @@ Public Class FormulariosTests
         NuevaEmpresa()
         BancoYCuenta()
         Dim menu = Entrar(Cajas)
-        Datos("INSERT INTO SUCTA_1 (COD_CTA,NRO_CHE,ESTADO,FECHA,MONTO,BENEFICIARIO,MOTIVO) VALUES ('001','00000001','EMITIDO',GETDATE(),250,'PROVEEDOR UNO','PAGO')",
+        Ejecutar("INSERT INTO SUCTA_1 (COD_CTA,NRO_CHE,ESTADO,FECHA,MONTO,BENEFICIARIO,MOTIVO) VALUES ('001','00000001','EMITIDO',GETDATE(),250,'PROVEEDOR UNO','PAGO')",
               "INSERT INTO SUCTA_1 (COD_CTA,NRO_CHE,ESTADO,FECHA,MONTO) VALUES ('001','00000002','PENDIENTE',NULL,NULL)",
               "INSERT INTO PROVEEDO (COD_PROV,NOM_PROV) VALUES ('00001','LENTES DEL SUR')",
               "INSERT INTO CTAPAG (ID,FECHA,COD_PRO,FACTURA) VALUES (1,GETDATE(),'00001','F-100')",
@@ -210,11 +171,11 @@ Public Class FormulariosTests
                             End If
                             f.Close()
                         End Sub)
-        Clic(menu, menu.rbtRelaCheque)
+        Clic(menu.rbtRelaCheque)
         Assert.Equal(2, CInt(Valor("SELECT COUNT(*) FROM TeEdoP_1")))
         Assert.Equal(250.0, CDbl(Valor("SELECT Monto FROM TeEdoP_1 WHERE NroCheq = '00000001'")))
         BRIMETIA.My.MyProject.Forms.frmListadoChequera.Dispose()
-        Clic(menu, menu.rbtRelaTransf)
+        Clic(menu.rbtRelaTransf)
         Assert.Equal("LENTES DEL SUR", Valor("SELECT Benefic FROM TeEdoP_1"))
         Assert.Equal(1, CInt(Valor("SELECT COUNT(*) FROM TeEdoP_1")))
         Assert.Equal({"frmListadoChequera", "rpListadoChequera", "frmListadoChequera", "rpListadoTransferencia"}, vistos)
@@ -223,7 +184,7 @@ Public Class FormulariosTests
     <Fact>
     Public Sub ConsultaDeTarjeta_CargaLaTarjetaElegida()
         NuevaEmpresa()
-        Datos("INSERT INTO SUTAR (NOM_TARJ,NOM_BANCO,POR_RETENC,POR_IMPUES,COD_SUC) VALUES ('MAESTRO','BANCO MERCANTIL',1,2,'001')",
+        Ejecutar("INSERT INTO SUTAR (NOM_TARJ,NOM_BANCO,POR_RETENC,POR_IMPUES,COD_SUC) VALUES ('MAESTRO','BANCO MERCANTIL',1,2,'001')",
               "INSERT INTO SUTAR (NOM_TARJ,NOM_BANCO,POR_RETENC,POR_IMPUES,COD_SUC) VALUES ('VISA','BANESCO',3,4,'001')")
         Dim menu = Entrar(Cajas)
         Dim tarjeta As String = Nothing, banco As String = Nothing
@@ -239,7 +200,7 @@ Public Class FormulariosTests
                                 t.Close()
                             End If
                         End Sub)
-        Clic(menu, menu.rbtTarjeta)
+        Clic(menu.rbtTarjeta)
         Assert.Equal("VISA", tarjeta)
         Assert.Equal("BANESCO", banco)
     End Sub
@@ -247,7 +208,7 @@ Public Class FormulariosTests
     <Fact>
     Public Sub LibroDeInventario_MuestraElMesCerrado()
         NuevaEmpresa()
-        Datos("INSERT INTO INVHIS (COD_SUC,COD_ARTI,DES_ARTI,TIPO_PRO,CAN_INICI,CAN_ENTRA,CAN_SALE,CAN_FINAL,COST_PROM,FECHA,COS_PRO_IN) VALUES ('001','0000001','MONTURA ACETATO','1',10,5,-3,12,20,GETDATE(),18)")
+        Ejecutar("INSERT INTO INVHIS (COD_SUC,COD_ARTI,DES_ARTI,TIPO_PRO,CAN_INICI,CAN_ENTRA,CAN_SALE,CAN_FINAL,COST_PROM,FECHA,COS_PRO_IN) VALUES ('001','0000001','MONTURA ACETATO','1',10,5,-3,12,20,GETDATE(),18)")
         Dim menu = Entrar(Cajas)
         Dim vistos As New List(Of String)
         AlAbrir(Sub(f)
@@ -255,7 +216,7 @@ Public Class FormulariosTests
                             If TypeOf f Is frmLibroINV Then CType(f, frmLibroINV).btImprimir.PerformClick()
                             f.Close()
                         End Sub)
-        Clic(menu, menu.rbtLibroINV)
+        Clic(menu.rbtLibroINV)
         Assert.Equal({"frmLibroINV", "rpLibroINV"}, vistos)
         Assert.Equal(3.0, CDbl(Valor("SELECT Can_Sali FROM LibrInv WHERE Cod_arti = '0000001'")))
         Assert.Equal(12.0, CDbl(Valor("SELECT Can_Fina FROM LibrInv WHERE Cod_arti = '0000001'")))
@@ -264,7 +225,7 @@ Public Class FormulariosTests
     <Fact>
     Public Sub ListadoDeComisiones_MuestraLasDelDia()
         NuevaEmpresa()
-        Datos("INSERT INTO COMISION (COD_SUC,COD_EMP,NOMBRE,COD_CAR,STATUS,NRO_FAC,NRO_ORDEN,MON_VEN,ATENDIDO,EXAMEN,FEC_CAN) VALUES ('001','00001','VENDEDOR UNO','001','A',1,1,300,15,5,GETDATE())")
+        Ejecutar("INSERT INTO COMISION (COD_SUC,COD_EMP,NOMBRE,COD_CAR,STATUS,NRO_FAC,NRO_ORDEN,MON_VEN,ATENDIDO,EXAMEN,FEC_CAN) VALUES ('001','00001','VENDEDOR UNO','001','A',1,1,300,15,5,GETDATE())")
         Dim menu = Entrar(Cajas)
         Dim vistos As New List(Of String)
         AlAbrir(Sub(f)
@@ -272,7 +233,7 @@ Public Class FormulariosTests
                             If TypeOf f Is frmListadoComision Then CType(f, frmListadoComision).btImprimir.PerformClick()
                             f.Close()
                         End Sub)
-        Clic(menu, menu.rbtComision)
+        Clic(menu.rbtComision)
         Assert.Equal({"frmListadoComision", "rpListadoComision"}, vistos)
         Assert.Equal(15.0, CDbl(Valor("SELECT Mon_Atend FROM TempComi WHERE Cod_Emple = '00001'")))
     End Sub
@@ -280,12 +241,12 @@ Public Class FormulariosTests
     <Fact>
     Public Sub ListadoDeDesincorporadas_MuestraLasOrdenes()
         NuevaEmpresa()
-        Datos("INSERT INTO SUDESSOB (NRO_ORDEN,FEC_ORDEN,NOM_CLIE,MON_VEN,DES_VEN,ABO_VEN1,ABO_VEN2,FEC_DES) VALUES (12,GETDATE(),'CLIENTE PRUEBA',200,20,50,0,GETDATE())",
+        Ejecutar("INSERT INTO SUDESSOB (NRO_ORDEN,FEC_ORDEN,NOM_CLIE,MON_VEN,DES_VEN,ABO_VEN1,ABO_VEN2,FEC_DES) VALUES (12,GETDATE(),'CLIENTE PRUEBA',200,20,50,0,GETDATE())",
               "INSERT INTO SUDESSO1 (NRO_ORDEN,COD_ARTI,DES_ARTI,CAN_ARTI) VALUES (12,'0000001','MONTURA ACETATO',1)",
               "INSERT INTO SUDESSO1 (NRO_ORDEN,COD_ARTI,DES_ARTI,CAN_ARTI) VALUES (12,'0000002','CRISTAL',2)")
         Dim menu = Entrar(Cajas)
         Dim vistos = Reportes()
-        Clic(menu, menu.rbtOrdenDes)
+        Clic(menu.rbtOrdenDes)
         BRIMETIA.My.MyProject.Forms.frmListadoOrdDesincor.btImprimir.PerformClick()
         Assert.Equal({"rpListadoDesincorpora"}, vistos)
         Assert.Equal(2, CInt(Valor("SELECT COUNT(*) FROM Desin WHERE Orden = '12'")))
@@ -295,7 +256,7 @@ Public Class FormulariosTests
     <Fact>
     Public Sub ConsultaDeFacturaDeProveedor_LlenaLaFilaDeLaDevolucion()
         NuevaEmpresa()
-        Datos("INSERT INTO PROVEEDO (COD_PROV,NOM_PROV) VALUES ('00001','LENTES DEL SUR')",
+        Ejecutar("INSERT INTO PROVEEDO (COD_PROV,NOM_PROV) VALUES ('00001','LENTES DEL SUR')",
               "INSERT INTO SIPED (COD_SUC,NRO_PEDI,COD_ARTI,DES_ARTI,CAN_ARTI,COST_UNI,P_IMPUESTO,COD_PROV,NRO_FACT,NRO_ORDEN,CONTROL,STATUS) VALUES ('001','0000001','0000001','MONTURA ACETATO',4,20,16,'00001','F-100','1','00-1',NULL)")
         Dim menu = Entrar(Cajas)
         Dim fila As Object() = Nothing
@@ -312,7 +273,7 @@ Public Class FormulariosTests
                             fila = d.DataGridView1.Rows(0).Cells.Cast(Of DataGridViewCell)().Select(Function(x) x.Value).ToArray()
                             d.Close()
                         End Sub)
-        Clic(menu, menu.rbtDevProvee)
+        Clic(menu.rbtDevProvee)
         Assert.Equal("0000001", fila(0))
         Assert.Equal("MONTURA ACETATO", fila(2))
         Assert.Equal(4.0, CDbl(fila(3)))
@@ -323,10 +284,10 @@ Public Class FormulariosTests
     Public Sub ConsultaDePresupuesto_CargaElElegido()
         NuevaEmpresa()
         Dim menu = Entrar(Cajas)
-        Datos("INSERT INTO SUPRE (COD_SUC,NRO_PRE,FEC_PRE,T_CLIENTE,CEDULA,NOM_CLIE,DIRECCION,TELEFONO,MON_VEN,COD_EMP) VALUES ('001',5,GETDATE(),'N','V12345678','CLIENTE PRUEBA','LA CANDELARIA','0212-5551111',120,'00001')",
+        Ejecutar("INSERT INTO SUPRE (COD_SUC,NRO_PRE,FEC_PRE,T_CLIENTE,CEDULA,NOM_CLIE,DIRECCION,TELEFONO,MON_VEN,COD_EMP) VALUES ('001',5,GETDATE(),'N','V12345678','CLIENTE PRUEBA','LA CANDELARIA','0212-5551111',120,'00001')",
               "INSERT INTO SUPRE_1 (COD_SUC,NRO_PRE,COD_ARTI,CAN_ARTI,PRE_ARTI,P_IMPUESTO,DES_ARTI) VALUES ('001',5,'0000001',2,60,16,'MONTURA ACETATO')")
         AlAbrir(Sub(f) DobleClic(CType(f, ConsultaPresupuesto).Datalista, 0))
-        Clic(menu, menu.rbtPresupuesto)
+        Clic(menu.rbtPresupuesto)
         Dim p = BRIMETIA.My.MyProject.Forms.frmpresupuesto
         ' btConsPresu shows this search panel after clearing the grid; on focus .NET makes the grid's
         ' first cell current and Mono does not, so the panel is shown and the cell made current here.
@@ -343,7 +304,7 @@ Public Class FormulariosTests
         Dim menu = Entrar(Cajas)
         Dim ruta = IO.Path.Combine(IO.Path.GetTempPath(), "plantilla-" & Guid.NewGuid().ToString("N") & ".xlsx")
         AlAbrir(Sub(f) Elegir(f, ruta))
-        Clic(menu, menu.rbtMercancia)
+        Clic(menu.rbtMercancia)
         Dim c = BRIMETIA.My.MyProject.Forms.frmCompMercancia
         c.btPlantilla.PerformClick()
         Using libro As New ClosedXML.Excel.XLWorkbook(ruta)
@@ -363,7 +324,7 @@ Public Class FormulariosTests
         NuevaEmpresa()
         Dim menu = Entrar(Cajas)
         Cajas.Textos.Clear()
-        Clic(menu, menu.BarButtonItem2)
+        Clic(menu.BarButtonItem2)
         Dim f = BRIMETIA.My.MyProject.Forms.ActivaLicencia
         Assert.Equal(CStr(Valor("SELECT xserlic FROM spt_fallback_dbs", "master")), f.lblLicencia.Text)
         Assert.Equal(CStr(Valor("SELECT xsereg FROM spt_fallback_dbs", "master")), f.lblRegistro.Text)
@@ -387,18 +348,18 @@ Public Class FormulariosTests
                             If TypeOf f Is frmListadoComision Then CType(f, frmListadoComision).btImprimir.PerformClick()
                             f.Close()
                         End Sub)
-        Clic(menu, menu.rbtTasaDia)
+        Clic(menu.rbtTasaDia)
         BRIMETIA.My.MyProject.Forms.frmTasaCambiaria.btGuarda.PerformClick()
-        Clic(menu, menu.rbdReintegro)
+        Clic(menu.rbdReintegro)
         BRIMETIA.My.MyProject.Forms.frmReintegroClie.txtNota.Text = "99"
         BRIMETIA.My.MyProject.Forms.frmReintegroClie.btBuscar.PerformClick()
-        Clic(menu, menu.rbtCheque)
-        Clic(menu, menu.rbtConciliacion)
+        Clic(menu.rbtCheque)
+        Clic(menu.rbtConciliacion)
         BRIMETIA.My.MyProject.Forms.frmConciliacionBancaria.btProcesar.PerformClick()
-        Clic(menu, menu.rbtRelaCheque)
-        Clic(menu, menu.rbtLibroINV)
-        Clic(menu, menu.rbtComision)
-        Clic(menu, menu.rbtOrdenDes)
+        Clic(menu.rbtRelaCheque)
+        Clic(menu.rbtLibroINV)
+        Clic(menu.rbtComision)
+        Clic(menu.rbtOrdenDes)
         BRIMETIA.My.MyProject.Forms.frmListadoOrdDesincor.btImprimir.PerformClick()
         Assert.Equal({"Ingrese tasa de cambio del día", "Nota de crédito no existe", "Seleccione banco", "Seleccione cuenta bancaria", "Seleccione cuenta bancaria",
                       "No existe inventario cerrado para el período, verifique cierre de mes",

@@ -7,30 +7,6 @@ Public Class MenuTests
 
     Private Const Restringido As String = "Acceso Restringido, Comuníquese con el administrador del sistema"
 
-    ''' <summary>Clicks an item's button on the ribbon, on its page, as a user does.</summary>
-    Private Shared Sub Pulsar(menu As BRIMETIA.frmMenu, item As BarItem)
-        Dim boton = Tiras(menu.RibbonControl).SelectMany(Function(t) t.Items.Cast(Of ToolStripItem)()).First(Function(b) b.Tag Is item)
-        Dim pagina = boton.Owner.Parent
-        While pagina IsNot Nothing AndAlso TypeOf pagina IsNot TabPage
-            pagina = pagina.Parent
-        End While
-        If pagina IsNot Nothing Then CType(pagina.Parent, TabControl).SelectedTab = CType(pagina, TabPage)
-        boton.PerformClick()
-        MsgBoxes.Pump()
-    End Sub
-
-    Private Shared Function Tiras(c As Control) As IEnumerable(Of ToolStrip)
-        Dim propias = If(TypeOf c Is ToolStrip, {CType(c, ToolStrip)}, New ToolStrip() {})
-        Return propias.Concat(c.Controls.Cast(Of Control)().SelectMany(AddressOf Tiras))
-    End Function
-
-    Private Shared Sub Ejecutar(sql As String)
-        Dim cn As New ADODB.Connection With {.ConnectionString = "driver={SQL Server};server=" & Environment.MachineName & "\" & Instancia & ";uid=sa;pwd=clave;database=RALLELIA"}
-        cn.Open()
-        cn.Execute(sql)
-        cn.Close()
-    End Sub
-
     Private Shared Function Abierto(Of T As Form)() As Boolean
         Return Application.OpenForms.OfType(Of T)().Any(Function(f) f.Visible)
     End Function
@@ -40,12 +16,12 @@ Public Class MenuTests
         NuevaEmpresa()
         Ejecutar("UPDATE ACCESO SET MANPRODU = 'R' WHERE USUARIO = '00002'")
         Dim menu = Entrar(Cajas)
-        Pulsar(menu, menu.rbtProducto)
+        Clic(menu.rbtProducto)
         Assert.Contains(Restringido, Cajas.Textos)
         Assert.False(Abierto(Of BRIMETIA.frmActProducto)())
 
         Ejecutar("UPDATE ACCESO SET MANPRODU = 'O' WHERE USUARIO = '00002'")
-        Pulsar(menu, menu.rbtProducto)
+        Clic(menu.rbtProducto)
         Assert.True(Abierto(Of BRIMETIA.frmActProducto)())
     End Sub
 
@@ -54,7 +30,7 @@ Public Class MenuTests
         NuevaEmpresa()
         Dim menu = Entrar(Cajas)
         Assert.True(menu.ClientPanel.Visible)
-        Pulsar(menu, menu.rbtRetIVA)
+        Clic(menu.rbtRetIVA)
         Dim hijo = Application.OpenForms.OfType(Of BRIMETIA.frmRetencionIVA)().Single()
         Assert.Same(menu, hijo.MdiParent)
         Assert.Equal(1, menu.XtraTabbedMdiManager1.Pages.Count)
@@ -71,7 +47,7 @@ Public Class MenuTests
         NuevaEmpresa(conIGTF:=True)
         Ejecutar("INSERT INTO DEPOSITOS (TIPO_PRO, COD_ARTI, DES_ARTI, COSTO, CAN_EXIS, COD_ALMACEN) VALUES (1, 'P0001', 'LENTE DE PRUEBA', 10, 5, '1')")
         Dim menu = Entrar(Cajas)
-        Pulsar(menu, menu.rbtAlmacen)
+        Clic(menu.rbtAlmacen)
         Dim almacen = Application.OpenForms.OfType(Of BRIMETIA.frmDepositoInv)().Single()
         Dim fila = almacen.Datalista.Rows.Cast(Of DataGridViewRow)().Single(Function(r) "P0001".Equals(r.Cells(0).Value))
         fila.Cells(5).Value = "A-01"
@@ -89,7 +65,7 @@ Public Class MenuTests
                         End Sub
         NuevaEmpresa()
         Dim menu = Entrar(Cajas)
-        Pulsar(menu, menu.rbtIGTF)
+        Clic(menu.rbtIGTF)
         Assert.Contains("Modulo disponible solo para agente de percepción al IGTF", Cajas.Textos)
         Assert.Empty(abiertos.OfType(Of BRIMETIA.frmListadoAnalisisIGTF)())
         Salir()
@@ -97,7 +73,7 @@ Public Class MenuTests
         NuevaEmpresa(conIGTF:=True)
         Assert.Equal("x", Valor("SELECT IGTF FROM CONTROL"))
         menu = Entrar(Cajas)
-        Pulsar(menu, menu.rbtIGTF)
+        Clic(menu.rbtIGTF)
         Assert.Single(abiertos.OfType(Of BRIMETIA.frmListadoAnalisisIGTF)())
     End Sub
 End Class

@@ -3,7 +3,7 @@ Imports System.Reflection
 ''' <summary>
 ''' Answers the message boxes the programs show and records their text, so a test can run a job
 ''' to its end. A box gets the next queued answer, else Yes or OK.
-''' Other forms that open modally can be handled through Dialogo.
+''' Other forms that open modally are handed to Dialogo each time they show.
 ''' </summary>
 Public Class MsgBoxes
     Implements IDisposable
@@ -19,6 +19,8 @@ Public Class MsgBoxes
     End Sub
 
     Private Sub Reloj_Tick(sender As Object, e As EventArgs) Handles Reloj.Tick
+        ' A closed dialog is only hidden and comes back when the program reuses its default instance.
+        Vistos.RemoveWhere(Function(f) Not f.Visible)
         For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
             If Not f.Visible Then Continue For
             If f.GetType().Name = "MessageBoxForm" Then

@@ -35,6 +35,33 @@ Public Module Programa
         Loop
     End Sub
 
+    ''' <summary>A click on a ribbon item as a user makes it: its page is selected and the button the ribbon shows for it pressed.</summary>
+    Public Sub Clic(item As DevExpress.XtraBars.BarItem)
+        Dim boton = Controles(BRIMETIA.My.MyProject.Forms.frmMenu).OfType(Of ToolStrip)().SelectMany(Function(t) t.Items.Cast(Of ToolStripItem)()).First(Function(b) b.Tag Is item)
+        Dim pagina = boton.Owner.Parent
+        While pagina IsNot Nothing AndAlso TypeOf pagina IsNot TabPage
+            pagina = pagina.Parent
+        End While
+        If pagina IsNot Nothing Then CType(pagina.Parent, TabControl).SelectedTab = CType(pagina, TabPage)
+        boton.PerformClick()
+        MsgBoxes.Pump()
+    End Sub
+
+    ''' <summary>A control and every control inside it, at any depth.</summary>
+    Public Function Controles(c As Control) As IEnumerable(Of Control)
+        Return c.Controls.Cast(Of Control)().SelectMany(Function(h) {h}.Concat(Controles(h)))
+    End Function
+
+    ''' <summary>Runs statements on the company database: data a user entered through forms outside the job under test.</summary>
+    Public Sub Ejecutar(ParamArray sql() As String)
+        Dim cn As New ADODB.Connection With {.ConnectionString = "driver={SQL Server};server=" & Environment.MachineName & "\" & Instancia & ";uid=sa;pwd=clave;database=RALLELIA"}
+        cn.Open()
+        For Each s In sql
+            cn.Execute(s)
+        Next
+        cn.Close()
+    End Sub
+
     ''' <summary>Closes every form of the program so the next test starts clean.</summary>
     Public Sub Salir()
         For Each f In Application.OpenForms.Cast(Of Form)().ToList()

@@ -5,19 +5,6 @@ Imports Xunit
 Public Class RecursosTests
     Inherits PruebaPrograma
 
-    ''' <summary>Clicks a ribbon item the way the DevExpress stand-in does: through the ToolStrip item that shows it.</summary>
-    Private Shared Sub Clic(item As DevExpress.XtraBars.BarItem)
-        Dim mostrados = CType(GetType(DevExpress.XtraBars.BarItem).GetField("shown", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(item), IEnumerable)
-        mostrados.Cast(Of ToolStripItem)().First().PerformClick()
-    End Sub
-
-    Private Shared Sub Ejecutar(sql As String)
-        Dim cn As New ADODB.Connection With {.ConnectionString = "driver={SQL Server};server=" & Environment.MachineName & "\" & Instancia & ";uid=sa;pwd=clave;database=RALLELIA"}
-        cn.Open()
-        cn.Execute(sql)
-        cn.Close()
-    End Sub
-
     <Fact>
     Public Sub CadaFormulario_AbreSinErrorDeRecursos()
         NuevaEmpresa()

@@ -8,30 +8,6 @@ Imports DevExpress.XtraBars
 Public Class ReportesTests
     Inherits PruebaPrograma
 
-    ''' <summary>Clicks an item's button on the ribbon, on its page, as a user does.</summary>
-    Private Shared Sub Pulsar(menu As BRIMETIA.frmMenu, item As BarItem)
-        Dim boton = Tiras(menu.RibbonControl).SelectMany(Function(t) t.Items.Cast(Of ToolStripItem)()).First(Function(b) b.Tag Is item)
-        Dim pagina = boton.Owner.Parent
-        While pagina IsNot Nothing AndAlso TypeOf pagina IsNot TabPage
-            pagina = pagina.Parent
-        End While
-        If pagina IsNot Nothing Then CType(pagina.Parent, TabControl).SelectedTab = CType(pagina, TabPage)
-        boton.PerformClick()
-        MsgBoxes.Pump()
-    End Sub
-
-    Private Shared Function Tiras(c As Control) As IEnumerable(Of ToolStrip)
-        Dim propias = If(TypeOf c Is ToolStrip, {CType(c, ToolStrip)}, New ToolStrip() {})
-        Return propias.Concat(c.Controls.Cast(Of Control)().SelectMany(AddressOf Tiras))
-    End Function
-
-    Private Shared Sub Ejecutar(sql As String)
-        Dim cn As New ADODB.Connection With {.ConnectionString = "driver={SQL Server};server=" & Environment.MachineName & "\" & Instancia & ";uid=sa;pwd=clave;database=RALLELIA"}
-        cn.Open()
-        cn.Execute(sql)
-        cn.Close()
-    End Sub
-
     ''' <summary>What the report viewer of a report form shows: tab title → rows of its grid.</summary>
     Private Shared Function Mostrado(visor As Microsoft.Reporting.WinForms.ReportViewer) As Dictionary(Of String, Integer)
         Dim pestanas = visor.Controls.OfType(Of TabControl)().Single()
@@ -84,7 +60,7 @@ Public Class ReportesTests
                                 End Try
                             End If
                         End Sub
-        Pulsar(menu, item)
+        Clic(item)
         Esperar(Function() hecho)
     End Sub
 
@@ -99,7 +75,7 @@ Public Class ReportesTests
                 empresa = CStr(rp.dsListadoDepartamento.control(0)("NOM_SUC"))
                 vista = Mostrado(rp.ReportViewer1)
             End Sub)
-        Pulsar(menu, menu.rbtRepDpto)
+        Clic(menu.rbtRepDpto)
         Esperar(listo)
         Assert.Contains("ALMACEN", tipos)
         Assert.Equal(CInt(Valor("SELECT COUNT(*) FROM TIPOPRO")), tipos.Count)
@@ -211,7 +187,7 @@ Public Class ReportesTests
                  "VALUES ('001', 'OT', 7, 1, 116, 116, 0, " & hoy & ", '1', 'V-1234567', '00001')")
         Ejecutar("INSERT INTO VENHIS (COD_SUC, NRO_DOC, NRO_FAC, TRANSAC, FEC_FAC, COD_ARTI, CAN_ARTI, PVP_BRUTO, B_DESC, B_IMPUESTO, PVP_NETO, CEDULA, NOM_CLIE, CONTROL) " &
                  "VALUES ('001', 7, 15, 211, " & hoy & ", 'P0001', 1, 100, 0, 16, 116, 'V-1234567', 'PEDRO PEREZ', 15)")
-        Pulsar(menu, menu.rbtHisVetas)
+        Clic(menu.rbtHisVetas)
         Dim historico = Application.OpenForms.OfType(Of BRIMETIA.frmHistoricoVentas)().Single()
         historico.Datalista.CurrentCell = historico.Datalista.Rows(0).Cells(0)
         GetType(DataGridView).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(historico.Datalista, {EventArgs.Empty})
@@ -239,7 +215,7 @@ Public Class ReportesTests
         NuevaEmpresa()
         Dim grande = Jpg(200, 60), archivo = Jpg(120, 60)
         Dim menu = Entrar(Cajas)
-        Pulsar(menu, menu.rbtConfiguracion)
+        Clic(menu.rbtConfiguracion)
         Dim config = Application.OpenForms.OfType(Of BRIMETIA.frmConfgurarSistema)().Single()
         ' The logo is on another tab of the settings; the file dialog gets the file name and Open.
         Dim elegido = grande
@@ -277,7 +253,4 @@ Public Class ReportesTests
         Return archivo
     End Function
 
-    Private Shared Function Controles(c As Control) As IEnumerable(Of Control)
-        Return c.Controls.Cast(Of Control)().SelectMany(Function(h) {h}.Concat(Controles(h)))
-    End Function
 End Class
