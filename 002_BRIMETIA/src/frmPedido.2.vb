@@ -420,6 +420,9 @@ Partial Public Class frmPedido
     Public Sub CalTotaliza()
         Try
             DataGridView1.Focus()
+            ' Focus makes the first cell current in .NET but not in Mono, where the grid cleared by
+            ' txtCodigo_KeyPress is left with no current cell; it is made current here as well.
+            If DataGridView1.CurrentCell Is Nothing AndAlso DataGridView1.RowCount > 0 Then DataGridView1.CurrentCell = DataGridView1(0, 0)
             Dim xsColumnIndex, xsRowindex As Integer
             Dim sColumnIndex, sRowindex As Integer
             Dim xCurrentCell As DataGridViewCell

@@ -1,0 +1,168 @@
+Imports System.IO
+Imports System.Reflection
+Imports Xunit
+Imports BRIMETIA
+
+''' <summary>
+''' Ventas → Facturar pedidos (issue 10): an order entered in frmPedido goes to Form1 (F9), where it
+''' is paid and invoiced on the fiscal printer (issue 7: the invoice number comes from the printer).
+''' </summary>
+Public Class VentasTests
+    Inherits PruebaPrograma
+
+    ''' <summary>A click on a ribbon item, through the button the ribbon shows for it.</summary>
+    Private Shared Sub Pulsar(menu As frmMenu, item As DevExpress.XtraBars.BarItem)
+        Controles(menu).OfType(Of ToolStrip)().SelectMany(Function(t) t.Items.Cast(Of ToolStripItem)()).First(Function(b) b.Tag Is item).PerformClick()
+        MsgBoxes.Pump()
+    End Sub
+
+    Private Shared Iterator Function Controles(c As Control) As IEnumerable(Of Control)
+        For Each h As Control In c.Controls
+            Yield h
+            For Each n In Controles(h)
+                Yield n
+            Next
+        Next
+    End Function
+
+    ''' <summary>Test data the user would have entered through forms outside this area.</summary>
+    Private Shared Sub Datos(ParamArray sql() As String)
+        Dim cn As New ADODB.Connection With {.ConnectionString = "driver={SQL Server};server=" & Environment.MachineName & "\" & Instancia & ";uid=sa;pwd=clave;database=RALLELIA"}
+        cn.Open()
+        For Each s In sql
+            cn.Execute(s)
+        Next
+        cn.Close()
+    End Sub
+
+    Private Shared Sub Tecla(control As Control, tecla As Char)
+        control.GetType().GetMethod("OnKeyPress", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(control, {New KeyPressEventArgs(tecla)})
+    End Sub
+
+    Private Shared Sub Escribir(control As Control, texto As String)
+        control.Text = texto
+        Tecla(control, ChrW(13))
+    End Sub
+
+    Private Shared Sub Soltar(f As Form, tecla As Keys)
+        GetType(Control).GetMethod("OnKeyUp", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {New KeyEventArgs(tecla)})
+    End Sub
+
+    ''' <summary>A file beside the program ("" while there is none).</summary>
+    Private Shared Function Bitacora(archivo As String) As String
+        Dim ruta = Path.Combine(Bin, archivo)
+        Return If(File.Exists(ruta), File.ReadAllText(ruta), "")
+    End Function
+
+    ''' <summary>A counter of the fiscal printer's memory (Tfhka.mem beside the program; 0 while there is none).</summary>
+    Private Shared Function Memoria(clave As String) As Integer
+        Dim linea = Bitacora("Tfhka.mem").Split({vbLf, vbCr}, StringSplitOptions.RemoveEmptyEntries).FirstOrDefault(Function(l) l.StartsWith(clave & "="))
+        Return If(linea Is Nothing, 0, CInt(linea.Substring(clave.Length + 1)))
+    End Function
+
+    ''' <summary>The lines the panel's ShapeContainers draw in their line colour.</summary>
+    Private Shared Function LineasDibujadas(panel As Control) As Integer
+        For Each lienzo In Controles(panel).OfType(Of Microsoft.VisualBasic.PowerPacks.ShapeContainer)().Where(Function(c) c.Visible)
+            Using imagen As New Bitmap(lienzo.Width, lienzo.Height)
+                lienzo.DrawToBitmap(imagen, New Rectangle(Point.Empty, lienzo.Size))
+                LineasDibujadas += lienzo.Shapes.OfType(Of Microsoft.VisualBasic.PowerPacks.LineShape)().Count(
+                    Function(l) imagen.GetPixel((l.X1 + l.X2) \ 2, (l.Y1 + l.Y2) \ 2).ToArgb() = l.BorderColor.ToArgb())
+            End Using
+        Next
+    End Function
+
+    ''' <summary>
+    ''' A new company (HKA80 fiscal printer) with one article (PVP 100, IVA 16, 10 in stock), one customer and
+    ''' one card; the user sets the printer's port and firmware in Configuración de impresora, enters an
+    ''' order for the article in Facturar pedidos and presses F9. Form1 opens modally: the caja's work
+    ''' runs once its dialog tick has returned, so the message boxes it raises get answered.
+    ''' </summary>
+    Private Sub Facturar(caja As Action(Of Form1))
+        NuevaEmpresa()
+        Datos("INSERT INTO PRODUCTO (COD_ARTI, TIPO_PRO, DES_ARTI, PVP_ARTI, IMPUESTO, VTAS_GRAV, INVENTARIO, CAN_EXIS, CAN_VTAS, STA_INV) VALUES ('0000001', 1, 'LENTE DE SOL', 100, 16, 'S', 'I', 10, 1, 'A')",
+              "INSERT INTO DATOCLIE (CODIGO, CED_CLIE, NOMB_CLIE, APEL_CLIE, TIPO_CLIE, COD_EMP, TIPO_PRECIO) VALUES ('000000001', 'V12345678', 'ANA', 'PEREZ', 'N', '00002', 0)",
+              "INSERT INTO SUTAR (NOM_TARJ, NOM_BANCO, COD_SUC) VALUES ('VISA', 'BANESCO', '001')")
+        Dim menu = Entrar(Cajas)
+        Pulsar(menu, menu.rbtPrintFiscal)
+        Dim config = BRIMETIA.My.MyProject.Forms.frmConfigPrint
+        config.Combo1.Text = "COM1"
+        config.Combo3.Text = "Ver_1"
+        config.Close()
+        Cajas.Textos.Clear()
+        Cajas.Dialogo = Sub(f)
+                            If TypeOf f Is Form1 Then f.BeginInvoke(New MethodInvoker(Sub() caja(CType(f, Form1))))
+                        End Sub
+        Pulsar(menu, menu.rbtOrdenes)
+        Dim p = BRIMETIA.My.MyProject.Forms.frmPedido
+        Escribir(p.txtCodigo, "1")
+        Dim grilla = p.DataGridView1
+        grilla.CurrentCell = grilla.Rows(0).Cells(0)
+        grilla.BeginEdit(False)
+        grilla.EditingControl.Text = "0000001"
+        GetType(frmPedido).GetMethod("ProcessCmdKey", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(p, {New Message(), Keys.Enter})
+        p.CalTotaliza()
+        Soltar(p, Keys.F9)
+    End Sub
+
+    ''' <summary>The card panel of Form1 with one VISA line of the given amount.</summary>
+    Private Shared Sub Tarjeta(f As Form1, monto As String)
+        f.Combo3.SelectedIndex = 0
+        f.txtdoc_finan.Text = "4111111111111111"
+        f.txtcod_valid.Text = "123456"
+        Escribir(f.txtmonto, monto)
+    End Sub
+
+    <Fact>
+    Public Sub FacturarPedido_PagaConTarjetaYEfectivoEImprimeLaFactura()
+        Dim lineas = 0
+        Dim antes As String = Nothing
+        Dim log = Bitacora("Tfhka.log").Length
+        Dim impresas = Memoria("Factura")
+        Dim cerrado = False
+        Facturar(Sub(f)
+                     lineas = LineasDibujadas(f.Frame1)
+                     antes = CStr(Valor("SELECT ULT_FACT FROM CONTROL"))
+                     AddHandler f.FormClosed, Sub() cerrado = True
+                     Escribir(f.txtTar, "50")
+                     Tarjeta(f, "50")
+                     f.txtEfe.Text = "66.00"
+                     f.btActualiza.PerformClick()
+                 End Sub)
+        Esperar(Function() cerrado)
+        Assert.Empty(Cajas.Textos)
+        Assert.Equal(4, lineas)
+        Assert.Equal(50.0, CDbl(Valor("SELECT SUM(MON_PAGO) FROM PAGOS WHERE COD_PAGO = '3'")))
+        Assert.Equal(66.0, CDbl(Valor("SELECT SUM(MON_PAGO) FROM PAGOS WHERE COD_PAGO = '1'")))
+        Assert.Equal("C", Valor("SELECT STATUS_VTAS FROM SUORD"))
+        Assert.Equal(0.0, CDbl(Valor("SELECT SALDO FROM SUORD")))
+        Dim factura = CInt(If(antes, "0")) + 1
+        Assert.Equal(factura, CInt(Valor("SELECT NRO_FACT FROM SUORD")))
+        Assert.Equal(factura, CInt(Valor("SELECT ULT_FACT FROM CONTROL")))
+        Assert.Equal(1, CInt(Valor("SELECT COUNT(*) FROM VENHIS")))
+        Assert.Equal(9.0, CDbl(Valor("SELECT CAN_EXIS FROM PRODUCTO WHERE COD_ARTI = '0000001'")))
+        ' The printer got the invoice and the sale keeps the number the printer moved on to.
+        Dim recibido = Bitacora("Tfhka.log").Substring(log)
+        Assert.Contains("COM1" & vbTab & "!0000010000" & "00001000" & "0000001 LENTE DE SOL" & vbLf & "COM1" & vbTab & "i02Ref.: " & factura, recibido)
+        Assert.Equal(impresas + 1, Memoria("Factura"))
+        Assert.Equal(impresas + 1, CInt(Valor("SELECT CONTROL FROM SUORD")))
+    End Sub
+
+    <Fact>
+    Public Sub Caja_RechazaTarjetaMayorYPagoMayorAlSaldo_YEscCierraSinPagar()
+        Dim cerrado = False
+        Facturar(Sub(f)
+                     AddHandler f.FormClosed, Sub() cerrado = True
+                     Escribir(f.txtTar, "50")
+                     Tarjeta(f, "60")
+                     Tarjeta(f, "50")
+                     f.txtEfe.Text = "150.00"
+                     f.Pago.Text = "200.00"
+                     f.btActualiza.PerformClick()
+                     Soltar(f, Keys.Escape)
+                 End Sub)
+        Esperar(Function() cerrado)
+        Assert.Equal({"Monto de tarjetas no puede ser mayor al seleccionado", "Monto del pago seleccionado no puede mayor al saldo"}, Cajas.Textos)
+        Assert.Equal(0, CInt(Valor("SELECT COUNT(*) FROM PAGOS")))
+        Assert.NotEqual("C", Valor("SELECT STATUS_VTAS FROM SUORD"))
+    End Sub
+End Class
