@@ -9,6 +9,18 @@ Imports BRIMETIA
 ''' </summary>
 Public Class VentasTests
     Inherits PruebaPrograma
+    Implements IDisposable
+
+    Private Caja As Form1
+
+    ''' <summary>
+    ''' Form1 closed from ShowDialog is only hidden; left to the finalizer it would be disposed after its
+    ''' owner, so it is disposed here before the rest.
+    ''' </summary>
+    Private Sub Terminar() Implements IDisposable.Dispose
+        Caja?.Dispose()
+        MyBase.Dispose()
+    End Sub
 
     ''' <summary>A click on a ribbon item, through the button the ribbon shows for it.</summary>
     Private Shared Sub Pulsar(menu As frmMenu, item As DevExpress.XtraBars.BarItem)
@@ -74,10 +86,10 @@ Public Class VentasTests
     ''' <summary>
     ''' A new company (HKA80 fiscal printer) with one article (PVP 100, IVA 16, 10 in stock), one customer and
     ''' one card; the user sets the printer's port and firmware in Configuración de impresora, enters an
-    ''' order for the article in Facturar pedidos and presses F9. Form1 opens modally: the caja's work
+    ''' order for the article in Facturar pedidos and presses F9. Form1 opens modally: the work given
     ''' runs once its dialog tick has returned, so the message boxes it raises get answered.
     ''' </summary>
-    Private Sub Facturar(caja As Action(Of Form1))
+    Private Sub Facturar(trabajo As Action(Of Form1))
         NuevaEmpresa()
         Datos("INSERT INTO PRODUCTO (COD_ARTI, TIPO_PRO, DES_ARTI, PVP_ARTI, IMPUESTO, VTAS_GRAV, INVENTARIO, CAN_EXIS, CAN_VTAS, STA_INV) VALUES ('0000001', 1, 'LENTE DE SOL', 100, 16, 'S', 'I', 10, 1, 'A')",
               "INSERT INTO DATOCLIE (CODIGO, CED_CLIE, NOMB_CLIE, APEL_CLIE, TIPO_CLIE, COD_EMP, TIPO_PRECIO) VALUES ('000000001', 'V12345678', 'ANA', 'PEREZ', 'N', '00002', 0)",
@@ -90,7 +102,10 @@ Public Class VentasTests
         config.Close()
         Cajas.Textos.Clear()
         Cajas.Dialogo = Sub(f)
-                            If TypeOf f Is Form1 Then f.BeginInvoke(New MethodInvoker(Sub() caja(CType(f, Form1))))
+                            If TypeOf f Is Form1 Then
+                                Caja = CType(f, Form1)
+                                f.BeginInvoke(New MethodInvoker(Sub() trabajo(Caja)))
+                            End If
                         End Sub
         Pulsar(menu, menu.rbtOrdenes)
         Dim p = BRIMETIA.My.MyProject.Forms.frmPedido
