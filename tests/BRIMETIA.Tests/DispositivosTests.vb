@@ -6,12 +6,6 @@ Imports Xunit
 Public Class DispositivosTests
     Inherits PruebaPrograma
 
-    ''' <summary>A file beside the program ("" while there is none).</summary>
-    Private Shared Function Bitacora(archivo As String) As String
-        Dim Ruta = Path.Combine(Bin, archivo)
-        Return If(File.Exists(Ruta), File.ReadAllText(Ruta), "")
-    End Function
-
     ''' <summary>The PDF files the cups-pdf printer (this machine's default) has left.</summary>
     Private Shared Function Impresos() As String()
         Dim Carpeta = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
@@ -34,17 +28,6 @@ Public Class DispositivosTests
         Catch ex As Exception
             Return Nothing
         End Try
-    End Function
-
-    ''' <summary>The lines the panel's ShapeContainers draw in their line colour.</summary>
-    Private Shared Function LineasDibujadas(panel As Control) As Integer
-        For Each lienzo In Controles(panel).OfType(Of Microsoft.VisualBasic.PowerPacks.ShapeContainer)().Where(Function(c) c.Visible)
-            Using imagen As New Bitmap(lienzo.Width, lienzo.Height)
-                lienzo.DrawToBitmap(imagen, New Rectangle(Point.Empty, lienzo.Size))
-                LineasDibujadas += lienzo.Shapes.OfType(Of Microsoft.VisualBasic.PowerPacks.LineShape)().Count(
-                    Function(l) imagen.GetPixel((l.X1 + l.X2) \ 2, (l.Y1 + l.Y2) \ 2).ToArgb() = l.BorderColor.ToArgb())
-            End Using
-        Next
     End Function
 
     <Theory>

@@ -27,11 +27,6 @@ Public Class FormulariosTests
 
     Private Const Cuenta As String = "01020001000000000001"
 
-    ''' <summary>A key typed in a control, as the keyboard raises it.</summary>
-    Private Shared Sub Tecla(control As Control, tecla As Char)
-        control.GetType().GetMethod("OnKeyPress", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(control, {New KeyPressEventArgs(tecla)})
-    End Sub
-
     ''' <summary>A double-click on a row of a lookup grid.</summary>
     Private Shared Sub DobleClic(grilla As DataGridView, fila As Integer)
         grilla.CurrentCell = grilla.Rows(fila).Cells(0)

@@ -12,6 +12,8 @@ Public Class MsgBoxes
     Public ReadOnly Respuestas As New Queue(Of DialogResult)
     Public Dialogo As Action(Of Form)
     Private ReadOnly Vistos As New HashSet(Of Form)
+    ''' <summary>The modal forms handed to Dialogo: closed, they are only hidden.</summary>
+    Public ReadOnly Manejados As New HashSet(Of Form)
     Private WithEvents Reloj As New Timer With {.Interval = 20}
 
     Public Sub New()
@@ -31,6 +33,7 @@ Public Class MsgBoxes
                 f.DialogResult = If(Respuestas.Count > 0, Respuestas.Dequeue(), porDefecto)
                 f.Close()
             ElseIf f.Modal AndAlso Dialogo IsNot Nothing AndAlso Vistos.Add(f) Then
+                Manejados.Add(f)
                 Dialogo(f)
             End If
         Next

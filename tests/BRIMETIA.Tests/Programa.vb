@@ -62,6 +62,28 @@ Public Module Programa
         cn.Close()
     End Sub
 
+    ''' <summary>A key typed in a control, as the keyboard raises it.</summary>
+    Public Sub Tecla(control As Control, caracter As Char)
+        control.GetType().GetMethod("OnKeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(control, {New KeyPressEventArgs(caracter)})
+    End Sub
+
+    ''' <summary>A file beside the program ("" while there is none).</summary>
+    Public Function Bitacora(archivo As String) As String
+        Dim ruta = IO.Path.Combine(Bin, archivo)
+        Return If(IO.File.Exists(ruta), IO.File.ReadAllText(ruta), "")
+    End Function
+
+    ''' <summary>The lines the panel's ShapeContainers draw in their line colour.</summary>
+    Public Function LineasDibujadas(panel As Control) As Integer
+        For Each lienzo In Controles(panel).OfType(Of Microsoft.VisualBasic.PowerPacks.ShapeContainer)().Where(Function(c) c.Visible)
+            Using imagen As New Bitmap(lienzo.Width, lienzo.Height)
+                lienzo.DrawToBitmap(imagen, New Rectangle(Point.Empty, lienzo.Size))
+                LineasDibujadas += lienzo.Shapes.OfType(Of Microsoft.VisualBasic.PowerPacks.LineShape)().Count(
+                    Function(l) imagen.GetPixel((l.X1 + l.X2) \ 2, (l.Y1 + l.Y2) \ 2).ToArgb() = l.BorderColor.ToArgb())
+            End Using
+        Next
+    End Function
+
     ''' <summary>Closes every form of the program so the next test starts clean.</summary>
     Public Sub Salir()
         For Each f In Application.OpenForms.Cast(Of Form)().ToList()
@@ -80,6 +102,10 @@ Public MustInherit Class PruebaPrograma
     Protected ReadOnly Cajas As New MsgBoxes
 
     Public Sub Dispose() Implements IDisposable.Dispose
+        ' Hidden dialogs go first: left to the finalizer they would be disposed after their owner.
+        For Each f In Cajas.Manejados
+            f.Dispose()
+        Next
         Salir()
         Cajas.Dispose()
     End Sub

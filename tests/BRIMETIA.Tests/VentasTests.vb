@@ -22,35 +22,6 @@ Public Class VentasTests
         MyBase.Dispose()
     End Sub
 
-    ''' <summary>A click on a ribbon item, through the button the ribbon shows for it.</summary>
-    Private Shared Sub Pulsar(menu As frmMenu, item As DevExpress.XtraBars.BarItem)
-        Controles(menu).OfType(Of ToolStrip)().SelectMany(Function(t) t.Items.Cast(Of ToolStripItem)()).First(Function(b) b.Tag Is item).PerformClick()
-        MsgBoxes.Pump()
-    End Sub
-
-    Private Shared Iterator Function Controles(c As Control) As IEnumerable(Of Control)
-        For Each h As Control In c.Controls
-            Yield h
-            For Each n In Controles(h)
-                Yield n
-            Next
-        Next
-    End Function
-
-    ''' <summary>Test data the user would have entered through forms outside this area.</summary>
-    Private Shared Sub Datos(ParamArray sql() As String)
-        Dim cn As New ADODB.Connection With {.ConnectionString = "driver={SQL Server};server=" & Environment.MachineName & "\" & Instancia & ";uid=sa;pwd=clave;database=RALLELIA"}
-        cn.Open()
-        For Each s In sql
-            cn.Execute(s)
-        Next
-        cn.Close()
-    End Sub
-
-    Private Shared Sub Tecla(control As Control, tecla As Char)
-        control.GetType().GetMethod("OnKeyPress", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(control, {New KeyPressEventArgs(tecla)})
-    End Sub
-
     Private Shared Sub Escribir(control As Control, texto As String)
         control.Text = texto
         Tecla(control, ChrW(13))
@@ -60,27 +31,10 @@ Public Class VentasTests
         GetType(Control).GetMethod("OnKeyUp", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {New KeyEventArgs(tecla)})
     End Sub
 
-    ''' <summary>A file beside the program ("" while there is none).</summary>
-    Private Shared Function Bitacora(archivo As String) As String
-        Dim ruta = Path.Combine(Bin, archivo)
-        Return If(File.Exists(ruta), File.ReadAllText(ruta), "")
-    End Function
-
     ''' <summary>A counter of the fiscal printer's memory (Tfhka.mem beside the program; 0 while there is none).</summary>
     Private Shared Function Memoria(clave As String) As Integer
         Dim linea = Bitacora("Tfhka.mem").Split({vbLf, vbCr}, StringSplitOptions.RemoveEmptyEntries).FirstOrDefault(Function(l) l.StartsWith(clave & "="))
         Return If(linea Is Nothing, 0, CInt(linea.Substring(clave.Length + 1)))
-    End Function
-
-    ''' <summary>The lines the panel's ShapeContainers draw in their line colour.</summary>
-    Private Shared Function LineasDibujadas(panel As Control) As Integer
-        For Each lienzo In Controles(panel).OfType(Of Microsoft.VisualBasic.PowerPacks.ShapeContainer)().Where(Function(c) c.Visible)
-            Using imagen As New Bitmap(lienzo.Width, lienzo.Height)
-                lienzo.DrawToBitmap(imagen, New Rectangle(Point.Empty, lienzo.Size))
-                LineasDibujadas += lienzo.Shapes.OfType(Of Microsoft.VisualBasic.PowerPacks.LineShape)().Count(
-                    Function(l) imagen.GetPixel((l.X1 + l.X2) \ 2, (l.Y1 + l.Y2) \ 2).ToArgb() = l.BorderColor.ToArgb())
-            End Using
-        Next
     End Function
 
     ''' <summary>
@@ -91,11 +45,11 @@ Public Class VentasTests
     ''' </summary>
     Private Sub Facturar(trabajo As Action(Of Form1))
         NuevaEmpresa()
-        Datos("INSERT INTO PRODUCTO (COD_ARTI, TIPO_PRO, DES_ARTI, PVP_ARTI, IMPUESTO, VTAS_GRAV, INVENTARIO, CAN_EXIS, CAN_VTAS, STA_INV) VALUES ('0000001', 1, 'LENTE DE SOL', 100, 16, 'S', 'I', 10, 1, 'A')",
+        Ejecutar("INSERT INTO PRODUCTO (COD_ARTI, TIPO_PRO, DES_ARTI, PVP_ARTI, IMPUESTO, VTAS_GRAV, INVENTARIO, CAN_EXIS, CAN_VTAS, STA_INV) VALUES ('0000001', 1, 'LENTE DE SOL', 100, 16, 'S', 'I', 10, 1, 'A')",
               "INSERT INTO DATOCLIE (CODIGO, CED_CLIE, NOMB_CLIE, APEL_CLIE, TIPO_CLIE, COD_EMP, TIPO_PRECIO) VALUES ('000000001', 'V12345678', 'ANA', 'PEREZ', 'N', '00002', 0)",
               "INSERT INTO SUTAR (NOM_TARJ, NOM_BANCO, COD_SUC) VALUES ('VISA', 'BANESCO', '001')")
         Dim menu = Entrar(Cajas)
-        Pulsar(menu, menu.rbtPrintFiscal)
+        Clic(menu.rbtPrintFiscal)
         Dim config = BRIMETIA.My.MyProject.Forms.frmConfigPrint
         config.Combo1.Text = "COM1"
         config.Combo3.Text = "Ver_1"
@@ -107,7 +61,7 @@ Public Class VentasTests
                                 f.BeginInvoke(New MethodInvoker(Sub() trabajo(Caja)))
                             End If
                         End Sub
-        Pulsar(menu, menu.rbtOrdenes)
+        Clic(menu.rbtOrdenes)
         Dim p = BRIMETIA.My.MyProject.Forms.frmPedido
         Escribir(p.txtCodigo, "1")
         Dim grilla = p.DataGridView1
