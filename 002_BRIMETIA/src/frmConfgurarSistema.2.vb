@@ -124,7 +124,8 @@ Partial Public Class frmConfgurarSistema
                 Rs.Close()
 
             Catch EX As Exception
-
+                ' A failed drop leaves Rs open; the later sections open it again.
+                If Rs.State = 1 Then Rs.Close()
             End Try
 
             sTaller = Nothing
