@@ -3,7 +3,7 @@ Imports System.Reflection
 ''' <summary>
 ''' Answers the message boxes the programs show and records their text, so a test can run a job
 ''' to its end. A box gets the next queued answer, else Yes or OK.
-''' Other forms that open modally can be handled through Dialogo.
+''' Other forms that open modally are handed to Dialogo each time they show.
 ''' </summary>
 Public Class MsgBoxes
     Implements IDisposable
@@ -19,13 +19,15 @@ Public Class MsgBoxes
     End Sub
 
     Private Sub Reloj_Tick(sender As Object, e As EventArgs) Handles Reloj.Tick
+        ' A closed dialog is only hidden and comes back when the program reuses its default instance.
+        Vistos.RemoveWhere(Function(f) Not f.Visible)
         For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
             If Not f.Visible Then Continue For
             If f.GetType().Name = "MessageBoxForm" Then
                 Dim campos = BindingFlags.NonPublic Or BindingFlags.Instance
                 Textos.Add(CStr(f.GetType().GetField("msgbox_text", campos).GetValue(f)))
-                Dim botones = CType(f.GetType().GetField("buttons", campos).GetValue(f), Button())
-                Dim porDefecto = If(botones.Any(Function(b) b.DialogResult = DialogResult.Yes), DialogResult.Yes, botones(0).DialogResult)
+                Dim tipo = CType(f.GetType().GetField("msgbox_buttons", campos).GetValue(f), MessageBoxButtons)
+                Dim porDefecto = If(tipo = MessageBoxButtons.YesNo OrElse tipo = MessageBoxButtons.YesNoCancel, DialogResult.Yes, DialogResult.OK)
                 f.DialogResult = If(Respuestas.Count > 0, Respuestas.Dequeue(), porDefecto)
                 f.Close()
             ElseIf f.Modal AndAlso Dialogo IsNot Nothing AndAlso Vistos.Add(f) Then
