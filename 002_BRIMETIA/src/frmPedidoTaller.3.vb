@@ -146,8 +146,9 @@ Partial Public Class frmPedidoTaller
 
         Try
             Me.DataGridView1.Focus()
-            ' With no current cell this throws; the message is shown and the totals keep their old
-            ' values.
+            ' Focus makes the first cell current in .NET but not in Mono, where the grid cleared by
+            ' txtCodigo_KeyPress is left with no current cell; it is made current here as well.
+            If DataGridView1.CurrentCell Is Nothing AndAlso DataGridView1.RowCount > 0 Then DataGridView1.CurrentCell = DataGridView1(0, 0)
             miCampo = Me.DataGridView1.CurrentCell
             miColumna = miCampo.ColumnIndex
             miFila = miCampo.RowIndex

@@ -1,0 +1,169 @@
+Imports System.Reflection
+Imports Xunit
+Imports BRIMETIA
+
+''' <summary>
+''' The jobs of the split forms (issue 11): the pre-load of a goods receipt, the workshop order sent to
+''' payment, the budget in another currency and the customer form's keys.
+''' </summary>
+Public Class FormulariosDivididosTests
+    Inherits PruebaPrograma
+    Implements IDisposable
+
+    Private Caja As Form1
+
+    Private Sub Terminar() Implements IDisposable.Dispose
+        Caja?.Dispose()
+        MyBase.Dispose()
+    End Sub
+
+    ''' <summary>Raises a control's protected On* event method as Windows does.</summary>
+    Private Shared Sub Evento(control As Control, metodo As String, e As EventArgs)
+        control.GetType().GetMethod(metodo, BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, {e.GetType()}, Nothing).Invoke(control, {e})
+    End Sub
+
+    Private Shared Sub Soltar(f As Form, tecla As Keys)
+        Evento(f, "OnKeyUp", New KeyEventArgs(tecla))
+    End Sub
+
+    ''' <summary>An article typed in the grid's first cell and Enter pressed, as the form's ProcessCmdKey takes it.</summary>
+    Private Shared Sub Articulo(f As Form, grilla As DataGridView, codigo As String)
+        grilla.CurrentCell = grilla.Rows(0).Cells(0)
+        grilla.BeginEdit(False)
+        grilla.EditingControl.Text = codigo
+        f.GetType().GetMethod("ProcessCmdKey", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {New Message(), Keys.Enter})
+    End Sub
+
+    Private Const Lente = "INSERT INTO PRODUCTO (COD_ARTI, TIPO_PRO, DES_ARTI, PVP_ARTI, IMPUESTO, VTAS_GRAV, INVENTARIO, CAN_EXIS, CAN_VTAS, STA_INV) VALUES ('0000001', 1, 'LENTE DE SOL', 100, 16, 'S', 'I', 10, 1, 'A')"
+
+    <Fact>
+    Public Sub CompraMercancia_PreCargaSeGuardaListaCargaYElimina()
+        NuevaEmpresa()
+        Ejecutar(Lente, "INSERT INTO PROVEEDO (COD_PROV,NOM_PROV) VALUES ('00001','LABORATORIO ÓPTICO')")
+        Dim menu = Entrar(Cajas)
+        ' Pre-loads are part of the Operativo setting (row 25 of Configuración), which makes SIPEDPRE.
+        Clic(menu.rbtConfiguracion)
+        Dim config = BRIMETIA.My.MyProject.Forms.frmConfgurarSistema
+        config.DataGridView2.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(0).Value) = "25").Cells(2).Value = "Si"
+        config.ValidVariables()
+        config.GestionOperativo()
+        config.Close()
+        Dim reportes As New List(Of Form)
+        Cajas.Dialogo = Sub(f)
+                            reportes.Add(f)
+                            f.BeginInvoke(New Action(AddressOf f.Close))
+                        End Sub
+        Clic(menu.rbtMercancia)
+        Dim c = BRIMETIA.My.MyProject.Forms.frmCompMercancia
+        c.txtCodProv.Text = "1"
+        Evento(c.txtCodProv, "OnValidated", EventArgs.Empty)
+        c.txtFactura.Text = "F-0042" : c.txtControl.Text = "00-0042"
+        c.DataGridView1.Rows.Add("0000001", Nothing, "LENTE DE SOL", 3, 10.5, "G", 0, 31.5, 16)
+        c.btPreCarga.PerformClick()
+        Assert.Contains("Pre-Carga ingresada de forma satisfactoria", Cajas.Textos)
+        Assert.Contains(reportes, Function(f) TypeOf f Is rpComprasMercancia)
+        Assert.Equal(3.0, CDbl(Valor("SELECT CAN_ARTI FROM SIPEDPRE WHERE NRO_FACT = 'F-0042' AND COD_PROV = '00001'")))
+        ' The supplier again: the pre-load is offered (answered Yes) and listed.
+        c.txtCodProv.Text = "1"
+        Evento(c.txtCodProv, "OnValidated", EventArgs.Empty)
+        Assert.True(c.Panel7.Visible)
+        Assert.Equal("F-0042", CStr(c.DataGridView3.Rows(0).Cells(2).Value))
+        Assert.Equal(36.54, CDbl(c.DataGridView3.Rows(0).Cells(7).Value))
+        Evento(c.DataGridView3, "OnCellDoubleClick", New DataGridViewCellEventArgs(0, 0))
+        Assert.Equal("0000001", CStr(c.DataGridView1.Rows(0).Cells(0).Value))
+        Assert.Equal("F-0042", c.txtFactura.Text)
+        ' Listed again, selected and deleted.
+        Evento(c.txtCodProv, "OnValidated", EventArgs.Empty)
+        Evento(c.DataGridView3, "OnCellClick", New DataGridViewCellEventArgs(0, 0))
+        c.btEliminaPreCarga.PerformClick()
+        Assert.Equal(0, CInt(Valor("SELECT COUNT(*) FROM SIPEDPRE")))
+        Assert.False(c.Panel7.Visible)
+        Assert.True(c.DataGridView3.Rows.Cast(Of DataGridViewRow)().All(Function(r) r.IsNewRow))
+    End Sub
+
+    <Fact>
+    Public Sub PedidoTaller_SeIngresaGuardaElSiniestroYVaAlPago()
+        NuevaEmpresa()
+        Ejecutar(Lente, "INSERT INTO DATOCLIE (CODIGO, CED_CLIE, NOMB_CLIE, APEL_CLIE, TIPO_CLIE, COD_EMP, TIPO_PRECIO) VALUES ('000000001', 'V12345678', 'ANA', 'PEREZ', 'N', '00002', 0)")
+        Dim menu = Entrar(Cajas)
+        Clic(menu.rbtConfiguracion)
+        Dim c = BRIMETIA.My.MyProject.Forms.frmConfgurarSistema
+        c.DataGridView2.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(0).Value) = "28").Cells(2).Value = "Si"
+        c.ValidVariables()
+        c.GestionTaller()
+        c.Close()
+        Clic(menu.rbtPrintFiscal)
+        Dim impresora = BRIMETIA.My.MyProject.Forms.frmConfigPrint
+        impresora.Combo1.Text = "COM1"
+        impresora.Combo3.Text = "Ver_1"
+        impresora.Close()
+        Cajas.Textos.Clear()
+        Dim total As String = Nothing
+        Cajas.Dialogo = Sub(f)
+                            If TypeOf f Is Form1 Then
+                                Caja = CType(f, Form1)
+                                f.BeginInvoke(New MethodInvoker(Sub()
+                                                                    total = Caja.txtTotal.Text
+                                                                    Soltar(Caja, Keys.Escape)
+                                                                End Sub))
+                            End If
+                        End Sub
+        Clic(menu.rbtOrdenes)
+        Dim p = BRIMETIA.My.MyProject.Forms.frmPedidoTaller
+        Esperar(Function() p.Visible)
+        p.txtCodigo.Text = "1"
+        Tecla(p.txtCodigo, ChrW(13))
+        p.txtCodPlaca.Text = "AB123CD" : p.txtpoliza.Text = "P-77"
+        Articulo(p, p.DataGridView1, "0000001")
+        p.CalTotaliza()
+        Soltar(p, Keys.F9)
+        Esperar(Function() total IsNot Nothing)
+        Assert.Empty(Cajas.Textos)
+        Assert.Equal(116.0, CDbl(total))
+        Assert.Equal(116.0, CDbl(Valor("SELECT MON_VEN FROM SUORD")))
+        Assert.Equal("P-77", Valor("SELECT POLIZA FROM SUASEG WHERE PLACA = 'AB123CD'"))
+    End Sub
+
+    <Fact>
+    Public Sub Presupuesto_EnOtraMonedaConvierteElPrecio()
+        NuevaEmpresa()
+        Ejecutar(Lente, "INSERT INTO TASACAM (MONEDA_DE, MONEDA_A, DIVISOR) VALUES ('USD', 'VEB', 4)")
+        Dim menu = Entrar(Cajas)
+        Clic(menu.rbtPresupuesto)
+        Dim p = BRIMETIA.My.MyProject.Forms.frmpresupuesto
+        Esperar(Function() p.Visible)
+        p.cmbMoneda.SelectedItem = "DOLAR"
+        Assert.Equal("Total $", p.Label12.Text)
+        Assert.Equal("Tasa a " & FormatNumber(4, 3, TriState.False), p.lblTasa.Text)
+        Articulo(p, p.DataGridView1, "0000001")
+        Assert.Equal(25.0, CDbl(p.DataGridView1.Rows(0).Cells(4).Value))
+    End Sub
+
+    <Fact>
+    Public Sub Cliente_RespondeASusTeclas()
+        NuevaEmpresa()
+        Dim menu = Entrar(Cajas)
+        Dim abiertos As New List(Of Form)
+        Cajas.Dialogo = Sub(d)
+                            abiertos.Add(d)
+                            d.BeginInvoke(New Action(AddressOf d.Close))
+                        End Sub
+        Clic(menu.rbtClientes)
+        Dim f = BRIMETIA.My.MyProject.Forms.frmcliente
+        Cajas.Textos.Clear()
+        Soltar(f, Keys.F12)
+        Assert.Equal({"Existen errores de carga, favor verifique los iconos en rojo"}, Cajas.Textos)
+        f.txtNombre.Text = "ANA"
+        Soltar(f, Keys.F2)
+        Assert.Equal("", f.txtNombre.Text)
+        Cajas.Respuestas.Enqueue(DialogResult.No)
+        Soltar(f, Keys.F8)
+        Assert.Equal("Realmente desea eliminar el registro?", Cajas.Textos.Last())
+        Soltar(f, Keys.F3)
+        Soltar(f, Keys.F11)
+        Assert.Contains(abiertos, Function(d) TypeOf d Is frmConsultaCliente)
+        Assert.Contains(abiertos, Function(d) TypeOf d Is rpFichaCliente)
+        Soltar(f, Keys.Escape)
+        Assert.False(f.Visible)
+    End Sub
+End Class
