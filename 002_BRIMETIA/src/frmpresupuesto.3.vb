@@ -189,6 +189,8 @@ Partial Public Class frmpresupuesto
         DataGridView1.Focus()
         ' The grid must have a current cell. This read sits outside the Try, so an empty grid
         ' raises to the caller instead of showing a message.
+        ' Focus makes the first cell current in .NET but not in Mono; it is made current here as well.
+        If DataGridView1.CurrentCell Is Nothing AndAlso DataGridView1.RowCount > 0 Then DataGridView1.CurrentCell = DataGridView1(0, 0)
         xCelda = DataGridView1.CurrentCell
         Dim xcolumna As Integer, xfila As Integer
         xcolumna = xCelda.ColumnIndex
@@ -319,7 +321,7 @@ Partial Public Class frmpresupuesto
         ' Same current-cell precondition as CalTotaliza. The read is outside the Try.
         DataGridView1.Focus()
         Dim xCelda As DataGridViewCell
-
+        If DataGridView1.CurrentCell Is Nothing AndAlso DataGridView1.RowCount > 0 Then DataGridView1.CurrentCell = DataGridView1(0, 0)
         xCelda = DataGridView1.CurrentCell
 
         Dim xcolumna As Integer, xfila As Integer

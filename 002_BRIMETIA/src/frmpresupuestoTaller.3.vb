@@ -256,6 +256,8 @@ Partial Public Class frmpresupuestoTaller
         Dim dblTotLin As Double
 
         DataGridView1.Focus()
+        ' Focus makes the first cell current in .NET but not in Mono; it is made current here as well.
+        If DataGridView1.CurrentCell Is Nothing AndAlso DataGridView1.RowCount > 0 Then DataGridView1.CurrentCell = DataGridView1(0, 0)
         Dim celda As DataGridViewCell = DataGridView1.CurrentCell
         Dim col As Integer = celda.ColumnIndex
         Dim fil As Integer = celda.RowIndex

@@ -6,6 +6,7 @@ Partial Public Class frmpresupuestoTaller
     Public Sub BusPresu()
 
         DataGridView1.Focus()
+        If DataGridView1.CurrentCell Is Nothing AndAlso DataGridView1.RowCount > 0 Then DataGridView1.CurrentCell = DataGridView1(0, 0)
         Dim vCELL As DataGridViewCell = DataGridView1.CurrentCell
         Dim colI As Integer = vCELL.ColumnIndex
         Dim rowI As Integer = vCELL.RowIndex
