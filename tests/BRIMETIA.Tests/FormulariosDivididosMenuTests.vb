@@ -4,6 +4,7 @@ Imports BRIMETIA
 ''' <summary>
 ''' The split forms (issue 11) open from their ribbon items: as MDI tabs, or modally for Orden de Pago and
 ''' Listado de Productos; with the workshop setting, Facturar pedidos and Presupuesto open the Taller forms.
+''' Also the budget's salesperson choice.
 ''' </summary>
 Public Class FormulariosDivididosMenuTests
     Inherits PruebaPrograma
@@ -41,5 +42,28 @@ Public Class FormulariosDivididosMenuTests
         Clic(menu.rbtOrdenes)
         Clic(menu.rbtPresupuesto)
         Assert.Equal({"frmPedidoTaller", "frmpresupuestoTaller"}, menu.MdiChildren.Where(Function(f) f.Visible).Select(Function(f) f.Name))
+    End Sub
+
+    ''' <summary>Presupuesto: the salesperson picked after the customer's own is the one the budget is saved with.</summary>
+    <Fact>
+    Public Sub Presupuesto_GuardaElVendedorElegido()
+        NuevaEmpresa()
+        Ejecutar("INSERT INTO PRODUCTO (COD_ARTI, TIPO_PRO, DES_ARTI, PVP_ARTI, IMPUESTO, VTAS_GRAV, INVENTARIO, CAN_EXIS, CAN_VTAS, STA_INV) VALUES ('0000001', 1, 'LENTE DE SOL', 100, 16, 'S', 'I', 10, 1, 'A')",
+                 "INSERT INTO DATOCLIE (CODIGO, CED_CLIE, NOMB_CLIE, APEL_CLIE, TIPO_CLIE, COD_EMP, TIPO_PRECIO) VALUES ('000000001', 'V12345678', 'ANA', 'PEREZ', 'N', '00002', 0)")
+        Dim menu = Entrar(Cajas)
+        Cajas.Dialogo = Sub(f) f.BeginInvoke(New Action(AddressOf f.Close))
+        Clic(menu.rbtPresupuesto)
+        Dim p = BRIMETIA.My.MyProject.Forms.frmpresupuesto
+        p.txtCodigo.Text = "1"
+        Tecla(p.txtCodigo, ChrW(13))
+        Assert.StartsWith("00002-", p.cmdVendedor.Text)
+        p.cmdVendedor.SelectedItem = p.cmdVendedor.Items.Cast(Of String)().First(Function(v) v.StartsWith("00001-"))
+        Dim grilla = p.DataGridView1
+        grilla.CurrentCell = grilla.Rows(0).Cells(0)
+        grilla.BeginEdit(False)
+        grilla.EditingControl.Text = "0000001"
+        GetType(frmpresupuesto).GetMethod("ProcessCmdKey", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(p, {New Message(), Keys.Enter})
+        p.btGuarda.PerformClick()
+        Assert.Equal("00001", Valor("SELECT COD_EMP FROM SUPRE"))
     End Sub
 End Class
