@@ -432,13 +432,13 @@ Partial Public Class frmpresupuesto
         End If
     End Sub
 
-    Private Sub txtCedula_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub txtCedula_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtCedula.KeyPress
         If e.KeyChar = Chr(13) Then
             Globalvariables.FormAct = 1
             BusClie()
         End If
     End Sub
-    Private Sub cmdVendedor_SelectedIndexChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub cmdVendedor_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles cmdVendedor.SelectedIndexChanged
         ' The salesperson code is taken as the first five characters of the combo text.
         xCodVended = Mid(cmdVendedor.Text, 1, 5)
     End Sub

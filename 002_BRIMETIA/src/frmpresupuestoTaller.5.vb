@@ -412,14 +412,14 @@ Partial Public Class frmpresupuestoTaller
         End If
     End Sub
 
-    Private Sub txtCedula_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub txtCedula_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtCedula.KeyPress
         If AscW(e.KeyChar) = 13 Then
             Globalvariables.FormAct = 1
             BusClie()
         End If
     End Sub
 
-    Private Sub cmdVendedor_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdVendedor_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdVendedor.SelectedIndexChanged
         ' The seller code is the first 5 characters of the combo text.
         xCodVended = Mid(Me.cmdVendedor.Text, 1, 5)
     End Sub
