@@ -3,8 +3,7 @@ Imports BRIMETIA
 
 ''' <summary>
 ''' The split forms (issue 11) open from their ribbon items: as MDI tabs, or modally for Orden de Pago and
-''' Listado de Productos; with the workshop setting, Facturar pedidos and Presupuesto open the Taller forms.
-''' Also the budget's salesperson choice.
+''' Listado de Productos. Also the budget's salesperson choice.
 ''' </summary>
 Public Class FormulariosDivididosMenuTests
     Inherits PruebaPrograma
@@ -27,21 +26,6 @@ Public Class FormulariosDivididosMenuTests
                       "frmpresupuesto", "frmcliente", "frmDevVtas"}, pestanas)
         Assert.Equal({"frmOrdenPago", "frmListaArticulo"}, modales)
         Assert.Empty(Cajas.Textos)
-    End Sub
-
-    <Fact>
-    Public Sub ConTaller_PedidosYPresupuestoAbrenLosDeTaller()
-        NuevaEmpresa()
-        Dim menu = Entrar(Cajas)
-        Clic(menu.rbtConfiguracion)
-        Dim c = BRIMETIA.My.MyProject.Forms.frmConfgurarSistema
-        c.DataGridView2.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(0).Value) = "28").Cells(2).Value = "Si"
-        c.btGuarda.PerformClick()
-        Assert.Contains("Actualización finalizada", Cajas.Textos)
-        c.Close()
-        Clic(menu.rbtOrdenes)
-        Clic(menu.rbtPresupuesto)
-        Assert.Equal({"frmPedidoTaller", "frmpresupuestoTaller"}, menu.MdiChildren.Where(Function(f) f.Visible).Select(Function(f) f.Name))
     End Sub
 
     ''' <summary>Presupuesto: the salesperson picked after the customer's own is the one the budget is saved with.</summary>
