@@ -22,10 +22,6 @@ Public Class FormulariosDivididosTests
         control.GetType().GetMethod(metodo, BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, {e.GetType()}, Nothing).Invoke(control, {e})
     End Sub
 
-    Private Shared Sub Soltar(f As Form, tecla As Keys)
-        Evento(f, "OnKeyUp", New KeyEventArgs(tecla))
-    End Sub
-
     ''' <summary>An article typed in the grid's first cell and Enter pressed, as the form's ProcessCmdKey takes it.</summary>
     Private Shared Sub Articulo(f As Form, grilla As DataGridView, codigo As String)
         grilla.CurrentCell = grilla.Rows(0).Cells(0)

@@ -67,6 +67,11 @@ Public Module Programa
         control.GetType().GetMethod("OnKeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(control, {New KeyPressEventArgs(caracter)})
     End Sub
 
+    ''' <summary>A key released on a form, as the keyboard raises it (the forms' KeyUp shortcuts).</summary>
+    Public Sub Soltar(f As Form, tecla As Keys)
+        GetType(Control).GetMethod("OnKeyUp", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, {New KeyEventArgs(tecla)})
+    End Sub
+
     ''' <summary>A file beside the program ("" while there is none).</summary>
     Public Function Bitacora(archivo As String) As String
         Dim ruta = IO.Path.Combine(Bin, archivo)

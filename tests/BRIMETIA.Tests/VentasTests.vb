@@ -27,10 +27,6 @@ Public Class VentasTests
         Tecla(control, ChrW(13))
     End Sub
 
-    Private Shared Sub Soltar(f As Form, tecla As Keys)
-        GetType(Control).GetMethod("OnKeyUp", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {New KeyEventArgs(tecla)})
-    End Sub
-
     ''' <summary>A counter of the fiscal printer's memory (Tfhka.mem beside the program; 0 while there is none).</summary>
     Private Shared Function Memoria(clave As String) As Integer
         Dim linea = Bitacora("Tfhka.mem").Split({vbLf, vbCr}, StringSplitOptions.RemoveEmptyEntries).FirstOrDefault(Function(l) l.StartsWith(clave & "="))
