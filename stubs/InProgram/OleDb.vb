@@ -7,37 +7,13 @@ Imports SqlServerStandIn
 Namespace Global.System.Data.OleDb
 
     Public Class OleDbConnection
-        Implements IDisposable
-
-        Friend Session As SqlSession
-
-        Public Property ConnectionString As String
+        Inherits StandInConnection
 
         Public Sub New()
         End Sub
 
         Public Sub New(connectionString As String)
             Me.ConnectionString = connectionString
-        End Sub
-
-        Public ReadOnly Property State As ConnectionState
-            Get
-                Return If(Session IsNot Nothing AndAlso Session.IsOpen, ConnectionState.Open, ConnectionState.Closed)
-            End Get
-        End Property
-
-        Public Sub Open()
-            If State = ConnectionState.Open Then Throw New InvalidOperationException("The connection was not closed. The connection's current state is open.")
-            Session = SqlEngine.Connect(ConnectionString)
-        End Sub
-
-        Public Sub Close()
-            If Session IsNot Nothing Then Session.Dispose()
-            Session = Nothing
-        End Sub
-
-        Public Sub Dispose() Implements IDisposable.Dispose
-            Close()
         End Sub
     End Class
 
