@@ -14,7 +14,7 @@ Partial Public Class frmCompMercancia
                 xCodDivisa = Rc!Codigo
                 xSimbolo = Rc!SIMBOLO
                 ' A null MONEDA_LOCAL is stored as Nothing rather than raising a conversion error.
-                If Not IsDBNull(Rc!MONEDA_LOCAL) Then
+                If Not IsDBNull(Rc!MONEDA_LOCAL.Value) Then
                     xTipoMenda = Rc!MONEDA_LOCAL
                 Else
                     xTipoMenda = Nothing

@@ -52,7 +52,7 @@ Partial Public Class frmConfgurarSistema
                         ' product move below selects products by this old value. If no 'R' row
                         ' exists it stays 0, so taxed products stored with IMPUESTO '0' are the
                         ' ones moved.
-                        If Not IsDBNull(!IMPUESTO) Then xAlicuotaANT = !IMPUESTO
+                        If Not IsDBNull(!IMPUESTO.Value) Then xAlicuotaANT = !IMPUESTO
 
                         If xConfigImpR <> xAlicuotaANT Then
                             Cn.Execute("Update IVA set IMPUESTO = '" & xConfigImpR & "', T_IMP = '" & xALI_RED & "' where TIPO = 'R'")

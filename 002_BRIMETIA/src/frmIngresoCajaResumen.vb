@@ -88,7 +88,7 @@ Public Class frmIngresoCajaResumen
                 TipVen = Rs!TIPO_VENTA
                 nDocu = Rs!Nro_Docu
 
-                If Not IsDBNull(Rs!Cod_Pago) Then
+                If Not IsDBNull(Rs!Cod_Pago.Value) Then
                     CoP = Rs!Cod_Pago
                 Else
                     CoP = Nothing
@@ -97,10 +97,10 @@ Public Class frmIngresoCajaResumen
                 MPago = Rs!Mon_Pago
                 Tip_Pago = Nothing
 
-                If IsDBNull(Rs!Cod_Banco) Then Cod_Banc = Nothing Else Cod_Banc = Rs!Cod_Banco
-                If IsDBNull(Rs!Nro_CheQ) Then NRef_Cheq = Nothing Else NRef_Cheq = Rs!Nro_CheQ
-                If IsDBNull(Rs!Nro_tarj) Then NRef_Tran = Nothing Else NRef_Tran = Rs!Nro_tarj
-                If IsDBNull(Rs!NOTA_Cons) Then Nota_Cons = 0 Else Nota_Cons = Rs!NOTA_Cons
+                If IsDBNull(Rs!Cod_Banco.Value) Then Cod_Banc = Nothing Else Cod_Banc = Rs!Cod_Banco
+                If IsDBNull(Rs!Nro_CheQ.Value) Then NRef_Cheq = Nothing Else NRef_Cheq = Rs!Nro_CheQ
+                If IsDBNull(Rs!Nro_tarj.Value) Then NRef_Tran = Nothing Else NRef_Tran = Rs!Nro_tarj
+                If IsDBNull(Rs!NOTA_Cons.Value) Then Nota_Cons = 0 Else Nota_Cons = Rs!NOTA_Cons
 
                 ' Only codes 1, 2, 3 and 6, plus 4 in detailed mode, add to Tot_Ing. Other codes
                 ' are still written to PAGTE1 but stay out of the totals.
@@ -127,7 +127,7 @@ Public Class frmIngresoCajaResumen
                     Else
                         If CoP = "3" Then
 
-                            If IsDBNull(Rs!Literal) Then
+                            If IsDBNull(Rs!Literal.Value) Then
                                 Tra_Banc = "Otras Tarjetas"
                                 Tip_Pago = 2
                             Else

@@ -558,7 +558,7 @@ Public Class frmPedidoCredito
         rsc.Open("Select *FROM DATOCLIE Where CODIGO <> '' Order By CODIGO asc", Cn, CursorTypeEnum.adOpenUnspecified, LockTypeEnum.adLockUnspecified)
         While rsc.EOF = False
             Dim COD_CLI As String
-            If Not IsDBNull(rsc!CODIGO) Then
+            If Not IsDBNull(rsc!CODIGO.Value) Then
                 COD_CLI = rsc!CODIGO
             Else
                 COD_CLI = Nothing
@@ -580,7 +580,7 @@ Public Class frmPedidoCredito
             If GenFlag = True Then
                 gNomclieord = rsc!NOMB_CLIE & " " & rsc!APel_Clie
                 gCedclieord = rsc!Ced_Clie
-                If Not IsDBNull(rsc!DIAS_CREDITO) Then
+                If Not IsDBNull(rsc!DIAS_CREDITO.Value) Then
                     gCondClient = rsc!DIAS_CREDITO
                 Else
                     gCondClient = 0
@@ -600,12 +600,12 @@ Public Class frmPedidoCredito
                 DataGridView1.Rows(fila).Cells(1).Value = COD_CLI
 
                 'Carga Propietario del Establecimiento
-                If Not IsDBNull(rsc!Nomb_Resp) Then
+                If Not IsDBNull(rsc!Nomb_Resp.Value) Then
                     DataGridView1.Rows(fila).Cells(2).Value = rsc!Nomb_Resp
                 Else
                     DataGridView1.Rows(fila).Cells(2).Value = Nothing
                 End If
-                If Not IsDBNull(rsc!Ced_Resp) Then
+                If Not IsDBNull(rsc!Ced_Resp.Value) Then
                     DataGridView1.Rows(fila).Cells(3).Value = rsc!Ced_Resp
                 Else
                     DataGridView1.Rows(fila).Cells(3).Value = Nothing
@@ -632,7 +632,7 @@ Public Class frmPedidoCredito
                 DataGridView1.Rows(fila).Cells(6).Value = TotalImpu
                 DataGridView1.Rows(fila).Cells(7).Value = TotalMonto
 
-                If Not IsDBNull(rsc!Cod_Emp) Then
+                If Not IsDBNull(rsc!Cod_Emp.Value) Then
                     DataGridView1.Rows(fila).Cells(8).Value = rsc!Cod_Emp
                 Else
                     DataGridView1.Rows(fila).Cells(8).Value = Nothing

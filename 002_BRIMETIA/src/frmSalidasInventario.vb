@@ -115,28 +115,28 @@ Public Class frmSalidasInventario
             Rs.Open("SELECT *FROM SALIDA WHERE NRO_DOC = '" & SqlTexto(txtDocumen.Text) & _
                     "' AND MOTIVO <> '" & 98 & "'", Cn)
             If Not Rs.EOF Then
-                If IsDBNull(Rs!NOM_CLIE) = False Then
+                If IsDBNull(Rs!NOM_CLIE.Value) = False Then
                     txtCliente.Text = Rs!NOM_CLIE
                 Else
                     txtCliente.Text = vbNullString
                 End If
-                If IsDBNull(Rs!MOTIVO) = False Then
+                If IsDBNull(Rs!MOTIVO.Value) = False Then
                     xCodSalida = Rs!MOTIVO
                 Else
                     xCodSalida = 0
                 End If
-                If IsDBNull(Rs!OBS1) = False Then
+                If IsDBNull(Rs!OBS1.Value) = False Then
                     txtObs.Text = Rs!OBS1
                 Else
                     txtObs.Text = vbNullString
                 End If
 
-                If IsDBNull(Rs!STATUS) = False Then
+                If IsDBNull(Rs!STATUS.Value) = False Then
                     Sta = Rs!STATUS
                 Else
                     Sta = vbNullString
                 End If
-                If IsDBNull(Rs!CLAVE) = False Then
+                If IsDBNull(Rs!CLAVE.Value) = False Then
                     txtCodOpcMot.Text = Rs!CLAVE
                 Else
                     Sta = vbNullString
@@ -144,7 +144,7 @@ Public Class frmSalidasInventario
                 ' For motives 6 and 99 the depot or branch name is kept in OBS2, the column
                 ' btGuarda fills from txtDescripcion.
                 If xCodSalida = 6 Or xCodSalida = 99 Then
-                    If IsDBNull(Rs!OBS2) = False Then
+                    If IsDBNull(Rs!OBS2.Value) = False Then
                         txtDescripcion.Text = Rs!OBS2
                     Else
                         txtObs.Text = vbNullString
@@ -189,7 +189,7 @@ Public Class frmSalidasInventario
                 Rs.Open("SElect *From SALIDAS WHERE Cod_SAlida = '" & xCodSalida & "'", Cn)
                 If Not Rs.EOF Then
                     Bus_Salida = True
-                    If IsDBNull(Rs!DES_SALIDA) = False Then
+                    If IsDBNull(Rs!DES_SALIDA.Value) = False Then
                         cmbMotivo.Text = Rs!DES_SALIDA
                     End If
                 End If
@@ -206,17 +206,17 @@ Public Class frmSalidasInventario
                     ' Rows.Add returns the index of the row just added, which receives this line's
                     ' values.
                     RowIndex = DataGridView1.Rows.Add(1)
-                    If IsDBNull(Rs!COD_ARTI) = False Then
+                    If IsDBNull(Rs!COD_ARTI.Value) = False Then
                         xCodProdu = Rs!COD_ARTI
                     Else
                         xCodProdu = vbNullString
                     End If
-                    If IsDBNull(Rs!CANTIDAD) = False Then
+                    If IsDBNull(Rs!CANTIDAD.Value) = False Then
                         Can_Arti = Rs!CANTIDAD
                     Else
                         Can_Arti = 0
                     End If
-                    If IsDBNull(Rs!PVP_ARTI) = False Then
+                    If IsDBNull(Rs!PVP_ARTI.Value) = False Then
                         xPrecio = Rs!PVP_ARTI
                     Else
                         xPrecio = 0
@@ -249,7 +249,7 @@ Public Class frmSalidasInventario
                 If xCodSalida = 6 Then
                     Rs.Open("SElect *From NOM_CATE WHERE Cod_uso = '08' AND Descripcio = '" & SqlTexto(txtDescripcion.Text) & "'", Cn)
                     If Not Rs.EOF Then
-                        If IsDBNull(Rs!COD_DEFI) = False Then
+                        If IsDBNull(Rs!COD_DEFI.Value) = False Then
                             txtCodOpcMot.Text = Rs!COD_DEFI
                         End If
                     End If
@@ -280,7 +280,7 @@ Public Class frmSalidasInventario
             Rs.Open("SELECT *FROM NOM_CATE WHERE COD_USO = '08' AND " & _
             " COD_DEFI = '" & SqlTexto(txtCodOpcMot.Text) & "'", Cn)
             If Not Rs.EOF Then
-                If IsDBNull(Rs!DESCRIPCIO) = False Then
+                If IsDBNull(Rs!DESCRIPCIO.Value) = False Then
                     txtDescripcion.Text = Rs!DESCRIPCIO
                 End If
             ElseIf Rs.EOF Then
@@ -682,7 +682,7 @@ Public Class frmSalidasInventario
 
             Rs.Open("Select *From Control", Cn)
             If Not Rs.EOF Then
-                If IsDBNull(Rs!NRO_SAL) = False Then
+                If IsDBNull(Rs!NRO_SAL.Value) = False Then
                     ' The next number is the stored last number plus one, e.g. NRO_SAL 1524 gives
                     ' 1525; a null NRO_SAL starts at 1.
                     txtDocumen.Text = Rs!NRO_SAL + 1
@@ -690,7 +690,7 @@ Public Class frmSalidasInventario
                     txtDocumen.Text = 1
                 End If
 
-                If IsDBNull(Rs!NRO_SUC) = False Then
+                If IsDBNull(Rs!NRO_SUC.Value) = False Then
                     xNro_Suc = Rs!NRO_SUC
                 End If
             End If
@@ -700,7 +700,7 @@ Public Class frmSalidasInventario
 
             Rs.Open("SElect *From SALIDAS order by Cod_SAlida", Cn)
             Do While Not Rs.EOF
-                If Not IsDBNull(Rs!DES_SALIDA) Then
+                If Not IsDBNull(Rs!DES_SALIDA.Value) Then
                     cmbMotivo.Items.Add(Rs!DES_SALIDA)
                 End If
                 Rs.MoveNext()
@@ -902,58 +902,58 @@ Public Class frmSalidasInventario
                             Rs.Open("Select *From Producto Where Cod_arti = '" & SqlTexto(CodProducto) & "'", Cn)
                             If Not Rs.EOF Then
                                 Try1 = True
-                                If IsDBNull(Rs!COSTO) = False Then
+                                If IsDBNull(Rs!COSTO.Value) = False Then
                                     Costo = Rs!COSTO
                                 Else
                                     Costo = Nothing
                                 End If
 
-                                If IsDBNull(Rs!CAN_EXIS) = False Then
+                                If IsDBNull(Rs!CAN_EXIS.Value) = False Then
                                     Existencia = Rs!CAN_EXIS
                                 Else
                                     Existencia = 0
                                 End If
-                                If IsDBNull(Rs!CAN_RESE) = False Then
+                                If IsDBNull(Rs!CAN_RESE.Value) = False Then
                                     ValRes = Rs!CAN_RESE
                                 Else
                                     ValRes = 0
                                 End If
-                                If IsDBNull(Rs!STA_INV) = False Then
+                                If IsDBNull(Rs!STA_INV.Value) = False Then
                                     xStaInv = Rs!STA_INV
                                 Else
                                     xStaInv = Nothing
                                 End If
 
-                                If IsDBNull(Rs!INVENTARIO) = False Then
+                                If IsDBNull(Rs!INVENTARIO.Value) = False Then
                                     xInv = Rs!INVENTARIO
                                 Else
                                     xInv = Nothing
                                 End If
 
-                                If IsDBNull(Rs!VTAS_GRAV) = False Then
+                                If IsDBNull(Rs!VTAS_GRAV.Value) = False Then
                                     xImpuesto = Rs!VTAS_GRAV
                                 Else
                                     xImpuesto = Nothing
                                 End If
 
-                                If IsDBNull(Rs!DES_Arti) = False Then
+                                If IsDBNull(Rs!DES_Arti.Value) = False Then
                                     Me.DataGridView1.Rows(RowIndex).Cells(2).Value = Rs!DES_Arti
                                 Else
                                     Me.DataGridView1.Rows(RowIndex).Cells(2).Value = vbNullString
                                 End If
-                                If IsDBNull(Rs!CAN_VTAS) = False Then
+                                If IsDBNull(Rs!CAN_VTAS.Value) = False Then
                                     Me.DataGridView1.Rows(RowIndex).Cells(3).Value = Rs!CAN_VTAS
                                 Else
                                     Me.DataGridView1.Rows(RowIndex).Cells(3).Value = vbNullString
                                 End If
                                 Me.DataGridView1.Rows(RowIndex).Cells(4).Value = Costo
 
-                                If IsDBNull(Rs!IMPUESTO) = False Then
+                                If IsDBNull(Rs!IMPUESTO.Value) = False Then
                                     Me.DataGridView1.Rows(RowIndex).Cells(8).Value = Rs!IMPUESTO
                                 Else
                                     Me.DataGridView1.Rows(RowIndex).Cells(8).Value = vbNullString
                                 End If
-                                If IsDBNull(Rs!TIPO_PRO) = False Then
+                                If IsDBNull(Rs!TIPO_PRO.Value) = False Then
                                     Me.DataGridView1.Rows(RowIndex).Cells(9).Value = Rs!TIPO_PRO
                                 Else
                                     Me.DataGridView1.Rows(RowIndex).Cells(9).Value = vbNullString
@@ -1074,7 +1074,7 @@ Public Class frmSalidasInventario
                                         ValRes = 0
                                     End If
 
-                                    If IsDBNull(Rs!INVENTARIO) = False Then
+                                    If IsDBNull(Rs!INVENTARIO.Value) = False Then
                                         xInv = Rs!INVENTARIO
                                     Else
                                         xInv = Nothing
@@ -1182,7 +1182,7 @@ Public Class frmSalidasInventario
         Rx.Open("SElect *From SALIDAS Where des_SALIDA= '" & SqlTexto(cmbMotivo.Text) & "'", Cn)
 
         If Not Rx.EOF Then
-            If IsDBNull(Rx!COD_SALIDA) = False Then
+            If IsDBNull(Rx!COD_SALIDA.Value) = False Then
                 xCodSalida = Rx!COD_SALIDA
 
             End If
