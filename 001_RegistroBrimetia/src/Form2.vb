@@ -191,7 +191,7 @@ Public Class Form2
                     ' "'" & Nothing & "'" gives '' because Nothing joins as an empty string. The
                     ' columns written this way therefore get empty strings, while the bare Null
                     ' entries get SQL NULL.
-                    MiBase.Execute("INSERT INTO CONTROL (ULT_MONTU,ULT_CRIST,ULT_LCONT,ULT_LIQUI,ULT_MISCE,ULT_LSOL,ULT_CARGO,ULT_FACT,ULT_ABON,ULT_ORDEN,ULT_PRESU,COD_SUC,NOM_SUC,CLAVE,TLF_SUC,TLF_SUC1,RIF_SUC,DIR_SUC,DIR_SUC2,FEC_CIER,NRO_DEV,ULT_CRED,FONDO,FEC_RES,FEC_LIS,NRO_AJUSTE,NIT_SUC,NRO_SAL,LINEAS,VEN_NC,CIU_SUC,ULT_N_ENVI,ULT_AJUSTE,TIPO_SUC,NRO_SUC,FEC_N_SIST,ULT_N_PEDI,ULT_N_RECE,ULT_N_AJUS,COD_PROV,ULT_N_REPE,ULT_CREABO,ULT_N_ENV,SERIAL,RESPUESTA,IMPRESORA,Nro_Reg,ULT_PRE,ZEBRA,IMPUESTO,ULT_RETENCION,COPIAS,CONFIG_IMP,PORT,ADM,RUTA,NENTREGA) VALUES ('','','','','','','','" & 0 & "','" & 0 & "','" & 0 & "','" & 0 & "','" + SqlTexto(TextBox1.Text) + "','" + SqlTexto(TextBox3.Text) + "','2525','" + SqlTexto(TextBox6.Text) + "','" + SqlTexto(TextBox7.Text) + "','" + SqlTexto(TextBox4.Text) + "','" + SqlTexto(TextBox5.Text) + "','" & Nothing & "','" + Today + "','0','" & 0 & "','" & 0 & "','" + Today + "','" + Today + "','0',Null,'" & 0 & "',Null,Null,'" + SqlTexto(TextBox8.Text) + "','" & 0 & "','" & 0 & "','N','" + SqlTexto(TextBox2.Text) + "','" + Today + "','" & 0 & "','" & 0 & "','" & 0 & "',Null,'" & 0 & "','" & 0 & "','" & 0 & "','" & Nothing & "','" & Nothing & "','N','" & 0 & "','" & 0 & "','G','" & 16 & "','" & 0 & "','" & 1 & "','" & Nothing & "','" & Nothing & "','N','" & Nothing & "','X')")
+                    MiBase.Execute("INSERT INTO CONTROL (ULT_MONTU,ULT_CRIST,ULT_LCONT,ULT_LIQUI,ULT_MISCE,ULT_LSOL,ULT_CARGO,ULT_FACT,ULT_ABON,ULT_ORDEN,ULT_PRESU,COD_SUC,NOM_SUC,CLAVE,TLF_SUC,TLF_SUC1,RIF_SUC,DIR_SUC,DIR_SUC2,FEC_CIER,NRO_DEV,ULT_CRED,FONDO,FEC_RES,FEC_LIS,NRO_AJUSTE,NIT_SUC,NRO_SAL,LINEAS,VEN_NC,CIU_SUC,ULT_N_ENVI,ULT_AJUSTE,TIPO_SUC,NRO_SUC,FEC_N_SIST,ULT_N_PEDI,ULT_N_RECE,ULT_N_AJUS,COD_PROV,ULT_N_REPE,ULT_CREABO,ULT_N_ENV,SERIAL,RESPUESTA,IMPRESORA,Nro_Reg,ULT_PRE,ZEBRA,IMPUESTO,ULT_RETENCION,COPIAS,CONFIG_IMP,PORT,ADM,RUTA,NENTREGA) VALUES ('','','','','','','','" & 0 & "','" & 0 & "','" & 0 & "','" & 0 & "','" + SqlTexto(TextBox1.Text) + "','" + SqlTexto(TextBox3.Text) + "','2525','" + SqlTexto(TextBox6.Text) + "','" + SqlTexto(TextBox7.Text) + "','" + SqlTexto(TextBox4.Text) + "','" + SqlTexto(TextBox5.Text) + "','" & Nothing & "','" + Today + "','0','" & 0 & "','" & 0 & "','" + Today + "','" + Today + "','0',Null,'" & 0 & "',Null,'" & 0 & "','" + SqlTexto(TextBox8.Text) + "','" & 0 & "','" & 0 & "','N','" + SqlTexto(TextBox2.Text) + "','" + Today + "','" & 0 & "','" & 0 & "','" & 0 & "',Null,'" & 0 & "','" & 0 & "','" & 0 & "','" & Nothing & "','" & Nothing & "','N','" & 0 & "','" & 0 & "','G','" & 16 & "','" & 0 & "','" & 1 & "','" & Nothing & "','" & Nothing & "','N','" & Nothing & "','X')")
                     ' This UPDATE has no WHERE clause. It sets the remaining columns on the row
                     ' just inserted because the table was empty before that insert.
                     MiBase.Execute("update control set firmver = '', PVPFactor = '" & 30 & "', TOT_IGTF = '" & Nothing & "', sFicha = '" & Nothing & "', Taller = '" & Nothing & "', PVPMonExt = '" & Nothing & "', PVPMonLib = '" & Nothing & "', PVPMonImp = '" & Nothing & "', IGTF = '" & Nothing & "', ConfTick = '" & Nothing & "'")
@@ -279,7 +279,7 @@ Public Class Form2
             With Rs
                 .Open("SELECT *FROM IVA", MiBase)
                 If .EOF = True Then
-                    MiBase.Execute("Insert Into IVA (IMPUESTO,FACTOR,T_IMP,POR_RETE,FEC_VIGPROV) Values ('" & 16 & "', '" & 1 & "', '1600', '" & 75 & "', '31/12/2017' )")
+                    MiBase.Execute("Insert Into IVA (IMPUESTO,FACTOR,T_IMP,POR_RETE,FEC_VIGPROV,TIPO) Values ('" & 16 & "', '" & 1 & "', '1600', '" & 75 & "', '31/12/2017', 'G' )")
                 End If
                 .Close()
             End With
@@ -311,6 +311,7 @@ Public Class Form2
                     MiBase.Execute("Insert Into SALIDAS (COD_SALIDA,DES_SALIDA) Values ('" & 3 & "', 'CAMBIO POR GARANTIA')")
                     MiBase.Execute("Insert Into SALIDAS (COD_SALIDA,DES_SALIDA) Values ('" & 4 & "', 'OBSEQUIO')")
                     MiBase.Execute("Insert Into SALIDAS (COD_SALIDA,DES_SALIDA) Values ('" & 5 & "', 'PEDIDOS ESPECIALES')")
+                    MiBase.Execute("Insert Into SALIDAS (COD_SALIDA,DES_SALIDA) Values ('" & 6 & "', 'DEPOSITOS EN ALMACEN')")
                     MiBase.Execute("Insert Into SALIDAS (COD_SALIDA,DES_SALIDA) Values ('" & 8 & "', 'SERVICIOS ESPECIALES')")
                     MiBase.Execute("Insert Into SALIDAS (COD_SALIDA,DES_SALIDA) Values ('" & 99 & "', 'ENVIO ENTRE SUCURSAL')")
                 End If
@@ -352,6 +353,20 @@ Public Class Form2
                     MiBase.Execute("Insert Into SUMON (TIP_MONEDA,CAM_MONEDA,CODIGO,MONEDA_LOCAL,SIMBOLO,MONEDA_PREDO) Values ('DOLAR', NULL, 'USD', NULL, '$', 'x')")
                     MiBase.Execute("Insert Into SUMON (TIP_MONEDA,CAM_MONEDA,CODIGO,MONEDA_LOCAL,SIMBOLO,MONEDA_PREDO) Values ('EUROS', NULL, 'EUD', NULL, '€', NULL)")
                     MiBase.Execute("Insert Into SUMON (TIP_MONEDA,CAM_MONEDA,CODIGO,MONEDA_LOCAL,SIMBOLO,MONEDA_PREDO) Values ('BOLIVAR', NULL, 'VEB', 'x', 'Bs.', NULL)")
+                End If
+                .Close()
+            End With
+
+            With Rs
+                .Open("SELECT *FROM cuadremoneda", MiBase)
+                If .EOF = True Then
+                    ' The bills counted in Ajustes tesoreria: tipomoneda VEB adds to the local currency, USD to the dollar.
+                    For Each Billete In {5, 10, 20, 50, 100}
+                        MiBase.Execute("Insert Into cuadremoneda (denominacion,valor,tipomoneda) Values ('Billete de " & Billete & " Bs.', '" & Billete & "', 'VEB')")
+                    Next
+                    For Each Billete In {1, 2, 5, 10, 20, 50, 100}
+                        MiBase.Execute("Insert Into cuadremoneda (denominacion,valor,tipomoneda) Values ('Billete de " & Billete & " $', '" & Billete & "', 'USD')")
+                    Next
                 End If
                 .Close()
             End With

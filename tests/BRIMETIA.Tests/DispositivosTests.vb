@@ -108,6 +108,22 @@ Public Class DispositivosTests
     End Sub
 
     <Fact>
+    Public Sub Etiquetar_EnModoGodexLlenaZebraYAbreElDiseno()
+        NuevaEmpresa()
+        Ejecutar("INSERT INTO PRODUCTO (COD_ARTI, TIPO_PRO, DES_ARTI, PVP_ARTI, CAN_EXIS, IMPUESTO, INVENTARIO, VTAS_GRAV, FABRI_CASA) VALUES ('0000001', 1, 'LENTE DE SOL', 100, 2, 16, 'I', 'S', '01')")
+        Dim menu = Entrar(Cajas)
+        Dim antes = Bitacora("GoLabel.log").Length
+        ' Godex (G) is the printer type the setup leaves.
+        Clic(menu.rbtEtiqueta)
+        BRIMETIA.My.MyProject.Forms.frmEtiquetar.btEtiquetar.PerformClick()
+
+        Esperar(Function() Bitacora("GoLabel.log").Length > antes)
+        Assert.EndsWith(" Zebra.ezp: 2 filas en ZEBRA" & vbLf, Bitacora("GoLabel.log"))
+        Assert.Equal(2, CInt(Valor("SELECT COUNT(*) FROM ZEBRA WHERE Cod_Arti = '0000001' AND Monto = '" & FormatNumber(116, 2) & "'")))
+        Assert.Empty(Cajas.Textos)
+    End Sub
+
+    <Fact>
     Public Sub Plantilla_GuardaUnLibroConLosOchoEncabezados()
         NuevaEmpresa()
         Dim archivo = Path.Combine(Path.GetTempPath(), "plantilla-" & Guid.NewGuid().ToString("N") & ".xlsx")

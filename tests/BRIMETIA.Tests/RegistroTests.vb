@@ -25,6 +25,203 @@ Public Class RegistroTests
         NuevaEmpresa(conIGTF:=True)
         Assert.Equal("x", Valor("SELECT IGTF FROM CONTROL"))
         Assert.Equal(3.0, CDbl(Valor("SELECT IMP_IGTF FROM IVA WHERE TIPO = 'G'")))
+        ' One IVA row: the seeded general rate, which Form3 updated.
+        Assert.Equal(1, CInt(Valor("SELECT COUNT(*) FROM IVA")))
         Assert.Equal(0, CInt(Valor("SELECT COUNT(*) FROM DEPOSITOS WHERE MODELO = '' OR COD_PROV = ''")))
+    End Sub
+
+    <Fact>
+    Public Sub Instalar_CreaLasTablasYLosDatosQueLeenLosTrabajos()
+        NuevaEmpresa()
+        ' Each column or table a job reads is there (a missing one fails the query).
+        For Each consulta In {"SELECT MARCA FROM SUORD_1", "SELECT MARCA FROM D317668553", "SELECT PLACA, CONDUCTOR FROM SUVEHI",
+                              "SELECT NRO_PEDI, FECHA_RETEN FROM SIPEDPRE", "SELECT Cod_Arti, DesPrec FROM ZEBRA"}
+            Assert.Null(Valor(consulta))
+        Next
+        Assert.Equal("G", Valor("SELECT TIPO FROM IVA"))
+        Assert.Equal("DEPOSITOS EN ALMACEN", Valor("SELECT DES_SALIDA FROM SALIDAS WHERE COD_SALIDA = 6"))
+        Assert.Equal(0.0, CDbl(Valor("SELECT VEN_NC FROM CONTROL")))
+        Assert.Equal(185.0, CDbl(Valor("SELECT SUM(valor) FROM cuadremoneda WHERE tipomoneda = 'VEB'")))
+        Assert.Equal(188.0, CDbl(Valor("SELECT SUM(valor) FROM cuadremoneda WHERE tipomoneda = 'USD'")))
+    End Sub
+End Class
+
+''' <summary>
+''' Issue 22: the jobs of 002 that read a table, a column or a row that the setup makes, on a fresh install
+''' (001 run as a user would, then 002 from its start).
+''' </summary>
+Public Class InstalacionNuevaTests
+    Inherits PruebaPrograma
+
+    Private Const Lente = "INSERT INTO PRODUCTO (COD_ARTI, TIPO_PRO, DES_ARTI, PVP_ARTI, IMPUESTO, VTAS_GRAV, INVENTARIO, CAN_EXIS, CAN_VTAS, STA_INV, COST_PROM, FABRI_CASA, COD_PROV) VALUES ('0000001', 1, 'LENTE DE SOL', 100, 16, 'S', 'I', 10, 1, 'A', 40, '01', '00001')"
+    Private Const Cliente = "INSERT INTO DATOCLIE (CODIGO, CED_CLIE, NOMB_CLIE, APEL_CLIE, TIPO_CLIE, COD_EMP, TIPO_PRECIO, NOMB_RESP, CED_RESP, DIAS_CREDITO) VALUES ('000000001', 'J123456789', 'OPTICA', 'CENTRO', 'J', '00002', 0, 'ANA PEREZ', 'V12345678', 30)"
+
+    Private Shared Sub Escribir(control As Control, texto As String)
+        control.Text = texto
+        Tecla(control, ChrW(13))
+    End Sub
+
+    ''' <summary>An article typed in the grid's first cell and Enter pressed, as the form's ProcessCmdKey takes it.</summary>
+    Private Shared Sub Articulo(f As Form, grilla As DataGridView, codigo As String)
+        grilla.CurrentCell = grilla.Rows(0).Cells(0)
+        grilla.BeginEdit(False)
+        grilla.EditingControl.Text = codigo
+        f.GetType().GetMethod("ProcessCmdKey", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, {New Message(), Keys.Enter})
+    End Sub
+
+    <Fact>
+    Public Sub Iva_ImpresorasYLaCajaLeenElIGTFDeLaInstalacion()
+        NuevaEmpresa(conIGTF:=True)
+        Ejecutar(Lente, Cliente)
+        Dim menu = Entrar(Cajas)
+        Clic(menu.rbtPrintFiscal)
+        Dim config = BRIMETIA.My.MyProject.Forms.frmConfigPrint
+        Assert.Equal("3%", config.TextBox1.Text)
+        config.Close()
+        Dim igtf As String = Nothing
+        Cajas.Dialogo = Sub(f)
+                            If TypeOf f Is BRIMETIA.Form1 Then f.BeginInvoke(New MethodInvoker(
+                                Sub()
+                                    Escribir(CType(f, BRIMETIA.Form1).txtDiv, "10")
+                                    igtf = CType(f, BRIMETIA.Form1).Label12.Text
+                                    Soltar(f, Keys.Escape)
+                                End Sub))
+                        End Sub
+        Clic(menu.rbtOrdenes)
+        Dim p = BRIMETIA.My.MyProject.Forms.frmPedido
+        Escribir(p.txtCodigo, "1")
+        Articulo(p, p.DataGridView1, "0000001")
+        p.CalTotaliza()
+        Soltar(p, Keys.F9)
+        Esperar(Function() igtf IsNot Nothing)
+        Assert.Equal("Monto Adic. IGTF 3%", igtf)
+        Assert.Equal(1, CInt(Valor("SELECT COUNT(*) FROM IVA")))
+    End Sub
+
+    <Fact>
+    Public Sub FacturarACredito_GuardaElPedidoConSusLineas()
+        NuevaEmpresa()
+        Ejecutar(Lente, Cliente,
+                 "INSERT INTO CARGO_1 (CODIGO, COD_SUC, COD_ARTI, TIPO_ORDEN, CAN_ARTI, TIP_ARTI, PVP_ARTI, P_IMPUESTO, B_IMPUESTO, TIPO_DESC, B_DESC, P_DESC, PVP_BRUTO, PVP_NETO, TIPO_PRO, DES_ARTI, MARCA) " &
+                 "VALUES ('000000001', '001', '0000001', 1, 1, 'A', 100, 16, 16, 0, 0, 0, 100, 116, 1, 'LENTE DE SOL', 'RAYBAN')")
+        Dim menu = Entrar(Cajas)
+        Dim hecho = False, facturas = 0
+        Cajas.Dialogo = Sub(f)
+                            If TypeOf f Is BRIMETIA.frmPedidoCredito Then
+                                Dim credito = CType(f, BRIMETIA.frmPedidoCredito)
+                                f.BeginInvoke(New MethodInvoker(Sub()
+                                                                    credito.CheckBox1.Checked = True
+                                                                    credito.btGenera.PerformClick()
+                                                                    f.Close()
+                                                                    hecho = True
+                                                                End Sub))
+                            Else
+                                If TypeOf f Is BRIMETIA.rpFactura_SerieOT Then facturas += 1
+                                f.BeginInvoke(New Action(AddressOf f.Close))
+                            End If
+                        End Sub
+        Clic(menu.rbtFacturar)
+        Esperar(Function() hecho)
+        Assert.Contains("Generación finalizada satisfactoriamente... Cantidad de pedidos generados =  1", Cajas.Textos)
+        Assert.Equal("RAYBAN", Valor("SELECT MARCA FROM SUORD_1 WHERE NRO_ORDEN = 1 AND COD_ARTI = '0000001'"))
+        Assert.Equal("RAYBAN", Valor("SELECT MARCA FROM D317668553 WHERE NRO_ORDEN = 1 AND COD_ARTI = '0000001'"))
+        Assert.Equal(1, facturas)
+        Assert.Equal(116.0, CDbl(Valor("SELECT PVP_NETO FROM VENHIS WHERE NRO_DOC = 1")))
+    End Sub
+
+    <Fact>
+    Public Sub Presupuesto_GuardadoSeImprimeConSusDatos()
+        NuevaEmpresa()
+        Ejecutar(Lente, Cliente)
+        Dim menu = Entrar(Cajas)
+        Dim pestanas As String() = Nothing
+        Cajas.Dialogo = Sub(f)
+                            If TypeOf f Is BRIMETIA.rpPresupuesto Then pestanas = Controles(CType(f, BRIMETIA.rpPresupuesto).ReportViewer1).OfType(Of TabPage)().Select(Function(t) t.Text).ToArray()
+                            f.BeginInvoke(New Action(AddressOf f.Close))
+                        End Sub
+        Clic(menu.rbtPresupuesto)
+        Dim p = BRIMETIA.My.MyProject.Forms.frmpresupuesto
+        Escribir(p.txtCodigo, "1")
+        Articulo(p, p.DataGridView1, "0000001")
+        p.btGuarda.PerformClick()
+        Assert.Equal(1.0, CDbl(Valor("SELECT COUNT(*) FROM SUPRE_1")))
+        Assert.Empty(Cajas.Textos)
+        Assert.Contains(pestanas, Function(t) t.EndsWith("SUPRE_1"))
+    End Sub
+
+    <Fact>
+    Public Sub Mercancia_ElProveedorSeIngresaSinMensaje()
+        NuevaEmpresa()
+        Ejecutar("INSERT INTO PROVEEDO (COD_PROV,NOM_PROV) VALUES ('00001','LABORATORIO ÓPTICO')")
+        Dim menu = Entrar(Cajas)
+        Clic(menu.rbtMercancia)
+        Dim c = BRIMETIA.My.MyProject.Forms.frmCompMercancia
+        c.txtCodProv.Text = "1"
+        c.txtCodProv.GetType().GetMethod("OnValidated", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c.txtCodProv, {EventArgs.Empty})
+        Assert.Equal("LABORATORIO ÓPTICO", c.txtProveedor.Text)
+        Assert.Empty(Cajas.Textos)
+        Assert.False(c.Panel7.Visible)
+    End Sub
+
+    <Fact>
+    Public Sub Salidas_AbreEnElMotivoDepositosEnAlmacen()
+        NuevaEmpresa()
+        Dim menu = Entrar(Cajas)
+        Clic(menu.rbtSalidas)
+        Dim s = BRIMETIA.My.MyProject.Forms.frmSalidasInventario
+        Assert.Equal("DEPOSITOS EN ALMACEN", s.cmbMotivo.SelectedItem)
+        Assert.Equal("Almacén", s.Label1.Text)
+        Assert.Equal("Usuario", s.Label6.Text)
+    End Sub
+
+    <Fact>
+    Public Sub CierreDeDia_ElPrimeroCierraElDiaConSusReportes()
+        NuevaEmpresa()
+        Dim menu = Entrar(Cajas)
+        Dim hoy = Today.ToString("yyyyMMdd")
+        ' A sale of the day, paid in cash.
+        Ejecutar(Lente,
+                 "INSERT INTO SUORD (COD_SUC, NRO_ORDEN, TIPO_ORDEN, FEC_ORDEN, NOM_CLIE, CEDULA, MON_VEN, IMPUESTO, SALDO, NRO_FACT, COD_EMP, STATUS_VTAS) VALUES ('001', 1, 1, '" & hoy & "', 'ANA PEREZ', 'V12345678', 116, 16, 0, 1, '00002', 'C')",
+                 "INSERT INTO SUORD_1 (COD_SUC, TIPO_ORDEN, NRO_ORDEN, COD_ARTI, CAN_ARTI, PVP_ARTI, PVP_NETO) VALUES ('001', 1, 1, '0000001', 1, 100, 116)",
+                 "INSERT INTO PAGOS (COD_SUC, TIPO_VENTA, NRO_DOCU, NRO_PAGO, MONT_VENTA, MON_PAGO, SALDO, FEC_PAGO, COD_PAGO, LITERAL, COD_EMP) VALUES ('001', 'OT', 1, 1, 116, 116, 0, '" & hoy & "', '1', 'Efectivo', '00002')")
+        Dim hecho = False
+        ' The form's Load runs DoEvents before it makes its work tables (the last is tmpCOMIC): the user clicks once it has.
+        Dim reloj As New Timer With {.Interval = 50}
+        AddHandler reloj.Tick, Sub()
+                                   If CInt(Valor("SELECT COUNT(*) FROM sys.tables WHERE name = 'tmpCOMIC'")) = 0 Then Return
+                                   reloj.Dispose()
+                                   Dim cierre = BRIMETIA.My.MyProject.Forms.frmCuadreCaja
+                                   cierre.btImprimir.PerformClick()
+                                   cierre.Close()
+                                   hecho = True
+                               End Sub
+        Cajas.Dialogo = Sub(f) If TypeOf f Is BRIMETIA.frmCuadreCaja Then reloj.Start()
+        Clic(menu.rbtCierreDia)
+        Esperar(Function() hecho)
+        Assert.Empty(Cajas.Textos)
+        Assert.True(BRIMETIA.My.MyProject.Forms.rpCuadreCaja.Visible AndAlso BRIMETIA.My.MyProject.Forms.rpAnalVtaDia.Visible)
+        Assert.Equal(Today, CDate(Valor("SELECT FECHREG FROM SUORD_1 WHERE NRO_ORDEN = 1")))
+        Assert.Equal(1, CInt(Valor("SELECT COUNT(*) FROM AUDITORIA WHERE ACCION = 'REGISTRO NUEVO' AND TIPO = 'Reporte'")))
+    End Sub
+
+    <Fact>
+    Public Sub AjustesTesoreria_ListaLasDenominacionesYTomaElConteo()
+        NuevaEmpresa()
+        Dim menu = Entrar(Cajas)
+        Clic(menu.BarButtonItem4)
+        Dim d = BRIMETIA.My.MyProject.Forms.frmCuadreDiario
+        Dim grilla = d.DataGridView1
+        Assert.Equal({"Billete de 5 Bs.", "Billete de 10 Bs.", "Billete de 20 Bs.", "Billete de 50 Bs.", "Billete de 100 Bs.",
+                      "Billete de 1 $", "Billete de 2 $", "Billete de 5 $", "Billete de 10 $", "Billete de 20 $", "Billete de 50 $", "Billete de 100 $"},
+                     grilla.Rows.Cast(Of DataGridViewRow)().Where(Function(r) r.Cells(0).Value IsNot Nothing).Select(Function(r) CStr(r.Cells(0).Value)))
+        Assert.False(grilla.Columns(1).ReadOnly)
+        ' Three 20 Bs. bills counted.
+        grilla.CurrentCell = grilla.Rows(2).Cells(1)
+        grilla.BeginEdit(False)
+        grilla.EditingControl.Text = "3"
+        GetType(BRIMETIA.frmCuadreDiario).GetMethod("ProcessCmdKey", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(d, {New Message(), Keys.Enter})
+        Assert.Equal(FormatNumber(60, 2), d.lblTotalLocal.Text)
+        Assert.Equal(3.0, CDbl(Valor("SELECT cantidad FROM cuadremoneda_1 WHERE cuadremoneda_id = 3")))
+        Assert.Empty(Cajas.Textos)
     End Sub
 End Class
