@@ -1,9 +1,9 @@
-' Stand-in for GoLabel, Godex's label-design program, which opens the label layouts Zebra.ezp and ZebraC.ezp
-' that 002 starts beside itself through the shell (Inventario → Etiquetar in Godex mode, after filling the
-' ZEBRA table with one row per label). The program and its layouts can't be had here; the layouts ship as
-' small files that start this with their own path. The real program prints one label per ZEBRA row, read
-' through the ODBC data source CrFile.dsn beside it; this reads ZEBRA the same way (on the ADODB stand-in)
-' and notes in GoLabel.log beside it the layout it opened and how many ZEBRA rows it found.
+' Stand-in for GoLabel, Godex's label-design program. 002's Inventario → Etiquetar in Godex mode fills the ZEBRA table
+' with one row per label and opens the layout Zebra.ezp or ZebraC.ezp beside itself through the shell, and the layout,
+' linked to ZEBRA, prints those rows. Neither the program nor its layouts can be had here: the layouts ship as small
+' scripts that start this with their own path. It reads ZEBRA through CrFile.dsn beside it (the data source the setup
+' writes, on the ADODB stand-in) and notes in GoLabel.log beside it the layout it opened and how many ZEBRA rows it
+' found. Nothing is printed.
 Imports System.IO
 
 Module GoLabel
