@@ -249,9 +249,7 @@ Public Class frmProcesoEgreso
                             If Combo1.Text = "Egreso" And (Combo3.Text = "Cheque" Or Combo3.Text = "Depósito/Transferencia/Pago Móvil") Then
                                 Cn.Execute("Insert Into CTAPAG (ID,FECHA,COD_EMP,COD_PRO,COD_PAG,COND,FACTURA,CONTROL,DIAS,EXENTO,MONTO,IMPUESTO,NETO,OBS,FEC_FACT,STATUS) Values ('" & xNum & "', '" & FecComp & "', '" & SqlTexto(xCod_Tit) & "', '" & Nothing & "', '" & SqlTexto(xCodPago) & "', 'G', '" & SqlTexto(Text2.Text) & "', '" & Nothing & "', '" & 0 & "', '" & xMonto & "', '" & 0 & "', '" & 0 & "', '" & xMonto & "', '" & SqlTexto(Text5.Text) & "', '" & FecComp & "', 'A')")
                             End If
-                            ' Audit MONTO and TOTAL take the amount text as displayed, with its
-                            ' formatting, not xMonto.
-                            Cn.Execute("INSERT INTO AUDITORIA (PROCESO,ACCION,TIPO,NRO_TRANSACCION,NRO_VENTA,NRO_FACTURA,MONTO,IMPUESTO,TOTAL,FEC_ING,HOR_ING,USUARIO) VALUES ('" & SqlTexto(Me.Text) & "','REGISTRO NUEVO','" & SqlTexto(Combo1.Text) & "','" & SqlTexto(Text1.Text) & "','" & SqlTexto(Text2.Text) & "',null,'" & SqlTexto(Text3.Text) & "',NULL,'" & SqlTexto(Text3.Text) & "', '" & Today.ToShortDateString() & "', '" & TimeOfDay.ToString("HH:mm:ss") & "', '" & SqlTexto(innCod_Usu & "-" & innNom_Usu) & "')")
+                            Cn.Execute("INSERT INTO AUDITORIA (PROCESO,ACCION,TIPO,NRO_TRANSACCION,NRO_VENTA,NRO_FACTURA,MONTO,IMPUESTO,TOTAL,FEC_ING,HOR_ING,USUARIO) VALUES ('" & SqlTexto(Me.Text) & "','REGISTRO NUEVO','" & SqlTexto(Combo1.Text) & "','" & SqlTexto(Text1.Text) & "','" & SqlTexto(Text2.Text) & "',null,'" & xMonto & "',NULL,'" & xMonto & "', '" & Today.ToShortDateString() & "', '" & TimeOfDay.ToString("HH:mm:ss") & "', '" & SqlTexto(innCod_Usu & "-" & innNom_Usu) & "')")
                         Else
                             If PrivINC = "N" Then
                                 MsgBox("Acción denegada, usuario sin privilegio, comuníquese con el administrador del sistema...", MsgBoxStyle.Information)
