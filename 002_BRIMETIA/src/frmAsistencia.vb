@@ -61,13 +61,14 @@ Public Class frmAsistencia
         End With
 
         '\\\\ Determina el Campo a Registrar \\\\
-        If Horas0.Text = "00:00:00" Then
+        ' A free slot holds midnight: "00:00:00" from Limpiar, or "0:00:00" as Registrar saves it.
+        If CDate(Horas0.Text) = #12:00:00 AM# Then
             Horas0.Text = TimeOfDay
-        ElseIf Horas1.Text = "00:00:00" Then
+        ElseIf CDate(Horas1.Text) = #12:00:00 AM# Then
             Horas1.Text = TimeOfDay
-        ElseIf Horas2.Text = "00:00:00" Then
+        ElseIf CDate(Horas2.Text) = #12:00:00 AM# Then
             Horas2.Text = TimeOfDay
-        ElseIf Horas3.Text = "00:00:00" Then
+        ElseIf CDate(Horas3.Text) = #12:00:00 AM# Then
             Horas3.Text = TimeOfDay
         End If
 

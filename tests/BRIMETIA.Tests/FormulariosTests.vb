@@ -218,6 +218,28 @@ Public Class FormulariosTests
     End Sub
 
     <Fact>
+    Public Sub RegistroDeAsistencia_GuardaLasCuatroMarcasDelDia()
+        NuevaEmpresa()
+        Dim menu = Entrar(Cajas)
+        Dim marcas As String() = Nothing
+        AlAbrir(Sub(f)
+                            Dim a = CType(f, frmAsistencia)
+                            a.txtCodEmp.Text = "1"
+                            Tecla(a.txtCodEmp, ChrW(13))
+                            a.btGuarda.PerformClick()
+                            marcas = {a.Horas0.Text, a.Horas1.Text, a.Horas2.Text, a.Horas3.Text}
+                            a.btSalir.PerformClick()
+                        End Sub)
+        ' Arrival, lunch exit, lunch return and exit: the form is opened once for each.
+        For i = 1 To 4
+            Clic(menu.rbtControlAsistencia)
+        Next
+        Assert.All(marcas, Sub(m) Assert.NotEqual(#12:00:00 AM#, CDate(m)))
+        Assert.Equal(marcas, {"HORA1", "HORA2", "HORA3", "HORA4"}.Select(Function(c) CStr(Valor("SELECT " & c & " FROM ASISTEN_1 WHERE COD_EMPL = '00001'"))))
+        Assert.Matches("^\d+:\d+$", CStr(Valor("SELECT TOTAL FROM ASISTEN_1 WHERE COD_EMPL = '00001'")))
+    End Sub
+
+    <Fact>
     Public Sub ListadoDeComisiones_MuestraLasDelDia()
         NuevaEmpresa()
         Ejecutar("INSERT INTO COMISION (COD_SUC,COD_EMP,NOMBRE,COD_CAR,STATUS,NRO_FAC,NRO_ORDEN,MON_VEN,ATENDIDO,EXAMEN,FEC_CAN) VALUES ('001','00001','VENDEDOR UNO','001','A',1,1,300,15,5,GETDATE())")
