@@ -107,4 +107,15 @@ Public Class frmListadoOrdDesincor
     Private Sub btSalir_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btSalir.Click
         Close()
     End Sub
+
+    ''' <summary>
+    ''' Cab_Arti is shared with the other listings, each with its own columns, so it is dropped on
+    ''' closing as they do. Errors are ignored when it was never created.
+    ''' </summary>
+    Private Sub frmListadoOrdDesincor_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        Try
+            Cn.Execute("Drop Table Cab_Arti")
+        Catch ex As Exception
+        End Try
+    End Sub
 End Class

@@ -173,6 +173,34 @@ Public Class ReportesTests
     End Sub
 
     <Fact>
+    Public Sub Comisiones_LuegoProductosMasVendidos_ListaLosVendidos()
+        NuevaEmpresa()
+        Ejecutar("INSERT INTO COMISION (COD_SUC,COD_EMP,NOMBRE,COD_CAR,STATUS,NRO_FAC,NRO_ORDEN,MON_VEN,ATENDIDO,EXAMEN,FEC_CAN) VALUES ('001','00001','VENDEDOR UNO','001','A',1,1,300,15,5,GETDATE())",
+                 "INSERT INTO VENCOM (COD_SUC, NRO_DOC, NRO_FAC, TRANSAC, FEC_FAC, TIPO_PRO, COD_ARTI, DES_ARTI, CAN_ARTI, COS_ARTI, PVP_ARTI) " &
+                 "VALUES ('001', 7, 15, 201, '" & Today.ToString("yyyyMMdd") & "', 1, 'P0001', 'LENTE', 2, 60, 100)")
+        Dim menu = Entrar(Cajas)
+        Dim comisiones = 0, vendidos As DataTable = Nothing, vista As Dictionary(Of String, Integer) = Nothing
+        Imprimir(Of BRIMETIA.frmListadoComision)(menu, menu.rbtComision,
+            Sub(f) f.btImprimir.PerformClick(),
+            Sub(rp) comisiones = CType(rp, BRIMETIA.rpListadoComision).dsListadoVentas.TempComi.Rows.Count)
+        Imprimir(Of BRIMETIA.frmListaArtVtas)(menu, menu.rbtRepProVen,
+            Sub(f)
+                f.nudAtributo.Value = 10
+                f.btImprimir.PerformClick()
+            End Sub,
+            Sub(rp)
+                Dim lista = CType(rp, BRIMETIA.rpListaArtVtas)
+                vendidos = lista.dsListaArtVtas.VENTEMP.Copy()
+                vista = Mostrado(lista.ReportViewer1)
+            End Sub)
+        Assert.Equal(1, comisiones)
+        Dim fila = vendidos.Rows.Cast(Of DataRow)().Single()
+        Assert.Equal("LENTE", fila("DES_ARTI"))
+        Assert.Equal(2.0, CDbl(fila("CAN_ARTI")))
+        Assert.Equal(1, vista("DataSet2 - VENTEMP"))
+    End Sub
+
+    <Fact>
     Public Sub ReciboDeUnPedido_DesdeElHistoricoDeVentasLlevaElPagoAlRecibo()
         NuevaEmpresa()
         ' AUDITORIA, which the triggers on SUORD and PAGOS write, is made by 002's start.
