@@ -53,18 +53,19 @@ Namespace SqlServerStandIn
         Private Shared ReadOnly IsoFormats As String() = {"yyyy-MM-dd HH:mm:ss", "yyyy-MM-dd", "yyyy-MM-dd HH:mm:ss.FFFFFFF", "yyyy-MM-ddTHH:mm:ss", "yyyy-MM-ddTHH:mm:ss.FFFFFFF", "yyyyMMdd", "yyyy-MM-dd HH:mm", "yyyy/MM/dd", "yyyy/MM/dd HH:mm:ss"}
         Private Shared ReadOnly DmyFormats As String() = {"d/M/yyyy", "d/M/yyyy H:mm:ss", "d/M/yyyy H:mm", "d/M/yyyy h:mm:ss tt", "d-M-yyyy", "d.M.yyyy", "d/M/yy"}
 
-        ''' <summary>Reads a date sent as text: ISO first, then the client's current culture (what CStr(Date)
-        ''' wrote), then day/month/year. '' is 1900-01-01, as on SQL Server.</summary>
+        ''' <summary>Reads a date sent as text: ISO first, then a time alone (on 1900-01-01, as on SQL Server, not
+        ''' today), then the client's current culture (what CStr(Date) wrote), then day/month/year. '' is
+        ''' 1900-01-01, as on SQL Server.</summary>
         Public Shared Function TryParseDate(text As String, ByRef result As Date) As Boolean
             Dim s = If(text, "").Trim()
             If s = "" Then result = BaseDate : Return True
             If Date.TryParseExact(s, IsoFormats, CultureInfo.InvariantCulture, DateTimeStyles.None, result) Then Return True
+            Dim t As TimeSpan
+            If TimeSpan.TryParse(s, CultureInfo.InvariantCulture, t) AndAlso t >= TimeSpan.Zero AndAlso t < TimeSpan.FromDays(1) Then result = BaseDate.Add(t) : Return True
             ' "p.m."/"a.m." as some Spanish cultures write them
             Dim s2 = s.Replace("a. m.", "AM").Replace("p. m.", "PM").Replace("a.m.", "AM").Replace("p.m.", "PM")
             If Date.TryParse(s2, CultureInfo.CurrentCulture, DateTimeStyles.AllowWhiteSpaces, result) Then Return True
             If Date.TryParseExact(s2, DmyFormats, CultureInfo.InvariantCulture, DateTimeStyles.AllowWhiteSpaces, result) Then Return True
-            Dim t As TimeSpan
-            If TimeSpan.TryParse(s, CultureInfo.InvariantCulture, t) AndAlso t >= TimeSpan.Zero AndAlso t < TimeSpan.FromDays(1) Then result = BaseDate.Add(t) : Return True
             Return False
         End Function
 

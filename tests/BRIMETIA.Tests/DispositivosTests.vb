@@ -60,6 +60,30 @@ Public Class DispositivosTests
     End Sub
 
     <Fact>
+    Public Sub ReporteZ_ConElPuertoCerradoDejaLasVentasParaElSiguiente()
+        NuevaEmpresa()
+        ' A new start of 002 has no port until one is chosen; this process may keep an earlier test's.
+        BRIMETIA.ConexionP = Nothing
+        Dim menu = Entrar(Cajas)
+        Ejecutar("INSERT INTO VENHIS (COD_SUC, NRO_FAC, FEC_FAC) VALUES ('001', 1, '" & Today.ToShortDateString & "')")
+
+        Cajas.Respuestas.Enqueue(DialogResult.Yes)
+        Clic(menu.rbtReporteZ)
+        Esperar(Function() Cajas.Textos.Contains("Reporte generado satisfactoriamente"))
+        Assert.Equal(1, CInt(Valor("SELECT COUNT(*) FROM VENHIS WHERE NROZ IS NULL")))
+
+        Clic(menu.rbtPrintFiscal)
+        Dim config = BRIMETIA.My.MyProject.Forms.frmConfigPrint
+        config.Combo1.Text = "COM3"
+        config.Close()
+        Cajas.Textos.Clear()
+        Cajas.Respuestas.Enqueue(DialogResult.Yes)
+        Clic(menu.rbtReporteZ)
+        Esperar(Function() Cajas.Textos.Contains("Reporte generado satisfactoriamente"))
+        Assert.Contains("Z=" & CStr(Valor("SELECT NROZ FROM VENHIS WHERE NRO_FAC = 1")), File.ReadAllLines(Path.Combine(Bin, "Tfhka.mem")))
+    End Sub
+
+    <Fact>
     Public Sub Respaldos_ArrancaElProgramaDeRespaldoYLoAudita()
         NuevaEmpresa()
         Dim menu = Entrar(Cajas)
