@@ -443,10 +443,14 @@ Partial Public Class frmOrdenPago
                     Text2.Text = 0
                     Text2.Visible = False
                 End If
+                ' The save marks this line's cheque and lowers its account's balance, so the number,
+                ' account and balance outlive the reset to Efectivo, whose handler clears them.
+                Dim xNroChe As String = Text3.Text, xCtaChe As String = xCodCtaB, xSalChe As Double = xMonFinCta
                 Combo1.Text = Nothing
                 Combo2.Text = Nothing
                 Text3.Text = Nothing
                 Combo3.Text = "Efectivo"
+                Text3.Text = xNroChe : xCodCtaB = xCtaChe : xMonFinCta = xSalChe
             End If
         Catch ex As Exception
             MessageBox.Show(Err.Description)

@@ -280,7 +280,7 @@ Partial Public Class frmOrdenPago
 					Cn.Execute("Update SUCTA_1 Set ESTADO = 'PAGADO', FECHA = '" & FecComp & "', MONTO = '" & vPago & "', BENEFICIARIO = '" & SqlTexto(Text6.Text) & "' Where Cod_CTA = '" & SqlTexto(xCodCtaB) & "' and Nro_Che = '" & SqlTexto(Text3.Text) & "' ")
 
 	                'Aquí se agregó para ubsanar salvedad por caja
-	                Cn.Execute("Update SUCTA Set SAL_FIN = '" & xMonFinCta - CDbl(Text2.Text) & "' Where Cod_CTA = '" & SqlTexto(xCodCtaB) & "'")
+	                Cn.Execute("Update SUCTA Set SAL_FIN = '" & xMonFinCta - vPago & "' Where Cod_CTA = '" & SqlTexto(xCodCtaB) & "'")
 
 	                ' The slots are applied in order 1 to 5 against this invoice's balance. A
 	                ' slot's amount is reduced by what it paid, and any rest stays for the next

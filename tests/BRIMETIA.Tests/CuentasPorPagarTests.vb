@@ -53,4 +53,38 @@ Public Class CuentasPorPagarTests
         Assert.Equal(1200.0, CDbl(Valor("SELECT TOTAL FROM AUDITORIA WHERE ACCION = 'REGISTRO NUEVO'")))
         Assert.Equal(1200.0, CDbl(impreso.Rows.Cast(Of DataRow)().Single()("Monto")))
     End Sub
+
+    <Fact>
+    Public Sub OrdenDePago_PorChequeLoPagaYBajaElSaldoDeLaCuenta()
+        NuevaEmpresa()
+        ' AUDITORIA, which the trigger on CTAPAG writes, is made by 002's start.
+        Dim menu = Entrar(Cajas)
+        Ejecutar("INSERT INTO GEMPRESA (COD_EMP,NOM_EMP,RIF_EMP,COD_SUC,CIUDAD) VALUES ('00001','ÓPTICA DEMO C.A.','J-12345678-9','001','CARACAS')",
+              "INSERT INTO PROVEEDO (COD_PROV,NOM_PROV) VALUES ('00001','LENTES DEL SUR')",
+              "INSERT INTO SUPAG (COD_PAGO,NOM_PAGO,COD_DEFI) VALUES ('00001','MERCANCIA',1)",
+              "INSERT INTO CTAPAG (ID,FECHA,COD_EMP,COD_PRO,COD_PAG,COND,FACTURA,CONTROL,DIAS,EXENTO,MONTO,IMPUESTO,NETO,FEC_FACT,Status) VALUES (1,GETDATE(),'00001','00001','00001','C','F-100','00-100',30,0,200,32,232,GETDATE(),'A')",
+              "INSERT INTO SUBAN (COD_BANC,NRO_CTA,NOM_BANC) VALUES ('001','0102','BANCO DE VENEZUELA')",
+              "INSERT INTO SUCTA (COD_CTA,COD_BANC,NRO_CTA,COD_EMP,SAL_INI,SAL_FIN,FECHA,STATUS) VALUES ('001','001','01020001000000000001','00001',1000,1000,GETDATE(),NULL)",
+              "INSERT INTO SUCTA_1 (COD_CTA,NRO_CHE,ESTADO) VALUES ('001','00000001','PENDIENTE')",
+              "INSERT INTO PARCHEQ VALUES ('001',600,40,100,80,100,110,100,140,300,140,300,170,10,10,10,10,10,10)")
+        AlAbrir(Of frmOrdenPago)(
+            Sub(f)
+                f.Text1.Text = "1"
+                Tecla(f.Text1, ChrW(13))
+                f.Combo3.Text = "Cheque"
+                f.Combo1.Text = "BANCO DE VENEZUELA"
+                f.Combo2.SelectedIndex = 0
+                ' Selección de Cheque lists the account's pending cheques; a double-click takes one.
+                f.Command4.PerformClick()
+                f.DataGrid1.CurrentCell = f.DataGrid1.Rows(0).Cells(1)
+                GetType(DataGridView).GetMethod("OnCellDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.DataGrid1, {New DataGridViewCellEventArgs(1, 0)})
+                f.btAddPago.PerformClick()
+                f.Command2.PerformClick()
+            End Sub)
+        Clic(menu.rbtOPago)
+        Assert.Contains("Registro actualizado satisfactoriamente", Cajas.Textos)
+        Assert.Equal("PAGADO", Valor("SELECT ESTADO FROM SUCTA_1 WHERE NRO_CHE = '00000001'"))
+        Assert.Equal(232.0, CDbl(Valor("SELECT MONTO FROM SUCTA_1 WHERE NRO_CHE = '00000001'")))
+        Assert.Equal(768.0, CDbl(Valor("SELECT SAL_FIN FROM SUCTA WHERE COD_CTA = '001'")))
+    End Sub
 End Class
