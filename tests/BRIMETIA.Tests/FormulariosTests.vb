@@ -5,8 +5,8 @@ Imports BRIMETIA
 ''' <summary>
 ''' The forms of issues 13 and 14: exchange rate, refund, cheque layout, bank reconciliation,
 ''' cheque and transfer listings, card and supplier-invoice lookups, inventory book, commission
-''' and write-off listings, quotation lookup, Excel import and the licence form, each opened from
-''' the ribbon the way a user does.
+''' and write-off listings, quotation lookup, Excel import, the licence form and the attendance
+''' register, each opened from the ribbon the way a user does.
 ''' </summary>
 Public Class FormulariosTests
     Inherits PruebaPrograma
@@ -215,6 +215,28 @@ Public Class FormulariosTests
         Assert.Equal({"frmLibroINV", "rpLibroINV"}, vistos)
         Assert.Equal(3.0, CDbl(Valor("SELECT Can_Sali FROM LibrInv WHERE Cod_arti = '0000001'")))
         Assert.Equal(12.0, CDbl(Valor("SELECT Can_Fina FROM LibrInv WHERE Cod_arti = '0000001'")))
+    End Sub
+
+    <Fact>
+    Public Sub RegistroDeAsistencia_GuardaLasCuatroMarcasDelDia()
+        NuevaEmpresa()
+        Dim menu = Entrar(Cajas)
+        Dim marcas As String() = Nothing
+        AlAbrir(Sub(f)
+                            Dim a = CType(f, frmAsistencia)
+                            a.txtCodEmp.Text = "1"
+                            Tecla(a.txtCodEmp, ChrW(13))
+                            a.btGuarda.PerformClick()
+                            marcas = {a.Horas0.Text, a.Horas1.Text, a.Horas2.Text, a.Horas3.Text}
+                            a.btSalir.PerformClick()
+                        End Sub)
+        ' Arrival, lunch exit, lunch return and exit: the form is opened once for each.
+        For i = 1 To 4
+            Clic(menu.rbtControlAsistencia)
+        Next
+        Assert.All(marcas, Sub(m) Assert.NotEqual(#12:00:00 AM#, CDate(m)))
+        Assert.Equal(marcas, {"HORA1", "HORA2", "HORA3", "HORA4"}.Select(Function(c) CStr(Valor("SELECT " & c & " FROM ASISTEN_1 WHERE COD_EMPL = '00001'"))))
+        Assert.Matches("^\d+:\d+$", CStr(Valor("SELECT TOTAL FROM ASISTEN_1 WHERE COD_EMPL = '00001'")))
     End Sub
 
     <Fact>
