@@ -318,6 +318,8 @@ Partial Public Class frmActualizaPrecio
 
             dv.Table = ds.Tables(0)
             Datalista.DataSource = dv
+            ' Mono's grid throws on a value set in its new row and enters that row when a filter leaves no rows, which stops later filters and Limpiar; no new row is offered.
+            Datalista.AllowUserToAddRows = False
 
             Datalista.Columns(0).Width = 100
             Datalista.Columns(2).Width = 150

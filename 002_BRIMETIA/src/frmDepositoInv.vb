@@ -37,6 +37,8 @@ Public Class frmDepositoInv
 
             dv.Table = ds.Tables(0)
             Datalista.DataSource = (dv)
+            ' Mono's grid enters its new row when a filter leaves no rows, adding a row to the view that stops later filters and Refrescar; no new row is offered.
+            Datalista.AllowUserToAddRows = False
 
             Datalista.Columns(0).Width = 100
             Datalista.Columns(2).Width = 150

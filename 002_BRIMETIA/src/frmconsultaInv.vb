@@ -301,6 +301,8 @@ Public Class frmconsultaInv
             dv.Table = ds.Tables(0)
 
             Datalista.DataSource = dv
+            ' A read-only grid has no new row in .NET; Mono's has one, enters it when a filter leaves no rows and then follows no later filter.
+            Datalista.AllowUserToAddRows = False
             ' Widths, alignment and format are set by position, so they follow the order of the
             ' SELECT list.
             Datalista.Columns(0).Width = 50

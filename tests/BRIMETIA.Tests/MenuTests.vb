@@ -57,6 +57,26 @@ Public Class MenuTests
     End Sub
 
     <Fact>
+    Public Sub Almacen_TrasUnFiltroSinFilasVuelveALlenarseRefrescaYGuardaLaUbicacion()
+        NuevaEmpresa()
+        Ejecutar("INSERT INTO DEPOSITOS (TIPO_PRO, COD_ARTI, DES_ARTI, COSTO, CAN_EXIS, COD_ALMACEN) VALUES (1, 'P0001', 'LENTE DE PRUEBA', 10, 5, '1')")
+        Dim menu = Entrar(Cajas)
+        Clic(menu.rbtAlmacen)
+        Dim almacen = Application.OpenForms.OfType(Of BRIMETIA.frmDepositoInv)().Single()
+        almacen.TextBox1.Text = "ZZ"
+        almacen.TextBox1.Text = "LENTE"
+        MsgBoxes.Pump()
+        Assert.Equal("P0001", almacen.Datalista.Rows(0).Cells(0).Value)
+
+        almacen.btRefresh.PerformClick()
+        MsgBoxes.Pump()
+        almacen.Datalista.Rows(0).Cells(5).Value = "B-02"
+        almacen.Button1.PerformClick()
+        Assert.Equal({"Actualización finalizada"}, Cajas.Textos)
+        Assert.Equal("B-02", Valor("SELECT MODELO FROM DEPOSITOS WHERE COD_ARTI = 'P0001'"))
+    End Sub
+
+    <Fact>
     Public Sub AnalisisIGTF_AbreSoloConIGTF()
         Dim abiertos As New List(Of Form)
         Cajas.Dialogo = Sub(f As Form)

@@ -1,0 +1,117 @@
+Imports System.Reflection
+Imports Xunit
+Imports BRIMETIA
+
+''' <summary>
+''' Inventario (issues 19 and 20): adjustments recalled by number, stock taken out of a product made in
+''' Productos, selling prices changed by Cambio Global, and the product lookup's filter, each from its
+''' ribbon item as a user works them.
+''' </summary>
+Public Class InventarioTests
+    Inherits PruebaPrograma
+
+    Private Const Producto As String = "INSERT INTO PRODUCTO (COD_ARTI, TIPO_PRO, DES_ARTI, COSTO, PVP_ARTI, PVP_ARTI1, PVP_ARTI2, PVP_ARTI3, IMPUESTO, VTAS_GRAV, INVENTARIO, CAN_EXIS, CAN_RESE, CAN_VTAS, STA_INV, COD_PROV) VALUES ('0000001', 1, 'LENTE DE SOL', 20, 100, 100, 100, 100, 16, 'S', 'I', 10, 0, 1, 'A', '00001')"
+
+    ''' <summary>A value typed in a grid cell and Enter pressed, as the form's ProcessCmdKey takes it.</summary>
+    Private Shared Sub Escribir(f As Form, grilla As DataGridView, fila As Integer, columna As Integer, texto As String)
+        grilla.CurrentCell = grilla.Rows(fila).Cells(columna)
+        grilla.BeginEdit(False)
+        grilla.EditingControl.Text = texto
+        f.GetType().GetMethod("ProcessCmdKey", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {New Message(), Keys.Enter})
+    End Sub
+
+    ''' <summary>A number typed in a box and Enter pressed.</summary>
+    Private Shared Sub Teclear(caja As Control, texto As String)
+        caja.Text = texto
+        Tecla(caja, ChrW(13))
+    End Sub
+
+    <Fact>
+    Public Sub Ajustes_GuardaElAjusteYLoRecuperaPorSuNumero()
+        NuevaEmpresa()
+        Ejecutar(Producto)
+        Dim menu = Entrar(Cajas)
+        Cajas.Dialogo = Sub(f) f.BeginInvoke(New Action(AddressOf f.Close))
+        Clic(menu.rbtAjustes)
+        Dim a = BRIMETIA.My.MyProject.Forms.frmAjusteInv
+        Dim numero = a.txtDocumen.Text
+        Escribir(a, a.DataGridView1, 0, 0, "0000001")
+        Escribir(a, a.DataGridView1, 0, 3, "5")
+        a.btGuarda.PerformClick()
+        Assert.Equal(15.0, CDbl(Valor("SELECT CAN_EXIS FROM PRODUCTO WHERE COD_ARTI = '0000001'")))
+
+        Teclear(a.txtDocumen, numero)
+        Assert.Empty(Cajas.Textos)
+        Assert.Equal("0000001", a.DataGridView1.Rows(0).Cells(0).Value)
+        Assert.Equal(5.0, CDbl(a.DataGridView1.Rows(0).Cells(3).Value))
+        Assert.False(a.DataGridView1.Enabled)
+    End Sub
+
+    <Fact>
+    Public Sub Salidas_TomaUnProductoHechoEnProductosYBajaSuExistencia()
+        NuevaEmpresa()
+        Ejecutar("INSERT INTO PROVEEDO (COD_PROV, NOM_PROV) VALUES ('00001', 'OPTICAS UNIDAS')")
+        Dim menu = Entrar(Cajas)
+        Cajas.Dialogo = Sub(f) f.BeginInvoke(New Action(AddressOf f.Close))
+        Clic(menu.rbtProducto)
+        Dim p = BRIMETIA.My.MyProject.Forms.frmActProducto
+        Teclear(p.txtCodProv, "1")
+        Teclear(p.txtCodAlmacen, "1")
+        Dim codigo = p.txtCodArticulo.Text
+        p.txtDescripcion.Text = "LENTE DE SOL"
+        Teclear(p.txtCosto, "20")
+        p.btGuarda.PerformClick()
+        Assert.Equal("LENTE DE SOL", Valor("SELECT DES_ARTI FROM PRODUCTO WHERE COD_ARTI = '" & codigo & "'"))
+        ' Ten units received elsewhere (Compras).
+        Ejecutar("UPDATE PRODUCTO SET CAN_EXIS = 10 WHERE COD_ARTI = '" & codigo & "'")
+
+        Clic(menu.rbtSalidas)
+        Dim s = BRIMETIA.My.MyProject.Forms.frmSalidasInventario
+        s.cmbMotivo.SelectedIndex = s.cmbMotivo.FindStringExact("OBSEQUIO")
+        Escribir(s, s.DataGridView1, 0, 0, codigo)
+        Escribir(s, s.DataGridView1, 0, 3, "3")
+        s.btGuarda.PerformClick()
+        Assert.Empty(Cajas.Textos)
+        Assert.Equal(7.0, CDbl(Valor("SELECT CAN_EXIS FROM PRODUCTO WHERE COD_ARTI = '" & codigo & "'")))
+        Assert.Equal(3.0, CDbl(Valor("SELECT CANTIDAD FROM SALIDA_1 WHERE COD_ARTI = '" & codigo & "'")))
+    End Sub
+
+    <Fact>
+    Public Sub PrecioDeVenta_TrasUnFiltroSinFilasCambioGlobalSubeYGuardaLosPrecios()
+        NuevaEmpresa()
+        Ejecutar(Producto)
+        Dim menu = Entrar(Cajas)
+        Clic(menu.rbtPrecio)
+        Dim a = BRIMETIA.My.MyProject.Forms.frmActualizaPrecio
+        a.txtCodArti.Text = "9"
+        a.txtCodArti.Text = ""
+        MsgBoxes.Pump()
+        Assert.Equal("0000001", a.Datalista.Rows(0).Cells(0).Value)
+
+        a.btCambioGlobal.PerformClick()
+        a.txtColumnPre0.Text = "10"
+        a.Button1.PerformClick()
+        Assert.Equal({"Cambio Concluido"}, Cajas.Textos)
+        a.btActualizarInm.PerformClick()
+        MsgBoxes.Pump()
+        Assert.Equal(110.0, CDbl(Valor("SELECT PVP_ARTI FROM PRODUCTO WHERE COD_ARTI = '0000001'")))
+        Assert.Equal(100.0, CDbl(Valor("SELECT PVP_ARTI1 FROM PRODUCTO WHERE COD_ARTI = '0000001'")))
+        Assert.Equal(110.0, CDbl(a.Datalista.Rows(0).Cells(2).Value))
+    End Sub
+
+    <Fact>
+    Public Sub ConsultaInventario_TrasUnFiltroSinFilasVuelveALlenarseYMuestraElProducto()
+        NuevaEmpresa()
+        Ejecutar(Producto)
+        Dim menu = Entrar(Cajas)
+        Clic(menu.rbtConInv)
+        Dim c = BRIMETIA.My.MyProject.Forms.frmconsultaInv
+        c.TextBox1.Text = "ZZ"
+        c.TextBox1.Text = "LENTE"
+        MsgBoxes.Pump()
+        Assert.Equal("0000001", c.Datalista.Rows(0).Cells(1).Value)
+        Tecla(c.TextBox1, ChrW(13))
+        Assert.Equal("LENTE DE SOL", c.txtDescripcion.Text)
+        Assert.Equal("10", c.txtExistencia.Text)
+    End Sub
+End Class
