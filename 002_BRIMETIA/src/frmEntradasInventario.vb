@@ -8,6 +8,8 @@ Public Class frmEntradasInventario
             DataGridView1.Enabled = True
         End If
         DataGridView1.Focus()
+        ' Focus makes the first cell current in .NET but not in Mono; it is made current here as well.
+        If DataGridView1.CurrentCell Is Nothing AndAlso DataGridView1.RowCount > 0 Then DataGridView1.CurrentCell = DataGridView1(0, 0)
 
         '*******************
         Dim CurrCell As DataGridViewCell = DataGridView1.CurrentCell

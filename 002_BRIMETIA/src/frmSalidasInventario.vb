@@ -105,6 +105,8 @@ Public Class frmSalidasInventario
             DataGridView1.Enabled = True
         End If
         DataGridView1.Focus()
+        ' Focus makes the first cell current in .NET but not in Mono; it is made current here as well.
+        If DataGridView1.CurrentCell Is Nothing AndAlso DataGridView1.RowCount > 0 Then DataGridView1.CurrentCell = DataGridView1(0, 0)
 
         Dim cell As DataGridViewCell = Me.DataGridView1.CurrentCell
         Dim ColIndex As Integer = cell.ColumnIndex

@@ -48,7 +48,7 @@ Public Class InventarioTests
     End Sub
 
     <Fact>
-    Public Sub Salidas_TomaUnProductoHechoEnProductosYBajaSuExistencia()
+    Public Sub Salidas_BajaLaExistenciaDeUnProductoHechoEnProductosYRecuperaLaSalida()
         NuevaEmpresa()
         Ejecutar("INSERT INTO PROVEEDO (COD_PROV, NOM_PROV) VALUES ('00001', 'OPTICAS UNIDAS')")
         Dim menu = Entrar(Cajas)
@@ -67,13 +67,43 @@ Public Class InventarioTests
 
         Clic(menu.rbtSalidas)
         Dim s = BRIMETIA.My.MyProject.Forms.frmSalidasInventario
+        Dim numero = s.txtDocumen.Text
         s.cmbMotivo.SelectedIndex = s.cmbMotivo.FindStringExact("OBSEQUIO")
         Escribir(s, s.DataGridView1, 0, 0, codigo)
         Escribir(s, s.DataGridView1, 0, 3, "3")
         s.btGuarda.PerformClick()
-        Assert.Empty(Cajas.Textos)
         Assert.Equal(7.0, CDbl(Valor("SELECT CAN_EXIS FROM PRODUCTO WHERE COD_ARTI = '" & codigo & "'")))
         Assert.Equal(3.0, CDbl(Valor("SELECT CANTIDAD FROM SALIDA_1 WHERE COD_ARTI = '" & codigo & "'")))
+
+        Teclear(s.txtDocumen, numero)
+        Assert.Equal(codigo, s.DataGridView1.Rows(0).Cells(0).Value)
+        Assert.Equal("OBSEQUIO", s.cmbMotivo.Text)
+        Assert.Empty(Cajas.Textos)
+    End Sub
+
+    <Fact>
+    Public Sub IngresoATienda_PasaDelDepositoALaTiendaYRecuperaLaEntrada()
+        NuevaEmpresa()
+        Ejecutar(Producto,
+                 "INSERT INTO NOM_CATE (COD_USO, COD_DEFI, DESCRIPCIO) VALUES ('08', '1', 'DEPOSITO CENTRAL')",
+                 "INSERT INTO DEPOSITOS (TIPO_PRO, COD_ARTI, DES_ARTI, COSTO, CAN_EXIS, COD_ALMACEN) VALUES (1, '0000001', 'LENTE DE SOL', 20, 5, '1')")
+        Dim menu = Entrar(Cajas)
+        Cajas.Dialogo = Sub(f) f.BeginInvoke(New Action(AddressOf f.Close))
+        Clic(menu.rbtAlmacen)
+        Application.OpenForms.OfType(Of frmDepositoInv)().Single().btRecibir.PerformClick()
+        Dim e = BRIMETIA.My.MyProject.Forms.frmEntradasInventario
+        Dim numero = e.txtDocumen.Text
+        Teclear(e.txtCodOpcMot, "1")
+        Escribir(e, e.DataGridView1, 0, 0, "0000001")
+        Escribir(e, e.DataGridView1, 0, 3, "2")
+        e.btGuarda.PerformClick()
+        Assert.Equal(12.0, CDbl(Valor("SELECT CAN_EXIS FROM PRODUCTO WHERE COD_ARTI = '0000001'")))
+        Assert.Equal(3.0, CDbl(Valor("SELECT CAN_EXIS FROM DEPOSITOS WHERE COD_ARTI = '0000001'")))
+
+        Teclear(e.txtDocumen, numero)
+        Assert.Equal("0000001", e.DataGridView1.Rows(0).Cells(0).Value)
+        Assert.Equal("DEPOSITO CENTRAL", e.txtDescripcion.Text)
+        Assert.Empty(Cajas.Textos)
     End Sub
 
     <Fact>
