@@ -3,9 +3,9 @@ Imports Xunit
 Imports BRIMETIA
 
 ''' <summary>
-''' Inventario (issues 19 and 20): adjustments recalled by number, stock taken out of a product made in
-''' Productos, selling prices changed by Cambio Global, and the product lookup's filter, each from its
-''' ribbon item as a user works them.
+''' Inventario (issues 19 and 20): adjustments, exits (Salidas, of a product made in Productos) and
+''' entries from the depot (Almacén > Ingreso a Tienda) saved and recalled by number, selling prices
+''' changed by Cambio Global, and the product lookup's filter, each from its ribbon item as a user works them.
 ''' </summary>
 Public Class InventarioTests
     Inherits PruebaPrograma
@@ -62,6 +62,7 @@ Public Class InventarioTests
         Teclear(p.txtCosto, "20")
         p.btGuarda.PerformClick()
         Assert.Equal("LENTE DE SOL", Valor("SELECT DES_ARTI FROM PRODUCTO WHERE COD_ARTI = '" & codigo & "'"))
+        Assert.IsType(Of DBNull)(Valor("SELECT STA_INV FROM PRODUCTO WHERE COD_ARTI = '" & codigo & "'"))
         ' Ten units received elsewhere (Compras).
         Ejecutar("UPDATE PRODUCTO SET CAN_EXIS = 10 WHERE COD_ARTI = '" & codigo & "'")
 
@@ -121,9 +122,9 @@ Public Class InventarioTests
         a.btCambioGlobal.PerformClick()
         a.txtColumnPre0.Text = "10"
         a.Button1.PerformClick()
-        Assert.Equal({"Cambio Concluido"}, Cajas.Textos)
         a.btActualizarInm.PerformClick()
         MsgBoxes.Pump()
+        Assert.Equal({"Cambio Concluido", "Actualización finalizada"}, Cajas.Textos)
         Assert.Equal(110.0, CDbl(Valor("SELECT PVP_ARTI FROM PRODUCTO WHERE COD_ARTI = '0000001'")))
         Assert.Equal(100.0, CDbl(Valor("SELECT PVP_ARTI1 FROM PRODUCTO WHERE COD_ARTI = '0000001'")))
         Assert.Equal(110.0, CDbl(a.Datalista.Rows(0).Cells(2).Value))
