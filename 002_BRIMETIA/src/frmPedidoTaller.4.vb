@@ -6,6 +6,8 @@ Partial Public Class frmPedidoTaller
             DataGridView1.Enabled = True
         End If
         DataGridView1.Focus()
+        ' Focus makes the first cell current in .NET but not in Mono; it is made current here as well.
+        If DataGridView1.CurrentCell Is Nothing AndAlso DataGridView1.RowCount > 0 Then DataGridView1.CurrentCell = DataGridView1(0, 0)
         With DataGridView1
             Dim cell As DataGridViewCell = .CurrentCell
             Dim thisColumn As Integer = cell.ColumnIndex

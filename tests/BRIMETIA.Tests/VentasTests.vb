@@ -6,6 +6,8 @@ Imports BRIMETIA
 ''' <summary>
 ''' Ventas → Facturar pedidos (issue 10): an order entered in frmPedido goes to Form1 (F9), where it
 ''' is paid and invoiced on the fiscal printer (issue 7: the invoice number comes from the printer).
+''' Under Mono (issue 19): a saved order reopens for an instalment, NC Factura and NC Abonos list the
+''' document's lines, and the product search opens from Presupuesto and the customer's credit items.
 ''' </summary>
 Public Class VentasTests
     Inherits PruebaPrograma
@@ -35,14 +37,12 @@ Public Class VentasTests
 
     ''' <summary>
     ''' A new company (HKA80 fiscal printer) with one article (PVP 100, IVA 16, 10 in stock), one customer and
-    ''' one card; the user sets the printer's port and firmware in Configuración de impresora, enters an
-    ''' order for the article in Facturar pedidos and presses F9. Form1 opens modally: the work given
-    ''' runs once its dialog tick has returned, so the message boxes it raises get answered.
+    ''' one card; the user sets the printer's port and firmware in Configuración de impresora. Returns the menu.
     ''' </summary>
-    Private Sub Facturar(trabajo As Action(Of Form1))
+    Private Function Empresa() As frmMenu
         NuevaEmpresa()
         Ejecutar("INSERT INTO PRODUCTO (COD_ARTI, TIPO_PRO, DES_ARTI, PVP_ARTI, IMPUESTO, VTAS_GRAV, INVENTARIO, CAN_EXIS, CAN_VTAS, STA_INV) VALUES ('0000001', 1, 'LENTE DE SOL', 100, 16, 'S', 'I', 10, 1, 'A')",
-              "INSERT INTO DATOCLIE (CODIGO, CED_CLIE, NOMB_CLIE, APEL_CLIE, TIPO_CLIE, COD_EMP, TIPO_PRECIO) VALUES ('000000001', 'V12345678', 'ANA', 'PEREZ', 'N', '00002', 0)",
+              "INSERT INTO DATOCLIE (CODIGO, CED_CLIE, NOMB_CLIE, APEL_CLIE, DIRECC1, TIPO_CLIE, COD_EMP, TIPO_PRECIO) VALUES ('000000001', 'V12345678', 'ANA', 'PEREZ', 'LA CANDELARIA', 'N', '00002', 0)",
               "INSERT INTO SUTAR (NOM_TARJ, NOM_BANCO, COD_SUC) VALUES ('VISA', 'BANESCO', '001')")
         Dim menu = Entrar(Cajas)
         Clic(menu.rbtPrintFiscal)
@@ -51,12 +51,11 @@ Public Class VentasTests
         config.Combo3.Text = "Ver_1"
         config.Close()
         Cajas.Textos.Clear()
-        Cajas.Dialogo = Sub(f)
-                            If TypeOf f Is Form1 Then
-                                Caja = CType(f, Form1)
-                                f.BeginInvoke(New MethodInvoker(Sub() trabajo(Caja)))
-                            End If
-                        End Sub
+        Return menu
+    End Function
+
+    ''' <summary>Facturar pedidos with an order for the customer and the article entered, not yet saved.</summary>
+    Private Function Pedir(menu As frmMenu) As frmPedido
         Clic(menu.rbtOrdenes)
         Dim p = BRIMETIA.My.MyProject.Forms.frmPedido
         Escribir(p.txtCodigo, "1")
@@ -66,8 +65,36 @@ Public Class VentasTests
         grilla.EditingControl.Text = "0000001"
         GetType(frmPedido).GetMethod("ProcessCmdKey", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(p, {New Message(), Keys.Enter})
         p.CalTotaliza()
-        Soltar(p, Keys.F9)
+        Return p
+    End Function
+
+    ''' <summary>
+    ''' The order is entered and F9 pressed. Form1 opens modally: the work given runs once its dialog tick
+    ''' has returned, so the message boxes it raises get answered.
+    ''' </summary>
+    Private Sub Facturar(trabajo As Action(Of Form1))
+        Dim menu = Empresa()
+        Cajas.Dialogo = Sub(f)
+                            If TypeOf f Is Form1 Then
+                                Caja = CType(f, Form1)
+                                f.BeginInvoke(New MethodInvoker(Sub() trabajo(Caja)))
+                            End If
+                        End Sub
+        Soltar(Pedir(menu), Keys.F9)
     End Sub
+
+    ''' <summary>The order entered and saved with F10 (its printout closed), nothing paid; returns the menu.</summary>
+    Private Function Guardar() As frmMenu
+        Dim menu = Empresa()
+        Cajas.Dialogo = Sub(f) If TypeOf f Is rpOrdenes Then f.BeginInvoke(New Action(AddressOf f.Close))
+        Soltar(Pedir(menu), Keys.F10)
+        Return menu
+    End Function
+
+    ''' <summary>Code, description, quantity, price and total of each line of a return's grid.</summary>
+    Private Shared Function Lineas(nota As frmDevVtas) As String()
+        Return nota.DataGridView1.Rows.Cast(Of DataGridViewRow)().Select(Function(r) String.Join(" ", {1, 2, 3, 4, 6}.Select(Function(i) r.Cells(i).FormattedValue))).ToArray()
+    End Function
 
     ''' <summary>The card panel of Form1 with one VISA line of the given amount.</summary>
     Private Shared Sub Tarjeta(f As Form1, monto As String)
@@ -129,5 +156,105 @@ Public Class VentasTests
         Assert.Equal({"Monto de tarjetas no puede ser mayor al seleccionado", "Monto del pago seleccionado no puede mayor al saldo"}, Cajas.Textos)
         Assert.Equal(0, CInt(Valor("SELECT COUNT(*) FROM PAGOS")))
         Assert.NotEqual("C", Valor("SELECT STATUS_VTAS FROM SUORD"))
+    End Sub
+
+    ''' <summary>
+    ''' A saved order chosen in the order list reopens with its line, and F9 takes an instalment of 50 in
+    ''' cash ("Abonar"); its receipt is closed and Form1 left with Esc.
+    ''' </summary>
+    <Fact>
+    Public Sub FacturarPedido_PedidoGuardadoSeReabreYRecibeUnAbono()
+        Guardar()
+        Dim p = BRIMETIA.My.MyProject.Forms.frmPedido
+        Escribir(p.txtCodigo, "1")
+        p.cmbNroOrden.SelectedIndex = 0
+        Assert.Equal("0000001", p.DataGridView1(0, 0).Value)
+        Assert.Equal("116.00", p.txtTotal.Text)
+        Cajas.Dialogo = Sub(f)
+                            If TypeOf f Is Form1 Then
+                                Caja = CType(f, Form1)
+                                f.BeginInvoke(New MethodInvoker(Sub()
+                                                                    Caja.Combo2.Text = "Abonar"
+                                                                    Caja.txtEfe.Text = "50.00"
+                                                                    Caja.Pago.Text = "50.00"
+                                                                    Caja.btActualiza.PerformClick()
+                                                                    Soltar(Caja, Keys.Escape)
+                                                                End Sub))
+                            Else
+                                f.BeginInvoke(New Action(AddressOf f.Close))
+                            End If
+                        End Sub
+        Soltar(p, Keys.F9)
+        Assert.Empty(Cajas.Textos)
+        Assert.Equal(50.0, CDbl(Valor("SELECT SUM(MON_PAGO) FROM PAGOS WHERE COD_PAGO = '1'")))
+        Assert.Equal(66.0, CDbl(Valor("SELECT SALDO FROM SUORD")))
+        Assert.Equal("A", Valor("SELECT STATUS_VTAS FROM SUORD"))
+    End Sub
+
+    ''' <summary>With the workshop mode switched on in Configuración, its order form reopens the saved order too.</summary>
+    <Fact>
+    Public Sub FacturarPedidoTaller_PedidoGuardadoSeReabre()
+        Dim menu = Guardar()
+        Clic(menu.rbtConfiguracion)
+        Dim configuracion = BRIMETIA.My.MyProject.Forms.frmConfgurarSistema
+        configuracion.DataGridView2.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(0).Value) = "28").Cells(2).Value = "Si"
+        configuracion.btGuarda.PerformClick()
+        Cajas.Textos.Clear()
+        Clic(menu.rbtOrdenes)
+        Dim p = BRIMETIA.My.MyProject.Forms.frmPedidoTaller
+        Escribir(p.txtCodigo, "1")
+        p.cmbNroOrden.SelectedIndex = 0
+        Assert.Empty(Cajas.Textos)
+        Assert.Equal("0000001", p.DataGridView1(0, 0).Value)
+        Assert.Equal("116.00", p.txtTotal.Text)
+    End Sub
+
+    ''' <summary>NC Factura: the paid order's invoice number and Enter list the invoice's line.</summary>
+    <Fact>
+    Public Sub NCFactura_ListaLasLineasDeLaFactura()
+        Facturar(Sub(f)
+                     f.txtEfe.Text = "116.00"
+                     f.btActualiza.PerformClick()
+                 End Sub)
+        Clic(BRIMETIA.My.MyProject.Forms.frmMenu.rbtNCFactura)
+        Dim nota = BRIMETIA.My.MyProject.Forms.frmDevVtas
+        Escribir(nota.Text1, CStr(Valor("SELECT NRO_FACT FROM SUORD")))
+        Assert.Empty(Cajas.Textos)
+        Assert.Equal({"0000001 LENTE DE SOL 1 100 116"}, Lineas(nota))
+    End Sub
+
+    ''' <summary>NC Abonos: the saved order's number and Enter list its line and total.</summary>
+    <Fact>
+    Public Sub NCAbonos_ListaLasLineasDelPedido()
+        Clic(Guardar().rbtNCAbono)
+        Dim nota = BRIMETIA.My.MyProject.Forms.frmDevVtas
+        Escribir(nota.Text1, "1")
+        Assert.Empty(Cajas.Textos)
+        Assert.Equal({"0000001 LENTE DE SOL 1 100 116"}, Lineas(nota))
+        Assert.Equal("116", nota.txtneto6.Text)
+    End Sub
+
+    ''' <summary>The product button opens the product search in Presupuesto and in the customer's credit items (Clientes).</summary>
+    <Fact>
+    Public Sub BuscarProducto_AbreLaConsultaEnPresupuestoYEnLosArticulosDelCliente()
+        Dim menu = Empresa()
+        Clic(menu.rbtPresupuesto)
+        Dim presupuesto = BRIMETIA.My.MyProject.Forms.frmpresupuesto
+        Escribir(presupuesto.txtCodigo, "1")
+        presupuesto.btBusPro.PerformClick()
+        Assert.True(BRIMETIA.My.MyProject.Forms.frmconsultaInv.Visible)
+        BRIMETIA.My.MyProject.Forms.frmconsultaInv.Close()
+        Dim abierta = False
+        Cajas.Dialogo = Sub(f) f.BeginInvoke(New Action(Sub()
+                                                            CType(f, frmItemFacCred).btBusPro.PerformClick()
+                                                            abierta = BRIMETIA.My.MyProject.Forms.frmconsultaInv.Visible
+                                                            f.Close()
+                                                        End Sub))
+        Clic(menu.rbtClientes)
+        Dim cliente = BRIMETIA.My.MyProject.Forms.frmcliente
+        Escribir(cliente.txtCedula, "12345678")
+        cliente.btItemFac.PerformClick()
+        Assert.True(abierta)
+        Assert.Empty(Cajas.Textos)
     End Sub
 End Class
