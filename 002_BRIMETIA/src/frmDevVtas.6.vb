@@ -96,6 +96,8 @@ Partial Public Class frmDevVtas
                 DataGridView1.Enabled = True
             End If
             DataGridView1.Focus()
+            ' Focus makes the first visible cell current in .NET but not in Mono (column 0 is hidden here).
+            If DataGridView1.CurrentCell Is Nothing AndAlso DataGridView1.RowCount > 0 Then DataGridView1.CurrentCell = DataGridView1(1, 0)
 
             ' If the grid has no current cell, this throws and the Catch shows the error.
             Dim CurrentCellPosition = DataGridView1.CurrentCell

@@ -123,6 +123,8 @@ Partial Public Class frmDevVtas
             If Sac = True Then
                 If DataGridView1.Enabled = False Then DataGridView1.Enabled = True
                 DataGridView1.Focus()
+                ' Focus makes the first cell current in .NET but not in Mono; it is made current here as well.
+                If DataGridView1.CurrentCell Is Nothing AndAlso DataGridView1.RowCount > 0 Then DataGridView1.CurrentCell = DataGridView1(0, 0)
                 Dim celda As DataGridViewCell = DataGridView1.CurrentCell
                 Dim posX As Integer = DataGridView1.CurrentCell.ColumnIndex
                 Dim posY As Integer = DataGridView1.CurrentCell.RowIndex

@@ -117,6 +117,8 @@ Public Class frmItemFacCred
     Public Sub BusInv()
         Try
             DataGridView1.Focus()
+            ' Focus makes the first cell current in .NET but not in Mono; it is made current here as well.
+            If DataGridView1.CurrentCell Is Nothing AndAlso DataGridView1.RowCount > 0 Then DataGridView1.CurrentCell = DataGridView1(0, 0)
 
             Dim nCurrentCell As DataGridViewCell = DataGridView1.CurrentCell
             Dim nRowIndex As Integer = nCurrentCell.RowIndex

@@ -7,6 +7,8 @@ Partial Public Class frmpresupuesto
         Try
             'cambiar elfocus a la columna 0 para qu lo tome la seleccion de la celda
             DataGridView1.Focus()
+            ' Focus makes the first cell current in .NET but not in Mono; it is made current here as well.
+            If DataGridView1.CurrentCell Is Nothing AndAlso DataGridView1.RowCount > 0 Then DataGridView1.CurrentCell = DataGridView1(0, 0)
             'desviar el programa a la grilla de productos
             Dim row As Integer
             Dim col As Integer
