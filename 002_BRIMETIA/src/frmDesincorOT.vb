@@ -273,6 +273,8 @@ Public Class frmDesincorOT
 
             If Not DataGridView1.Enabled Then DataGridView1.Enabled = True
             DataGridView1.Focus()
+            ' Focus makes the first cell current in .NET but not in Mono; it is made current here as well.
+            If DataGridView1.CurrentCell Is Nothing AndAlso DataGridView1.RowCount > 0 Then DataGridView1.CurrentCell = DataGridView1(0, 0)
             CurrentCell = DataGridView1.CurrentCell
             R1 = CurrentCell.ColumnIndex
             Register = CurrentCell.RowIndex

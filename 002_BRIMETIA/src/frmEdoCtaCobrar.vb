@@ -81,6 +81,8 @@ Public Class frmEdoCtaCobrar
             Dim ds As New DataSet
 
             da.Fill(ds)
+            ' Mono's grid keeps a swapped DataView's old columns; unbound first, it takes the new ones.
+            Datalista.DataSource = Nothing
             dv.Table = ds.Tables(0)
             Datalista.DataSource = dv
 

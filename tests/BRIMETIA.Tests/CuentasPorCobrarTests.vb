@@ -1,0 +1,49 @@
+Imports Xunit
+Imports BRIMETIA
+
+''' <summary>
+''' Cuentas por Cobrar under Mono (issue 19): Estado de Cuenta switches lists and Dev. Pedidos reverses an
+''' order, on an order saved in Facturar pedidos (one LENTE DE SOL at 100 + IVA 16, nothing paid, one unit
+''' reserved).
+''' </summary>
+Public Class CuentasPorCobrarTests
+    Inherits PruebaPrograma
+
+    ''' <summary>A new company with the saved order, entered after the login (which makes the audit table); returns the menu.</summary>
+    Private Function Pedido() As frmMenu
+        NuevaEmpresa()
+        Dim menu = Entrar(Cajas)
+        Ejecutar("INSERT INTO PRODUCTO (COD_ARTI, TIPO_PRO, DES_ARTI, PVP_ARTI, IMPUESTO, VTAS_GRAV, INVENTARIO, CAN_EXIS, CAN_RESE, CAN_VTAS, STA_INV) VALUES ('0000001', 1, 'LENTE DE SOL', 100, 16, 'S', 'I', 10, 1, 1, 'A')",
+                 "INSERT INTO SUORD (COD_SUC, NRO_ORDEN, TIPO_ORDEN, FEC_ORDEN, FEC_OFREC, T_CLIENTE, NOM_CLIE, CEDULA, MON_VEN, DES_VEN, IMPUESTO, SALDO, COD_EMP, CON_VENT, NRO_CARGA, STATUS_VTAS, CLIENTE) VALUES ('001', 1, 1, GETDATE(), GETDATE(), 'N', 'ANA PEREZ', 'V12345678', 116, 0, 16, 116, '00002', 'A', 0, 'A', '000000001')",
+                 "INSERT INTO SUORD_1 (COD_SUC, TIPO_ORDEN, NRO_ORDEN, COD_ARTI, CAN_ARTI, TIP_ARTI, PVP_ARTI, P_IMPUESTO, B_IMPUESTO, TIPO_DESC, B_DESC, P_DESC, PVP_BRUTO, PVP_NETO, TIPO_PRO, DES_ARTI, TIPO_DIVI, TASA_CAMB) VALUES ('001', 1, 1, '0000001', 1, 'N', 100, 16, 16, '0', 0, 0, 100, 116, 1, 'LENTE DE SOL', 'VEB', 1)")
+        Return menu
+    End Function
+
+    ''' <summary>Estado de Cuenta opens on the pending payments and switches to the orders pending invoice, with their columns.</summary>
+    <Fact>
+    Public Sub EstadoDeCuenta_CambiaALasOrdenesPendientesPorFacturar()
+        Clic(Pedido().rbtEdoCta)
+        Dim estado = BRIMETIA.My.MyProject.Forms.frmEdoCtaCobrar
+        estado.cmbTransaccion.Text = "Ordenes Pendiente por Facturas"
+        Assert.Empty(Cajas.Textos)
+        Assert.Equal({"ORDEN", "CEDULA", "NOM_CLIE", "MON_VEN", "SALDO", "FEC_ORDEN", "FEC_OFREC", "STATUS", "NRO_ENV", "NRO_FACT", "FEC_FACT", "CONTROL"},
+                     estado.Datalista.Columns.Cast(Of DataGridViewColumn)().Select(Function(c) c.Name))
+        Assert.Equal("ANA PEREZ", estado.Datalista(2, 0).Value)
+        Assert.Equal(60, estado.Datalista.Columns(11).Width)
+    End Sub
+
+    ''' <summary>Dev. Pedidos: the order number and Enter list its line; Aceptar records it and frees its reservation.</summary>
+    <Fact>
+    Public Sub DevPedidos_ListaYDesincorporaElPedido()
+        Clic(Pedido().rbtDevOren)
+        Dim devolucion = BRIMETIA.My.MyProject.Forms.frmDesincorOT
+        devolucion.Text1.Text = "1"
+        Tecla(devolucion.Text1, ChrW(13))
+        Assert.Equal("LENTE DE SOL", devolucion.DataGridView1(1, 0).Value)
+        devolucion.btAceptar.PerformClick()
+        Assert.Equal({"Orden desincorporada satisfactoriamente"}, Cajas.Textos)
+        Assert.Equal("D", Valor("SELECT NOTACRED FROM SUORD"))
+        Assert.Equal(1.0, CDbl(Valor("SELECT CAN_ARTI FROM SUDESSO1 WHERE COD_ARTI = '0000001'")))
+        Assert.Equal(0.0, CDbl(Valor("SELECT CAN_RESE FROM PRODUCTO")))
+    End Sub
+End Class
