@@ -92,7 +92,8 @@ Partial Public Class frmCompMercancia
                             Pvp_Arti = Convert.ToDouble(row.Cells(7).Value)
                             Tipo_Pro = Convert.ToDouble(row.Cells(9).Value)
                             Cos_Tot = Cos_Uni * Can_Arti 'Costo * Cantidad en la moneda del proveedor
-                            Cos_Pun = Cos_Tot / xTasaVigen  'cost Mon del proveedor / la Tasa de la recepcion
+                            ' A receipt in local currency has no rate (0); its cost is kept as it is.
+                            If xTasaVigen <> 0 Then Cos_Pun = Cos_Tot / xTasaVigen Else Cos_Pun = Cos_Tot  'cost Mon del proveedor / la Tasa de la recepcion
                             Cant_Desc = Cos_Tot * Des_PvpArti / 100
                             If Iva_Arti <> 0 Then    ' Calculo el porcentaje x la cantidad del producto
                                 MtoIva = ((Cos_Tot * Iva_Arti) / 100)

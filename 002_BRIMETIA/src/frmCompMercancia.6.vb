@@ -4,9 +4,9 @@ Partial Public Class frmCompMercancia
 
     Sub CalTotaliza()
 
-        ' The grid must have a current cell before this runs, because its column and row are read
-        ' before the Try block.
         DataGridView1.Focus()
+        ' Focus makes the first cell current in .NET but not in Mono; it is made current here as well.
+        If DataGridView1.CurrentCell Is Nothing AndAlso DataGridView1.RowCount > 0 Then DataGridView1.CurrentCell = DataGridView1(0, 0)
         Dim oCellObj = DataGridView1.CurrentCell
         Dim xColAcceso As Integer = oCellObj.ColumnIndex
         Dim xRowAcceso As Integer = oCellObj.RowIndex

@@ -177,6 +177,8 @@ Partial Public Class frmCompMercancia
                     ActPr = False
                 ElseIf Not xProc And sCodArti <> Nothing Then
                     DataGridView1.Rows(nRow).Cells(2).ReadOnly = False
+                    ' Mono keeps a cell of a read-only column read-only; the column is opened as well.
+                    DataGridView1.Columns(2).ReadOnly = False
                     nDesc = Convert.ToDouble(DataGridView1.Rows(nRow).Cells(6).Value)
                     If cmbMoneda.Enabled = True Then cmbMoneda.Enabled = False
                     If xValueInve = "S" Then

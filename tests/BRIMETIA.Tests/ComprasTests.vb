@@ -1,0 +1,107 @@
+Imports System.Reflection
+Imports Xunit
+Imports BRIMETIA
+
+''' <summary>
+''' Compras (issues 19 and 20): a goods receipt in local currency, a new product typed in its grid, the
+''' receipt in dollars, the services receipt with foreign-currency prices and the supplier form.
+''' </summary>
+Public Class ComprasTests
+    Inherits PruebaPrograma
+
+    ''' <summary>Raises a control's protected On* event method as Windows does.</summary>
+    Private Shared Sub Evento(control As Control, metodo As String, e As EventArgs)
+        control.GetType().GetMethod(metodo, BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, {e.GetType()}, Nothing).Invoke(control, {e})
+    End Sub
+
+    ''' <summary>A value typed in a grid cell and Enter pressed, as the form's ProcessCmdKey takes it.</summary>
+    Private Shared Sub Celda(f As Form, grilla As DataGridView, columna As Integer, texto As String)
+        grilla.CurrentCell = grilla.Rows(grilla.CurrentCell.RowIndex).Cells(columna)
+        Assert.True(grilla.BeginEdit(False))
+        grilla.EditingControl.Text = texto
+        f.GetType().GetMethod("ProcessCmdKey", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {New Message(), Keys.Enter})
+    End Sub
+
+    Private Const Lente = "INSERT INTO PRODUCTO (COD_ARTI, TIPO_PRO, DES_ARTI, PVP_ARTI, COSTO, IMPUESTO, VTAS_GRAV, COMP_GRAV, INVENTARIO, CAN_EXIS, CAN_VTAS, STA_INV) VALUES ('0000001', 1, 'LENTE DE SOL', 100, 40, 16, 'S', 'S', 'I', 10, 1, 'A')"
+    Private Const Laboratorio = "INSERT INTO PROVEEDO (COD_PROV,NOM_PROV) VALUES ('00001','LABORATORIO ÓPTICO')"
+
+    ''' <summary>Compras > Mercancía opened from the menu with the supplier, invoice and control typed in.</summary>
+    Private Function Mercancia(menu As frmMenu) As frmCompMercancia
+        Clic(menu.rbtMercancia)
+        Dim c = BRIMETIA.My.MyProject.Forms.frmCompMercancia
+        c.txtCodProv.Text = "1"
+        Evento(c.txtCodProv, "OnValidated", EventArgs.Empty)
+        Cajas.Textos.Clear()
+        c.txtFactura.Text = "F-0042"
+        Evento(c.txtFactura, "OnValidated", EventArgs.Empty)
+        c.txtControl.Text = "00-0042"
+        Evento(c.txtControl, "OnValidated", EventArgs.Empty)
+        Return c
+    End Function
+
+    <Fact>
+    Public Sub CompraMercancia_EnMonedaLocalSeGuardaConExistenciaYCuentaPorPagar()
+        NuevaEmpresa()
+        Ejecutar(Lente, Laboratorio)
+        Dim menu = Entrar(Cajas)
+        Dim reportes As New List(Of Form)
+        Cajas.Dialogo = Sub(f)
+                            reportes.Add(f)
+                            f.BeginInvoke(New Action(AddressOf f.Close))
+                        End Sub
+        Dim c = Mercancia(menu)
+        Assert.Empty(Cajas.Textos)
+        c.DataGridView1.CurrentCell = c.DataGridView1(0, 0)
+        Celda(c, c.DataGridView1, 0, "0000001")
+        Celda(c, c.DataGridView1, 3, "3")
+        Celda(c, c.DataGridView1, 4, "50")
+        Assert.Equal(174.0, CDbl(c.txtTotal.Text))
+        c.btGuarda.PerformClick()
+        Assert.Equal({"Recepción ingresada de forma satisfactoria"}, Cajas.Textos)
+        Assert.Contains(reportes, Function(f) TypeOf f Is rpComprasMercancia)
+        Assert.Equal(13.0, CDbl(Valor("SELECT CAN_EXIS FROM PRODUCTO WHERE COD_ARTI = '0000001'")))
+        Assert.Equal(50.0, CDbl(Valor("SELECT COSTO FROM PRODUCTO WHERE COD_ARTI = '0000001'")))
+        Assert.Equal(150.0, CDbl(Valor("SELECT COST_MON FROM SIPED WHERE NRO_FACT = 'F-0042'")))
+        Assert.Equal(174.0, CDbl(Valor("SELECT NETO FROM CTAPAG WHERE FACTURA = 'F-0042'")))
+    End Sub
+
+    <Fact>
+    Public Sub CompraMercancia_ProductoNuevoSeDescribeEnLaGrilla()
+        NuevaEmpresa()
+        Ejecutar(Laboratorio)
+        Dim c = Mercancia(Entrar(Cajas))
+        c.DataGridView1.CurrentCell = c.DataGridView1(0, 0)
+        Celda(c, c.DataGridView1, 0, "LN-01")
+        Assert.Equal(2, c.DataGridView1.CurrentCell.ColumnIndex)
+        Celda(c, c.DataGridView1, 2, "LENTE NUEVO")
+        Assert.Equal("LENTE NUEVO", Valor("SELECT DES_ARTI FROM PRODUCTO WHERE COD_ALTER = 'LN-01'"))
+        Assert.Equal(3, c.DataGridView1.CurrentCell.ColumnIndex)
+    End Sub
+
+    <Fact>
+    Public Sub CompraMercancia_EnDolaresConvierteElCostoYLaCuentaPorPagar()
+        NuevaEmpresa()
+        Ejecutar(Lente, Laboratorio, "INSERT INTO TASACAM (MONEDA_DE, MONEDA_A, DIVISOR) VALUES ('USD', 'VEB', 4)")
+        Dim menu = Entrar(Cajas)
+        Dim reportes As New List(Of Form)
+        Cajas.Dialogo = Sub(f)
+                            reportes.Add(f)
+                            f.BeginInvoke(New Action(AddressOf f.Close))
+                        End Sub
+        Dim c = Mercancia(menu)
+        c.cmbMoneda.SelectedItem = "DOLAR"
+        Assert.Empty(Cajas.Textos)
+        Assert.Equal("Total $", c.Label12.Text)
+        Assert.Equal("Tasa a " & FormatNumber(4, 3, TriState.False), c.lblTasa.Text)
+        c.DataGridView1.CurrentCell = c.DataGridView1(0, 0)
+        Celda(c, c.DataGridView1, 0, "0000001")
+        Assert.Equal(10.0, CDbl(c.DataGridView1(4, 0).Value))
+        Celda(c, c.DataGridView1, 3, "3")
+        Celda(c, c.DataGridView1, 4, "10")
+        c.btGuarda.PerformClick()
+        Assert.Equal({"Recepción ingresada de forma satisfactoria"}, Cajas.Textos)
+        Assert.Equal(13.0, CDbl(Valor("SELECT CAN_EXIS FROM PRODUCTO WHERE COD_ARTI = '0000001'")))
+        Assert.Equal(4.0, CDbl(Valor("SELECT TASA_CAMB FROM SIPED WHERE NRO_FACT = 'F-0042'")))
+        Assert.Equal(139.2, CDbl(Valor("SELECT NETO FROM CTAPAG WHERE FACTURA = 'F-0042'")))
+    End Sub
+End Class
