@@ -96,8 +96,9 @@ Public Class frmAddCliente
         txtCedClie.Text = Nothing
         txtNomClie.Text = Nothing
         txtDirClie.Text = Nothing
-        txtTelefono1.Text = Nothing
-        txtTelefono2.Text = Nothing
+        ' The masked phone boxes take "" (a MaskedTextBox under Mono fails on Nothing).
+        txtTelefono1.Text = ""
+        txtTelefono2.Text = ""
         RadioButton1.Checked = True
         Me.Close()
     End Sub

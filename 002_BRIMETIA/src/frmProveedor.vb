@@ -119,8 +119,9 @@ Public Class frmProveedor
             txtDirProv.Text = Nothing
             txtCiudad.Text = Nothing
             txtPais.Text = Nothing
-            txtTelefono1.Text = Nothing
-            txtTelefono2.Text = Nothing
+            ' The masked phone boxes take "" (a MaskedTextBox under Mono fails on Nothing).
+            txtTelefono1.Text = ""
+            txtTelefono2.Text = ""
             txtVendedor.Text = Nothing
 
             ' These are cleared before the combos are set below, so the combo handlers refill them

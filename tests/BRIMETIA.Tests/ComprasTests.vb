@@ -104,4 +104,19 @@ Public Class ComprasTests
         Assert.Equal(4.0, CDbl(Valor("SELECT TASA_CAMB FROM SIPED WHERE NRO_FACT = 'F-0042'")))
         Assert.Equal(139.2, CDbl(Valor("SELECT NETO FROM CTAPAG WHERE FACTURA = 'F-0042'")))
     End Sub
+
+    <Fact>
+    Public Sub Proveedor_SeGuardaConSuMoneda()
+        NuevaEmpresa()
+        Dim menu = Entrar(Cajas)
+        Clic(menu.rbtproveedor)
+        Dim p = BRIMETIA.My.MyProject.Forms.frmProveedor
+        Assert.Empty(Cajas.Textos)
+        p.txtNomProv.Text = "LABORATORIO ÓPTICO"
+        p.txtCedPro.Text = "J123456789"
+        p.txtDirProv.Text = "AV. BOLÍVAR"
+        p.btAddProv.PerformClick()
+        Assert.Equal({"Registro actualizado satisfactoriamente"}, Cajas.Textos)
+        Assert.Equal("VEB", Valor("SELECT TIP_DIVISA FROM PROVEEDO WHERE COD_PROV = '00001'"))
+    End Sub
 End Class

@@ -4,7 +4,7 @@ Imports BRIMETIA
 
 ''' <summary>
 ''' The jobs of the split forms (issue 11): the pre-load of a goods receipt, the workshop order sent to
-''' payment, the budget in another currency and the customer form's keys.
+''' payment, the budget in another currency, the customer form's keys and a new customer added from an order.
 ''' </summary>
 Public Class FormulariosDivididosTests
     Inherits PruebaPrograma
@@ -161,5 +161,29 @@ Public Class FormulariosDivididosTests
         Assert.Contains(abiertos, Function(d) TypeOf d Is rpFichaCliente)
         Soltar(f, Keys.Escape)
         Assert.False(f.Visible)
+    End Sub
+
+    <Fact>
+    Public Sub Pedido_ClienteNuevoSeIncluyeYVuelveAlPedido()
+        NuevaEmpresa()
+        Ejecutar("INSERT INTO DATOCLIE (CODIGO, CED_CLIE, NOMB_CLIE, APEL_CLIE, TIPO_CLIE, COD_EMP, TIPO_PRECIO) VALUES ('000000001', 'V12345678', 'ANA', 'PEREZ', 'N', '00002', 0)")
+        Dim menu = Entrar(Cajas)
+        Clic(menu.rbtOrdenes)
+        Dim p = BRIMETIA.My.MyProject.Forms.frmPedido
+        Cajas.Textos.Clear()
+        Cajas.Dialogo = Sub(d)
+                            d.BeginInvoke(New MethodInvoker(Sub()
+                                                                Dim a = CType(d, frmAddCliente)
+                                                                a.txtCedClie.Text = "V87654321"
+                                                                a.txtNomClie.Text = "LUIS GOMEZ"
+                                                                a.txtDirClie.Text = "AV. BOLÍVAR"
+                                                                a.btAddClie.PerformClick()
+                                                                If a.Visible Then a.Close()
+                                                            End Sub))
+                        End Sub
+        Soltar(p, Keys.F4)
+        Assert.Equal({"Cliente incluido satisfactoriamente"}, Cajas.Textos)
+        Assert.Equal("000000002", p.txtCodigo.Text)
+        Assert.Equal("LUIS", Valor("SELECT NOMB_CLIE FROM DATOCLIE WHERE CODIGO = '000000002'"))
     End Sub
 End Class
