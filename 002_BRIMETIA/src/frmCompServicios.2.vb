@@ -184,7 +184,8 @@ Partial Public Class frmCompServicios
                                 xCato_Promedio = xCato_Promedio * xTasaVigen
                             End If
                         ElseIf sPVP_MonEXT = "x" Then
-                            If xTipoMenda = "x" Then
+                            ' A receipt in local currency with no rate (0) keeps its cost as it is.
+                            If xTipoMenda = "x" And xTasaVigen <> 0 Then
                                 Prod_ACost = Prod_ACost / xTasaVigen
                                 xCato_Promedio = xCato_Promedio / xTasaVigen
                             End If

@@ -124,6 +124,8 @@ Partial Public Class frmCompServicios
     Public Sub Bus_Recepcion()
 
         Me.DataGridView1.Focus()
+        ' Focus makes the first cell current in .NET but not in Mono; it is made current here as well.
+        If DataGridView1.CurrentCell Is Nothing AndAlso DataGridView1.RowCount > 0 Then DataGridView1.CurrentCell = DataGridView1(0, 0)
         Dim xCell As DataGridViewCell = Me.DataGridView1.CurrentCell
         Dim xCol As Integer = xCell.ColumnIndex
         Dim xRow As Integer = xCell.RowIndex

@@ -4,7 +4,8 @@ Imports BRIMETIA
 
 ''' <summary>
 ''' Compras (issues 19 and 20): a goods receipt in local currency, a new product typed in its grid, the
-''' receipt in dollars, the services receipt with foreign-currency prices and the supplier form.
+''' receipt in dollars, the supplier form, and the services receipt with foreign-currency prices, saved
+''' and recalled.
 ''' </summary>
 Public Class ComprasTests
     Inherits PruebaPrograma
@@ -118,5 +119,46 @@ Public Class ComprasTests
         p.btAddProv.PerformClick()
         Assert.Equal({"Registro actualizado satisfactoriamente"}, Cajas.Textos)
         Assert.Equal("VEB", Valor("SELECT TIP_DIVISA FROM PROVEEDO WHERE COD_PROV = '00001'"))
+    End Sub
+
+    <Fact>
+    Public Sub CompraServicios_ConPreciosEnDivisaSeGuardaEnMonedaLocalYSeBusca()
+        NuevaEmpresa()
+        Ejecutar(Laboratorio, "INSERT INTO PRODUCTO (COD_ARTI, TIPO_PRO, DES_ARTI, PVP_ARTI, COSTO, IMPUESTO, VTAS_GRAV, COMP_GRAV, INVENTARIO, CAN_EXIS, CAN_VTAS, STA_INV) VALUES ('9000001', 9, 'MONTAJE', 20, 5, 16, 'S', 'S', 'S', 0, 1, 'A')")
+        Dim menu = Entrar(Cajas)
+        ' Prices in foreign currency are row 22 of Configuración.
+        Clic(menu.rbtConfiguracion)
+        Dim config = BRIMETIA.My.MyProject.Forms.frmConfgurarSistema
+        config.DataGridView2.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(0).Value) = "22").Cells(2).Value = "Si"
+        config.ValidVariables()
+        config.GestionMoneda()
+        config.Close()
+        Dim reportes As New List(Of Form)
+        Cajas.Dialogo = Sub(f)
+                            reportes.Add(f)
+                            f.BeginInvoke(New Action(AddressOf f.Close))
+                        End Sub
+        Clic(menu.rbtServicio)
+        Dim s = BRIMETIA.My.MyProject.Forms.frmCompServicios
+        s.txtCodProv.Text = "1"
+        Tecla(s.txtCodProv, ChrW(13))
+        s.txtFactura.Text = "S-0007" : s.txtControl.Text = "00-0007"
+        s.DataGridView1.CurrentCell = s.DataGridView1(0, 0)
+        Celda(s, s.DataGridView1, 0, "9000001")
+        Celda(s, s.DataGridView1, 3, "2")
+        Celda(s, s.DataGridView1, 4, "30")
+        s.btGuarda.PerformClick()
+        Assert.Equal({"Recepción ingresada de forma satisfactoria"}, Cajas.Textos)
+        Assert.Contains(reportes, Function(f) TypeOf f Is rpComprasServicio)
+        Assert.Equal(30.0, CDbl(Valor("SELECT COSTO FROM PRODUCTO WHERE COD_ARTI = '9000001'")))
+        Assert.Equal(69.6, CDbl(Valor("SELECT NETO FROM CTAPAG WHERE FACTURA = 'S-0007'")))
+        ' The saved receipt is recalled by its number.
+        s.txtCodProv.Text = "1"
+        Tecla(s.txtCodProv, ChrW(13))
+        s.btBusRecep.PerformClick()
+        s.txtRecep.Text = "1"
+        s.btBusRecepcion.PerformClick()
+        Assert.Equal("MONTAJE", s.DataGridView1(2, 0).Value)
+        Assert.Equal(69.6, CDbl(s.txtTotal.Text))
     End Sub
 End Class
