@@ -146,6 +146,8 @@ Partial Public Class frmCompMercancia
     ''' </summary>
     Sub Bus_Recepcion()
         Me.DataGridView1.Focus()
+        ' Focus makes the first cell current in .NET but not in Mono; it is made current here as well.
+        If DataGridView1.CurrentCell Is Nothing AndAlso DataGridView1.RowCount > 0 Then DataGridView1.CurrentCell = DataGridView1(0, 0)
         Dim oCell As DataGridViewCell = Me.DataGridView1.CurrentCell
         Dim Col As Integer = oCell.ColumnIndex
         Dim Fil As Integer = oCell.RowIndex

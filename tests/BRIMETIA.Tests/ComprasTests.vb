@@ -3,7 +3,7 @@ Imports Xunit
 Imports BRIMETIA
 
 ''' <summary>
-''' Compras (issues 19 and 20): a goods receipt in local currency, a new product typed in its grid, the
+''' Compras (issues 19 and 20): a goods receipt in local currency, saved and recalled, a new product typed in its grid, the
 ''' receipt in dollars, the supplier form, and the services receipt with foreign-currency prices, saved
 ''' and recalled.
 ''' </summary>
@@ -41,7 +41,7 @@ Public Class ComprasTests
     End Function
 
     <Fact>
-    Public Sub CompraMercancia_EnMonedaLocalSeGuardaConExistenciaYCuentaPorPagar()
+    Public Sub CompraMercancia_EnMonedaLocalSeGuardaConExistenciaYCuentaPorPagarYSeBusca()
         NuevaEmpresa()
         Ejecutar(Lente, Laboratorio)
         Dim menu = Entrar(Cajas)
@@ -64,6 +64,14 @@ Public Class ComprasTests
         Assert.Equal(50.0, CDbl(Valor("SELECT COSTO FROM PRODUCTO WHERE COD_ARTI = '0000001'")))
         Assert.Equal(150.0, CDbl(Valor("SELECT COST_MON FROM SIPED WHERE NRO_FACT = 'F-0042'")))
         Assert.Equal(174.0, CDbl(Valor("SELECT NETO FROM CTAPAG WHERE FACTURA = 'F-0042'")))
+        ' The saved receipt is recalled by its number.
+        c.txtCodProv.Text = "1"
+        Evento(c.txtCodProv, "OnValidated", EventArgs.Empty)
+        c.btBusRecep.PerformClick()
+        c.txtRecep.Text = "1"
+        c.btBusRecepcion.PerformClick()
+        Assert.Equal("LENTE DE SOL", c.DataGridView1(2, 0).Value)
+        Assert.Equal(174.0, CDbl(c.txtTotal.Text))
     End Sub
 
     <Fact>
