@@ -3,9 +3,9 @@ Imports Xunit
 Imports BRIMETIA
 
 ''' <summary>
-''' Compras (issues 19 and 20): a goods receipt in local currency, saved and recalled, a new product typed in its grid, the
-''' receipt in dollars, the supplier form, and the services receipt with foreign-currency prices, saved
-''' and recalled.
+''' Compras (issues 19 and 20): a goods receipt in local currency, saved and recalled, a new product typed
+''' in its grid, the receipt in dollars, the supplier form, and the services receipt with foreign-currency
+''' prices, saved and recalled.
 ''' </summary>
 Public Class ComprasTests
     Inherits PruebaPrograma
@@ -32,6 +32,7 @@ Public Class ComprasTests
         Dim c = BRIMETIA.My.MyProject.Forms.frmCompMercancia
         c.txtCodProv.Text = "1"
         Evento(c.txtCodProv, "OnValidated", EventArgs.Empty)
+        ' The supplier's pre-loads are looked up in SIPEDPRE, which a new company may lack; that is not this job.
         Cajas.Textos.Clear()
         c.txtFactura.Text = "F-0042"
         Evento(c.txtFactura, "OnValidated", EventArgs.Empty)
