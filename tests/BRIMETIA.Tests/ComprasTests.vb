@@ -1,0 +1,173 @@
+Imports System.Reflection
+Imports Xunit
+Imports BRIMETIA
+
+''' <summary>
+''' Compras (issues 19 and 20): a goods receipt in local currency, saved and recalled, a new product typed
+''' in its grid, the receipt in dollars, the supplier form, and the services receipt with foreign-currency
+''' prices, saved and recalled.
+''' </summary>
+Public Class ComprasTests
+    Inherits PruebaPrograma
+
+    ''' <summary>Raises a control's protected On* event method as Windows does.</summary>
+    Private Shared Sub Evento(control As Control, metodo As String, e As EventArgs)
+        control.GetType().GetMethod(metodo, BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, {e.GetType()}, Nothing).Invoke(control, {e})
+    End Sub
+
+    ''' <summary>A value typed in a grid cell and Enter pressed, as the form's ProcessCmdKey takes it.</summary>
+    Private Shared Sub Celda(f As Form, grilla As DataGridView, columna As Integer, texto As String)
+        grilla.CurrentCell = grilla.Rows(grilla.CurrentCell.RowIndex).Cells(columna)
+        Assert.True(grilla.BeginEdit(False))
+        grilla.EditingControl.Text = texto
+        f.GetType().GetMethod("ProcessCmdKey", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {New Message(), Keys.Enter})
+    End Sub
+
+    Private Const Lente = "INSERT INTO PRODUCTO (COD_ARTI, TIPO_PRO, DES_ARTI, PVP_ARTI, COSTO, IMPUESTO, VTAS_GRAV, COMP_GRAV, INVENTARIO, CAN_EXIS, CAN_VTAS, STA_INV) VALUES ('0000001', 1, 'LENTE DE SOL', 100, 40, 16, 'S', 'S', 'I', 10, 1, 'A')"
+    Private Const Laboratorio = "INSERT INTO PROVEEDO (COD_PROV,NOM_PROV) VALUES ('00001','LABORATORIO ÓPTICO')"
+
+    ''' <summary>Compras > Mercancía opened from the menu with the supplier, invoice and control typed in.</summary>
+    Private Function Mercancia(menu As frmMenu) As frmCompMercancia
+        Clic(menu.rbtMercancia)
+        Dim c = BRIMETIA.My.MyProject.Forms.frmCompMercancia
+        c.txtCodProv.Text = "1"
+        Evento(c.txtCodProv, "OnValidated", EventArgs.Empty)
+        ' The supplier's pre-loads are looked up in SIPEDPRE, which a new company may lack; that is not this job.
+        Cajas.Textos.Clear()
+        c.txtFactura.Text = "F-0042"
+        Evento(c.txtFactura, "OnValidated", EventArgs.Empty)
+        c.txtControl.Text = "00-0042"
+        Evento(c.txtControl, "OnValidated", EventArgs.Empty)
+        Return c
+    End Function
+
+    <Fact>
+    Public Sub CompraMercancia_EnMonedaLocalSeGuardaConExistenciaYCuentaPorPagarYSeBusca()
+        NuevaEmpresa()
+        Ejecutar(Lente, Laboratorio)
+        Dim menu = Entrar(Cajas)
+        Dim reportes As New List(Of Form)
+        Cajas.Dialogo = Sub(f)
+                            reportes.Add(f)
+                            f.BeginInvoke(New Action(AddressOf f.Close))
+                        End Sub
+        Dim c = Mercancia(menu)
+        Assert.Empty(Cajas.Textos)
+        c.DataGridView1.CurrentCell = c.DataGridView1(0, 0)
+        Celda(c, c.DataGridView1, 0, "0000001")
+        Celda(c, c.DataGridView1, 3, "3")
+        Celda(c, c.DataGridView1, 4, "50")
+        Assert.Equal(174.0, CDbl(c.txtTotal.Text))
+        c.btGuarda.PerformClick()
+        Assert.Equal({"Recepción ingresada de forma satisfactoria"}, Cajas.Textos)
+        Assert.Contains(reportes, Function(f) TypeOf f Is rpComprasMercancia)
+        Assert.Equal(13.0, CDbl(Valor("SELECT CAN_EXIS FROM PRODUCTO WHERE COD_ARTI = '0000001'")))
+        Assert.Equal(50.0, CDbl(Valor("SELECT COSTO FROM PRODUCTO WHERE COD_ARTI = '0000001'")))
+        Assert.Equal(150.0, CDbl(Valor("SELECT COST_MON FROM SIPED WHERE NRO_FACT = 'F-0042'")))
+        Assert.Equal(174.0, CDbl(Valor("SELECT NETO FROM CTAPAG WHERE FACTURA = 'F-0042'")))
+        ' The saved receipt is recalled by its number.
+        c.txtCodProv.Text = "1"
+        Evento(c.txtCodProv, "OnValidated", EventArgs.Empty)
+        c.btBusRecep.PerformClick()
+        c.txtRecep.Text = "1"
+        c.btBusRecepcion.PerformClick()
+        Assert.Equal("LENTE DE SOL", c.DataGridView1(2, 0).Value)
+        Assert.Equal(174.0, CDbl(c.txtTotal.Text))
+    End Sub
+
+    <Fact>
+    Public Sub CompraMercancia_ProductoNuevoSeDescribeEnLaGrilla()
+        NuevaEmpresa()
+        Ejecutar(Laboratorio)
+        Dim c = Mercancia(Entrar(Cajas))
+        c.DataGridView1.CurrentCell = c.DataGridView1(0, 0)
+        Celda(c, c.DataGridView1, 0, "LN-01")
+        Assert.Equal(2, c.DataGridView1.CurrentCell.ColumnIndex)
+        Celda(c, c.DataGridView1, 2, "LENTE NUEVO")
+        Assert.Equal("LENTE NUEVO", Valor("SELECT DES_ARTI FROM PRODUCTO WHERE COD_ALTER = 'LN-01'"))
+        Assert.Equal(3, c.DataGridView1.CurrentCell.ColumnIndex)
+    End Sub
+
+    <Fact>
+    Public Sub CompraMercancia_EnDolaresConvierteElCostoYLaCuentaPorPagar()
+        NuevaEmpresa()
+        Ejecutar(Lente, Laboratorio, "INSERT INTO TASACAM (MONEDA_DE, MONEDA_A, DIVISOR) VALUES ('USD', 'VEB', 4)")
+        Dim menu = Entrar(Cajas)
+        Dim reportes As New List(Of Form)
+        Cajas.Dialogo = Sub(f)
+                            reportes.Add(f)
+                            f.BeginInvoke(New Action(AddressOf f.Close))
+                        End Sub
+        Dim c = Mercancia(menu)
+        c.cmbMoneda.SelectedItem = "DOLAR"
+        Assert.Empty(Cajas.Textos)
+        Assert.Equal("Total $", c.Label12.Text)
+        Assert.Equal("Tasa a " & FormatNumber(4, 3, TriState.False), c.lblTasa.Text)
+        c.DataGridView1.CurrentCell = c.DataGridView1(0, 0)
+        Celda(c, c.DataGridView1, 0, "0000001")
+        Assert.Equal(10.0, CDbl(c.DataGridView1(4, 0).Value))
+        Celda(c, c.DataGridView1, 3, "3")
+        Celda(c, c.DataGridView1, 4, "10")
+        c.btGuarda.PerformClick()
+        Assert.Equal({"Recepción ingresada de forma satisfactoria"}, Cajas.Textos)
+        Assert.Equal(13.0, CDbl(Valor("SELECT CAN_EXIS FROM PRODUCTO WHERE COD_ARTI = '0000001'")))
+        Assert.Equal(4.0, CDbl(Valor("SELECT TASA_CAMB FROM SIPED WHERE NRO_FACT = 'F-0042'")))
+        Assert.Equal(139.2, CDbl(Valor("SELECT NETO FROM CTAPAG WHERE FACTURA = 'F-0042'")))
+    End Sub
+
+    <Fact>
+    Public Sub Proveedor_SeGuardaConSuMoneda()
+        NuevaEmpresa()
+        Dim menu = Entrar(Cajas)
+        Clic(menu.rbtproveedor)
+        Dim p = BRIMETIA.My.MyProject.Forms.frmProveedor
+        Assert.Empty(Cajas.Textos)
+        p.txtNomProv.Text = "LABORATORIO ÓPTICO"
+        p.txtCedPro.Text = "J123456789"
+        p.txtDirProv.Text = "AV. BOLÍVAR"
+        p.btAddProv.PerformClick()
+        Assert.Equal({"Registro actualizado satisfactoriamente"}, Cajas.Textos)
+        Assert.Equal("VEB", Valor("SELECT TIP_DIVISA FROM PROVEEDO WHERE COD_PROV = '00001'"))
+    End Sub
+
+    <Fact>
+    Public Sub CompraServicios_ConPreciosEnDivisaSeGuardaEnMonedaLocalYSeBusca()
+        NuevaEmpresa()
+        Ejecutar(Laboratorio, "INSERT INTO PRODUCTO (COD_ARTI, TIPO_PRO, DES_ARTI, PVP_ARTI, COSTO, IMPUESTO, VTAS_GRAV, COMP_GRAV, INVENTARIO, CAN_EXIS, CAN_VTAS, STA_INV) VALUES ('9000001', 9, 'MONTAJE', 20, 5, 16, 'S', 'S', 'S', 0, 1, 'A')")
+        Dim menu = Entrar(Cajas)
+        ' Prices in foreign currency are row 22 of Configuración.
+        Clic(menu.rbtConfiguracion)
+        Dim config = BRIMETIA.My.MyProject.Forms.frmConfgurarSistema
+        config.DataGridView2.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(0).Value) = "22").Cells(2).Value = "Si"
+        config.ValidVariables()
+        config.GestionMoneda()
+        config.Close()
+        Dim reportes As New List(Of Form)
+        Cajas.Dialogo = Sub(f)
+                            reportes.Add(f)
+                            f.BeginInvoke(New Action(AddressOf f.Close))
+                        End Sub
+        Clic(menu.rbtServicio)
+        Dim s = BRIMETIA.My.MyProject.Forms.frmCompServicios
+        s.txtCodProv.Text = "1"
+        Tecla(s.txtCodProv, ChrW(13))
+        s.txtFactura.Text = "S-0007" : s.txtControl.Text = "00-0007"
+        s.DataGridView1.CurrentCell = s.DataGridView1(0, 0)
+        Celda(s, s.DataGridView1, 0, "9000001")
+        Celda(s, s.DataGridView1, 3, "2")
+        Celda(s, s.DataGridView1, 4, "30")
+        s.btGuarda.PerformClick()
+        Assert.Equal({"Recepción ingresada de forma satisfactoria"}, Cajas.Textos)
+        Assert.Contains(reportes, Function(f) TypeOf f Is rpComprasServicio)
+        Assert.Equal(30.0, CDbl(Valor("SELECT COSTO FROM PRODUCTO WHERE COD_ARTI = '9000001'")))
+        Assert.Equal(69.6, CDbl(Valor("SELECT NETO FROM CTAPAG WHERE FACTURA = 'S-0007'")))
+        ' The saved receipt is recalled by its number.
+        s.txtCodProv.Text = "1"
+        Tecla(s.txtCodProv, ChrW(13))
+        s.btBusRecep.PerformClick()
+        s.txtRecep.Text = "1"
+        s.btBusRecepcion.PerformClick()
+        Assert.Equal("MONTAJE", s.DataGridView1(2, 0).Value)
+        Assert.Equal(69.6, CDbl(s.txtTotal.Text))
+    End Sub
+End Class
