@@ -4,7 +4,7 @@ set -uo pipefail
 cd "$(dirname "$0")"
 dotnet build BRIMETIA.slnx -nologo -v q || exit 1
 cp "$(dotnet nuget locals global-packages -l | sed 's/^global-packages: //')"/xunit.runner.console/2.9.3/tools/net48/* bin/
-cd bin
+cd bin && rm -f tests.xml
 LANG=es_VE.UTF-8 MONO_IOMAP=all PATH="$PWD/stubs-path:$PATH" xvfb-run -a -s "-screen 0 1280x1024x24" \
   mono xunit.console.exe BRIMETIA.Tests.exe -noshadow -xml tests.xml
 rc=$?

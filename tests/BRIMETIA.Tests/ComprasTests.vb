@@ -10,19 +10,6 @@ Imports BRIMETIA
 Public Class ComprasTests
     Inherits PruebaPrograma
 
-    ''' <summary>Raises a control's protected On* event method as Windows does.</summary>
-    Private Shared Sub Evento(control As Control, metodo As String, e As EventArgs)
-        control.GetType().GetMethod(metodo, BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, {e.GetType()}, Nothing).Invoke(control, {e})
-    End Sub
-
-    ''' <summary>A value typed in a grid cell and Enter pressed, as the form's ProcessCmdKey takes it.</summary>
-    Private Shared Sub Celda(f As Form, grilla As DataGridView, columna As Integer, texto As String)
-        grilla.CurrentCell = grilla.Rows(grilla.CurrentCell.RowIndex).Cells(columna)
-        Assert.True(grilla.BeginEdit(False))
-        grilla.EditingControl.Text = texto
-        f.GetType().GetMethod("ProcessCmdKey", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {New Message(), Keys.Enter})
-    End Sub
-
     Private Const Lente = "INSERT INTO PRODUCTO (COD_ARTI, TIPO_PRO, DES_ARTI, PVP_ARTI, COSTO, IMPUESTO, VTAS_GRAV, COMP_GRAV, INVENTARIO, CAN_EXIS, CAN_VTAS, STA_INV) VALUES ('0000001', 1, 'LENTE DE SOL', 100, 40, 16, 'S', 'S', 'I', 10, 1, 'A')"
     Private Const Laboratorio = "INSERT INTO PROVEEDO (COD_PROV,NOM_PROV) VALUES ('00001','LABORATORIO ÓPTICO')"
 
@@ -54,9 +41,9 @@ Public Class ComprasTests
         Dim c = Mercancia(menu)
         Assert.Empty(Cajas.Textos)
         c.DataGridView1.CurrentCell = c.DataGridView1(0, 0)
-        Celda(c, c.DataGridView1, 0, "0000001")
-        Celda(c, c.DataGridView1, 3, "3")
-        Celda(c, c.DataGridView1, 4, "50")
+        Celda(c, c.DataGridView1, 0, 0, "0000001")
+        Celda(c, c.DataGridView1, 0, 3, "3")
+        Celda(c, c.DataGridView1, 0, 4, "50")
         Assert.Equal(174.0, CDbl(c.txtTotal.Text))
         c.btGuarda.PerformClick()
         Assert.Equal({"Recepción ingresada de forma satisfactoria"}, Cajas.Textos)
@@ -81,9 +68,9 @@ Public Class ComprasTests
         Ejecutar(Laboratorio)
         Dim c = Mercancia(Entrar(Cajas))
         c.DataGridView1.CurrentCell = c.DataGridView1(0, 0)
-        Celda(c, c.DataGridView1, 0, "LN-01")
+        Celda(c, c.DataGridView1, 0, 0, "LN-01")
         Assert.Equal(2, c.DataGridView1.CurrentCell.ColumnIndex)
-        Celda(c, c.DataGridView1, 2, "LENTE NUEVO")
+        Celda(c, c.DataGridView1, 0, 2, "LENTE NUEVO")
         Assert.Equal("LENTE NUEVO", Valor("SELECT DES_ARTI FROM PRODUCTO WHERE COD_ALTER = 'LN-01'"))
         Assert.Equal(3, c.DataGridView1.CurrentCell.ColumnIndex)
     End Sub
@@ -104,10 +91,10 @@ Public Class ComprasTests
         Assert.Equal("Total $", c.Label12.Text)
         Assert.Equal("Tasa a " & FormatNumber(4, 3, TriState.False), c.lblTasa.Text)
         c.DataGridView1.CurrentCell = c.DataGridView1(0, 0)
-        Celda(c, c.DataGridView1, 0, "0000001")
+        Celda(c, c.DataGridView1, 0, 0, "0000001")
         Assert.Equal(10.0, CDbl(c.DataGridView1(4, 0).Value))
-        Celda(c, c.DataGridView1, 3, "3")
-        Celda(c, c.DataGridView1, 4, "10")
+        Celda(c, c.DataGridView1, 0, 3, "3")
+        Celda(c, c.DataGridView1, 0, 4, "10")
         c.btGuarda.PerformClick()
         Assert.Equal({"Recepción ingresada de forma satisfactoria"}, Cajas.Textos)
         Assert.Equal(13.0, CDbl(Valor("SELECT CAN_EXIS FROM PRODUCTO WHERE COD_ARTI = '0000001'")))
@@ -149,21 +136,19 @@ Public Class ComprasTests
                         End Sub
         Clic(menu.rbtServicio)
         Dim s = BRIMETIA.My.MyProject.Forms.frmCompServicios
-        s.txtCodProv.Text = "1"
-        Tecla(s.txtCodProv, ChrW(13))
+        Escribir(s.txtCodProv, "1")
         s.txtFactura.Text = "S-0007" : s.txtControl.Text = "00-0007"
         s.DataGridView1.CurrentCell = s.DataGridView1(0, 0)
-        Celda(s, s.DataGridView1, 0, "9000001")
-        Celda(s, s.DataGridView1, 3, "2")
-        Celda(s, s.DataGridView1, 4, "30")
+        Celda(s, s.DataGridView1, 0, 0, "9000001")
+        Celda(s, s.DataGridView1, 0, 3, "2")
+        Celda(s, s.DataGridView1, 0, 4, "30")
         s.btGuarda.PerformClick()
         Assert.Equal({"Recepción ingresada de forma satisfactoria"}, Cajas.Textos)
         Assert.Contains(reportes, Function(f) TypeOf f Is rpComprasServicio)
         Assert.Equal(30.0, CDbl(Valor("SELECT COSTO FROM PRODUCTO WHERE COD_ARTI = '9000001'")))
         Assert.Equal(69.6, CDbl(Valor("SELECT NETO FROM CTAPAG WHERE FACTURA = 'S-0007'")))
         ' The saved receipt is recalled by its number.
-        s.txtCodProv.Text = "1"
-        Tecla(s.txtCodProv, ChrW(13))
+        Escribir(s.txtCodProv, "1")
         s.btBusRecep.PerformClick()
         s.txtRecep.Text = "1"
         s.btBusRecepcion.PerformClick()

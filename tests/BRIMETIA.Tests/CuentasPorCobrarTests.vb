@@ -37,8 +37,7 @@ Public Class CuentasPorCobrarTests
     Public Sub DevPedidos_ListaYDesincorporaElPedido()
         Clic(Pedido().rbtDevOren)
         Dim devolucion = BRIMETIA.My.MyProject.Forms.frmDesincorOT
-        devolucion.Text1.Text = "1"
-        Tecla(devolucion.Text1, ChrW(13))
+        Escribir(devolucion.Text1, "1")
         Assert.Equal("LENTE DE SOL", devolucion.DataGridView1(1, 0).Value)
         devolucion.btAceptar.PerformClick()
         Assert.Equal({"Orden desincorporada satisfactoriamente"}, Cajas.Textos)

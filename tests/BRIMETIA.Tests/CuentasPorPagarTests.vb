@@ -36,8 +36,7 @@ Public Class CuentasPorPagarTests
                 f.Combo5.SelectedIndex = 0
                 f.Combo2.SelectedIndex = 0
                 f.Text2.Text = "REC-1"
-                f.Text3.Text = "1200"
-                Tecla(f.Text3, ChrW(13))
+                Escribir(f.Text3, "1200")
                 mostrado = f.Text3.Text
                 f.btGuarda.PerformClick()
                 f.Text1.Text = "1"
@@ -69,8 +68,7 @@ Public Class CuentasPorPagarTests
               "INSERT INTO PARCHEQ VALUES ('001',600,40,100,80,100,110,100,140,300,140,300,170,10,10,10,10,10,10)")
         AlAbrir(Of frmOrdenPago)(
             Sub(f)
-                f.Text1.Text = "1"
-                Tecla(f.Text1, ChrW(13))
+                Escribir(f.Text1, "1")
                 f.Combo3.Text = "Cheque"
                 f.Combo1.Text = "BANCO DE VENEZUELA"
                 f.Combo2.SelectedIndex = 0

@@ -38,15 +38,10 @@ Public Class FormulariosDivididosMenuTests
         Cajas.Dialogo = Sub(f) f.BeginInvoke(New Action(AddressOf f.Close))
         Clic(menu.rbtPresupuesto)
         Dim p = BRIMETIA.My.MyProject.Forms.frmpresupuesto
-        p.txtCodigo.Text = "1"
-        Tecla(p.txtCodigo, ChrW(13))
+        Escribir(p.txtCodigo, "1")
         Assert.StartsWith("00002-", p.cmdVendedor.Text)
         p.cmdVendedor.SelectedItem = p.cmdVendedor.Items.Cast(Of String)().First(Function(v) v.StartsWith("00001-"))
-        Dim grilla = p.DataGridView1
-        grilla.CurrentCell = grilla.Rows(0).Cells(0)
-        grilla.BeginEdit(False)
-        grilla.EditingControl.Text = "0000001"
-        GetType(frmpresupuesto).GetMethod("ProcessCmdKey", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(p, {New Message(), Keys.Enter})
+        Celda(p, p.DataGridView1, 0, 0, "0000001")
         p.btGuarda.PerformClick()
         Assert.Equal("00001", Valor("SELECT COD_EMP FROM SUPRE"))
     End Sub

@@ -17,19 +17,6 @@ Public Class FormulariosDivididosTests
         MyBase.Dispose()
     End Sub
 
-    ''' <summary>Raises a control's protected On* event method as Windows does.</summary>
-    Private Shared Sub Evento(control As Control, metodo As String, e As EventArgs)
-        control.GetType().GetMethod(metodo, BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, {e.GetType()}, Nothing).Invoke(control, {e})
-    End Sub
-
-    ''' <summary>An article typed in the grid's first cell and Enter pressed, as the form's ProcessCmdKey takes it.</summary>
-    Private Shared Sub Articulo(f As Form, grilla As DataGridView, codigo As String)
-        grilla.CurrentCell = grilla.Rows(0).Cells(0)
-        grilla.BeginEdit(False)
-        grilla.EditingControl.Text = codigo
-        f.GetType().GetMethod("ProcessCmdKey", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {New Message(), Keys.Enter})
-    End Sub
-
     Private Const Lente = "INSERT INTO PRODUCTO (COD_ARTI, TIPO_PRO, DES_ARTI, PVP_ARTI, IMPUESTO, VTAS_GRAV, INVENTARIO, CAN_EXIS, CAN_VTAS, STA_INV) VALUES ('0000001', 1, 'LENTE DE SOL', 100, 16, 'S', 'I', 10, 1, 'A')"
 
     <Fact>
@@ -107,10 +94,9 @@ Public Class FormulariosDivididosTests
         Clic(menu.rbtOrdenes)
         Dim p = BRIMETIA.My.MyProject.Forms.frmPedidoTaller
         Esperar(Function() p.Visible)
-        p.txtCodigo.Text = "1"
-        Tecla(p.txtCodigo, ChrW(13))
+        Escribir(p.txtCodigo, "1")
         p.txtCodPlaca.Text = "AB123CD" : p.txtpoliza.Text = "P-77"
-        Articulo(p, p.DataGridView1, "0000001")
+        Celda(p, p.DataGridView1, 0, 0, "0000001")
         p.CalTotaliza()
         Soltar(p, Keys.F9)
         Esperar(Function() total IsNot Nothing)
@@ -131,7 +117,7 @@ Public Class FormulariosDivididosTests
         p.cmbMoneda.SelectedItem = "DOLAR"
         Assert.Equal("Total $", p.Label12.Text)
         Assert.Equal("Tasa a " & FormatNumber(4, 3, TriState.False), p.lblTasa.Text)
-        Articulo(p, p.DataGridView1, "0000001")
+        Celda(p, p.DataGridView1, 0, 0, "0000001")
         Assert.Equal(25.0, CDbl(p.DataGridView1.Rows(0).Cells(4).Value))
     End Sub
 

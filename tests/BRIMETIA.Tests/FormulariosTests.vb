@@ -224,8 +224,7 @@ Public Class FormulariosTests
         Dim marcas As String() = Nothing
         AlAbrir(Sub(f)
                             Dim a = CType(f, frmAsistencia)
-                            a.txtCodEmp.Text = "1"
-                            Tecla(a.txtCodEmp, ChrW(13))
+                            Escribir(a.txtCodEmp, "1")
                             a.btGuarda.PerformClick()
                             marcas = {a.Horas0.Text, a.Horas1.Text, a.Horas2.Text, a.Horas3.Text}
                             a.btSalir.PerformClick()
@@ -279,10 +278,8 @@ Public Class FormulariosTests
         Dim fila As Object() = Nothing
         AlAbrir(Sub(f)
                             Dim d = CType(f, frmDevolucionProv)
-                            d.txtCodProv.Text = "00001"
-                            Tecla(d.txtCodProv, ChrW(13))
-                            d.txtFactura.Text = "F-100"
-                            Tecla(d.txtFactura, ChrW(13))
+                            Escribir(d.txtCodProv, "00001")
+                            Escribir(d.txtFactura, "F-100")
                             d.DataGridView1.CurrentCell = d.DataGridView1.Rows(0).Cells(1)
                             GetType(DataGridView).GetMethod("OnCellClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(d.DataGridView1, {New DataGridViewCellEventArgs(1, 0)})
                             Dim c = BRIMETIA.My.MyProject.Forms.frmConsultaFacProv

@@ -12,20 +12,6 @@ Public Class InventarioTests
 
     Private Const Producto As String = "INSERT INTO PRODUCTO (COD_ARTI, TIPO_PRO, DES_ARTI, COSTO, PVP_ARTI, PVP_ARTI1, PVP_ARTI2, PVP_ARTI3, IMPUESTO, VTAS_GRAV, INVENTARIO, CAN_EXIS, CAN_RESE, CAN_VTAS, STA_INV, COD_PROV) VALUES ('0000001', 1, 'LENTE DE SOL', 20, 100, 100, 100, 100, 16, 'S', 'I', 10, 0, 1, 'A', '00001')"
 
-    ''' <summary>A value typed in a grid cell and Enter pressed, as the form's ProcessCmdKey takes it.</summary>
-    Private Shared Sub Escribir(f As Form, grilla As DataGridView, fila As Integer, columna As Integer, texto As String)
-        grilla.CurrentCell = grilla.Rows(fila).Cells(columna)
-        grilla.BeginEdit(False)
-        grilla.EditingControl.Text = texto
-        f.GetType().GetMethod("ProcessCmdKey", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {New Message(), Keys.Enter})
-    End Sub
-
-    ''' <summary>A number typed in a box and Enter pressed.</summary>
-    Private Shared Sub Teclear(caja As Control, texto As String)
-        caja.Text = texto
-        Tecla(caja, ChrW(13))
-    End Sub
-
     <Fact>
     Public Sub Ajustes_GuardaElAjusteYLoRecuperaPorSuNumero()
         NuevaEmpresa()
@@ -35,12 +21,12 @@ Public Class InventarioTests
         Clic(menu.rbtAjustes)
         Dim a = BRIMETIA.My.MyProject.Forms.frmAjusteInv
         Dim numero = a.txtDocumen.Text
-        Escribir(a, a.DataGridView1, 0, 0, "0000001")
-        Escribir(a, a.DataGridView1, 0, 3, "5")
+        Celda(a, a.DataGridView1, 0, 0, "0000001")
+        Celda(a, a.DataGridView1, 0, 3, "5")
         a.btGuarda.PerformClick()
         Assert.Equal(15.0, CDbl(Valor("SELECT CAN_EXIS FROM PRODUCTO WHERE COD_ARTI = '0000001'")))
 
-        Teclear(a.txtDocumen, numero)
+        Escribir(a.txtDocumen, numero)
         Assert.Empty(Cajas.Textos)
         Assert.Equal("0000001", a.DataGridView1.Rows(0).Cells(0).Value)
         Assert.Equal(5.0, CDbl(a.DataGridView1.Rows(0).Cells(3).Value))
@@ -55,11 +41,11 @@ Public Class InventarioTests
         Cajas.Dialogo = Sub(f) f.BeginInvoke(New Action(AddressOf f.Close))
         Clic(menu.rbtProducto)
         Dim p = BRIMETIA.My.MyProject.Forms.frmActProducto
-        Teclear(p.txtCodProv, "1")
-        Teclear(p.txtCodAlmacen, "1")
+        Escribir(p.txtCodProv, "1")
+        Escribir(p.txtCodAlmacen, "1")
         Dim codigo = p.txtCodArticulo.Text
         p.txtDescripcion.Text = "LENTE DE SOL"
-        Teclear(p.txtCosto, "20")
+        Escribir(p.txtCosto, "20")
         p.btGuarda.PerformClick()
         Assert.Equal("LENTE DE SOL", Valor("SELECT DES_ARTI FROM PRODUCTO WHERE COD_ARTI = '" & codigo & "'"))
         Assert.IsType(Of DBNull)(Valor("SELECT STA_INV FROM PRODUCTO WHERE COD_ARTI = '" & codigo & "'"))
@@ -70,13 +56,13 @@ Public Class InventarioTests
         Dim s = BRIMETIA.My.MyProject.Forms.frmSalidasInventario
         Dim numero = s.txtDocumen.Text
         s.cmbMotivo.SelectedIndex = s.cmbMotivo.FindStringExact("OBSEQUIO")
-        Escribir(s, s.DataGridView1, 0, 0, codigo)
-        Escribir(s, s.DataGridView1, 0, 3, "3")
+        Celda(s, s.DataGridView1, 0, 0, codigo)
+        Celda(s, s.DataGridView1, 0, 3, "3")
         s.btGuarda.PerformClick()
         Assert.Equal(7.0, CDbl(Valor("SELECT CAN_EXIS FROM PRODUCTO WHERE COD_ARTI = '" & codigo & "'")))
         Assert.Equal(3.0, CDbl(Valor("SELECT CANTIDAD FROM SALIDA_1 WHERE COD_ARTI = '" & codigo & "'")))
 
-        Teclear(s.txtDocumen, numero)
+        Escribir(s.txtDocumen, numero)
         Assert.Equal(codigo, s.DataGridView1.Rows(0).Cells(0).Value)
         Assert.Equal("OBSEQUIO", s.cmbMotivo.Text)
         Assert.Empty(Cajas.Textos)
@@ -94,14 +80,14 @@ Public Class InventarioTests
         Application.OpenForms.OfType(Of frmDepositoInv)().Single().btRecibir.PerformClick()
         Dim e = BRIMETIA.My.MyProject.Forms.frmEntradasInventario
         Dim numero = e.txtDocumen.Text
-        Teclear(e.txtCodOpcMot, "1")
-        Escribir(e, e.DataGridView1, 0, 0, "0000001")
-        Escribir(e, e.DataGridView1, 0, 3, "2")
+        Escribir(e.txtCodOpcMot, "1")
+        Celda(e, e.DataGridView1, 0, 0, "0000001")
+        Celda(e, e.DataGridView1, 0, 3, "2")
         e.btGuarda.PerformClick()
         Assert.Equal(12.0, CDbl(Valor("SELECT CAN_EXIS FROM PRODUCTO WHERE COD_ARTI = '0000001'")))
         Assert.Equal(3.0, CDbl(Valor("SELECT CAN_EXIS FROM DEPOSITOS WHERE COD_ARTI = '0000001'")))
 
-        Teclear(e.txtDocumen, numero)
+        Escribir(e.txtDocumen, numero)
         Assert.Equal("0000001", e.DataGridView1.Rows(0).Cells(0).Value)
         Assert.Equal("DEPOSITO CENTRAL", e.txtDescripcion.Text)
         Assert.Empty(Cajas.Textos)

@@ -67,6 +67,25 @@ Public Module Programa
         control.GetType().GetMethod("OnKeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(control, {New KeyPressEventArgs(caracter)})
     End Sub
 
+    ''' <summary>A text typed in a box and Enter pressed.</summary>
+    Public Sub Escribir(control As Control, texto As String)
+        control.Text = texto
+        Tecla(control, ChrW(13))
+    End Sub
+
+    ''' <summary>A value typed in a grid cell and Enter pressed, as the form's ProcessCmdKey takes it.</summary>
+    Public Sub Celda(f As Form, grilla As DataGridView, fila As Integer, columna As Integer, texto As String)
+        grilla.CurrentCell = grilla.Rows(fila).Cells(columna)
+        grilla.BeginEdit(False)
+        grilla.EditingControl.Text = texto
+        f.GetType().GetMethod("ProcessCmdKey", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, {New Message(), Keys.Enter})
+    End Sub
+
+    ''' <summary>Raises a control's protected On* event method as Windows does.</summary>
+    Public Sub Evento(control As Control, metodo As String, e As EventArgs)
+        control.GetType().GetMethod(metodo, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance, Nothing, {e.GetType()}, Nothing).Invoke(control, {e})
+    End Sub
+
     ''' <summary>A key released on a form, as the keyboard raises it (the forms' KeyUp shortcuts).</summary>
     Public Sub Soltar(f As Form, tecla As Keys)
         GetType(Control).GetMethod("OnKeyUp", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, {New KeyEventArgs(tecla)})

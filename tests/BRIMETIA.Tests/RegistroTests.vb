@@ -56,19 +56,6 @@ Public Class InstalacionNuevaTests
     Private Const Lente = "INSERT INTO PRODUCTO (COD_ARTI, TIPO_PRO, DES_ARTI, PVP_ARTI, IMPUESTO, VTAS_GRAV, INVENTARIO, CAN_EXIS, CAN_VTAS, STA_INV, COST_PROM, FABRI_CASA, COD_PROV) VALUES ('0000001', 1, 'LENTE DE SOL', 100, 16, 'S', 'I', 10, 1, 'A', 40, '01', '00001')"
     Private Const Cliente = "INSERT INTO DATOCLIE (CODIGO, CED_CLIE, NOMB_CLIE, APEL_CLIE, TIPO_CLIE, COD_EMP, TIPO_PRECIO, NOMB_RESP, CED_RESP, DIAS_CREDITO) VALUES ('000000001', 'J123456789', 'OPTICA', 'CENTRO', 'J', '00002', 0, 'ANA PEREZ', 'V12345678', 30)"
 
-    Private Shared Sub Escribir(control As Control, texto As String)
-        control.Text = texto
-        Tecla(control, ChrW(13))
-    End Sub
-
-    ''' <summary>An article typed in the grid's first cell and Enter pressed, as the form's ProcessCmdKey takes it.</summary>
-    Private Shared Sub Articulo(f As Form, grilla As DataGridView, codigo As String)
-        grilla.CurrentCell = grilla.Rows(0).Cells(0)
-        grilla.BeginEdit(False)
-        grilla.EditingControl.Text = codigo
-        f.GetType().GetMethod("ProcessCmdKey", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, {New Message(), Keys.Enter})
-    End Sub
-
     <Fact>
     Public Sub Iva_ImpresorasYLaCajaLeenElIGTFDeLaInstalacion()
         NuevaEmpresa(conIGTF:=True)
@@ -90,7 +77,7 @@ Public Class InstalacionNuevaTests
         Clic(menu.rbtOrdenes)
         Dim p = BRIMETIA.My.MyProject.Forms.frmPedido
         Escribir(p.txtCodigo, "1")
-        Articulo(p, p.DataGridView1, "0000001")
+        Celda(p, p.DataGridView1, 0, 0, "0000001")
         p.CalTotaliza()
         Soltar(p, Keys.F9)
         Esperar(Function() igtf IsNot Nothing)
@@ -142,7 +129,7 @@ Public Class InstalacionNuevaTests
         Clic(menu.rbtPresupuesto)
         Dim p = BRIMETIA.My.MyProject.Forms.frmpresupuesto
         Escribir(p.txtCodigo, "1")
-        Articulo(p, p.DataGridView1, "0000001")
+        Celda(p, p.DataGridView1, 0, 0, "0000001")
         p.btGuarda.PerformClick()
         Assert.Equal(1.0, CDbl(Valor("SELECT COUNT(*) FROM SUPRE_1")))
         Assert.Empty(Cajas.Textos)
@@ -157,7 +144,7 @@ Public Class InstalacionNuevaTests
         Clic(menu.rbtMercancia)
         Dim c = BRIMETIA.My.MyProject.Forms.frmCompMercancia
         c.txtCodProv.Text = "1"
-        c.txtCodProv.GetType().GetMethod("OnValidated", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c.txtCodProv, {EventArgs.Empty})
+        Evento(c.txtCodProv, "OnValidated", EventArgs.Empty)
         Assert.Equal("LABORATORIO ÓPTICO", c.txtProveedor.Text)
         Assert.Empty(Cajas.Textos)
         Assert.False(c.Panel7.Visible)
@@ -216,10 +203,7 @@ Public Class InstalacionNuevaTests
                      grilla.Rows.Cast(Of DataGridViewRow)().Where(Function(r) r.Cells(0).Value IsNot Nothing).Select(Function(r) CStr(r.Cells(0).Value)))
         Assert.False(grilla.Columns(1).ReadOnly)
         ' Three 20 Bs. bills counted.
-        grilla.CurrentCell = grilla.Rows(2).Cells(1)
-        grilla.BeginEdit(False)
-        grilla.EditingControl.Text = "3"
-        GetType(BRIMETIA.frmCuadreDiario).GetMethod("ProcessCmdKey", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(d, {New Message(), Keys.Enter})
+        Celda(d, grilla, 2, 1, "3")
         Assert.Equal(FormatNumber(60, 2), d.lblTotalLocal.Text)
         Assert.Equal(3.0, CDbl(Valor("SELECT cantidad FROM cuadremoneda_1 WHERE cuadremoneda_id = 3")))
         Assert.Empty(Cajas.Textos)

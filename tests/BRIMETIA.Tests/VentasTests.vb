@@ -24,11 +24,6 @@ Public Class VentasTests
         MyBase.Dispose()
     End Sub
 
-    Private Shared Sub Escribir(control As Control, texto As String)
-        control.Text = texto
-        Tecla(control, ChrW(13))
-    End Sub
-
     ''' <summary>A counter of the fiscal printer's memory (Tfhka.mem beside the program; 0 while there is none).</summary>
     Private Shared Function Memoria(clave As String) As Integer
         Dim linea = Bitacora("Tfhka.mem").Split({vbLf, vbCr}, StringSplitOptions.RemoveEmptyEntries).FirstOrDefault(Function(l) l.StartsWith(clave & "="))
@@ -59,11 +54,7 @@ Public Class VentasTests
         Clic(menu.rbtOrdenes)
         Dim p = BRIMETIA.My.MyProject.Forms.frmPedido
         Escribir(p.txtCodigo, "1")
-        Dim grilla = p.DataGridView1
-        grilla.CurrentCell = grilla.Rows(0).Cells(0)
-        grilla.BeginEdit(False)
-        grilla.EditingControl.Text = "0000001"
-        GetType(frmPedido).GetMethod("ProcessCmdKey", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(p, {New Message(), Keys.Enter})
+        Celda(p, p.DataGridView1, 0, 0, "0000001")
         p.CalTotaliza()
         Return p
     End Function
