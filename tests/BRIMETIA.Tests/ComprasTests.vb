@@ -19,8 +19,6 @@ Public Class ComprasTests
         Dim c = BRIMETIA.My.MyProject.Forms.frmCompMercancia
         c.txtCodProv.Text = "1"
         Evento(c.txtCodProv, "OnValidated", EventArgs.Empty)
-        ' The supplier's pre-loads are looked up in SIPEDPRE, which a new company may lack; that is not this job.
-        Cajas.Textos.Clear()
         c.txtFactura.Text = "F-0042"
         Evento(c.txtFactura, "OnValidated", EventArgs.Empty)
         c.txtControl.Text = "00-0042"
@@ -123,12 +121,7 @@ Public Class ComprasTests
         Ejecutar(Laboratorio, "INSERT INTO PRODUCTO (COD_ARTI, TIPO_PRO, DES_ARTI, PVP_ARTI, COSTO, IMPUESTO, VTAS_GRAV, COMP_GRAV, INVENTARIO, CAN_EXIS, CAN_VTAS, STA_INV) VALUES ('9000001', 9, 'MONTAJE', 20, 5, 16, 'S', 'S', 'S', 0, 1, 'A')")
         Dim menu = Entrar(Cajas)
         ' Prices in foreign currency are row 22 of Configuración.
-        Clic(menu.rbtConfiguracion)
-        Dim config = BRIMETIA.My.MyProject.Forms.frmConfgurarSistema
-        config.DataGridView2.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(0).Value) = "22").Cells(2).Value = "Si"
-        config.ValidVariables()
-        config.GestionMoneda()
-        config.Close()
+        Configurar(menu, "22")
         Dim reportes As New List(Of Form)
         Cajas.Dialogo = Sub(f)
                             reportes.Add(f)

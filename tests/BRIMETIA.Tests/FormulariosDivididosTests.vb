@@ -25,12 +25,7 @@ Public Class FormulariosDivididosTests
         Ejecutar(Lente, "INSERT INTO PROVEEDO (COD_PROV,NOM_PROV) VALUES ('00001','LABORATORIO ÓPTICO')")
         Dim menu = Entrar(Cajas)
         ' Pre-loads are part of the Operativo setting (row 25 of Configuración), which makes SIPEDPRE.
-        Clic(menu.rbtConfiguracion)
-        Dim config = BRIMETIA.My.MyProject.Forms.frmConfgurarSistema
-        config.DataGridView2.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(0).Value) = "25").Cells(2).Value = "Si"
-        config.ValidVariables()
-        config.GestionOperativo()
-        config.Close()
+        Configurar(menu, "25")
         Dim reportes As New List(Of Form)
         Cajas.Dialogo = Sub(f)
                             reportes.Add(f)
@@ -69,12 +64,7 @@ Public Class FormulariosDivididosTests
         NuevaEmpresa()
         Ejecutar(Lente, "INSERT INTO DATOCLIE (CODIGO, CED_CLIE, NOMB_CLIE, APEL_CLIE, TIPO_CLIE, COD_EMP, TIPO_PRECIO) VALUES ('000000001', 'V12345678', 'ANA', 'PEREZ', 'N', '00002', 0)")
         Dim menu = Entrar(Cajas)
-        Clic(menu.rbtConfiguracion)
-        Dim c = BRIMETIA.My.MyProject.Forms.frmConfgurarSistema
-        c.DataGridView2.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(0).Value) = "28").Cells(2).Value = "Si"
-        c.ValidVariables()
-        c.GestionTaller()
-        c.Close()
+        Configurar(menu, "28")
         Clic(menu.rbtPrintFiscal)
         Dim impresora = BRIMETIA.My.MyProject.Forms.frmConfigPrint
         impresora.Combo1.Text = "COM1"

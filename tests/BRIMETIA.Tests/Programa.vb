@@ -86,6 +86,16 @@ Public Module Programa
         control.GetType().GetMethod(metodo, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance, Nothing, {e.GetType()}, Nothing).Invoke(control, {e})
     End Sub
 
+    ''' <summary>A setting of Configuración (its number in the second grid) turned on and saved as the user does; the save's boxes are not the job's.</summary>
+    Public Sub Configurar(menu As BRIMETIA.frmMenu, numero As String)
+        Clic(menu.rbtConfiguracion)
+        Dim c = BRIMETIA.My.MyProject.Forms.frmConfgurarSistema
+        c.DataGridView2.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(0).Value) = numero).Cells(2).Value = "Si"
+        c.btGuarda.PerformClick()
+        c.Close()
+        Mensajes.Clear()
+    End Sub
+
     ''' <summary>A key released on a form, as the keyboard raises it (the forms' KeyUp shortcuts).</summary>
     Public Sub Soltar(f As Form, tecla As Keys)
         GetType(Control).GetMethod("OnKeyUp", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, {New KeyEventArgs(tecla)})

@@ -74,15 +74,8 @@ Public Class RecursosTests
     Public Sub PresupuestoTaller_ConTallerHabilitado_SeIngresaYGuardaLaPlaca()
         NuevaEmpresa()
         Dim menu = Entrar(Cajas)
-        Clic(menu.rbtConfiguracion)
-        Dim c = BRIMETIA.My.MyProject.Forms.frmConfgurarSistema
-        Esperar(Function() c.Visible)
-        c.DataGridView2.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(0).Value) = "28").Cells(2).Value = "Si"
-        ' The save's steps for this setting (btGuarda asks "Seguro de Modificar el Registro?" first).
-        c.ValidVariables()
-        c.GestionTaller()
+        Configurar(menu, "28")
         Assert.Equal("x", Valor("SELECT Taller FROM CONTROL"))
-        c.Close()
         Clic(menu.rbtPresupuesto)
         Dim p = BRIMETIA.My.MyProject.Forms.frmpresupuestoTaller
         Esperar(Function() p.Visible)

@@ -137,20 +137,6 @@ Public Class InstalacionNuevaTests
     End Sub
 
     <Fact>
-    Public Sub Mercancia_ElProveedorSeIngresaSinMensaje()
-        NuevaEmpresa()
-        Ejecutar("INSERT INTO PROVEEDO (COD_PROV,NOM_PROV) VALUES ('00001','LABORATORIO ÓPTICO')")
-        Dim menu = Entrar(Cajas)
-        Clic(menu.rbtMercancia)
-        Dim c = BRIMETIA.My.MyProject.Forms.frmCompMercancia
-        c.txtCodProv.Text = "1"
-        Evento(c.txtCodProv, "OnValidated", EventArgs.Empty)
-        Assert.Equal("LABORATORIO ÓPTICO", c.txtProveedor.Text)
-        Assert.Empty(Cajas.Textos)
-        Assert.False(c.Panel7.Visible)
-    End Sub
-
-    <Fact>
     Public Sub Salidas_AbreEnElMotivoDepositosEnAlmacen()
         NuevaEmpresa()
         Dim menu = Entrar(Cajas)

@@ -186,11 +186,7 @@ Public Class VentasTests
     <Fact>
     Public Sub FacturarPedidoTaller_PedidoGuardadoSeReabre()
         Dim menu = Guardar()
-        Clic(menu.rbtConfiguracion)
-        Dim configuracion = BRIMETIA.My.MyProject.Forms.frmConfgurarSistema
-        configuracion.DataGridView2.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(0).Value) = "28").Cells(2).Value = "Si"
-        configuracion.btGuarda.PerformClick()
-        Cajas.Textos.Clear()
+        Configurar(menu, "28")
         Clic(menu.rbtOrdenes)
         Dim p = BRIMETIA.My.MyProject.Forms.frmPedidoTaller
         Escribir(p.txtCodigo, "1")
