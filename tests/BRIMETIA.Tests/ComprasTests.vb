@@ -31,11 +31,7 @@ Public Class ComprasTests
         NuevaEmpresa()
         Ejecutar(Lente, Laboratorio)
         Dim menu = Entrar(Cajas)
-        Dim reportes As New List(Of Form)
-        Cajas.Dialogo = Sub(f)
-                            reportes.Add(f)
-                            f.BeginInvoke(New Action(AddressOf f.Close))
-                        End Sub
+        Dim reportes = Cerrar()
         Dim c = Mercancia(menu)
         Assert.Empty(Cajas.Textos)
         c.DataGridView1.CurrentCell = c.DataGridView1(0, 0)
@@ -78,11 +74,7 @@ Public Class ComprasTests
         NuevaEmpresa()
         Ejecutar(Lente, Laboratorio, "INSERT INTO TASACAM (MONEDA_DE, MONEDA_A, DIVISOR) VALUES ('USD', 'VEB', 4)")
         Dim menu = Entrar(Cajas)
-        Dim reportes As New List(Of Form)
-        Cajas.Dialogo = Sub(f)
-                            reportes.Add(f)
-                            f.BeginInvoke(New Action(AddressOf f.Close))
-                        End Sub
+        Dim reportes = Cerrar()
         Dim c = Mercancia(menu)
         c.cmbMoneda.SelectedItem = "DOLAR"
         Assert.Empty(Cajas.Textos)
@@ -122,11 +114,7 @@ Public Class ComprasTests
         Dim menu = Entrar(Cajas)
         ' Prices in foreign currency are row 22 of Configuración.
         Configurar(menu, "22")
-        Dim reportes As New List(Of Form)
-        Cajas.Dialogo = Sub(f)
-                            reportes.Add(f)
-                            f.BeginInvoke(New Action(AddressOf f.Close))
-                        End Sub
+        Dim reportes = Cerrar()
         Clic(menu.rbtServicio)
         Dim s = BRIMETIA.My.MyProject.Forms.frmCompServicios
         Escribir(s.txtCodProv, "1")

@@ -8,14 +8,8 @@ Imports BRIMETIA
 ''' </summary>
 Public Class FormulariosDivididosTests
     Inherits PruebaPrograma
-    Implements IDisposable
 
     Private Caja As Form1
-
-    Private Sub Terminar() Implements IDisposable.Dispose
-        Caja?.Dispose()
-        MyBase.Dispose()
-    End Sub
 
     Private Const Lente = "INSERT INTO PRODUCTO (COD_ARTI, TIPO_PRO, DES_ARTI, PVP_ARTI, IMPUESTO, VTAS_GRAV, INVENTARIO, CAN_EXIS, CAN_VTAS, STA_INV) VALUES ('0000001', 1, 'LENTE DE SOL', 100, 16, 'S', 'I', 10, 1, 'A')"
 
@@ -26,11 +20,7 @@ Public Class FormulariosDivididosTests
         Dim menu = Entrar(Cajas)
         ' Pre-loads are part of the Operativo setting (row 25 of Configuración), which makes SIPEDPRE.
         Configurar(menu, "25")
-        Dim reportes As New List(Of Form)
-        Cajas.Dialogo = Sub(f)
-                            reportes.Add(f)
-                            f.BeginInvoke(New Action(AddressOf f.Close))
-                        End Sub
+        Dim reportes = Cerrar()
         Clic(menu.rbtMercancia)
         Dim c = BRIMETIA.My.MyProject.Forms.frmCompMercancia
         c.txtCodProv.Text = "1"
@@ -115,11 +105,7 @@ Public Class FormulariosDivididosTests
     Public Sub Cliente_RespondeASusTeclas()
         NuevaEmpresa()
         Dim menu = Entrar(Cajas)
-        Dim abiertos As New List(Of Form)
-        Cajas.Dialogo = Sub(d)
-                            abiertos.Add(d)
-                            d.BeginInvoke(New Action(AddressOf d.Close))
-                        End Sub
+        Dim abiertos = Cerrar()
         Clic(menu.rbtClientes)
         Dim f = BRIMETIA.My.MyProject.Forms.frmcliente
         Cajas.Textos.Clear()

@@ -10,20 +10,6 @@ Imports BRIMETIA
 ''' </summary>
 Public Class FormulariosTests
     Inherits PruebaPrograma
-    Implements IDisposable
-
-    Private ReadOnly Dialogos As New List(Of Form)
-
-    ''' <summary>
-    ''' A modal form a job closes is only hidden; left to the finalizer it would be disposed after its
-    ''' owner, so it is disposed here before the rest.
-    ''' </summary>
-    Private Sub Terminar() Implements IDisposable.Dispose
-        For Each f In Dialogos
-            f.Dispose()
-        Next
-        MyBase.Dispose()
-    End Sub
 
     Private Const Cuenta As String = "01020001000000000001"
 
@@ -53,10 +39,7 @@ Public Class FormulariosTests
     ''' work opens are answered in turn.
     ''' </summary>
     Private Sub AlAbrir(trabajo As Action(Of Form))
-        Cajas.Dialogo = Sub(f)
-                            Dialogos.Add(f)
-                            f.BeginInvoke(New MethodInvoker(Sub() trabajo(f)))
-                        End Sub
+        Cajas.Dialogo = Sub(f) f.BeginInvoke(New MethodInvoker(Sub() trabajo(f)))
     End Sub
 
     ''' <summary>Closes each modal form the job opens (report viewers) and remembers its name.</summary>

@@ -135,6 +135,16 @@ Public MustInherit Class PruebaPrograma
 
     Protected ReadOnly Cajas As New MsgBoxes
 
+    ''' <summary>Closes each modal form the job opens (reports, lookups); returns them in the order they opened.</summary>
+    Protected Function Cerrar() As List(Of Form)
+        Dim abiertos As New List(Of Form)
+        Cajas.Dialogo = Sub(f)
+                            abiertos.Add(f)
+                            f.BeginInvoke(New Action(AddressOf f.Close))
+                        End Sub
+        Return abiertos
+    End Function
+
     Public Sub Dispose() Implements IDisposable.Dispose
         ' Hidden dialogs go first: left to the finalizer they would be disposed after their owner.
         For Each f In Cajas.Manejados

@@ -39,11 +39,7 @@ Public Class RecursosTests
     ''' <summary>A quotation as the user enters it: client, one line, totals, save; the printout opens after saving.</summary>
     Private Sub IngresarPresupuesto(p As Object)
         Dim c = Function(nombre As String) CType(p, Form).Controls.Find(nombre, True).Single()
-        Dim reportes As New List(Of Form)
-        Cajas.Dialogo = Sub(f)
-                            reportes.Add(f)
-                            f.BeginInvoke(New Action(AddressOf f.Close))
-                        End Sub
+        Dim reportes = Cerrar()
         c("txtCedula").Text = "V12345678" : c("lblCliente").Text = "V12345678 JUAN PEREZ"
         CType(c("DataGridView1"), DataGridView).Rows.Add("0001", Nothing, "LENTE MONOFOCAL", 2, 50, "G", 10, Nothing, 16, Nothing)
         p.CalTotaliza()

@@ -11,18 +11,8 @@ Imports BRIMETIA
 ''' </summary>
 Public Class VentasTests
     Inherits PruebaPrograma
-    Implements IDisposable
 
     Private Caja As Form1
-
-    ''' <summary>
-    ''' Form1 closed from ShowDialog is only hidden; left to the finalizer it would be disposed after its
-    ''' owner, so it is disposed here before the rest.
-    ''' </summary>
-    Private Sub Terminar() Implements IDisposable.Dispose
-        Caja?.Dispose()
-        MyBase.Dispose()
-    End Sub
 
     ''' <summary>A counter of the fiscal printer's memory (Tfhka.mem beside the program; 0 while there is none).</summary>
     Private Shared Function Memoria(clave As String) As Integer
