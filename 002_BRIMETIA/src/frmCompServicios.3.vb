@@ -311,6 +311,12 @@ Partial Public Class frmCompServicios
                 If sPVP_MonEXT = Nothing Then
                     Me.xTasaVigen = 0
                     Me.lblTasa.Visible = False
+                Else
+                    ' As in Compras de Mercancía, the local currency takes the main currency's rate.
+                    xRC2 = Rc
+                    xRC2.Open(CrearComando("Select *from TASACAM Where MONEDA_DE = ? ORDER BY ID DESC", xCodDiviPredo))
+                    If Not xRC2.EOF Then Me.xTasaVigen = xRC2.Fields("Divisor").Value Else Me.xTasaVigen = 0
+                    xRC2.Close()
                 End If
             End If
         Catch ex As Exception

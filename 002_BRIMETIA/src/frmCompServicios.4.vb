@@ -74,6 +74,7 @@ Partial Public Class frmCompServicios
                     xSimbolo = rs1.Fields("SIMBOLO").Value
                     xTasaVigen = 0
                 End If
+                If Not IsDBNull(rs1.Fields("MONEDA_PREDO").Value) Then xCodDiviPredo = rs1.Fields("CODIGO").Value
                 rs1.MoveNext()
             End While
             rs1.Close() : rs1 = Nothing

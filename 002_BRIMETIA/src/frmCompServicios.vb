@@ -42,6 +42,7 @@ Partial Public Class frmCompServicios
     Dim Sta_Entra, StCorr As String
     Dim xPorc_IVA As Double
     Dim xCodDivisa As String
+    Dim xCodDiviPredo As String
     Dim xTipoMenda As String
     Dim xTasaVigen As Double
     Dim xSimbolo As String

@@ -110,7 +110,8 @@ Public Class ComprasTests
     <Fact>
     Public Sub CompraServicios_ConPreciosEnDivisaSeGuardaEnMonedaLocalYSeBusca()
         NuevaEmpresa()
-        Ejecutar(Laboratorio, "INSERT INTO PRODUCTO (COD_ARTI, TIPO_PRO, DES_ARTI, PVP_ARTI, COSTO, IMPUESTO, VTAS_GRAV, COMP_GRAV, INVENTARIO, CAN_EXIS, CAN_VTAS, STA_INV) VALUES ('9000001', 9, 'MONTAJE', 20, 5, 16, 'S', 'S', 'S', 0, 1, 'A')")
+        Ejecutar(Laboratorio, "INSERT INTO PRODUCTO (COD_ARTI, TIPO_PRO, DES_ARTI, PVP_ARTI, COSTO, IMPUESTO, VTAS_GRAV, COMP_GRAV, INVENTARIO, CAN_EXIS, CAN_VTAS, STA_INV) VALUES ('9000001', 9, 'MONTAJE', 20, 5, 16, 'S', 'S', 'S', 0, 1, 'A')",
+                 "INSERT INTO TASACAM (MONEDA_DE, MONEDA_A, DIVISOR) VALUES ('USD', 'VEB', 4)")
         Dim menu = Entrar(Cajas)
         ' Prices in foreign currency are row 22 of Configuración.
         Configurar(menu, "22")
@@ -121,12 +122,14 @@ Public Class ComprasTests
         s.txtFactura.Text = "S-0007" : s.txtControl.Text = "00-0007"
         s.DataGridView1.CurrentCell = s.DataGridView1(0, 0)
         Celda(s, s.DataGridView1, 0, 0, "9000001")
+        ' The receipt is in bolívares: the stored cost of 5 dollars shows at the dollar's rate of 4, and 30 is kept as 7.5.
+        Assert.Equal(20.0, CDbl(s.DataGridView1(4, 0).Value))
         Celda(s, s.DataGridView1, 0, 3, "2")
         Celda(s, s.DataGridView1, 0, 4, "30")
         s.btGuarda.PerformClick()
         Assert.Equal({"Recepción ingresada de forma satisfactoria"}, Cajas.Textos)
         Assert.Contains(reportes, Function(f) TypeOf f Is rpComprasServicio)
-        Assert.Equal(30.0, CDbl(Valor("SELECT COSTO FROM PRODUCTO WHERE COD_ARTI = '9000001'")))
+        Assert.Equal(7.5, CDbl(Valor("SELECT COSTO FROM PRODUCTO WHERE COD_ARTI = '9000001'")))
         Assert.Equal(69.6, CDbl(Valor("SELECT NETO FROM CTAPAG WHERE FACTURA = 'S-0007'")))
         ' The saved receipt is recalled by its number.
         Escribir(s.txtCodProv, "1")
