@@ -56,10 +56,8 @@ Public Class frmCierreMes
             If Rs.Fields(0).Value > 0 Then xMaximoProgr = xMaximoProgr + Rs.Fields(0).Value
             Rs.Close()
 
-            ' Matches the last loop of Actual_Inv, over rows at xFecha with no opening quantity.
-            Rs.Open("Select Count(Cod_Arti) FROM INVHIS Where Fecha = '" & xFecha & "' and CAN_INICI IS NULL", Cn)
-            If Rs.Fields(0).Value > 0 Then xMaximoProgr = xMaximoProgr + Rs.Fields(0).Value
-            Rs.Close()
+            ' The last loop of Actual_Inv walks the rows Actual_Inv inserts with no opening
+            ' quantity, so it adds one to the maximum for each as it inserts it.
             ' A month with no rows still gets a maximum of 1.
             If xMaximoProgr = 0 Then xMaximoProgr = 1
 
@@ -378,6 +376,8 @@ Public Class frmCierreMes
                     Cn.Execute("Update INVHIS set Can_Final = '" & xFac_Inic & "', Cost_Prom = '" & xCos_Pro & "' Where Cod_Arti = '" & SqlTexto(xCod_Arti) & "' and Fecha = '" & xFecha & "'")
                 ElseIf Rc.EOF Then
                     Cn.Execute("Insert Into INVHIS (Cod_Suc,Cod_Arti,Des_Arti,Tipo_Pro,Can_Final,Cost_Prom,Fecha) Values ('" & innCod_Suc & "', '" & SqlTexto(xCod_Arti) & "', '" & SqlTexto(xDes_Arti) & "', '" & SqlTexto(xTipo_Pro) & "', '" & xFac_Inic & "', '" & xCos_Pro & "', '" & xFecha & "')")
+                    ' The last loop walks this row again (its CAN_INICI is null).
+                    ProgressBar1.Maximum = ProgressBar1.Maximum + 1
                 End If
                 Rc.Close()
                 ProgressBar1.Value = ProgressBar1.Value + 1

@@ -5,7 +5,7 @@ Imports BRIMETIA
 ''' <summary>
 ''' Inventario (issues 19 and 20): adjustments, exits (Salidas, of a product made in Productos) and
 ''' entries from the depot (Almacén > Ingreso a Tienda) saved and recalled by number, selling prices
-''' changed by Cambio Global, and the product lookup's filter, each from its ribbon item as a user works them.
+''' changed by Cambio Global, the product lookup's filter and the month close's INVHIS rows, each from its ribbon item as a user works them.
 ''' </summary>
 Public Class InventarioTests
     Inherits PruebaPrograma
@@ -130,5 +130,24 @@ Public Class InventarioTests
         Tecla(c.TextBox1, ChrW(13))
         Assert.Equal("LENTE DE SOL", c.txtDescripcion.Text)
         Assert.Equal("10", c.txtExistencia.Text)
+    End Sub
+
+    <Fact>
+    Public Sub CierreDeMes_LlevaAlHistoricoLaEntradaDelProductoConExistencia()
+        NuevaEmpresa()
+        Ejecutar(Producto, "UPDATE PRODUCTO SET COST_PROM = 20")
+        Dim menu = Entrar(Cajas)
+        Dim hecho = False
+        Cajas.Dialogo = Sub(f)
+                            If TypeOf f Is frmCierreMes Then f.BeginInvoke(Sub()
+                                                                                 CType(f, frmCierreMes).btAceptar.PerformClick()
+                                                                                 f.Close()
+                                                                                 hecho = True
+                                                                             End Sub)
+                        End Sub
+        Clic(menu.rbtCierreMes)
+        Esperar(Function() hecho)
+        Assert.Equal({"Proceso culminado de forma satisfactorio"}, Cajas.Textos)
+        Assert.Equal(10.0, CDbl(Valor("SELECT CAN_ENTRA FROM INVHIS WHERE COD_ARTI = '0000001'")))
     End Sub
 End Class
