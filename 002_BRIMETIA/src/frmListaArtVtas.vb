@@ -231,4 +231,11 @@ Public Class frmListaArtVtas
     Private Sub RadioButton1_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton1.CheckedChanged
         BusProv()
     End Sub
+
+    Private Sub frmListaArtVtas_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        Try
+            Cn.Execute("Drop Table Cab_Arti")
+        Catch ex As Exception
+        End Try
+    End Sub
 End Class

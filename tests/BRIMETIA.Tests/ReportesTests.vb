@@ -173,8 +173,8 @@ Public Class ReportesTests
     End Sub
 
     <Fact>
-    Public Sub Comisiones_LuegoProductosMasVendidos_ListaLosVendidos()
-        NuevaEmpresa()
+    Public Sub Comisiones_LuegoProductosMasVendidos_ListaLosVendidos_YElAnalisisIGTFQueSigue()
+        NuevaEmpresa(conIGTF:=True)
         Ejecutar("INSERT INTO COMISION (COD_SUC,COD_EMP,NOMBRE,COD_CAR,STATUS,NRO_FAC,NRO_ORDEN,MON_VEN,ATENDIDO,EXAMEN,FEC_CAN) VALUES ('001','00001','VENDEDOR UNO','001','A',1,1,300,15,5,GETDATE())",
                  "INSERT INTO VENCOM (COD_SUC, NRO_DOC, NRO_FAC, TRANSAC, FEC_FAC, TIPO_PRO, COD_ARTI, DES_ARTI, CAN_ARTI, COS_ARTI, PVP_ARTI) " &
                  "VALUES ('001', 7, 15, 201, '" & Today.ToString("yyyyMMdd") & "', 1, 'P0001', 'LENTE', 2, 60, 100)")
@@ -193,6 +193,13 @@ Public Class ReportesTests
                 vendidos = lista.dsListaArtVtas.VENTEMP.Copy()
                 vista = Mostrado(lista.ReportViewer1)
             End Sub)
+        ' Más vendidos leaves no Cab_Arti of its own columns behind for the IGTF analysis.
+        Dim igtf As BRIMETIA.dsListadoVentas = Nothing
+        Imprimir(Of BRIMETIA.frmListadoAnalisisIGTF)(menu, menu.rbtIGTF,
+            Sub(f) f.btImprimir.PerformClick(),
+            Sub(rp) igtf = CType(rp, BRIMETIA.rpListadoAnalisisIGTF).dsListadoVentas.Copy())
+        Assert.Equal(1, igtf.Cab_Arti.Rows.Count)
+        Assert.Equal(1, igtf.PagTe1.Rows.Count)
         Assert.Equal(1, comisiones)
         Dim fila = vendidos.Rows.Cast(Of DataRow)().Single()
         Assert.Equal("LENTE", fila("DES_ARTI"))
