@@ -261,7 +261,7 @@ Public Class frmProcesoEgreso
                                 ' FECHA and IDTRANS are not rewritten, so an edited entry keeps
                                 ' its original date.
                                 Cn.Execute("Update ITCAJA set COD_EMPR = '" & SqlTexto(xCod_Tit) & "', DES_TRANS = '" & SqlTexto(Combo1.Text) & "', CONCEPTO = '" & SqlTexto(Combo2.Text) & "', RPAGO = '" & SqlTexto(Text2.Text) & "', MONTO = '" & xMonto & "', TPAGO = '" & SqlTexto(Combo3.Text) & "', COD_BANC = '" & SqlTexto(xCod_Ban) & "', COD_CTA = '" & SqlTexto(xCod_Cta) & "', OBSERVA = '" & SqlTexto(Text5.Text) & "' Where IDTRANS = '" & xNum & "'")
-                                Cn.Execute("INSERT INTO AUDITORIA (PROCESO,ACCION,TIPO,NRO_TRANSACCION,NRO_VENTA,NRO_FACTURA,MONTO,IMPUESTO,TOTAL,FEC_ING,HOR_ING,USUARIO) VALUES ('" & SqlTexto(Me.Text) & "','REGISTRO MODIFICADO','" & SqlTexto(Combo1.Text) & "','" & SqlTexto(Text1.Text) & "','" & SqlTexto(Text2.Text) & "',null,'" & SqlTexto(Text3.Text) & "',NULL,'" & SqlTexto(Text3.Text) & "', '" & Today.ToShortDateString() & "', '" & TimeOfDay.ToString("HH:mm:ss") & "', '" & SqlTexto(innCod_Usu & "-" & innNom_Usu) & "')")
+                                Cn.Execute("INSERT INTO AUDITORIA (PROCESO,ACCION,TIPO,NRO_TRANSACCION,NRO_VENTA,NRO_FACTURA,MONTO,IMPUESTO,TOTAL,FEC_ING,HOR_ING,USUARIO) VALUES ('" & SqlTexto(Me.Text) & "','REGISTRO MODIFICADO','" & SqlTexto(Combo1.Text) & "','" & SqlTexto(Text1.Text) & "','" & SqlTexto(Text2.Text) & "',null,'" & xMonto & "',NULL,'" & xMonto & "', '" & Today.ToShortDateString() & "', '" & TimeOfDay.ToString("HH:mm:ss") & "', '" & SqlTexto(innCod_Usu & "-" & innNom_Usu) & "')")
                                 MsgBox("Registro actualizado satisfactoriamente", MsgBoxStyle.Information)
                             Else
                                 If PrivMOD = "N" Then
@@ -312,7 +312,7 @@ Public Class frmProcesoEgreso
                         If rta = vbYes Then
                             ' The audit row is written before the deletes, while the fields still
                             ' show the entry.
-                            Cn.Execute("INSERT INTO AUDITORIA (PROCESO,ACCION,TIPO,NRO_TRANSACCION,NRO_VENTA,NRO_FACTURA,MONTO,IMPUESTO,TOTAL,FEC_ING,HOR_ING,USUARIO) VALUES ('" & SqlTexto(Me.Text) & "','REGISTRO ELIMINADO','" & SqlTexto(Combo1.Text) & "','" & SqlTexto(Text1.Text) & "','" & SqlTexto(Text2.Text) & "',null,'" & SqlTexto(Text3.Text) & "',NULL,'" & SqlTexto(Text3.Text) & "', '" & Today.ToShortDateString() & "', '" & TimeOfDay.ToString("HH:mm:ss") & "', '" & SqlTexto(innCod_Usu & "-" & innNom_Usu) & "')")
+                            Cn.Execute("INSERT INTO AUDITORIA (PROCESO,ACCION,TIPO,NRO_TRANSACCION,NRO_VENTA,NRO_FACTURA,MONTO,IMPUESTO,TOTAL,FEC_ING,HOR_ING,USUARIO) VALUES ('" & SqlTexto(Me.Text) & "','REGISTRO ELIMINADO','" & SqlTexto(Combo1.Text) & "','" & SqlTexto(Text1.Text) & "','" & SqlTexto(Text2.Text) & "',null,'" & Convert.ToDouble(Text3.Text) & "',NULL,'" & Convert.ToDouble(Text3.Text) & "', '" & Today.ToShortDateString() & "', '" & TimeOfDay.ToString("HH:mm:ss") & "', '" & SqlTexto(innCod_Usu & "-" & innNom_Usu) & "')")
                             Cn.Execute("Delete From ITCAJA Where IdTrans = '" & SqlTexto(Text1.Text) & "'")
                             Cn.Execute("Delete From CTAPAG Where Id = '" & SqlTexto(Text1.Text) & "'")
                             ' The PAGOS row is kept with amount 0 and a reversal text instead of

@@ -2,8 +2,8 @@ Imports Xunit
 Imports BRIMETIA
 
 ''' <summary>
-''' Cuentas por Pagar: an expense (Gastos) saved and printed, and a payment order (Orden de Pago)
-''' paid by cheque, each opened from the ribbon the way a user does.
+''' Cuentas por Pagar: an expense (Gastos) saved, printed, edited and deleted, and a payment order
+''' (Orden de Pago) paid by cheque, each opened from the ribbon the way a user does.
 ''' </summary>
 Public Class CuentasPorPagarTests
     Inherits PruebaPrograma
@@ -25,7 +25,7 @@ Public Class CuentasPorPagarTests
     End Sub
 
     <Fact>
-    Public Sub Gastos_DeMilOMasSeGuardaYSeImprime()
+    Public Sub Gastos_DeMilOMasSeGuardaImprimeModificaYElimina()
         NuevaEmpresa()
         Ejecutar("INSERT INTO GEMPRESA (COD_EMP,NOM_EMP,RIF_EMP,COD_SUC,CIUDAD) VALUES ('00001','ÓPTICA DEMO C.A.','J-12345678-9','001','CARACAS')",
               "INSERT INTO SUPAG (COD_PAGO,NOM_PAGO,COD_DEFI) VALUES ('00001','ALQUILER',2)")
@@ -44,6 +44,15 @@ Public Class CuentasPorPagarTests
                 Dim rp = Application.OpenForms.OfType(Of rpCaja)().Single()
                 impreso = rp.dsCaja.ITCAJA.Copy()
                 rp.Close()
+                ' The saved number typed again with its fields is an edit; then it is deleted.
+                f.Text1.Text = "1"
+                f.Combo2.SelectedIndex = 0
+                f.Text2.Text = "REC-1"
+                Escribir(f.Text3, "1200")
+                f.btGuarda.PerformClick()
+                f.Text1.Text = "1"
+                Escribir(f.Text3, "1200")
+                f.btEliminar.PerformClick()
             End Sub)
         Clic(menu.rbtEgreso)
         Assert.Equal("1,200.00", mostrado)
@@ -51,6 +60,9 @@ Public Class CuentasPorPagarTests
         Assert.Equal(1200.0, CDbl(Valor("SELECT MONTO FROM AUDITORIA WHERE ACCION = 'REGISTRO NUEVO'")))
         Assert.Equal(1200.0, CDbl(Valor("SELECT TOTAL FROM AUDITORIA WHERE ACCION = 'REGISTRO NUEVO'")))
         Assert.Equal(1200.0, CDbl(impreso.Rows.Cast(Of DataRow)().Single()("Monto")))
+        Assert.Equal(1200.0, CDbl(Valor("SELECT MONTO FROM AUDITORIA WHERE ACCION = 'REGISTRO MODIFICADO'")))
+        Assert.Equal(1200.0, CDbl(Valor("SELECT TOTAL FROM AUDITORIA WHERE ACCION = 'REGISTRO ELIMINADO'")))
+        Assert.Null(Valor("SELECT MONTO FROM ITCAJA"))
     End Sub
 
     <Fact>
