@@ -443,14 +443,15 @@ Partial Public Class frmOrdenPago
                     Text2.Text = 0
                     Text2.Visible = False
                 End If
-                ' The save marks this line's cheque and lowers its account's balance, so the number,
-                ' account and balance outlive the reset to Efectivo, whose handler clears them.
-                Dim xNroChe As String = Text3.Text, xCtaChe As String = xCodCtaB, xSalChe As Double = xMonFinCta
+                ' The save lowers this line's account's balance, so the account and balance outlive
+                ' the reset to Efectivo, whose handler clears them. The cheque's number stays in its
+                ' line, not in the box a cash line after it copies.
+                Dim xCtaChe As String = xCodCtaB, xSalChe As Double = xMonFinCta
                 Combo1.Text = Nothing
                 Combo2.Text = Nothing
                 Text3.Text = Nothing
                 Combo3.Text = "Efectivo"
-                Text3.Text = xNroChe : xCodCtaB = xCtaChe : xMonFinCta = xSalChe
+                xCodCtaB = xCtaChe : xMonFinCta = xSalChe
             End If
         Catch ex As Exception
             MessageBox.Show(Err.Description)

@@ -150,6 +150,9 @@ Partial Public Class frmOrdenPago
 			' filled slot are ignored, and a row with a zero amount leaves its slot free for the
 			' next row.
 			For Each xrow1 In MSFlexGrid2.Rows
+				' The cheque or transfer line, not a cash line added after it, gives the number and
+				' the amount that mark the cheque and lower the account's balance below.
+				If CLng(xrow1.Cells(0).Value) > 0 Then Text3.Text = CStr(xrow1.Cells(3).Value) : xMonPago = CDbl(xrow1.Cells(4).Value)
 				If Mon1 = 0 Then
 					Mon1 = CDbl(xrow1.Cells(4).Value)
 					Bco1 = CStr(xrow1.Cells(1).Value)

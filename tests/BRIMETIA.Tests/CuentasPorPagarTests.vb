@@ -3,7 +3,7 @@ Imports BRIMETIA
 
 ''' <summary>
 ''' Cuentas por Pagar: an expense (Gastos) saved, printed, edited and deleted, and a payment order
-''' (Orden de Pago) paid by cheque, each opened from the ribbon the way a user does.
+''' (Orden de Pago) paid by cheque and cash, each opened from the ribbon the way a user does.
 ''' </summary>
 Public Class CuentasPorPagarTests
     Inherits PruebaPrograma
@@ -66,14 +66,14 @@ Public Class CuentasPorPagarTests
     End Sub
 
     <Fact>
-    Public Sub OrdenDePago_PorChequeLoPagaYBajaElSaldoDeLaCuenta()
+    Public Sub OrdenDePago_PorChequeYEfectivoPagaElChequeYBajaElSaldoDeLaCuenta()
         NuevaEmpresa()
         ' AUDITORIA, which the trigger on CTAPAG writes, is made by 002's start.
         Dim menu = Entrar(Cajas)
         Ejecutar("INSERT INTO GEMPRESA (COD_EMP,NOM_EMP,RIF_EMP,COD_SUC,CIUDAD) VALUES ('00001','ÓPTICA DEMO C.A.','J-12345678-9','001','CARACAS')",
               "INSERT INTO PROVEEDO (COD_PROV,NOM_PROV) VALUES ('00001','LENTES DEL SUR')",
               "INSERT INTO SUPAG (COD_PAGO,NOM_PAGO,COD_DEFI) VALUES ('00001','MERCANCIA',1)",
-              "INSERT INTO CTAPAG (ID,FECHA,COD_EMP,COD_PRO,COD_PAG,COND,FACTURA,CONTROL,DIAS,EXENTO,MONTO,IMPUESTO,NETO,FEC_FACT,Status) VALUES (1,GETDATE(),'00001','00001','00001','C','F-100','00-100',30,0,200,32,232,GETDATE(),'A')",
+              "INSERT INTO CTAPAG (ID,FECHA,COD_EMP,COD_PRO,COD_PAG,COND,FACTURA,CONTROL,DIAS,EXENTO,MONTO,IMPUESTO,NETO,FEC_FACT,Status) VALUES (1,GETDATE(),'00001','00001','00001','C','F-100','00-100',30,0,500,80,580,GETDATE(),'A')",
               "INSERT INTO SUBAN (COD_BANC,NRO_CTA,NOM_BANC) VALUES ('001','0102','BANCO DE VENEZUELA')",
               "INSERT INTO SUCTA (COD_CTA,COD_BANC,NRO_CTA,COD_EMP,SAL_INI,SAL_FIN,FECHA,STATUS) VALUES ('001','001','01020001000000000001','00001',1000,1000,GETDATE(),NULL)",
               "INSERT INTO SUCTA_1 (COD_CTA,NRO_CHE,ESTADO) VALUES ('001','00000001','PENDIENTE')",
@@ -88,13 +88,16 @@ Public Class CuentasPorPagarTests
                 f.Command4.PerformClick()
                 f.DataGrid1.CurrentCell = f.DataGrid1.Rows(0).Cells(1)
                 GetType(DataGridView).GetMethod("OnCellDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.DataGrid1, {New DataGridViewCellEventArgs(1, 0)})
+                ' 300 by the cheque, then the 280 left in cash.
+                Escribir(f.Text2, "300")
                 f.btAddPago.PerformClick()
                 f.Command2.PerformClick()
             End Sub)
         Clic(menu.rbtOPago)
         Assert.Contains("Registro actualizado satisfactoriamente", Cajas.Textos)
         Assert.Equal("PAGADO", Valor("SELECT ESTADO FROM SUCTA_1 WHERE NRO_CHE = '00000001'"))
-        Assert.Equal(232.0, CDbl(Valor("SELECT MONTO FROM SUCTA_1 WHERE NRO_CHE = '00000001'")))
-        Assert.Equal(768.0, CDbl(Valor("SELECT SAL_FIN FROM SUCTA WHERE COD_CTA = '001'")))
+        Assert.Equal(300.0, CDbl(Valor("SELECT MONTO FROM SUCTA_1 WHERE NRO_CHE = '00000001'")))
+        Assert.Equal(700.0, CDbl(Valor("SELECT SAL_FIN FROM SUCTA WHERE COD_CTA = '001'")))
+        Assert.Equal("", Valor("SELECT REF_PAGO FROM CTAPAG_1 WHERE TIPO_PAGO = 0"))
     End Sub
 End Class
