@@ -70,8 +70,7 @@ Public Class frmEtiquetar
 
         Dim row As DataGridViewRow
         Dim Rps As ADODB.Recordset
-        ' Only rows passing dv.RowFilter are in Datalista.Rows. The blank new-row line gives a
-        ' zero quantity, so it prints nothing.
+        ' Only rows passing dv.RowFilter are in Datalista.Rows.
         For Each row In Datalista.Rows
             Codigo = Convert.ToString(row.Cells(0).Value) 'Codigo de producto
             Descripcion = Convert.ToString(row.Cells(1).Value)
@@ -677,6 +676,8 @@ Public Class frmEtiquetar
             ' table.
             dv.Table = ds.Tables(0)
             Datalista.DataSource = dv
+            ' Mono's grid enters its new row when a filter leaves no rows (Limpiar's empty txtCodAlmacen does) and then fails to paint the reloaded table or follow later filters; no new row is offered.
+            Datalista.AllowUserToAddRows = False
 
             ' The print routines read cells 0, 1 and 2 by position. The SELECT column order
             ' (CODIGO, DESCRIPCION, CANTIDAD, TIPO_PRO, FABRI_CASA) must stay as it is.

@@ -124,7 +124,12 @@ Public Class DispositivosTests
 
         Clic(menu.rbtEtiqueta)
         Dim etiquetas = BRIMETIA.My.MyProject.Forms.frmEtiquetar
-        Assert.Equal(1, etiquetas.Datalista.Rows.Cast(Of DataGridViewRow).Count(Function(f) Not f.IsNewRow))
+        ' Under Mono (issue 25): Refrescar, then a code with no product and another, lists that one.
+        etiquetas.btRefresh.PerformClick()
+        etiquetas.txtCodArti.Text = "999"
+        etiquetas.txtCodArti.Text = "1"
+        MsgBoxes.Pump()
+        Assert.Equal({"0000001"}, etiquetas.Datalista.Rows.Cast(Of DataGridViewRow).Select(Function(f) f.Cells(0).Value))
         etiquetas.btEtiquetar.PerformClick()
 
         Esperar(Function() Impresos().Except(antes).Any())
