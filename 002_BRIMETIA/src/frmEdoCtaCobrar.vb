@@ -363,6 +363,8 @@ Public Class frmEdoCtaCobrar
 
     Private Sub Datalista_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles Datalista.CellClick
         Try
+            ' Mono raises CellClick before it selects the clicked row (.NET selects first); the row is selected here.
+            If e.RowIndex >= 0 Then Datalista.Rows(e.RowIndex).Selected = True
             If Datalista.RowCount > 1 Then
                 ' Cells are read by position to match the SELECT order. 0 is the document and 1
                 ' the ID. In Pagos Pendiente 3 is TIPO_VENTA and 5 MON_PAGO; in the order queries
@@ -397,6 +399,8 @@ Public Class frmEdoCtaCobrar
     Private Sub txtFiltro_Validated(sender As Object, e As EventArgs) Handles txtFiltro.Validated
         ' Repeats the CellClick capture so leaving the filter box also records the selected row.
         ' Both blocks must change together.
+        ' Mono validates every box when the form closes, this one too while no row is selected; .NET only the active control.
+        If Datalista.SelectedCells.Count = 0 Then Exit Sub
         If Datalista.RowCount > 1 Then
             xCedCliente = Datalista.SelectedCells(1).Value
             xDocumento = Datalista.SelectedCells(0).Value

@@ -19,10 +19,14 @@ Public Class CuentasPorCobrarTests
         Return menu
     End Function
 
-    ''' <summary>Estado de Cuenta opens on the pending payments and switches to the orders pending invoice, with their columns.</summary>
+    ''' <summary>
+    ''' Estado de Cuenta opens on the pending payments and switches to the orders pending invoice, with their columns;
+    ''' under Mono (issue 25) one click takes an order for Dezglose de pagos and Esc closes the form.
+    ''' </summary>
     <Fact>
     Public Sub EstadoDeCuenta_CambiaALasOrdenesPendientesPorFacturar()
-        Clic(Pedido().rbtEdoCta)
+        Dim menu = Pedido()
+        Clic(menu.rbtEdoCta)
         Dim estado = BRIMETIA.My.MyProject.Forms.frmEdoCtaCobrar
         estado.cmbTransaccion.Text = "Ordenes Pendiente por Facturas"
         Assert.Empty(Cajas.Textos)
@@ -30,6 +34,25 @@ Public Class CuentasPorCobrarTests
                      estado.Datalista.Columns.Cast(Of DataGridViewColumn)().Select(Function(c) c.Name))
         Assert.Equal("ANA PEREZ", estado.Datalista(2, 0).Value)
         Assert.Equal(60, estado.Datalista.Columns(11).Width)
+
+        ' One click on the order, as the mouse makes it, takes it for Dezglose de pagos.
+        Dim celda = estado.Datalista.GetCellDisplayRectangle(2, 0, False)
+        Evento(estado.Datalista, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, celda.X + 5, celda.Y + 5, 0))
+        Evento(estado.Datalista, "OnMouseUp", New MouseEventArgs(MouseButtons.Left, 1, celda.X + 5, celda.Y + 5, 0))
+        Dim abiertos = Cerrar()
+        estado.btDezglose.PerformClick()
+        ' Form1's own check of the fiscal printer, whose port this company has not set, is the only message.
+        Assert.Equal({"Error en el puerto de la impresora fiscal, verifique el puerto configurado."}, Cajas.Textos)
+        Dim caja = CType(abiertos.Single(), Form1)
+        Assert.Equal({"V12345678", "1", "116.00", "OP"}, {caja.Cedula.Text, caja.Label3.Text, caja.Pago.Text, caja.ConVta.Text})
+
+        ' The list reloaded, with no row selected: Esc closes the form and the program goes on.
+        estado.cmbTransaccion.Text = "Pagos Pendiente"
+        estado.cmbTransaccion.Text = "Ordenes Pendiente por Facturas"
+        Soltar(estado, Keys.Escape)
+        Assert.True(estado.IsDisposed)
+        Assert.True(menu.Visible)
+        Assert.Single(Cajas.Textos)
     End Sub
 
     ''' <summary>Dev. Pedidos: the order number and Enter list its line; Aceptar records it and frees its reservation.</summary>
