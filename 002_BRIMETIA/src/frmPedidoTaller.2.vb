@@ -142,6 +142,8 @@ Partial Public Class frmPedidoTaller
             txtCedula.Text = vbNullString
             DataGridView1.Enabled = True
             cmbNroOrden.Items.Clear()
+            ' Mono: a current cell in the new row makes Clear add that row, left with a stale index that breaks painting.
+            DataGridView1.CurrentCell = Nothing
             DataGridView1.Rows.Clear()
             cmbAsesor.Items.Clear()
             cmbMoneda.Items.Clear()

@@ -148,14 +148,14 @@ Public Class rpOrdenes
                     If Not IsDBNull(ConexionesBD.Rc.Fields("COLOR").Value) Then Color = ConexionesBD.Rc.Fields("COLOR").Value
                     If Not IsDBNull(ConexionesBD.Rc.Fields("KMH").Value) Then KMH = ConexionesBD.Rc.Fields("KMH").Value
                     If Not IsDBNull(ConexionesBD.Rc.Fields("AÑO").Value) Then Anno = ConexionesBD.Rc.Fields("AÑO").Value
-                    ConexionesBD.Rc.Close()
 
                     ' Reached only when the plate is found in SUVEHI; otherwise the table stays
                     ' empty and the report shows no vehicle or insurer data.
                     ConexionesBD.Cn.Execute("Insert Into VEHICULO(NRO_ORDEN,COD_SEG,NOM_SEG,BENEFICIARIO,POLIZA,SINIESTRO,PLACA,SERIAL,MODELO,MARCA,COLOR,KMH,AÑO,INFORME) Values ('" & TextoSql(txtNroOrden.Text) & "','" & TextoSql(RsConexionBd.Fields("COD_SEG").Value) & "','" & TextoSql(COD_SEG) & "','" & TextoSql(RsConexionBd.Fields("BENEFICIARIO").Value) & "','" & TextoSql(RsConexionBd.Fields("POLIZA").Value) & "','" & TextoSql(RsConexionBd.Fields("SINIESTRO").Value) & "','" & TextoSql(PLACA) & "','" & TextoSql(SERIAL) & "','" & TextoSql(MODELO) & "','" & TextoSql(MARCA) & "','" & TextoSql(Color) & "','" & TextoSql(KMH) & "','" & TextoSql(Anno) & "','" & TextoSql(INFORME) & "')")
                 End If
-                RsConexionBd.Close()
+                ConexionesBD.Rc.Close()
             End If
+            RsConexionBd.Close()
             RsConexionBd = Nothing
         Catch ex As Exception
         End Try

@@ -72,6 +72,17 @@ Public Class VentasTests
         Return menu
     End Function
 
+    ''' <summary>
+    ''' F2 typed on the grid with its new row current, as Enter on a line's last cell leaves it: the grid's key down
+    ''' opens the cell for editing, the form's key up clears the order. The grid is painted.
+    ''' </summary>
+    Private Shared Sub Refrescar(f As Form, grilla As DataGridView)
+        grilla.CurrentCell = grilla(0, grilla.RowCount - 1)
+        Evento(grilla, "OnKeyDown", New KeyEventArgs(Keys.F2))
+        Soltar(f, Keys.F2)
+        grilla.DrawToBitmap(New Bitmap(grilla.Width, grilla.Height), grilla.ClientRectangle)
+    End Sub
+
     ''' <summary>Code, description, quantity, price and total of each line of a return's grid.</summary>
     Private Shared Function Lineas(nota As frmDevVtas) As String()
         Return nota.DataGridView1.Rows.Cast(Of DataGridViewRow)().Select(Function(r) String.Join(" ", {1, 2, 3, 4, 6}.Select(Function(i) r.Cells(i).FormattedValue))).ToArray()
@@ -147,6 +158,7 @@ Public Class VentasTests
     Public Sub FacturarPedido_PedidoGuardadoSeReabreYRecibeUnAbono()
         Guardar()
         Dim p = BRIMETIA.My.MyProject.Forms.frmPedido
+        Refrescar(p, p.DataGridView1)
         Escribir(p.txtCodigo, "1")
         p.cmbNroOrden.SelectedIndex = 0
         Assert.Equal("0000001", p.DataGridView1(0, 0).Value)
@@ -172,18 +184,27 @@ Public Class VentasTests
         Assert.Equal("A", Valor("SELECT STATUS_VTAS FROM SUORD"))
     End Sub
 
-    ''' <summary>With the workshop mode switched on in Configuración, its order form reopens the saved order too.</summary>
+    ''' <summary>
+    ''' With the workshop mode switched on in Configuración, its order form saves and prints an order (F10), the
+    ''' customer typed again reopens it (issue 26.6) and F2 clears it (issue 25.3).
+    ''' </summary>
     <Fact>
     Public Sub FacturarPedidoTaller_PedidoGuardadoSeReabre()
-        Dim menu = Guardar()
+        Dim menu = Empresa()
         Configurar(menu, "28")
         Clic(menu.rbtOrdenes)
         Dim p = BRIMETIA.My.MyProject.Forms.frmPedidoTaller
         Escribir(p.txtCodigo, "1")
-        p.cmbNroOrden.SelectedIndex = 0
+        Celda(p, p.DataGridView1, 0, 0, "0000001")
+        p.CalTotaliza()
+        Cerrar()
+        Soltar(p, Keys.F10)
+        Escribir(p.txtCodigo, "1")
         Assert.Empty(Cajas.Textos)
+        p.cmbNroOrden.SelectedIndex = 0
         Assert.Equal("0000001", p.DataGridView1(0, 0).Value)
         Assert.Equal("116.00", p.txtTotal.Text)
+        Refrescar(p, p.DataGridView1)
     End Sub
 
     ''' <summary>NC Factura: the paid order's invoice number and Enter list the invoice's line.</summary>
