@@ -361,15 +361,14 @@ Public Class frmPedidoCredito
                                             "'" & Sq(gCodProv) & "')")
 
                                 Cn.Execute("Update SUORD SET COD_EMP2 = '" & Sq(gCodEmpl) & "', CONTROL = '" & gUlt_Contr & "'  WHERE NRO_ORDEN = '" & gUlt_Orden & "'")
-
-                                ' Mon_Pago equals Mon_Ven and Saldo is 0, so the credit is
-                                ' recorded as fully paid. Monto_IVA is Mon_Ven minus Impuesto; for
-                                ' example, 116 and 16 give 100.
-                                Cn.Execute("Insert Into Pagos (Cod_Suc,Tipo_Venta,Nro_Docu,Nro_Pago,Mont_Venta,Mon_Pago,Saldo,Tipo_pago,Fec_Pago,Cod_Pago,Literal,Nro_Cheq,Nro_Tarj,Cod_Banco,Nota_Cons,Monto_IVA,Ced_Clie,Nomb_Clie,Cod_emp,Status,FechReg,Tipo_Suc,cod_usu) values ('" & Sq(innCod_Suc) & "', '" & "OT" & "', '" & gUlt_Orden & "', '" & "1" & "', '" & gMon_Ven & "', '" & gMon_Ven & "', '" & 0 & "', '" & "1" & "', '" & Today & "', '" & "5" & "', '" & "Crédito" & "', '" & 0 & "','" & Nothing & "','" & Nothing & "', '" & 0 & "', '" & gMon_Ven - gImp_Ven & "', '" & Sq(gRif_Cli) & "', '" & Sq(gRaz_Cli) & "', '" & Sq(gCodEmpl) & "', '" & "A" & "', null, '" & "N" & "', '" & Sq(innCod_Usu) & "')")
-
-                                Cn.Execute("INSERT INTO AUDITORIA (PROCESO,ACCION,TIPO,NRO_TRANSACCION,NRO_VENTA,NRO_FACTURA,MONTO,IMPUESTO,TOTAL,FEC_ING,HOR_ING,USUARIO) VALUES ('" & Sq(Me.Text) & "','REGISTRO NUEVO','" & "Factura a Crédito" & "','" & gUlt_Orden & "','" & gUlt_Contr & "','" & gUlt_Factu & "','" & Convert.ToDouble(gMon_Ven) & "','" & Convert.ToDouble(gImp_Ven) & "','" & Convert.ToDouble(gMon_Ven) & "', '" & Today.ToShortDateString & "', '" & TimeOfDay.ToString("HH:mm:ss") & "', '" & Sq(innCod_Usu & "-" & innNom_Usu) & "')")
                                 .MoveNext()
                             End While
+                            ' Mon_Pago equals Mon_Ven and Saldo is 0, so the credit is
+                            ' recorded as fully paid. Monto_IVA is Mon_Ven minus Impuesto; for
+                            ' example, 116 and 16 give 100.
+                            Cn.Execute("Insert Into Pagos (Cod_Suc,Tipo_Venta,Nro_Docu,Nro_Pago,Mont_Venta,Mon_Pago,Saldo,Tipo_pago,Fec_Pago,Cod_Pago,Literal,Nro_Cheq,Nro_Tarj,Cod_Banco,Nota_Cons,Monto_IVA,Ced_Clie,Nomb_Clie,Cod_emp,Status,FechReg,Tipo_Suc,cod_usu) values ('" & Sq(innCod_Suc) & "', '" & "OT" & "', '" & gUlt_Orden & "', '" & "1" & "', '" & gMon_Ven & "', '" & gMon_Ven & "', '" & 0 & "', '" & "1" & "', '" & Today & "', '" & "5" & "', '" & "Crédito" & "', '" & 0 & "','" & Nothing & "','" & Nothing & "', '" & 0 & "', '" & gMon_Ven - gImp_Ven & "', '" & Sq(gRif_Cli) & "', '" & Sq(gRaz_Cli) & "', '" & Sq(gCodEmpl) & "', '" & "A" & "', null, '" & "N" & "', '" & Sq(innCod_Usu) & "')")
+
+                            Cn.Execute("INSERT INTO AUDITORIA (PROCESO,ACCION,TIPO,NRO_TRANSACCION,NRO_VENTA,NRO_FACTURA,MONTO,IMPUESTO,TOTAL,FEC_ING,HOR_ING,USUARIO) VALUES ('" & Sq(Me.Text) & "','REGISTRO NUEVO','" & "Factura a Crédito" & "','" & gUlt_Orden & "','" & gUlt_Contr & "','" & gUlt_Factu & "','" & Convert.ToDouble(gMon_Ven) & "','" & Convert.ToDouble(gImp_Ven) & "','" & Convert.ToDouble(gMon_Ven) & "', '" & Today.ToShortDateString & "', '" & TimeOfDay.ToString("HH:mm:ss") & "', '" & Sq(innCod_Usu & "-" & innNom_Usu) & "')")
                             .Close()
 
                         End With

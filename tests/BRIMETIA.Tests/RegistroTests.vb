@@ -90,7 +90,7 @@ Public Class InstalacionNuevaTests
         NuevaEmpresa()
         Ejecutar(Lente, Cliente,
                  "INSERT INTO CARGO_1 (CODIGO, COD_SUC, COD_ARTI, TIPO_ORDEN, CAN_ARTI, TIP_ARTI, PVP_ARTI, P_IMPUESTO, B_IMPUESTO, TIPO_DESC, B_DESC, P_DESC, PVP_BRUTO, PVP_NETO, TIPO_PRO, DES_ARTI, MARCA) " &
-                 "VALUES ('000000001', '001', '0000001', 1, 1, 'A', 100, 16, 16, 0, 0, 0, 100, 116, 1, 'LENTE DE SOL', 'RAYBAN')")
+                 "VALUES ('000000001', '001', '0000001', 1, 1, 'A', 100, 16, 16, 0, 0, 0, 100, 116, 1, 'LENTE DE SOL', 'RAYBAN'), ('000000001', '001', '0000002', 1, 1, 'A', 100, 16, 16, 0, 0, 0, 100, 116, 1, 'ESTUCHE', 'RAYBAN')")
         Dim menu = Entrar(Cajas)
         Dim hecho = False, facturas = 0
         Cajas.Dialogo = Sub(f)
@@ -114,6 +114,10 @@ Public Class InstalacionNuevaTests
         Assert.Equal("RAYBAN", Valor("SELECT MARCA FROM D317668553 WHERE NRO_ORDEN = 1 AND COD_ARTI = '0000001'"))
         Assert.Equal(1, facturas)
         Assert.Equal(116.0, CDbl(Valor("SELECT PVP_NETO FROM VENHIS WHERE NRO_DOC = 1")))
+        ' Issue 26.7: one history row per line, one payment and one audit row per sale.
+        Assert.Equal(2, CInt(Valor("SELECT COUNT(*) FROM VENHIS WHERE NRO_DOC = 1")))
+        Assert.Equal(232.0, CDbl(Valor("SELECT SUM(MON_PAGO) FROM PAGOS WHERE NRO_DOCU = 1 AND COD_PAGO = '5'")))
+        Assert.Equal(1, CInt(Valor("SELECT COUNT(*) FROM AUDITORIA WHERE TIPO = 'Factura a Crédito'")))
     End Sub
 
     <Fact>
