@@ -16,6 +16,10 @@ Module ConexionesBD
         'agregamos referencia Microsoft ActiveX Data objects 2.6 Library
         Try
 
+            ' The previous Sec is closed first so a reconnect does not leave it open.
+            If Sec.State = 1 Then
+                Sec.Close()
+            End If
             Cn = New ADODB.Connection
             Sec = New ADODB.Connection
             Rs = New ADODB.Recordset
@@ -44,7 +48,10 @@ Module ConexionesBD
     Public Function DesconectADO()
         'en modulo ConexionesBD -------------------------------
         Try
-            ' State 1 is adStateOpen. Only Cn is closed here. False means it was not open.
+            ' State 1 is adStateOpen. Sec is closed as well. False means Cn was not open.
+            If Sec.State = 1 Then
+                Sec.Close()
+            End If
             If Cn.State = 1 Then
                 Cn.Close()
                 Return True
