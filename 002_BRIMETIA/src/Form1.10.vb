@@ -17,6 +17,7 @@ Partial Public Class Form1
 
 
     Public Sub Act_Fac_Serie()
+        Dim xTrans As Boolean = False
         Try
             Act_Pagos()
             Dim cOpen As String
@@ -34,6 +35,8 @@ Partial Public Class Form1
             If Tpo_Vta = "OT" Then
                 Rs.Open("select *from Suord_1 where Nro_Orden = '" & Nro_Docu & "'", Cn)
             End If
+            Cn.BeginTrans()
+            xTrans = True
             Do While Not Rs.EOF
                 xCosSAli = 0
                 xCod = Rs.Fields("COD_ARTI").Value
@@ -91,20 +94,25 @@ Partial Public Class Form1
             If Tpo_Vta = "VD" Then Cn.Execute("Update Sufac set Control = '" & CDbl(Control.Text) & "', fec_fac = '" & Today & "', hor_fec = '" & TimeOfDay.ToString("HH:mm:ss") & "' where Nro_Fac = '" & Nro_Docu & "'")
             If Tpo_Vta = "OT" And xSaldo <= 0 Then Cn.Execute("Update SUORD set Control = '" & CDbl(Control.Text) & "', STATUS_VTAS = 'C', STATUS = 'ENTREGADO', fec_fact = '" & Today & "', hor_fec = '" & TimeOfDay.ToString("HH:mm:ss") & "', Nro_Fact = '" & Nro_Ref_Fac & "', COD_EMP2 = '" & Bus_Ent & "', saldo = '" & xSaldo & "' where Nro_Orden = '" & Nro_Docu & "'")
             If Tpo_Vta = "OT" And xSaldo > 0 Then Cn.Execute("Update SUORD set Control = '" & CDbl(Control.Text) & "', STATUS_VTAS = 'A', STATUS = '', fec_fact = '" & Today & "', hor_fec = '" & TimeOfDay.ToString("HH:mm:ss") & "', Nro_Fact = '" & Nro_Ref_Fac & "', COD_EMP2 = '" & Bus_Ent & "', saldo = '" & xSaldo & "' where Nro_Orden = '" & Nro_Docu & "'")
-            If Con_Doc = "FC" Then Cn.Execute("Update SUORD set Control = '" & CDbl(Control.Text) & "', STATUS_VTAS = 'A', STATUS = '', fec_fact = '" & Today & "', hor_fec = '" & TimeOfDay.ToString("HH:mm:ss") & "', Nro_Fact = '" & Nro_Ref_Fac & "', COD_EMP2 = '" & Bus_Ent & "', saldo = '" & xSaldo & "' where Nro_Orden = '" & Nro_Docu & "'")
+            If Con_Doc = "FC" And Tpo_Vta = "OT" And xSaldo > 0 Then Cn.Execute("Update SUORD set Control = '" & CDbl(Control.Text) & "', STATUS_VTAS = 'A', STATUS = '', fec_fact = '" & Today & "', hor_fec = '" & TimeOfDay.ToString("HH:mm:ss") & "', Nro_Fact = '" & Nro_Ref_Fac & "', COD_EMP2 = '" & Bus_Ent & "', saldo = '" & xSaldo & "' where Nro_Orden = '" & Nro_Docu & "'")
             If CDbl(mPIGTF) <> 0 Then
                 If xTipoMenda = Nothing Then BaseIGTF = BaseIGTF * xTasaVigen
                 If xTipoMenda <> Nothing Then BaseIGTF = BaseIGTF * xTasaVigen
                 If sIGTF = "x" Then Cn.Execute("Insert Into HISIGTF (COD_SUC,NRO_DOC,NRO_FAC,CONTROL,TRANSAC,FECHA,BASE,P_IGTF,B_IGTF,NETO) values ('" & innCod_Suc & "', '" & Nro_Docu & "', '" & Nro_Ref_Fac & "', '" & CDbl(Control.Text) & "', '" & Cla_Cli & "', '" & Today & "', '" & BaseIGTF & "', '" & mIGTF & "', '" & CDbl(mPIGTF) & "', '" & BaseIGTF + CDbl(mPIGTF) & "')")
-                Cn.Execute("INSERT INTO AUDITORIA (PROCESO,ACCION,TIPO,NRO_TRANSACCION,NRO_VENTA,NRO_FACTURA,MONTO,IMPUESTO,TOTAL,FEC_ING,HOR_ING,USUARIO) VALUES ('" & Replace(Text, "'", "''") & "','REGISTRO NUEVO','IGTF Aplicado','" & Replace(Tpo_Vta, "'", "''") & "','" & Nro_Docu & "', '" & Replace(Control.Text, "'", "''") & "','" & CDbl(Exento.Text) + CDbl(Gravable.Text) & "','" & CDbl(Exento.Text) + CDbl(Impuesto.Text) & "','" & CDbl(Total.Text) & "', '" & Today.ToShortDateString & "', '" & TimeOfDay.ToString("HH:mm:ss") & "', '" & Replace(innCod_Usu & "-" & innNom_Usu, "'", "''") & "')")
+                Cn.Execute("INSERT INTO AUDITORIA (PROCESO,ACCION,TIPO,NRO_TRANSACCION,NRO_VENTA,NRO_FACTURA,MONTO,IMPUESTO,TOTAL,FEC_ING,HOR_ING,USUARIO) VALUES ('" & Replace(Text, "'", "''") & "','REGISTRO NUEVO','IGTF Aplicado','" & Replace(Tpo_Vta, "'", "''") & "','" & Nro_Docu & "', '" & Replace(Control.Text, "'", "''") & "','" & CDbl(Exento.Text) + CDbl(Gravable.Text) & "','" & CDbl(Impuesto.Text) & "','" & CDbl(Total.Text) & "', '" & Today.ToShortDateString & "', '" & TimeOfDay.ToString("HH:mm:ss") & "', '" & Replace(innCod_Usu & "-" & innNom_Usu, "'", "''") & "')")
             End If
-            Cn.Execute("INSERT INTO AUDITORIA (PROCESO,ACCION,TIPO,NRO_TRANSACCION,NRO_VENTA,NRO_FACTURA,MONTO,IMPUESTO,TOTAL,FEC_ING,HOR_ING,USUARIO) VALUES ('" & Replace(Text, "'", "''") & "','REGISTRO NUEVO','" & Replace(Combo2.Text, "'", "''") & "','" & Replace(Tpo_Vta, "'", "''") & "','" & Nro_Docu & "', '" & Replace(Control.Text, "'", "''") & "','" & CDbl(Exento.Text) + CDbl(Gravable.Text) & "','" & CDbl(Exento.Text) + CDbl(Impuesto.Text) & "','" & CDbl(Total.Text) & "', '" & Today.ToShortDateString & "', '" & TimeOfDay.ToString("HH:mm:ss") & "', '" & Replace(innCod_Usu & "-" & innNom_Usu, "'", "''") & "')")
+            Cn.Execute("INSERT INTO AUDITORIA (PROCESO,ACCION,TIPO,NRO_TRANSACCION,NRO_VENTA,NRO_FACTURA,MONTO,IMPUESTO,TOTAL,FEC_ING,HOR_ING,USUARIO) VALUES ('" & Replace(Text, "'", "''") & "','REGISTRO NUEVO','" & Replace(Combo2.Text, "'", "''") & "','" & Replace(Tpo_Vta, "'", "''") & "','" & Nro_Docu & "', '" & Replace(Control.Text, "'", "''") & "','" & CDbl(Exento.Text) + CDbl(Gravable.Text) & "','" & CDbl(Impuesto.Text) & "','" & CDbl(Total.Text) & "', '" & Today.ToShortDateString & "', '" & TimeOfDay.ToString("HH:mm:ss") & "', '" & Replace(innCod_Usu & "-" & innNom_Usu, "'", "''") & "')")
+            Cn.CommitTrans()
+            xTrans = False
 
             Saldo.Text = xSaldo
 
             Act_Inv()
             Rep_Docum()
         Catch ex As Exception
+            If xTrans Then Cn.RollbackTrans()
+            If Rs.State = 1 Then Rs.Close()
+            If Rx.State = 1 Then Rx.Close()
             MessageBox.Show(Err.Description)
         End Try
     End Sub

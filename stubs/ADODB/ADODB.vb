@@ -107,6 +107,28 @@ Namespace ADODB
             Return rs
         End Function
 
+        Public Sub BeginTrans()
+            If State = 0 Then Throw AdoError.NoConnection()
+            _session.BeginTransaction()
+        End Sub
+
+        Public Sub CommitTrans()
+            EndTrans(True)
+        End Sub
+
+        Public Sub RollbackTrans()
+            EndTrans(False)
+        End Sub
+
+        Private Sub EndTrans(commit As Boolean)
+            If State = 0 Then Throw AdoError.NoConnection()
+            Try
+                _session.EndTransaction(commit)
+            Catch ex As SqlServerError
+                Throw AdoError.Provider(ex, ErrorPrefix)
+            End Try
+        End Sub
+
         Friend Function Run(sql As String, values As IList(Of Object)) As SqlResult
             If State = 0 Then Throw AdoError.NoConnection()
             Try

@@ -248,6 +248,20 @@ Namespace SqlServerStandIn
             End Using
         End Sub
 
+        Private _tx As SqliteTransaction
+
+        ''' <summary>The client's own transaction (ADO's BeginTrans): the statements that follow run in it until
+        ''' EndTransaction commits or rolls it back. A statement's own transaction nests inside it.</summary>
+        Public Sub BeginTransaction()
+            _tx = _cn.BeginTransaction()
+        End Sub
+
+        Public Sub EndTransaction(commit As Boolean)
+            If _tx Is Nothing Then Throw New SqlServerError("No transaction is active.")
+            If commit Then _tx.Commit() Else _tx.Rollback()
+            _tx = Nothing
+        End Sub
+
         Public ReadOnly Property IsOpen As Boolean
             Get
                 Return _cn.State = ConnectionState.Open
