@@ -174,7 +174,7 @@ Partial Public Class Form1
                                 If xUrlSecurity = 1 Then
                                     ServicePointManager.SecurityProtocol = SecurityProtocolType.Tls12
                                 End If
-                                stPago = innCod_Suc & ";" & Tpo_Vta & ";" & Nro_Docu & ";" & Cod_Pag & ";" & Me.Total.Text & ";" & Mon_Pago & ";" & Tipo_Pago & ";" & xTipo_Pago & ";" & xxFecha & ";" & Mon_Pag & ";" & Lit_Pago & ";" & Monto_Div & ";" & Nro_Tarj & ";" & Tasa_Div & ";" & Tipo_Div & ";" & Me.Impuesto.Text & ";" & Me.Cedula.Text & ";" & st_razon_s & ";" & Bus_Ate & ";A;null;N;" & innCod_Usu
+                                stPago = innCod_Suc & ";" & Tpo_Vta & ";" & Nro_Docu & ";" & Cod_Pag & ";" & Me.Total.Text & ";" & Mon_Pago & ";" & Tipo_Pago & ";" & xTipo_Pago & ";" & xxFecha & ";" & Mon_Pag & ";" & Uri.EscapeDataString(Lit_Pago) & ";" & Monto_Div & ";" & Nro_Tarj & ";" & Tasa_Div & ";" & Tipo_Div & ";" & Me.Impuesto.Text & ";" & Uri.EscapeDataString(Me.Cedula.Text) & ";" & Uri.EscapeDataString(st_razon_s) & ";" & Bus_Ate & ";A;null;N;" & innCod_Usu
                                 urlPaginaWeb = xUrlProtocol & xUrlDomain & "/ligajusticiapagos/" & stPago
                                 ' Any cloud error is swallowed, so a failed upload never undoes or
                                 ' stops the local insert.
@@ -256,7 +256,7 @@ Partial Public Class Form1
                         If xUrlSecurity = 1 Then
                             ServicePointManager.SecurityProtocol = SecurityProtocolType.Tls12
                         End If
-                        stPago = innCod_Suc & ";" & Tpo_Vta & ";" & Nro_Docu & ";" & Cod_Pag & ";" & Me.Total.Text & ";" & Mon_Pago & ";" & Tipo_Pago & ";" & xTipo_Pago & ";" & xxFecha & ";" & Mon_Pag & ";" & Lit_Pago & ";" & Monto_Div & ";" & Nro_Tarj & ";" & Tasa_Div & ";" & Tipo_Div & ";" & Me.Impuesto.Text & ";" & Me.Cedula.Text & ";" & st_razon_s & ";" & Bus_Ate & ";A;null;N;" & innCod_Usu
+                        stPago = innCod_Suc & ";" & Tpo_Vta & ";" & Nro_Docu & ";" & Nro_Pago & ";" & Me.Total.Text & ";" & Mon_Pago & ";" & Tipo_Pago & ";" & xTipo_Pago & ";" & xxFecha & ";" & Mon_Pag & ";" & Uri.EscapeDataString(Lit_Pago) & ";" & 0 & ";" & "" & ";" & "" & ";" & 0 & ";" & Me.Impuesto.Text & ";" & Uri.EscapeDataString(Me.Cedula.Text) & ";" & Uri.EscapeDataString(st_razon_s) & ";" & Bus_Ate & ";A;null;N;" & innCod_Usu
                         urlPaginaWeb = xUrlProtocol & xUrlDomain & "/ligajusticiapagos/" & stPago
                         resultado = leerPaginaWeb(urlPaginaWeb)
 
@@ -299,12 +299,13 @@ Partial Public Class Form1
 
             ' MONTO is exempt plus taxable. With Exento 10 and Gravable 80 it is 90. The date and
             ' time are stored as text.
-            CmdSql("INSERT INTO AUDITORIA (PROCESO,ACCION,TIPO,NRO_TRANSACCION,NRO_VENTA,NRO_FACTURA,MONTO,IMPUESTO,TOTAL,FEC_ING,HOR_ING,USUARIO) VALUES (?,'REGISTRO NUEVO','Ingreso en Caja',?,?, ?,?,?,?, ?, ?, ?)", Me.Text, Tpo_Vta, Nro_Docu, Me.Control.Text, Convert.ToDouble(Me.Exento.Text) + Convert.ToDouble(Gravable.Text), Convert.ToDouble(Me.Exento.Text) + Convert.ToDouble(Me.Impuesto.Text), Convert.ToDouble(Me.Total.Text), Today.ToShortDateString, TimeOfDay.ToString("HH:mm:ss"), innCod_Usu & "-" & innNom_Usu).Execute()
+            CmdSql("INSERT INTO AUDITORIA (PROCESO,ACCION,TIPO,NRO_TRANSACCION,NRO_VENTA,NRO_FACTURA,MONTO,IMPUESTO,TOTAL,FEC_ING,HOR_ING,USUARIO) VALUES (?,'REGISTRO NUEVO','Ingreso en Caja',?,?, ?,?,?,?, ?, ?, ?)", Me.Text, Tpo_Vta, Nro_Docu, Me.Control.Text, Convert.ToDouble(Me.Exento.Text) + Convert.ToDouble(Gravable.Text), Convert.ToDouble(Me.Impuesto.Text), Convert.ToDouble(Me.Total.Text), Today.ToShortDateString, TimeOfDay.ToString("HH:mm:ss"), innCod_Usu & "-" & innNom_Usu).Execute()
             ProgressBar1.Value = ProgressBar1.Value + 1
 
         Catch ex As Exception
             ' Nothing here runs in a transaction, so rows inserted before an error stay in the
             ' database.
+            If ConexionesBD.Rs.State = 1 Then ConexionesBD.Rs.Close()
             MessageBox.Show(Err.Description)
         End Try
     End Sub

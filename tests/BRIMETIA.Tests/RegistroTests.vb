@@ -56,6 +56,46 @@ Public Class InstalacionNuevaTests
     Private Const Lente = "INSERT INTO PRODUCTO (COD_ARTI, TIPO_PRO, DES_ARTI, PVP_ARTI, IMPUESTO, VTAS_GRAV, INVENTARIO, CAN_EXIS, CAN_VTAS, STA_INV, COST_PROM, FABRI_CASA, COD_PROV) VALUES ('0000001', 1, 'LENTE DE SOL', 100, 16, 'S', 'I', 10, 1, 'A', 40, '01', '00001')"
     Private Const Cliente = "INSERT INTO DATOCLIE (CODIGO, CED_CLIE, NOMB_CLIE, APEL_CLIE, TIPO_CLIE, COD_EMP, TIPO_PRECIO, NOMB_RESP, CED_RESP, DIAS_CREDITO) VALUES ('000000001', 'J123456789', 'OPTICA', 'CENTRO', 'J', '00002', 0, 'ANA PEREZ', 'V12345678', 30)"
 
+    ''' <summary>Issue 29: an order with a taxable and an exempt line paid in cash; the cash audit row keeps the tax alone.</summary>
+    <Fact>
+    Public Sub Caja_AuditoriaDelIngresoGuardaSoloElImpuesto()
+        NuevaEmpresa()
+        Ejecutar(Lente, Cliente, "INSERT INTO PRODUCTO (COD_ARTI, TIPO_PRO, DES_ARTI, PVP_ARTI, IMPUESTO, VTAS_GRAV, INVENTARIO, CAN_EXIS, CAN_VTAS, STA_INV, COST_PROM, FABRI_CASA, COD_PROV) VALUES ('0000002', 1, 'ESTUCHE', 50, 0, 'N', 'I', 10, 1, 'A', 20, '01', '00001')")
+        Dim p = Caja(Sub(f)
+                         f.txtEfe.Text = "166.00"
+                         f.btActualiza.PerformClick()
+                     End Sub)
+        Celda(p, p.DataGridView1, 1, 0, "0000002")
+        p.CalTotaliza()
+        Soltar(p, Keys.F9)
+        Esperar(Function() Valor("SELECT IMPUESTO FROM AUDITORIA WHERE TIPO = 'Ingreso en Caja'") IsNot Nothing)
+        Assert.Equal(50.0, CDbl(Valor("SELECT SUM(PVP_NETO) FROM SUORD_1 WHERE P_IMPUESTO = 0")))
+        Assert.Equal(16.0, CDbl(Valor("SELECT IMPUESTO FROM AUDITORIA WHERE TIPO = 'Ingreso en Caja'")))
+    End Sub
+
+    ''' <summary>The fiscal printer set up, an order for the customer and the article entered; F9 opens the cash form, where the work given runs.</summary>
+    Private Function Caja(trabajo As Action(Of BRIMETIA.Form1)) As BRIMETIA.frmPedido
+        Dim menu = Entrar(Cajas)
+        Clic(menu.rbtPrintFiscal)
+        Dim config = BRIMETIA.My.MyProject.Forms.frmConfigPrint
+        config.Combo1.Text = "COM1"
+        config.Combo3.Text = "Ver_1"
+        config.Close()
+        Cajas.Dialogo = Sub(f)
+                            If TypeOf f Is BRIMETIA.Form1 Then
+                                f.BeginInvoke(New MethodInvoker(Sub() trabajo(CType(f, BRIMETIA.Form1))))
+                            Else
+                                f.BeginInvoke(New Action(AddressOf f.Close))
+                            End If
+                        End Sub
+        Clic(menu.rbtOrdenes)
+        Dim p = BRIMETIA.My.MyProject.Forms.frmPedido
+        Escribir(p.txtCodigo, "1")
+        Celda(p, p.DataGridView1, 0, 0, "0000001")
+        p.CalTotaliza()
+        Return p
+    End Function
+
     <Fact>
     Public Sub Iva_ImpresorasYLaCajaLeenElIGTFDeLaInstalacion()
         NuevaEmpresa(conIGTF:=True)
