@@ -195,13 +195,14 @@ Partial Public Class Form1
                     Rs.Close()
                     Rs = Nothing
 
-                    ' Each grid row already holding this payment code adds Label24 once to Monto
-                    ' before it is compared with the note's available balance.
+                    ' When any grid row already holds this payment code, Label24 is added once to
+                    ' Monto before it is compared with the note's available balance.
                     For Each row1 As DataGridViewRow In DataGridView1.Rows
                         Cod_Col = Convert.ToString(row1.Cells(1).Value)
                         ColNam_Col = Convert.ToString(row1.Cells(5).Value)
                         If Cod_Col = Cod_Pago Then
                             Monto += Convert.ToDouble(Me.Label24.Text)
+                            Exit For
                         End If
                     Next
 
