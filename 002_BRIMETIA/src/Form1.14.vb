@@ -52,11 +52,12 @@ Partial Public Class Form1
                 If Not .EOF Then
                     xTasaVigen = .Fields("Divisor").Value
                     Dim xText As String = Me.Text
-                    ' The check for "Tasa" stops repeated calls from appending the rate to the
-                    ' title more than once.
-                    If xText.IndexOf("Tasa") = -1 Then
-                        Me.Text = Me.Text & "      - Tasa a " & xSimbProc & FormatNumber(xTasaVigen, 3, TriState.False)
+                    ' Any earlier rate is cut from the title before the current one is appended,
+                    ' so repeated calls show it only once.
+                    If xText.IndexOf("      - Tasa a ") <> -1 Then
+                        xText = xText.Substring(0, xText.IndexOf("      - Tasa a "))
                     End If
+                    Me.Text = xText & "      - Tasa a " & xSimbProc & FormatNumber(xTasaVigen, 3, TriState.False)
                 End If
                 .Close()
             End With
@@ -117,8 +118,8 @@ Partial Public Class Form1
                         End If
                         Val_ConCre = True
 
-                        ' VB's And evaluates both comparisons, not just the first.
-                        If Not IsDBNull(.Fields("Fec_Fact").Value) And .Fields("STATUS_VTAS").Value = "A" Then
+                        ' AndAlso stops at the first null field, so a null STATUS_VTAS is never compared.
+                        If Not IsDBNull(.Fields("Fec_Fact").Value) AndAlso Not IsDBNull(.Fields("STATUS_VTAS").Value) AndAlso .Fields("STATUS_VTAS").Value = "A" Then
                             Val_ConCre = False
                         End If
                     ElseIf Cond_Vta = "A" Then
@@ -176,6 +177,22 @@ Partial Public Class Form1
                 .Close()
             End With
 
+            With Rc
+                If xCodDivisa = Nothing Then
+                    .Open("Select *from SUMON Where MONEDA_LOCAL = 'x'", Cn)
+                Else
+                    .Open("Select *from SUMON Where CODIGO = '" & Replace(xCodDivisa, "'", "''") & "'", Cn)
+                End If
+                If Not .EOF Then
+                    If IsDBNull(.Fields("MONEDA_LOCAL").Value) Then
+                        xTipoMenda = ""
+                    Else
+                        xTipoMenda = "x"
+                    End If
+                End If
+                .Close()
+            End With
+
             With Rs
                 If Globalvariables.Tpo_Vta = "OT" Then
                     .Open("Select *FROM SUORD_1 Where Nro_Orden = '" & Replace(Nro_Docu, "'", "''") & "'", Cn)
@@ -203,8 +220,7 @@ Partial Public Class Form1
                     If DF_cod_arti = "1999999" Or DF_cod_arti = "2999999" Or DF_cod_arti = "3999999" Or DF_cod_arti = "4999999" Then
                         Val_CodGen = True
                     End If
-                    ' xTipoMenda is set from SUMON further down, so this test uses the value left
-                    ' from an earlier call.
+                    ' xTipoMenda is set above from SUMON for this document's currency.
                     If Not xTipoMenda = "x" Then
                         If Globalvariables.Tpo_Vta = "VD" Then
                             TotalItem = .Fields("PRE_ARTI").Value * xTasaVigen
@@ -355,6 +371,8 @@ Partial Public Class Form1
             ' Errors are shown and not rethrown, so the form keeps whatever was filled in before
             ' the failure.
             MessageBox.Show(Err.Description)
+            If Rs.State <> 0 Then Rs.Close()
+            If Rc.State <> 0 Then Rc.Close()
         End Try
 
     End Sub
