@@ -71,10 +71,10 @@ Partial Public Class Form1
                 TPE = Convert.ToString(Row.Cells(1).Value)
                 MTE = Convert.ToString(Row.Cells(5).Value)
 
-                ' Types 16 and 17 are added whatever Cod_Pago is. IVA and ISLR retention rows
-                ' therefore share one total, and both count against txtRet in the "16" and "17"
-                ' cases below.
-                If TPE = "16" Or TPE = "17" Then
+                ' Types 16 and 17 are added together when Cod_Pago is 16 or 17. IVA and ISLR
+                ' retention rows therefore share one total, and both count against txtRet in the
+                ' "16" and "17" cases below.
+                If (TPE = "16" Or TPE = "17") And (Cod_Pago = "16" Or Cod_Pago = "17") Then
                     Label24.Text = Convert.ToDouble(Label24.Text) + Convert.ToDouble(MTE)
                 Else
                     ' Rows cleared by Limp_Trans have an empty type and no longer match a payment
@@ -166,6 +166,7 @@ Partial Public Class Form1
             Me.Label33.Text = "Operaciones con Cheques"
             Me.Frame5.Visible = True
             Me.txtdoc_finan.MaxLength = 8
+            Me.txtdoc_finan.Enabled = True
             Me.txtcod_valid.MaxLength = 6
             Me.txtcod_valid.Enabled = True
             Me.Combo10.Visible = False
@@ -191,8 +192,7 @@ Partial Public Class Form1
             rs = Nothing
 
             Me.Combo3.Focus()
-            ' Cod_Pago must already be set so the total covers only cheque rows plus retention
-            ' rows.
+            ' Cod_Pago must already be set so the total covers only cheque rows.
             Call Cal_Trans()
         Catch ex As Exception
             MessageBox.Show(Err.Description)
@@ -254,6 +254,7 @@ Partial Public Class Form1
             Me.Label33.Text = "Operaciones con Trans/Dep"
             Me.Frame5.Visible = True
             Me.txtdoc_finan.MaxLength = 20
+            Me.txtdoc_finan.Enabled = True
             ' Transfers have no key column, so the field is fixed to 0 and locked.
             Me.txtcod_valid.Text = 0
             Me.txtcod_valid.Enabled = False
@@ -351,6 +352,7 @@ Partial Public Class Form1
             Me.Label33.Text = "Operaciones con notas de crédito"
             Me.Frame5.Visible = True
             Me.txtdoc_finan.MaxLength = 7
+            Me.txtdoc_finan.Enabled = True
             Me.txtcod_valid.Enabled = True
             Me.Combo10.Visible = False
             Me.DataGridView1.Columns(2).HeaderText = "Tipo de Documento"
@@ -394,6 +396,7 @@ Partial Public Class Form1
             Me.Label33.Text = "Operaciones con Retención"
             Me.Frame5.Visible = True
             Me.txtdoc_finan.MaxLength = 14
+            Me.txtdoc_finan.Enabled = True
             Me.txtcod_valid.Enabled = True
             Me.Combo10.Visible = False
             Me.DataGridView1.Columns(2).HeaderText = "Operación"

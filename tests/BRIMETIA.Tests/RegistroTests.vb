@@ -73,6 +73,25 @@ Public Class InstalacionNuevaTests
         Assert.Equal(16.0, CDbl(Valor("SELECT IMPUESTO FROM AUDITORIA WHERE TIPO = 'Ingreso en Caja'")))
     End Sub
 
+    ''' <summary>Issue 29: after a part paid in foreign currency, the cheque panel takes the cheque number.</summary>
+    <Fact>
+    Public Sub Caja_TrasLaDivisaElChequeTomaSuNumero()
+        NuevaEmpresa()
+        Ejecutar(Lente, Cliente)
+        Dim habilitado As Boolean? = Nothing
+        Dim p = Caja(Sub(f)
+                         f.txtDiv.Text = "1"
+                         f.btInsDiv.PerformClick()
+                         f.txtChe.Text = "50"
+                         f.btInsChe.PerformClick()
+                         habilitado = f.txtdoc_finan.Enabled
+                         Soltar(f, Keys.Escape)
+                     End Sub)
+        Soltar(p, Keys.F9)
+        Esperar(Function() habilitado.HasValue)
+        Assert.True(habilitado.Value)
+    End Sub
+
     ''' <summary>The fiscal printer set up, an order for the customer and the article entered; F9 opens the cash form, where the work given runs.</summary>
     Private Function Caja(trabajo As Action(Of BRIMETIA.Form1)) As BRIMETIA.frmPedido
         Dim menu = Entrar(Cajas)
