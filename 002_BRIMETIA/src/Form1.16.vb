@@ -130,6 +130,7 @@ Partial Public Class Form1
                     If Not .EOF Then
                         ' Once a CONTROL row is found, everything below is drawn in 8 point. The 9
                         ' point font is used only when no row is found.
+                        If Font IsNot Nothing Then Font.Dispose()
                         Font = New Font("Arial", 8, FontStyle.Regular)
                         xCod_Suc = .Fields("RIF_SUC").Value
                         xNom_Suc = .Fields("NOM_SUC").Value
@@ -179,6 +180,7 @@ Partial Public Class Form1
                             Marge_Izquierdo = 0 : Marge_Izquierdo = (24 - Len(xNom_Suc)) * 5
                             xNom_Suc = xNom_Suc
                         ElseIf Len(xNom_Suc) > 24 Then
+                            Marge_Izquierdo = 0
                             xPar_Seg = Mid$(xNom_Suc, 25, 48)
                             Marge_Izquierdo1 = 0 : Marge_Izquierdo1 = (24 - Len(xPar_Seg)) * 5
                             xNom_Suc = Mid$(xNom_Suc, 1, 24)
@@ -354,6 +356,11 @@ Partial Public Class Form1
         Catch ex As Exception
             ' Any error shows its message and ends the page with whatever was already drawn.
             MessageBox.Show(Err.Description)
+        Finally
+            If (Rs.State And ObjectStateEnum.adStateOpen) <> 0 Then Rs.Close()
+            If (Rx.State And ObjectStateEnum.adStateOpen) <> 0 Then Rx.Close()
+            If (Rc.State And ObjectStateEnum.adStateOpen) <> 0 Then Rc.Close()
+            If Font IsNot Nothing Then Font.Dispose()
         End Try
     End Sub
 

@@ -32,6 +32,11 @@ Namespace ADODB
         adVarWChar = 202
     End Enum
 
+    Public Enum ObjectStateEnum
+        adStateClosed = 0
+        adStateOpen = 1
+    End Enum
+
     Public Enum ParameterDirectionEnum
         adParamInput = 1
     End Enum
