@@ -53,6 +53,7 @@ Partial Public Class Form1
                 With Rx
                     .Open("Select *From CONTROL Where Cod_SUC = '" + Replace(Globalvariables.innCod_Suc, "'", "''") + "'", Cn)
                     If Not .EOF Then
+                        FTe.Dispose()
                         FTe = New System.Drawing.Font("Arial", 8, FontStyle.Regular)
                         Rif = .Fields("RIF_SUC").Value
                         NomSuc = .Fields("NOM_SUC").Value
@@ -103,9 +104,10 @@ Partial Public Class Form1
                             MP = (29 - Len(NomSuc)) * 5
                             NomSuc = NomSuc
                         ElseIf Len(NomSuc) > 29 Then
+                            MP = 0
                             NP = 0
+                            DirSu1 = Mid(NomSuc, 30, 53)
                             NP = (29 - Len(DirSu1)) * 5
-                            DirSu1 = Mid(NomSuc, 29, 53)
                             ' Names of 30 or more characters keep the first 29 here; the rest
                             ' prints on its own line.
                             NomSuc = Mid(NomSuc, 1, 29)
@@ -124,16 +126,16 @@ Partial Public Class Form1
                         If Len(DirSuc) < 30 Then
                             DirSuc = DirSuc
                         ElseIf Len(DirSuc) > 29 And Len(DirSuc) < 54 Then
-                            DirSu2 = Mid(DirSuc, 30, 53)
+                            DirSu2 = Mid(DirSuc, 30, 24)
                             DirSuc = Mid(DirSuc, 1, 29)
-                        ElseIf Len(DirSuc) > 53 And Len(DirSuc) < 58 Then
-                            DirSu3 = Mid(DirSuc, 53, 77)
-                            DirSu2 = Mid(DirSuc, 30, 53)
+                        ElseIf Len(DirSuc) > 53 And Len(DirSuc) < 78 Then
+                            DirSu3 = Mid(DirSuc, 54, 24)
+                            DirSu2 = Mid(DirSuc, 30, 24)
                             DirSuc = Mid(DirSuc, 1, 29)
-                        ElseIf Len(DirSuc) > 79 Then
-                            DirSu4 = Mid(DirSuc, 78, 101)
-                            DirSu3 = Mid(DirSuc, 54, 77)
-                            DirSu2 = Mid(DirSuc, 30, 53)
+                        ElseIf Len(DirSuc) > 77 Then
+                            DirSu4 = Mid(DirSuc, 78, 24)
+                            DirSu3 = Mid(DirSuc, 54, 24)
+                            DirSu2 = Mid(DirSuc, 30, 24)
                             DirSuc = Mid(DirSuc, 1, 29)
                         End If
                         Z = Z + 15
@@ -257,8 +259,12 @@ Partial Public Class Form1
                 ' is.
                 e.HasMorePages = False
             Next
+            FTe.Dispose()
         Catch ex As Exception
             MessageBox.Show(Err.Description)
+            If Rs.State = 1 Then Rs.Close()
+            If Rx.State = 1 Then Rx.Close()
+            If Rc.State = 1 Then Rc.Close()
         End Try
     End Sub
     ''' <summary>
@@ -276,18 +282,22 @@ Partial Public Class Form1
                 If Nota = "11" Then
                     Nro_Nota = Convert.ToString(Fila.Cells(3).Value)
                     Monto = Convert.ToDouble(Fila.Cells(5).Value)
+                    dev = 0 : orden = 0
 
                     With Rs
                         ' Nro_Nota must be numeric; otherwise the conversion throws, and the Catch
                         ' ends the whole loop, so later grid rows are not applied.
                         .Open("Select *FROM SUNOC Where Nro_Nota = '" & Convert.ToDouble(Nro_Nota) & "'", Cn)
-                        If Not .EOF Then
-                            Cedu_cli = .Fields("CEDULA").Value
-                            orden = .Fields("NRO_DOC").Value
-                            dev = .Fields("MON_DISP").Value - Monto
-                            Cn.Execute("Update SUNOC set MON_DISP = '" & dev & "' Where Nro_Nota = '" & Convert.ToDouble(Nro_Nota) & "'")
-                        End If
-                        .Close()
+                        Try
+                            If Not .EOF Then
+                                Cedu_cli = .Fields("CEDULA").Value
+                                orden = .Fields("NRO_DOC").Value
+                                dev = .Fields("MON_DISP").Value - Monto
+                                Cn.Execute("Update SUNOC set MON_DISP = '" & dev & "' Where Nro_Nota = '" & Convert.ToDouble(Nro_Nota) & "'")
+                            End If
+                        Finally
+                            .Close()
+                        End Try
                     End With
 
                     Monto = FormatNumber(Monto, 2)
