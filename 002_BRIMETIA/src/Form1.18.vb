@@ -32,10 +32,10 @@ Partial Public Class Form1
                     Fpago = Convert.ToString(Fila.Cells(1).Value)
                     MontoC = Convert.ToString(Fila.Cells(5).Value)
                     If Fpago = "2" Then
-                        MontoDoc = Convert.ToDouble(MontoDoc) + Convert.ToDouble(MontoC)
+                        MontoDoc = Convert.ToDecimal(MontoDoc) + Convert.ToDecimal(MontoC)
                     End If
                 Next
-                If Not (MontoDoc = Convert.ToDouble(txtChe.Text)) Then
+                If Not (Convert.ToDecimal(MontoDoc) = Convert.ToDecimal(txtChe.Text)) Then
                     InsChe()
                     Frame4.Visible = False
                     btActualiza.Enabled = True
@@ -50,10 +50,10 @@ Partial Public Class Form1
                     Fpago = Convert.ToString(Fila.Cells(1).Value)
                     MontoC = Convert.ToString(Fila.Cells(5).Value)
                     If Fpago = "3" Then
-                        TarDoc = Convert.ToDouble(TarDoc) + Convert.ToDouble(MontoC)
+                        TarDoc = Convert.ToDecimal(TarDoc) + Convert.ToDecimal(MontoC)
                     End If
                 Next
-                If Not (TarDoc = Convert.ToDouble(txtTar.Text)) Then
+                If Not (Convert.ToDecimal(TarDoc) = Convert.ToDecimal(txtTar.Text)) Then
                     InsTar()
                     Frame4.Visible = False
                     btActualiza.Enabled = True
@@ -68,10 +68,10 @@ Partial Public Class Form1
                     Fpago = Convert.ToString(Fila.Cells(1).Value)
                     MontoC = Convert.ToString(Fila.Cells(5).Value)
                     If Fpago = "6" Then
-                        DepDoc = Convert.ToDouble(DepDoc) + Convert.ToDouble(MontoC)
+                        DepDoc = Convert.ToDecimal(DepDoc) + Convert.ToDecimal(MontoC)
                     End If
                 Next
-                If Not (DepDoc = Convert.ToDouble(txtDep.Text)) Then
+                If Not (Convert.ToDecimal(DepDoc) = Convert.ToDecimal(txtDep.Text)) Then
                     InsDep()
                     Frame4.Visible = False
                     btActualiza.Enabled = True
@@ -86,10 +86,10 @@ Partial Public Class Form1
                     Fpago = Convert.ToString(Fila.Cells(1).Value)
                     MontoC = Convert.ToString(Fila.Cells(5).Value)
                     If Fpago = "11" Then
-                        NotDoc = Convert.ToDouble(NotDoc) + Convert.ToDouble(MontoC)
+                        NotDoc = Convert.ToDecimal(NotDoc) + Convert.ToDecimal(MontoC)
                     End If
                 Next
-                If Not (NotDoc = Convert.ToDouble(txtNot.Text)) Then
+                If Not (Convert.ToDecimal(NotDoc) = Convert.ToDecimal(txtNot.Text)) Then
                     InsNot()
                     Frame4.Visible = False
                     btActualiza.Enabled = True
@@ -105,10 +105,10 @@ Partial Public Class Form1
                     Fpago = Convert.ToString(Fila.Cells(1).Value)
                     MontoC = Convert.ToString(Fila.Cells(5).Value)
                     If Fpago = "16" Or Fpago = "17" Then
-                        RetDoc = Convert.ToDouble(RetDoc) + Convert.ToDouble(MontoC)
+                        RetDoc = Convert.ToDecimal(RetDoc) + Convert.ToDecimal(MontoC)
                     End If
                 Next
-                If Not (RetDoc = Convert.ToDouble(txtRet.Text)) Then
+                If Not (Convert.ToDecimal(RetDoc) = Convert.ToDecimal(txtRet.Text)) Then
                     InsRet()
                     Frame4.Visible = False
                     btActualiza.Enabled = True
@@ -155,8 +155,8 @@ Partial Public Class Form1
                 cmdAud.CommandText = "INSERT INTO AUDITORIA (PROCESO,ACCION,TIPO,NRO_TRANSACCION,NRO_VENTA,NRO_FACTURA,MONTO,IMPUESTO,TOTAL,FEC_ING,HOR_ING,USUARIO) VALUES (?,'Error..., Factura está siendo usada en otra transacción', ?,?,?, ?,?,?,?, ?, ?, ?)"
                 ' The eleven values fill the eleven placeholders in order, because ACCION is a
                 ' literal and takes no parameter. MONTO is Exento plus Gravable, and IMPUESTO is
-                ' Exento plus Impuesto.
-                For Each valorAud As String In New String() {Me.Text, Err.Description, Tpo_Vta, CStr(Nro_Docu), Control.Text, CStr(Convert.ToDouble(Exento.Text) + Convert.ToDouble(Gravable.Text)), CStr(Convert.ToDouble(Exento.Text) + Convert.ToDouble(Impuesto.Text)), CStr(Convert.ToDouble(Total.Text)), Today.ToShortDateString, TimeOfDay.ToString("HH:mm:ss"), innCod_Usu & "-" & innNom_Usu}
+                ' Impuesto alone.
+                For Each valorAud As String In New String() {Me.Text, Err.Description, Tpo_Vta, CStr(Nro_Docu), Control.Text, CStr(Convert.ToDouble(Exento.Text) + Convert.ToDouble(Gravable.Text)), CStr(Convert.ToDouble(Impuesto.Text)), CStr(Convert.ToDouble(Total.Text)), Today.ToShortDateString, TimeOfDay.ToString("HH:mm:ss"), innCod_Usu & "-" & innNom_Usu}
                     ' The declared size is at least 1, so an empty value still gets a nonzero
                     ' parameter length.
                     cmdAud.Parameters.Append(cmdAud.CreateParameter("", ADODB.DataTypeEnum.adVarWChar, ADODB.ParameterDirectionEnum.adParamInput, Math.Max(1, Len(valorAud)), If(valorAud, "")))
@@ -224,6 +224,9 @@ Partial Public Class Form1
             ActProPagos = True
         Catch ex As Exception
             MessageBox.Show(Err.Description)
+            Frame4.Visible = False
+            btActualiza.Enabled = True
+            Salir.Enabled = True
         End Try
     End Sub
 End Class
