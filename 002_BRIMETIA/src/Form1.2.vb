@@ -25,7 +25,7 @@ Partial Public Class Form1
         Dim resultado As String
         Dim strurl As String
         Dim solicitud As HttpWebRequest
-        Dim contenido As StreamReader
+        Dim contenido As StreamReader = Nothing
         Try
             solicitud = TryCast(WebRequest.Create(Url), HttpWebRequest)
             ' CookieJar is shared across calls, so cookies set by earlier responses, such as a
@@ -46,6 +46,8 @@ Partial Public Class Form1
             leerPaginaWeb = strurl
             contenido.Close()
         Catch ex As Exception
+        Finally
+            If contenido IsNot Nothing Then contenido.Close()
         End Try
     End Function
 End Class
