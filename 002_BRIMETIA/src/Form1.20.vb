@@ -26,6 +26,7 @@ Partial Public Class Form1
                 Cal_Dif()
             End If
         Catch ex As Exception
+            MessageBox.Show(Err.Description)
         End Try
 
     End Sub
@@ -43,6 +44,7 @@ Partial Public Class Form1
                 Cal_Dif()
             End If
         Catch ex As Exception
+            MessageBox.Show(Err.Description)
         End Try
     End Sub
     Private Sub txtDiv_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtDiv.KeyPress
