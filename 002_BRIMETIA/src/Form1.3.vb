@@ -17,6 +17,7 @@ Partial Public Class Form1
 
     Public Sub Act_Fac_Fisc()
         Dim Dcto_Item, Por_Desc, Dcto_Glob As Double
+        Dim Archivo_Ok As Boolean = False
         StaPFPnp = True
         ' Mid is 1-based, so this takes characters 44 to 51; a shorter text gives a shorter or
         ' empty number.
@@ -28,7 +29,7 @@ Partial Public Class Form1
 
             ' This constructor creates or truncates the file, so each sale starts a fresh command
             ' file.
-            Dim vEscPtr As New StreamWriter(Ruta)
+            Using vEscPtr As New StreamWriter(Ruta)
             If Not File.Exists(Ruta) Then
                 Dim fs As FileStream
                 fs = File.Create(Ruta)
@@ -109,7 +110,7 @@ Partial Public Class Form1
                         dllBaseIGTF = FormatNumber(BaseIGTF, 2)
                         ' Rounded base is sent in cents, e.g. 123.45 becomes 12345, while
                         ' dllBaseIGTF keeps the two-decimal value.
-                        BaseIGTF = Convert.ToString(BaseIGTF) * 100
+                        BaseIGTF = CLng(Convert.ToString(BaseIGTF) * 100)
                         vEscPtr.WriteLine("E|U|")
                         vEscPtr.WriteLine(BaseIGTF)
                     ElseIf xTipoMenda = "x" And FormatNumber(BaseIGTF * xTasaVigen, 2) = FormatNumber(Convert.ToDouble(Total.Text), 2) Then
@@ -121,7 +122,7 @@ Partial Public Class Form1
                         End If
                         BaseIGTF = FormatNumber(BaseIGTF, 2)
                         dllBaseIGTF = FormatNumber(BaseIGTF, 2)
-                        BaseIGTF = Convert.ToString(BaseIGTF) * 100
+                        BaseIGTF = CLng(Convert.ToString(BaseIGTF) * 100)
                         vEscPtr.WriteLine("E|U|")
                         vEscPtr.WriteLine(BaseIGTF)
                     Else
@@ -134,8 +135,8 @@ Partial Public Class Form1
                             End If
                             BaseIGTF = FormatNumber(BaseIGTF, 2)
                             dllBaseIGTF = FormatNumber(BaseIGTF, 2)
-                            BaseIGTF = Convert.ToString(BaseIGTF) * 100
-                            vEscPtr.WriteLine("E|B|" & BaseIGTF)
+                            BaseIGTF = CLng(Convert.ToString(BaseIGTF) * 100)
+                            vEscPtr.WriteLine("E|B|")
                             vEscPtr.WriteLine(BaseIGTF)
                         End If
                     End If
@@ -164,10 +165,16 @@ Partial Public Class Form1
             If innCod_Suc = "MBO" Then vEscPtr.WriteLine("Factura pagada al tener sello y firma")
             vEscPtr.WriteLine("PFtotal")
             vEscPtr.Close()
+            End Using
+            Archivo_Ok = True
 
         Catch ex As Exception
             MessageBox.Show(Err.Description)
             OfLinePrintFiscal = False
+            Try
+                Rs.Close()
+            Catch
+            End Try
         End Try
         Try
             Dim proc As New Process()
@@ -176,7 +183,7 @@ Partial Public Class Form1
             proc.StartInfo.FileName = Path
             proc.StartInfo.UseShellExecute = True
             proc.StartInfo.RedirectStandardOutput = False
-            proc.Start()
+            If Archivo_Ok Then proc.Start()
             ' Dispose only releases the handle; it does not wait for the tool, which keeps running
             ' on its own.
             proc.Dispose()
