@@ -90,9 +90,9 @@ Partial Public Class Form1
                             Desc = (Convert.ToDouble(CFPreItem) * .Fields("P_Desc").Value) / 100
                             CFDes = CFDes + Desc
                             CFPreItem = Convert.ToDouble(CFPreItem) - Desc
-                            ' Fractional quantities are rounded to whole units here, before the
+                            ' Quantities are rounded to thousandths here, before the
                             ' scaling by 1000.
-                            CFCanItem = FormatNumber(Convert.ToDouble(CFCanItem), 0)
+                            CFCanItem = FormatNumber(Convert.ToDouble(CFCanItem), 3)
                             CFPreItem = FormatNumber(Convert.ToDouble(CFPreItem), 2)
                             CFDes = FormatNumber(CFDes, 2)
 
@@ -272,8 +272,12 @@ Partial Public Class Form1
 
             End If
 
-            Impresora.CloseFpCtrl()
         Catch ex As Exception
+            If Rs IsNot Nothing AndAlso (Rs.State And ADODB.ObjectStateEnum.adStateOpen) <> 0 Then Rs.Close()
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
+            OfLinePrintFiscal = False
+        Finally
+            Impresora.CloseFpCtrl()
         End Try
         ' The timer restarts after 3000 ms on every outcome, including a caught exception.
         Timer1.Interval = 3000 : Timer1.Enabled = True

@@ -257,4 +257,45 @@ Public Class InstalacionNuevaTests
         Assert.Equal(3.0, CDbl(Valor("SELECT cantidad FROM cuadremoneda_1 WHERE cuadremoneda_id = 3")))
         Assert.Empty(Cajas.Textos)
     End Sub
+
+    ''' <summary>An order of the article in the given quantity goes to Form1 (F9), where the work given runs; waits until Form1 closes.</summary>
+    Private Sub Cobrar(menu As BRIMETIA.frmMenu, cantidad As Double, trabajo As Action(Of BRIMETIA.Form1))
+        Dim cerrado = False
+        Cajas.Dialogo = Sub(f)
+                            If TypeOf f Is BRIMETIA.Form1 Then f.BeginInvoke(New MethodInvoker(
+                                Sub()
+                                    AddHandler f.FormClosed, Sub() cerrado = True
+                                    trabajo(CType(f, BRIMETIA.Form1))
+                                End Sub))
+                        End Sub
+        Clic(menu.rbtOrdenes)
+        Dim p = BRIMETIA.My.MyProject.Forms.frmPedido
+        Escribir(p.txtCodigo, "1")
+        Celda(p, p.DataGridView1, 0, 0, "0000001")
+        Celda(p, p.DataGridView1, 0, 3, cantidad.ToString())
+        p.CalTotaliza()
+        Soltar(p, Keys.F9)
+        Esperar(Function() cerrado)
+    End Sub
+
+    ''' <summary>Issue 29: 1.5 units invoiced on the HKA80 printer reach it as 1.500, not rounded to 2.</summary>
+    <Fact>
+    Public Sub FacturarFiscal_LaCantidadFraccionariaLlegaALaImpresora()
+        NuevaEmpresa()
+        Ejecutar(Lente, Cliente)
+        Dim menu = Entrar(Cajas)
+        Clic(menu.rbtPrintFiscal)
+        Dim config = BRIMETIA.My.MyProject.Forms.frmConfigPrint
+        config.Combo1.Text = "COM1"
+        config.Combo3.Text = "Ver_1"
+        config.Close()
+        Cajas.Textos.Clear()
+        Dim log = Bitacora("Tfhka.log").Length
+        Cobrar(menu, 1.5, Sub(caja)
+                              caja.txtEfe.Text = caja.Pago.Text
+                              caja.btActualiza.PerformClick()
+                          End Sub)
+        Assert.Empty(Cajas.Textos)
+        Assert.Contains("!0000010000" & "00001500" & "0000001 LENTE DE SOL", Bitacora("Tfhka.log").Substring(log))
+    End Sub
 End Class
