@@ -29,7 +29,7 @@ Partial Public Class Form1
             OfLinePrintFiscal = True
         Catch ex As Exception
             MessageBox.Show(Err.Description)
-            Cn.Execute("INSERT INTO AUDITORIA (PROCESO,ACCION,TIPO,NRO_TRANSACCION,NRO_VENTA,NRO_FACTURA,MONTO,IMPUESTO,TOTAL,FEC_ING,HOR_ING,USUARIO) VALUES ('" & Replace(Me.Text, "'", "''") & "','INTENTO DE FACTURA ' + '" & Replace(Err.Description, "'", "''") & "','" & Replace(Err.Description, "'", "''") & "','" & Replace(Tpo_Vta, "'", "''") & "','" & Nro_Docu & "', '" & Replace(Control.Text, "'", "''") & "','" & Convert.ToDouble(Exento.Text) + Convert.ToDouble(Gravable.Text) & "','" & Convert.ToDouble(Exento.Text) + Convert.ToDouble(Impuesto.Text) & "','" & Convert.ToDouble(Total.Text) & "', '" & Today.ToShortDateString & "', '" & TimeOfDay.ToString("HH:mm:ss") & "', '" & Replace(innCod_Usu, "'", "''") & "-" & Replace(innNom_Usu, "'", "''") & "')")
+            Cn.Execute("INSERT INTO AUDITORIA (PROCESO,ACCION,TIPO,NRO_TRANSACCION,NRO_VENTA,NRO_FACTURA,MONTO,IMPUESTO,TOTAL,FEC_ING,HOR_ING,USUARIO) VALUES ('" & Replace(Me.Text, "'", "''") & "','INTENTO DE FACTURA ' + '" & Replace(Err.Description, "'", "''") & "','" & Replace(Err.Description, "'", "''") & "','" & Replace(Tpo_Vta, "'", "''") & "','" & Nro_Docu & "', '" & Replace(Control.Text, "'", "''") & "','" & Convert.ToDouble(Exento.Text) + Convert.ToDouble(Gravable.Text) & "','" & Convert.ToDouble(Impuesto.Text) & "','" & Convert.ToDouble(Total.Text) & "', '" & Today.ToShortDateString & "', '" & TimeOfDay.ToString("HH:mm:ss") & "', '" & Replace(innCod_Usu, "'", "''") & "-" & Replace(innNom_Usu, "'", "''") & "')")
             OfLinePrintFiscal = False
         End Try
         'Generando el Archivo Comando con los Datos Necesarios para que el STA-PNP Consulte el Estado de la Impresora
@@ -55,7 +55,7 @@ Partial Public Class Form1
             OfLinePrintFiscal = True
         Catch ex As Exception
             MessageBox.Show(Err.Description)
-            Cn.Execute("INSERT INTO AUDITORIA (PROCESO,ACCION,TIPO,NRO_TRANSACCION,NRO_VENTA,NRO_FACTURA,MONTO,IMPUESTO,TOTAL,FEC_ING,HOR_ING,USUARIO) VALUES ('" & Replace(Me.Text, "'", "''") & "','INTENTO DE FACTURA ' + '" & Replace(Err.Description, "'", "''") & "','" & Replace(Err.Description, "'", "''") & "','" & Replace(Tpo_Vta, "'", "''") & "','" & Nro_Docu & "', '" & Replace(Control.Text, "'", "''") & "','" & Convert.ToDouble(Exento.Text) + Convert.ToDouble(Gravable.Text) & "','" & Convert.ToDouble(Exento.Text) + Convert.ToDouble(Impuesto.Text) & "','" & Convert.ToDouble(Total.Text) & "', '" & Today.ToShortDateString & "', '" & TimeOfDay.ToString("HH:mm:ss") & "', '" & Replace(innCod_Usu, "'", "''") & "-" & Replace(innNom_Usu, "'", "''") & "')")
+            Cn.Execute("INSERT INTO AUDITORIA (PROCESO,ACCION,TIPO,NRO_TRANSACCION,NRO_VENTA,NRO_FACTURA,MONTO,IMPUESTO,TOTAL,FEC_ING,HOR_ING,USUARIO) VALUES ('" & Replace(Me.Text, "'", "''") & "','INTENTO DE FACTURA ' + '" & Replace(Err.Description, "'", "''") & "','" & Replace(Err.Description, "'", "''") & "','" & Replace(Tpo_Vta, "'", "''") & "','" & Nro_Docu & "', '" & Replace(Control.Text, "'", "''") & "','" & Convert.ToDouble(Exento.Text) + Convert.ToDouble(Gravable.Text) & "','" & Convert.ToDouble(Impuesto.Text) & "','" & Convert.ToDouble(Total.Text) & "', '" & Today.ToShortDateString & "', '" & TimeOfDay.ToString("HH:mm:ss") & "', '" & Replace(innCod_Usu, "'", "''") & "-" & Replace(innNom_Usu, "'", "''") & "')")
             OfLinePrintFiscal = False
         End Try
 
@@ -80,12 +80,12 @@ Partial Public Class Form1
                     OfLinePrintFiscal = True
                 Else
                     MsgBox(My.Resources.texto.offline, MsgBoxStyle.Critical)
-                    Cn.Execute("INSERT INTO AUDITORIA (PROCESO,ACCION,TIPO,NRO_TRANSACCION,NRO_VENTA,NRO_FACTURA,MONTO,IMPUESTO,TOTAL,FEC_ING,HOR_ING,USUARIO) VALUES ('" & Replace(Me.Text, "'", "''") & "','INTENTO DE FACTURA ' + '" & Replace(My.Resources.texto.offline, "'", "''") & "','" & Replace(Err.Description, "'", "''") & "','" & Replace(Tpo_Vta, "'", "''") & "','" & Nro_Docu & "', '" & Replace(Control.Text, "'", "''") & "','" & Convert.ToDouble(Exento.Text) + Convert.ToDouble(Gravable.Text) & "','" & Convert.ToDouble(Exento.Text) + Convert.ToDouble(Impuesto.Text) & "','" & Convert.ToDouble(Total.Text) & "', '" & Today.ToShortDateString & "', '" & TimeOfDay.ToString("HH:mm:ss") & "', '" & Replace(innCod_Usu, "'", "''") & "-" & Replace(innNom_Usu, "'", "''") & "')")
+                    Cn.Execute("INSERT INTO AUDITORIA (PROCESO,ACCION,TIPO,NRO_TRANSACCION,NRO_VENTA,NRO_FACTURA,MONTO,IMPUESTO,TOTAL,FEC_ING,HOR_ING,USUARIO) VALUES ('" & Replace(Me.Text, "'", "''") & "','INTENTO DE FACTURA ' + '" & Replace(My.Resources.texto.offline, "'", "''") & "','" & Replace(Err.Description, "'", "''") & "','" & Replace(Tpo_Vta, "'", "''") & "','" & Nro_Docu & "', '" & Replace(Control.Text, "'", "''") & "','" & Convert.ToDouble(Exento.Text) + Convert.ToDouble(Gravable.Text) & "','" & Convert.ToDouble(Impuesto.Text) & "','" & Convert.ToDouble(Total.Text) & "', '" & Today.ToShortDateString & "', '" & TimeOfDay.ToString("HH:mm:ss") & "', '" & Replace(innCod_Usu, "'", "''") & "-" & Replace(innNom_Usu, "'", "''") & "')")
                     OfLinePrintFiscal = False
                 End If
             Else
                 MsgBox(My.Resources.texto.errorPort, MsgBoxStyle.Critical)
-                Cn.Execute("INSERT INTO AUDITORIA (PROCESO,ACCION,TIPO,NRO_TRANSACCION,NRO_VENTA,NRO_FACTURA,MONTO,IMPUESTO,TOTAL,FEC_ING,HOR_ING,USUARIO) VALUES ('" & Replace(Me.Text, "'", "''") & "','INTENTO DE FACTURA ' + '" & Replace(My.Resources.texto.errorPort, "'", "''") & "','" & Replace(Err.Description, "'", "''") & "','" & Replace(Tpo_Vta, "'", "''") & "','" & Nro_Docu & "', '" & Replace(Control.Text, "'", "''") & "','" & Convert.ToDouble(Exento.Text) + Convert.ToDouble(Gravable.Text) & "','" & Convert.ToDouble(Exento.Text) + Convert.ToDouble(Impuesto.Text) & "','" & Convert.ToDouble(Total.Text) & "', '" & Today.ToShortDateString & "', '" & TimeOfDay.ToString("HH:mm:ss") & "', '" & Replace(innCod_Usu, "'", "''") & "-" & Replace(innNom_Usu, "'", "''") & "')")
+                Cn.Execute("INSERT INTO AUDITORIA (PROCESO,ACCION,TIPO,NRO_TRANSACCION,NRO_VENTA,NRO_FACTURA,MONTO,IMPUESTO,TOTAL,FEC_ING,HOR_ING,USUARIO) VALUES ('" & Replace(Me.Text, "'", "''") & "','INTENTO DE FACTURA ' + '" & Replace(My.Resources.texto.errorPort, "'", "''") & "','" & Replace(Err.Description, "'", "''") & "','" & Replace(Tpo_Vta, "'", "''") & "','" & Nro_Docu & "', '" & Replace(Control.Text, "'", "''") & "','" & Convert.ToDouble(Exento.Text) + Convert.ToDouble(Gravable.Text) & "','" & Convert.ToDouble(Impuesto.Text) & "','" & Convert.ToDouble(Total.Text) & "', '" & Today.ToShortDateString & "', '" & TimeOfDay.ToString("HH:mm:ss") & "', '" & Replace(innCod_Usu, "'", "''") & "-" & Replace(innNom_Usu, "'", "''") & "')")
                 OfLinePrintFiscal = False
             End If
             ' Both the success branch and the refusal branches reach this line, so the port opened
@@ -95,9 +95,11 @@ Partial Public Class Form1
         Catch ex As Exception
 
             ' Any exception in the block lands here, including one thrown by the audit insert.
-            ' OfLinePrintFiscal keeps whatever value it had before this call.
+            ' OfLinePrintFiscal is set to False and the port is closed before the audit insert.
+            OfLinePrintFiscal = False
+            Impresora.CloseFpCtrl()
             MessageBox.Show(My.Resources.texto.puertocerrado, "")
-            Cn.Execute("INSERT INTO AUDITORIA (PROCESO,ACCION,TIPO,NRO_TRANSACCION,NRO_VENTA,NRO_FACTURA,MONTO,IMPUESTO,TOTAL,FEC_ING,HOR_ING,USUARIO) VALUES ('" & Replace(Me.Text, "'", "''") & "','INTENTO DE FACTURA ' + '" & Replace(My.Resources.texto.puertocerrado, "'", "''") & "','" & Replace(Err.Description, "'", "''") & "','" & Replace(Tpo_Vta, "'", "''") & "','" & Nro_Docu & "', '" & Replace(Control.Text, "'", "''") & "','" & Convert.ToDouble(Exento.Text) + Convert.ToDouble(Gravable.Text) & "','" & Convert.ToDouble(Exento.Text) + Convert.ToDouble(Impuesto.Text) & "','" & Convert.ToDouble(Total.Text) & "', '" & Today.ToShortDateString & "', '" & TimeOfDay.ToString("HH:mm:ss") & "', '" & Replace(innCod_Usu, "'", "''") & "-" & Replace(innNom_Usu, "'", "''") & "')")
+            Cn.Execute("INSERT INTO AUDITORIA (PROCESO,ACCION,TIPO,NRO_TRANSACCION,NRO_VENTA,NRO_FACTURA,MONTO,IMPUESTO,TOTAL,FEC_ING,HOR_ING,USUARIO) VALUES ('" & Replace(Me.Text, "'", "''") & "','INTENTO DE FACTURA ' + '" & Replace(My.Resources.texto.puertocerrado, "'", "''") & "','" & Replace(Err.Description, "'", "''") & "','" & Replace(Tpo_Vta, "'", "''") & "','" & Nro_Docu & "', '" & Replace(Control.Text, "'", "''") & "','" & Convert.ToDouble(Exento.Text) + Convert.ToDouble(Gravable.Text) & "','" & Convert.ToDouble(Impuesto.Text) & "','" & Convert.ToDouble(Total.Text) & "', '" & Today.ToShortDateString & "', '" & TimeOfDay.ToString("HH:mm:ss") & "', '" & Replace(innCod_Usu, "'", "''") & "-" & Replace(innNom_Usu, "'", "''") & "')")
         End Try
 
     End Sub
