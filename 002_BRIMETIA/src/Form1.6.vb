@@ -146,7 +146,7 @@ Partial Public Class Form1
                         CrearComando("Update SUORD set Control = ?, STATUS_VTAS = 'A', STATUS = '', fec_fact = ?, hor_fec = ?, Nro_Fact = ?, COD_EMP2 = ?, saldo = ? where Nro_Orden = ?", Convert.ToDouble(Control.Text), Today, TimeOfDay.ToString("HH:mm:ss"), Nro_Ref_Fac, Bus_Ent, Saldo2, Nro_Docu).Execute()
                     End If
 
-                    If Con_Doc = "FC" Then
+                    If Con_Doc = "FC" And Tpo_Vta = "OT" And Saldo2 > 0 Then
                         CrearComando("Update SUORD set Control = ?, STATUS_VTAS = 'A', STATUS = '', fec_fact = ?, hor_fec = ?, Nro_Fact = ?, COD_EMP2 = ?, saldo = ? where Nro_Orden = ?", Convert.ToDouble(Control.Text), Today, TimeOfDay.ToString("HH:mm:ss"), Nro_Ref_Fac, Bus_Ent, Saldo2, Nro_Docu).Execute()
                     End If
 
@@ -158,11 +158,11 @@ Partial Public Class Form1
                            & "values (?, ?, ?, ?, ?, ?, ?, ?, ?, ?)", innCod_Suc, Nro_Docu, Nro_Ref_Fac, Convert.ToDouble(Control.Text), xST, Today, dllBaseIGTF, mIGTF, Convert.ToDouble(mPIGTF), dllBaseIGTF + Convert.ToDouble(mPIGTF)).Execute()
                         End If
                         CrearComando("INSERT INTO AUDITORIA (PROCESO,ACCION,TIPO,NRO_TRANSACCION,NRO_VENTA,NRO_FACTURA,MONTO,IMPUESTO,TOTAL,FEC_ING,HOR_ING,USUARIO) VALUES (?,'REGISTRO NUEVO'," _
-                & "'IGTF Aplicado',?,?, ?,?,?,?, ?, ?, ?)", Me.Text, Tpo_Vta, Nro_Docu, Control.Text, Convert.ToDouble(Exento.Text) + Convert.ToDouble(Gravable.Text), Convert.ToDouble(Exento.Text) + Convert.ToDouble(Impuesto.Text), Convert.ToDouble(Total.Text), Today.ToShortDateString, TimeOfDay.ToString("HH:mm:ss"), innCod_Usu & "-" & innNom_Usu).Execute()
+                & "'IGTF Aplicado',?,?, ?,?,?,?, ?, ?, ?)", Me.Text, Tpo_Vta, Nro_Docu, Control.Text, Convert.ToDouble(Exento.Text) + Convert.ToDouble(Gravable.Text), Convert.ToDouble(Impuesto.Text), Convert.ToDouble(Total.Text), Today.ToShortDateString, TimeOfDay.ToString("HH:mm:ss"), innCod_Usu & "-" & innNom_Usu).Execute()
                     End If
 
                     CrearComando("INSERT INTO AUDITORIA (PROCESO,ACCION,TIPO,NRO_TRANSACCION,NRO_VENTA,NRO_FACTURA,MONTO,IMPUESTO,TOTAL,FEC_ING,HOR_ING,USUARIO) VALUES (?,'REGISTRO NUEVO'," _
-                & "?,?,?, ?,?,?,?, ?, ?, ?)", Me.Text, Combo2.Text, Tpo_Vta, Nro_Docu, Control.Text, Convert.ToDouble(Exento.Text) + Convert.ToDouble(Gravable.Text), Convert.ToDouble(Exento.Text) + Convert.ToDouble(Impuesto.Text), Convert.ToDouble(Total.Text), Today.ToShortDateString, TimeOfDay.ToString("HH:mm:ss"), innCod_Usu & "-" & innNom_Usu).Execute()
+                & "?,?,?, ?,?,?,?, ?, ?, ?)", Me.Text, Combo2.Text, Tpo_Vta, Nro_Docu, Control.Text, Convert.ToDouble(Exento.Text) + Convert.ToDouble(Gravable.Text), Convert.ToDouble(Impuesto.Text), Convert.ToDouble(Total.Text), Today.ToShortDateString, TimeOfDay.ToString("HH:mm:ss"), innCod_Usu & "-" & innNom_Usu).Execute()
 
                     Saldo.Text = Saldo2
                     ' Stock is updated only after the history and status rows are written.
@@ -181,6 +181,8 @@ Partial Public Class Form1
         Catch ex As Exception
             ' Statements already executed before the failure are not undone here.
             MessageBox.Show(Err.Description)
+            If Rx IsNot Nothing AndAlso Rx.State = ADODB.ObjectStateEnum.adStateOpen Then Rx.Close()
+            If Rs IsNot Nothing AndAlso Rs.State = ADODB.ObjectStateEnum.adStateOpen Then Rs.Close()
         End Try
     End Sub
 
