@@ -80,7 +80,10 @@ Partial Public Class Form1
                         Frame4.Visible = False
                         btActualiza.Enabled = True
                         Salir.Enabled = True
+                        Exit Sub
                     End If
+                    ' A print that failed cleared OfLinePrintFiscal: no invoice number is taken then.
+                    If Tpo_Imp = "F" And OfLinePrintFiscal = False Then Exit Sub
                     ' OT sales store both the invoice number and ULT_CREABO. VD sales below store
                     ' only ULT_CREABO, and CDbl throws on non-numeric Control.Text, which goes to
                     ' the Catch.
@@ -228,6 +231,7 @@ Partial Public Class Form1
             ProgressBar1.Value = ProgressBar1.Value + 1
 
         Catch ex As Exception
+            If Rs.State <> ADODB.ObjectStateEnum.adStateClosed Then Rs.Close()
 
             MessageBox.Show(Err.Description)
         End Try

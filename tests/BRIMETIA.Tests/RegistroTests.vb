@@ -298,4 +298,20 @@ Public Class InstalacionNuevaTests
         Assert.Empty(Cajas.Textos)
         Assert.Contains("!0000010000" & "00001500" & "0000001 LENTE DE SOL", Bitacora("Tfhka.log").Substring(log))
     End Sub
+
+    ''' <summary>Issue 29: with the fiscal printer's port not set, Facturar says so and the invoice counter stays as it was.</summary>
+    <Fact>
+    Public Sub FacturarFiscal_SinPuertoNoAvanzaElContadorDeFacturas()
+        NuevaEmpresa()
+        Ejecutar(Lente, Cliente)
+        Dim menu = Entrar(Cajas)
+        Dim antes = Valor("SELECT ULT_FACT FROM CONTROL")
+        Cobrar(menu, 1, Sub(caja)
+                            caja.txtEfe.Text = caja.Pago.Text
+                            caja.btActualiza.PerformClick()
+                            Soltar(caja, Keys.Escape)
+                        End Sub)
+        Assert.Contains("Favor verifique maquina fiscal", Cajas.Textos)
+        Assert.Equal(antes, Valor("SELECT ULT_FACT FROM CONTROL"))
+    End Sub
 End Class
