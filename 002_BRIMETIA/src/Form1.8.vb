@@ -205,21 +205,22 @@ Partial Public Class Form1
                         Dim FechaEn As Date = Today
                         Dim vFecha As String = FechaEn.ToString("yyyy-MM-dd")
                         Dim vDescrOrt1 = Replace(Des_Arti, "/", " ")
-                        Dim vDescrOrt2 = Replace(vDescrOrt1, ";", " ")
+                        Dim vDescrOrt2 = Uri.EscapeDataString(If(Replace(vDescrOrt1, ";", " "), ""))
                         Dim vClienteOrt1 = Replace(Razon.Text, "/", " ")
-                        Dim vClienteOrt2 = Replace(vClienteOrt1, ";", " ")
+                        Dim vClienteOrt2 = Uri.EscapeDataString(If(Replace(vClienteOrt1, ";", " "), ""))
                         If Globalvariables.xUrlSecurity = 1 Then
                             System.Net.ServicePointManager.SecurityProtocol = Net.SecurityProtocolType.Tls12
                         End If
 
                         Comando = Globalvariables.innCod_Suc & ";" & Nro_Docu & ";" & Nro_Ref_Fac & ";" & Nothing & ";" & Cond_Vta & ";" & Transac & ";" & vFecha & ";" &
                     xTipo_Pro & ";" & Cod_Arti & ";" & vDescrOrt2 & ";" & "0" & ";" & Can_Arti & ";" & Pvp_Arti & ";" & Pvp_Bruto & ";" & P_Desc & ";" & B_Desc & ";" & Tipo_Desc & ";" & P_Impuesto & ";" &
-                    B_Impuesto & ";" & PVP_Neto & ";" & DescOtras & ";" & B_Desc_Adi & ";" & Total_Neto & ";" & Bus_Ate & ";" & Bus_Ent & ";" & Bus_Opt & ";" & Nothing & ";" & Cedula.Text & ";" & vClienteOrt2 & ";" & xTipo_Suc & ";" &
-                    Nothing & ";" & Nothing & ";" & Nothing & ";" & Nothing & ";" & Nothing & ";" & Nothing & ";" & Nothing & ";" & Nothing & ";" & Nothing & ";" & Control.Text & ";" & Nothing & ";" & Fp_Sn
+                    B_Impuesto & ";" & PVP_Neto & ";" & DescOtras & ";" & B_Desc_Adi & ";" & Total_Neto & ";" & Bus_Ate & ";" & Bus_Ent & ";" & Bus_Opt & ";" & Nothing & ";" & Uri.EscapeDataString(Cedula.Text) & ";" & vClienteOrt2 & ";" & xTipo_Suc & ";" &
+                    Nothing & ";" & Nothing & ";" & Nothing & ";" & Nothing & ";" & Nothing & ";" & Nothing & ";" & Nothing & ";" & Nothing & ";" & Nothing & ";" & Uri.EscapeDataString(Control.Text) & ";" & Nothing & ";" & Fp_Sn
 
                         DireccionCompleta = Globalvariables.xUrlProtocol & Globalvariables.xUrlDomain & "/ligajusticiavencom/" & Comando
                         Requ = leerPaginaWeb(DireccionCompleta) 'para validar que el comando se inserto o no en la pagina del rbm
                     Catch ex As Exception
+                        MessageBox.Show(ex.Message)
                     End Try
                 End If
                 Rs.MoveNext()
