@@ -107,6 +107,7 @@ Partial Public Class Form1
                             If Not IsDBNull(Rc.Fields("DES_ARTI").Value) Then xDes_Arti = Rc.Fields("DES_ARTI").Value Else xDes_Arti = 0
                             If Not IsDBNull(Rc.Fields("PVP_ARTI").Value) Then xPvp_Art = Rc.Fields("PVP_ARTI").Value Else xPvp_Art = 0
                             If Not IsDBNull(Rc.Fields("CAN_EXIS").Value) Then xCan_Exis = Rc.Fields("CAN_EXIS").Value Else xCan_Exis = 0
+                            xCan_Exis = xCan_Exis - xCan_Arti
                             If Not IsDBNull(Rc.Fields("COSTO").Value) Then xCosto = Rc.Fields("COSTO").Value Else xCosto = 0
                             If Not IsDBNull(Rc.Fields("IMPUESTO").Value) Then xImpuesto = Rc.Fields("IMPUESTO").Value Else xImpuesto = 0
 
@@ -129,6 +130,11 @@ Partial Public Class Form1
                             xDes_Art = Replace(xDes_Arti, ";", " ")
                             xCod_Alter = Replace(xCod_Alter, ";", " ")
                             xCod_Alter = Replace(xCod_Alter, "/", " ")
+                            xDes_Art = Uri.EscapeDataString(If(xDes_Art, ""))
+                            xClase = Uri.EscapeDataString(If(xClase, ""))
+                            xCod_Casa = Uri.EscapeDataString(If(xCod_Casa, ""))
+                            xCod_Prove = Uri.EscapeDataString(If(xCod_Prove, ""))
+                            xCod_Alter = Uri.EscapeDataString(If(xCod_Alter, ""))
 
                             'Para evitar errores de seguridad  
                             If xUrlSecurity = 1 Then
@@ -141,7 +147,7 @@ Partial Public Class Form1
                             ' fields keep those positions in place. Doubles are turned into text
                             ' using the current culture, so the decimal separator follows the
                             ' machine's regional settings.
-                            xUrlCadena = xUrlProtocol + xUrlDomain + "/ligajusticiaproducto/" & xCod_Arti & ";" & xTip_Prov & ";" & xDes_Art & ";" & xPvp_Art & _
+                            xUrlCadena = xUrlProtocol + xUrlDomain + "/ligajusticiaproducto/" & Uri.EscapeDataString(xCod_Arti) & ";" & xTip_Prov & ";" & xDes_Art & ";" & xPvp_Art & _
                                          ";" & xCan_Exis & ";" & xCosto & ";" & xImpuesto & ";" & innCod_Suc & ";" & "NA" & ";" & "NA" & ";" & "NA" & ";" & _
                                          "NA;" & xClase & ";" & 1 & ";" & xCod_Casa & ";" & "NA" & ";NA;" & xFecha & ";" & xFecha & ";" & _
                                          xFecha & ";" & xCosto & ";" & xCod_Prove & ";NA;" & xPvp_Art & ";" & xTasa_Cam & ";" & xVtasGrav & ";" & xCompGrav & ";" & xCod_Alter & ";I;" & 1 & ";" & xTasa_Cam & ";" & xCodDivisa & ";" & xTasaVigen
@@ -164,6 +170,8 @@ Partial Public Class Form1
 
         Catch ex As Exception
             ' Any error stops the loop. Updates already executed for earlier lines are not undone.
+            If Rc.State <> ADODB.ObjectStateEnum.adStateClosed Then Rc.Close()
+            If Rs.State <> ADODB.ObjectStateEnum.adStateClosed Then Rs.Close()
             MessageBox.Show(Err.Description)
         End Try
     End Sub
