@@ -295,9 +295,11 @@ Partial Public Class frmCompMercancia
         If Valor = True Then
             DataGridView1.Rows.Clear()
             Bus_Recepcion()
-        Else
+        ElseIf Status = "A" Then
             MsgBox("Recepción de mercancía anulada", MsgBoxStyle.Information)
             Limpiar()
+        Else
+            MsgBox("Recepción de mercancía no existe", MsgBoxStyle.Information)
         End If
     End Sub
 
@@ -352,9 +354,11 @@ Partial Public Class frmCompMercancia
             ' This path loads the receipt without clearing DataGridView1 first.
             If Valor = True Then
                 Bus_Recepcion()
-            Else
+            ElseIf Status = "A" Then
                 MsgBox("Recepción de mercancía anulada", MsgBoxStyle.Information)
                 Limpiar()
+            Else
+                MsgBox("Recepción de mercancía no existe", MsgBoxStyle.Information)
             End If
         End If
     End Sub
@@ -406,13 +410,15 @@ Partial Public Class frmCompMercancia
         End If
 
         ' Only active employees (STATUS 'A') with COD_CAR 'TRA' are accepted. Usuario and the name
-        ' box are set only when such a row is found.
+        ' box are filled when such a row is found and emptied otherwise.
         Rs.Open("Select *FROM EMPL Where COD_EMP = '" & Replace(TextBox1.Text, "'", "''") & "' and STATUS = 'A' AND COD_CAR='TRA'", Cn)
         If Not Rs.EOF Then
             Usuario = Rs!Cod_Emp
             Me.TextBox2.Text = Rs!NOMBRE
 
         ElseIf Rs.EOF Then
+            Usuario = Nothing
+            Me.TextBox2.Text = Nothing
             MsgBox("Usuario no existe", MsgBoxStyle.Information)
             Me.TextBox1.Focus()
 

@@ -57,6 +57,18 @@ Public Class ComprasTests
     End Sub
 
     <Fact>
+    Public Sub CompraMercancia_RecepcionInexistenteSeAvisaSinBorrarLoEscrito()
+        NuevaEmpresa()
+        Ejecutar(Laboratorio)
+        Dim c = Mercancia(Entrar(Cajas))
+        c.btBusRecep.PerformClick()
+        c.txtRecep.Text = "5"
+        c.btBusRecepcion.PerformClick()
+        Assert.Equal({"Recepción de mercancía no existe"}, Cajas.Textos)
+        Assert.Equal("F-0042", c.txtFactura.Text)
+    End Sub
+
+    <Fact>
     Public Sub CompraMercancia_ProductoNuevoSeDescribeEnLaGrilla()
         NuevaEmpresa()
         Ejecutar(Laboratorio)
