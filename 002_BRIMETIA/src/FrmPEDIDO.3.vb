@@ -22,7 +22,7 @@ Partial Public Class frmPedido
                         .Open("Select *FROM ACCESO Where Usuario = '" & Replace(u1, "'", "''") & "'", Cn)
                         ' Only "O" and "R" are handled. Any other AUTDESC value leaves the cells
                         ' unchanged and keeps xAutorizaVendor at its previous value.
-                        If ![AUTDESC].Value = "O" Then ' Esta AUtorizado
+                        If Not .EOF AndAlso ![AUTDESC].Value = "O" Then ' Esta AUtorizado
                             If j = 4 Then
                                 DataGridView1.Rows(i).Cells(4).ReadOnly = False
                             End If
@@ -43,7 +43,7 @@ Partial Public Class frmPedido
                                 CalTotaliza()
                             End If
                             xAutorizaVendor = True
-                        ElseIf ![AUTDESC].Value = "R" Then ' NO Esta AUtorizado
+                        ElseIf .EOF OrElse ![AUTDESC].Value = "R" Then ' NO Esta AUtorizado
                             MsgBox("Usuario no Autorizado", vbCritical)
                             DataGridView1.Rows(i).Cells(4).ReadOnly = True
                             If j = 7 Then
@@ -129,6 +129,8 @@ Partial Public Class frmPedido
             DataGridView1.Focus()
         Catch ex As Exception
             MessageBox.Show(Err.Description)
+            If Rx.State <> ObjectStateEnum.adStateClosed Then Rx.Close()
+            If Rc.State <> ObjectStateEnum.adStateClosed Then Rc.Close()
         End Try
     End Sub
 
@@ -210,6 +212,7 @@ Partial Public Class frmPedido
                     xOptMod = xCodMedico
                 ElseIf .EOF Then
                     Modifica = False
+                    xUlt_Orden = Nothing
                     MsgBox("Orden no existe", vbInformation)
                 End If
                 .Close()
@@ -244,10 +247,10 @@ Partial Public Class frmPedido
                     End If
                     ' A zero tax rate marks the line "E" and leaves column 8 empty. Any other rate
                     ' marks it "G" and stores the rate.
-                    If ![P_IMPUESTO].Value = 0 Then
+                    If IsDBNull(![P_IMPUESTO].Value) OrElse ![P_IMPUESTO].Value = 0 Then
                         DataGridView1.Rows(i1).Cells(5).Value = "E"
                     End If
-                    If Not ![P_IMPUESTO].Value = 0 Then
+                    If Not IsDBNull(![P_IMPUESTO].Value) AndAlso Not ![P_IMPUESTO].Value = 0 Then
                         DataGridView1.Rows(i1).Cells(5).Value = "G"
                         DataGridView1.Rows(i1).Cells(8).Value = ![P_IMPUESTO].Value
                     End If
