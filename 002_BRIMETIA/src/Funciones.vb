@@ -5,6 +5,25 @@ Imports TfhkaNet
 
 Module Funciones
 
+    'Escapa los caracteres especiales del texto usado en el filtro
+    Public Function EscaparFiltro(ByVal texto As String) As String
+        ' Escapes text for a DataView LIKE filter. A quote is doubled to stay inside the string
+        ' literal, and [ ] * % are wrapped in brackets so they match literally. For example,
+        ' O'NEIL becomes O''NEIL and 50% becomes 50[%]. Nothing comes back as Nothing.
+        If texto Is Nothing Then Return texto
+        Dim sb As New System.Text.StringBuilder()
+        For Each c As Char In texto
+            Select Case c
+                Case "'"c
+                    sb.Append("''")
+                Case "["c, "]"c, "*"c, "%"c
+                    sb.Append("[").Append(c).Append("]")
+                Case Else
+                    sb.Append(c)
+            End Select
+        Next
+        Return sb.ToString()
+    End Function
 
     ''' <summary>
     ''' Evaluates one two-operand expression such as "10*3" to "30". Characters before the first
@@ -142,9 +161,8 @@ Module Funciones
                 Dim mstream As New System.IO.MemoryStream
                 ' Always re-encoded as JPEG, whatever the source format.
                 Imagen.Save(mstream, Imaging.ImageFormat.Jpeg)
-                ' GetBuffer returns the stream's whole internal buffer, which can be longer than
-                ' the written image.
-                Bytes = mstream.GetBuffer
+                ' ToArray returns only the bytes of the written image.
+                Bytes = mstream.ToArray
             Else : Return Nothing
             End If
         Catch ex As Exception
@@ -198,9 +216,9 @@ Module Funciones
             End If
             Rs.Close()
 
-            ' The trailing comma from bytesToString gives a final empty entry, and empty entries
-            ' stay 0. An empty Consulta gives a one-byte array.
-            Dim arreglo() As String = Consulta.Split(",")
+            ' The trailing comma from bytesToString is removed first, and empty entries stay 0.
+            ' An empty Consulta gives a one-byte array.
+            Dim arreglo() As String = Consulta.TrimEnd(","c).Split(",")
             ReDim LectImagRect(arreglo.Length - 1)
 
             For iContador = 0 To arreglo.Length - 1
@@ -213,6 +231,7 @@ Module Funciones
 
 
         Catch ex As Exception
+            If (Rs.State And ObjectStateEnum.adStateOpen) <> 0 Then Rs.Close()
         End Try
         Return LectImagRect
     End Function
