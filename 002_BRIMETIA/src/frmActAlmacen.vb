@@ -89,7 +89,7 @@ Public Class frmActAlmacen
                     ElseIf TpoInvOp = "S" Then
                         cmbTipoAlmacen.Text = "Mercancía intangible (Servicios)"
                     End If
-                    If StCorr = "S" Then
+                    If StCorr = "A" Or StCorr = "S" Then
                         cmbCorrelativo.Text = "Si"
                     End If
                     If StCorr = "N" Then
@@ -101,9 +101,10 @@ Public Class frmActAlmacen
                 ElseIf .EOF Then
                     MsgBox("No existe Almacén", MsgBoxStyle.Information)
                     txtCodAlmacen.Enabled = True
+                    .Close()
                     Limpiar()
                 End If
-                .Close()
+                If .State = ObjectStateEnum.adStateOpen Then .Close()
             End With
         Catch ex As Exception
             MessageBox.Show(Err.Description)
@@ -214,6 +215,7 @@ Public Class frmActAlmacen
                 Limpiar()
             End If
         Catch ex As Exception
+            If Rs.State = ObjectStateEnum.adStateOpen Then Rs.Close()
             MessageBox.Show(Err.Description)
         End Try
     End Sub

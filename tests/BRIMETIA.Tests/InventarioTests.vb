@@ -150,4 +150,18 @@ Public Class InventarioTests
         Assert.Equal({"Proceso culminado de forma satisfactorio"}, Cajas.Textos)
         Assert.Equal(10.0, CDbl(Valor("SELECT CAN_ENTRA FROM INVHIS WHERE COD_ARTI = '0000001'")))
     End Sub
+
+    <Fact>
+    Public Sub TiposDeProducto_UnCodigoQueNoExisteAvisaYLaPantallaSigueBuscando()
+        NuevaEmpresa()
+        Dim menu = Entrar(Cajas)
+        Clic(menu.rbtTipoPro)
+        Dim t = BRIMETIA.My.MyProject.Forms.frmActAlmacen
+        Escribir(t.txtCodAlmacen, "9")
+        Assert.Equal({"No existe Almacén"}, Cajas.Textos)
+        Assert.Equal("2", t.txtCodAlmacen.Text)
+        Escribir(t.txtCodAlmacen, "1")
+        Assert.Equal("ALMACEN", t.txtAlmacen.Text)
+        Assert.Single(Cajas.Textos)
+    End Sub
 End Class
