@@ -13,8 +13,7 @@ Public Class frmActAsegurado
             Dim SQL As String
             SQL = Nothing
 
-            ' The column order here sets the indexes used in the grid sizing below and in
-            ' CellClick.
+            ' The column order here sets the indexes used in the grid sizing below.
             SQL = "SELECT BENEFICIARIO,SINIESTRO,PLACA,NRO_ORDEN FROM SUASEG WHERE NOT SINIESTRO = ''"
             Dim da As New OleDbDataAdapter(SQL, CnOleDB)
             Dim ds As New DataSet
@@ -44,10 +43,13 @@ Public Class frmActAsegurado
             If sqldata.EOF = False Then
 
                 Dim xINFORME As String
-                xINFORME = sqldata.Fields("INFORME").Value
+                xINFORME = Convert.ToString(sqldata.Fields("INFORME").Value)
 
-                ' Null columns leave the previous claim's value in place, because these fields are
-                ' never cleared between clicks.
+                ' Null columns leave these fields empty, because they are cleared before each
+                ' lookup.
+                xCopyCodSeguro = ""
+                xCopyCodPlaca = ""
+                xCopyPoliza = ""
                 If IsDBNull(sqldata.Fields("COD_SEG").Value) = False Then
                     xCopyCodSeguro = sqldata.Fields("COD_SEG").Value
                 End If
@@ -103,11 +105,11 @@ Public Class frmActAsegurado
         Try
             If ComboBox1.Text = "Beneficiario" Then
                 ' An empty filter gives LIKE '%%', which shows every row again.
-                dv.RowFilter = String.Format("BENEFICIARIO LIKE '%{0}%'", txtFiltro.Text)
+                dv.RowFilter = String.Format("BENEFICIARIO LIKE '%{0}%'", EscaparFiltro(txtFiltro.Text))
             ElseIf ComboBox1.Text = "Siniestro" Then
-                dv.RowFilter = String.Format("SINIESTRO LIKE '%{0}%'", txtFiltro.Text)
+                dv.RowFilter = String.Format("SINIESTRO LIKE '%{0}%'", EscaparFiltro(txtFiltro.Text))
             ElseIf ComboBox1.Text = "Placa" Then
-                dv.RowFilter = String.Format("PLACA LIKE '%{0}%'", txtFiltro.Text)
+                dv.RowFilter = String.Format("PLACA LIKE '%{0}%'", EscaparFiltro(txtFiltro.Text))
             End If
 
         Catch ex As Exception
@@ -117,9 +119,9 @@ Public Class frmActAsegurado
 
     Private Sub Datalista_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles Datalista.CellClick
 
-        ' With full-row selection, cell 1 is taken as the claim number, so SINIESTRO must stay the
-        ' second column of the query in Mostrar.
-        xCopySiniestro = Convert.ToString(Datalista.SelectedCells.Item(1).Value)
+        ' The claim number is read by column name from the clicked row.
+        If e.RowIndex < 0 Then Exit Sub
+        xCopySiniestro = Convert.ToString(Datalista.Rows(e.RowIndex).Cells("SINIESTRO").Value)
 
         Buscar()
 
