@@ -73,18 +73,21 @@ Public Class frmActCuentasBancarias
             End If
 
         Catch ex As Exception
+            If Rs.State = ObjectStateEnum.adStateOpen Then Rs.Close()
+            If Rc.State = ObjectStateEnum.adStateOpen Then Rc.Close()
             MessageBox.Show(Err.Description)
         End Try
     End Sub
 
     ''' <summary>
     ''' Resets the form for a new account. It clears every field, reloads the owner list, preselects
-    ''' the current owner code and proposes the next free account code. Label25 is hidden but keeps
-    ''' its text.
+    ''' the current owner code and proposes the next free account code. Label25 is hidden and its
+    ''' text is cleared.
     ''' </summary>
     Public Sub Limpiar()
 
         Label25.Visible = False
+        Label25.Text = Nothing
         RadioButton1.Checked = False
 
         txtCodigo.Enabled = True
@@ -412,6 +415,8 @@ Public Class frmActCuentasBancarias
             End If
 
         Catch ex As Exception
+            If Rs.State = ObjectStateEnum.adStateOpen Then Rs.Close()
+            If Rc.State = ObjectStateEnum.adStateOpen Then Rc.Close()
             MessageBox.Show(Err.Description)
         End Try
     End Sub
