@@ -17,8 +17,8 @@ Public Class frmActDepositosINV
     End Function
 
     Sub Limpiar()
-        ' Setting Checked to False fires CheckedChanged only if it was True. That runs a lookup
-        ' while the old code is still in the box.
+        ' Setting Checked to False fires CheckedChanged only if it was True. The handler looks up
+        ' only while the radio is checked.
         RadioButton1.Checked = False
 
         txtCodigo.Text = vbNullString
@@ -115,6 +115,7 @@ Public Class frmActDepositosINV
     End Sub
 
     Private Sub txtDescripcion_KeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles txtDescripcion.KeyPress
+        Me.BeginInvoke(New MethodInvoker(Sub()
         Try
             'validacion de caja de texto 
             If DirectCast(sender, System.Windows.Forms.TextBox).Text.Length > 0 Then
@@ -125,10 +126,11 @@ Public Class frmActDepositosINV
         Catch ex As Exception
             Me.erroricono.SetError(sender, Err.Description)
         End Try
+                                         End Sub))
     End Sub
 
     Private Sub RadioButton1_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles RadioButton1.CheckedChanged
-        BusDeposito()
+        If RadioButton1.Checked Then BusDeposito()
     End Sub
 
     Private Sub btSalir_Click(sender As System.Object, e As System.EventArgs) Handles btSalir.Click
@@ -175,6 +177,7 @@ Public Class frmActDepositosINV
 
         Catch ex As Exception
             MessageBox.Show(Err.Description)
+            If Rs.State <> 0 Then Rs.Close()
         End Try
 
     End Sub
