@@ -24,12 +24,13 @@ Public Class frmActMarcas
                     ' this row instead of inserting another.
                     txtCodigo.Enabled = False
                 ElseIf .EOF Then
+                    .Close()
                     MsgBox("No existe marca y linea", MsgBoxStyle.Information)
                     Limpiar()
                     txtCodigo.Enabled = True
                 End If
                 ' Rs is reused by the next Open, which needs it closed first.
-                .Close()
+                If .State <> ObjectStateEnum.adStateClosed Then .Close()
             End With
         Catch ex As Exception
             MessageBox.Show(Err.Description)
@@ -122,6 +123,7 @@ Public Class frmActMarcas
                 Limpiar()
             End If
         Catch ex As Exception
+            If Rs.State <> ObjectStateEnum.adStateClosed Then Rs.Close()
             MessageBox.Show(Err.Description)
         End Try
     End Sub
