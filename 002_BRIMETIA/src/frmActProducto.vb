@@ -402,6 +402,7 @@ Public Class frmActProducto
             End If
         Catch ex As Exception
             MessageBox.Show(Err.Description)
+            If Rs.State = ObjectStateEnum.adStateOpen Then Rs.Close()
         End Try
         ' Every lookup opens the same Rs object, so each must be closed before the next Open; the
         ' supplier, type and brand lookups run only after RsInv and RsImp are closed.
@@ -505,6 +506,7 @@ Public Class frmActProducto
         Factor = (Factor / 100) + 1
         Dim RsAlma As Recordset
         RsAlma = Rs
+        Try
         RsAlma.Open("SELECT *FROM PRODUCTO WHERE COD_ARTI = '" & SqlTexto(txtCodArticulo.Text) & "'", Cn)
         If RsAlma.EOF = True Then 'Grabar Producto
             If StCorr = "A" Then
@@ -584,6 +586,12 @@ Public Class frmActProducto
         End If
         RsAlma.Close()
         RsAlma = Nothing
+        Catch ex As Exception
+            MessageBox.Show(Err.Description)
+            If Rc.State = ObjectStateEnum.adStateOpen Then Rc.Close()
+            If Rs.State = ObjectStateEnum.adStateOpen Then Rs.Close()
+            Exit Sub
+        End Try
         ' Both the insert and the update end by resetting the form, with no confirmation message.
         Call Limpiar()
     End Sub
