@@ -141,6 +141,7 @@ Public Class frmActSeguro
             End If
         Catch ex As Exception
             MessageBox.Show(Err.Description)
+            If ConexionesBD.Rs.State <> 0 Then ConexionesBD.Rs.Close()
         End Try
 
 
@@ -176,9 +177,9 @@ Public Class frmActSeguro
 
 
             If ComboBox1.Text = "Nombre" Then
-                dv.RowFilter = String.Format("Seguro LIKE '%{0}%'", txtFiltro.Text)
+                dv.RowFilter = String.Format("Seguro LIKE '%{0}%'", EscaparFiltro(txtFiltro.Text))
             ElseIf ComboBox1.Text = "Código" Then
-                dv.RowFilter = String.Format("Codigo LIKE '%{0}%'", txtFiltro.Text)
+                dv.RowFilter = String.Format("Codigo LIKE '%{0}%'", EscaparFiltro(txtFiltro.Text))
             End If
         Catch ex As Exception
             MessageBox.Show(Err.Description)
@@ -187,7 +188,7 @@ Public Class frmActSeguro
 
     Private Sub Datalista_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles Datalista.CellClick
         ' Only the code is read from the grid. Buscar then loads the name from the database.
-        txtCodigo.Text = Convert.ToString(Datalista.SelectedCells(0).Value)
+        txtCodigo.Text = Convert.ToString(Datalista.CurrentRow.Cells(0).Value)
         Buscar()
 
     End Sub
