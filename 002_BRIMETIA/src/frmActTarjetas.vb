@@ -63,6 +63,8 @@ Public Class frmActTarjetas
                 .Close()
             End With
         Catch ex As Exception
+            If Rc.State = ObjectStateEnum.adStateOpen Then Rc.Close()
+            If Rs.State = ObjectStateEnum.adStateOpen Then Rs.Close()
             MessageBox.Show(Err.Description)
         End Try
     End Sub
@@ -174,6 +176,7 @@ Public Class frmActTarjetas
             End With
             Limpiar()
         Catch ex As Exception
+            If Rs.State = ObjectStateEnum.adStateOpen Then Rs.Close()
             MessageBox.Show(Err.Description)
         End Try
     End Sub
