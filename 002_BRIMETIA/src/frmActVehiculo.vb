@@ -16,6 +16,10 @@ Public Class frmActVehiculo
         Return Replace(valor, "'", "''")
     End Function
 
+    Private Sub frmActVehiculo_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+        If CnOleDB IsNot Nothing Then CnOleDB.Close()
+    End Sub
+
     Sub Mostrar()
         Try
             Dim sSQL As String = Nothing
@@ -252,11 +256,11 @@ Public Class frmActVehiculo
             ' No branch matches until a field is picked in ComboBox1, so the list stays unfiltered
             ' until then.
             If ComboBox1.Text = "Placa" Then
-                dv.RowFilter = String.Format("PLACA LIKE '%{0}%'", txtFiltro.Text)
+                dv.RowFilter = String.Format("PLACA LIKE '%{0}%'", EscaparFiltro(txtFiltro.Text))
             ElseIf ComboBox1.Text = "Modelo" Then
-                dv.RowFilter = String.Format("MODELO LIKE '%{0}%'", txtFiltro.Text)
+                dv.RowFilter = String.Format("MODELO LIKE '%{0}%'", EscaparFiltro(txtFiltro.Text))
             ElseIf ComboBox1.Text = "Conductor" Then
-                dv.RowFilter = String.Format("CONDUCTOR LIKE '%{0}%'", txtFiltro.Text)
+                dv.RowFilter = String.Format("CONDUCTOR LIKE '%{0}%'", EscaparFiltro(txtFiltro.Text))
             End If
 
         Catch ex As Exception
@@ -265,7 +269,7 @@ Public Class frmActVehiculo
     End Sub
 
     Private Sub Datalista_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles Datalista.CellClick
-        txtplaca.Text = Convert.ToString(Datalista.SelectedCells(0).Value)
+        txtplaca.Text = Convert.ToString(Datalista.CurrentRow.Cells("PLACA").Value)
 
 
         Call Buscar()

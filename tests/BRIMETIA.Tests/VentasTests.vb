@@ -207,6 +207,37 @@ Public Class VentasTests
         Refrescar(p, p.DataGridView1)
     End Sub
 
+    ''' <summary>
+    ''' In the workshop order form the vehicle catalog filters by a driver's name with an apostrophe, and a click
+    ''' on the row takes its plate.
+    ''' </summary>
+    <Fact>
+    Public Sub FacturarPedidoTaller_VehiculoSeFiltraPorConductor()
+        Dim menu = Empresa()
+        Configurar(menu, "28")
+        Ejecutar("INSERT INTO SUVEHI (PLACA, MODELO, MARCA, CONDUCTOR) VALUES ('AB123CD', 'COROLLA', 'TOYOTA', 'PEDRO O''NEIL')",
+                 "INSERT INTO SUVEHI (PLACA, MODELO, MARCA, CONDUCTOR) VALUES ('XY987ZW', 'FIESTA', 'FORD', 'ANA PEREZ')")
+        Clic(menu.rbtOrdenes)
+        Dim placa As String = Nothing
+        Dim filas = 0
+        Cajas.Dialogo = Sub(f) f.BeginInvoke(New Action(Sub()
+                                                            Dim v = CType(f, frmActVehiculo)
+                                                            v.ComboBox1.Text = "Conductor"
+                                                            v.txtFiltro.Text = "O'NEIL"
+                                                            filas = v.Datalista.Rows.Cast(Of DataGridViewRow)().Count(Function(r) Not r.IsNewRow)
+                                                            v.Datalista.CurrentCell = v.Datalista(0, 0)
+                                                            Evento(v.Datalista, "OnCellClick", New DataGridViewCellEventArgs(0, 0))
+                                                            placa = v.txtplaca.Text
+                                                            v.Close()
+                                                        End Sub))
+        Dim p = BRIMETIA.My.MyProject.Forms.frmPedidoTaller
+        Escribir(p.txtCodigo, "1")
+        Evento(p.btVehiculo, "OnClick", EventArgs.Empty)
+        Assert.Empty(Cajas.Textos)
+        Assert.Equal(1, filas)
+        Assert.Equal("AB123CD", placa)
+    End Sub
+
     ''' <summary>NC Factura: the paid order's invoice number and Enter list the invoice's line.</summary>
     <Fact>
     Public Sub NCFactura_ListaLasLineasDeLaFactura()
