@@ -126,6 +126,7 @@ Public Class frmActbancos
             End If
         Catch ex As Exception
             MessageBox.Show(Err.Description)
+            If Rs.State <> 0 Then Rs.Close()
         End Try
 
     End Sub
