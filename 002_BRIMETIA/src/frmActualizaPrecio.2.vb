@@ -413,15 +413,15 @@ Partial Public Class frmActualizaPrecio
     Private Sub txtCodArti_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtCodArti.TextChanged
         ' Each text filter replaces the whole RowFilter, so only the last edited box applies.
         ' Empty text gives '%%', which matches every value.
-        dv.RowFilter = String.Format("COD_ARTI LIKE '%{0}%'", txtCodArti.Text)
+        dv.RowFilter = String.Format("COD_ARTI LIKE '%{0}%'", EscaparFiltro(txtCodArti.Text))
     End Sub
 
     Private Sub txtCodProv_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtCodProv.TextChanged
-        dv.RowFilter = String.Format("COD_PROV LIKE '%{0}%'", txtCodProv.Text)
+        dv.RowFilter = String.Format("COD_PROV LIKE '%{0}%'", EscaparFiltro(txtCodProv.Text))
     End Sub
 
     Private Sub txtCodMarca_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtCodMarca.TextChanged
-        dv.RowFilter = String.Format("FABRI_CASA LIKE '%{0}%'", txtCodMarca.Text)
+        dv.RowFilter = String.Format("FABRI_CASA LIKE '%{0}%'", EscaparFiltro(txtCodMarca.Text))
     End Sub
 
     ''' <summary>
@@ -522,6 +522,7 @@ Partial Public Class frmActualizaPrecio
 
         Catch ex As Exception
             MessageBox.Show(Err.Description)
+            If Rs.State <> ADODB.ObjectStateEnum.adStateClosed Then Rs.Close()
         End Try
     End Sub
 End Class
