@@ -41,10 +41,15 @@ Partial Public Class frmActualizaPrecio
         'Posicionamos para saber en que columna y fila estamos
         Dim MyCelda As DataGridViewCell
         MyCelda = Datalista.CurrentCell
+        If MyCelda Is Nothing Then Exit Sub
         Dim columna As Integer
         Dim fila As Integer
         columna = MyCelda.ColumnIndex
         fila = MyCelda.RowIndex
+        If Trim(txtColumnPre0.Text) = "" Then txtColumnPre0.Text = FormatNumber(0, 2)
+        If Trim(txtColumnPre1.Text) = "" Then txtColumnPre1.Text = FormatNumber(0, 2)
+        If Trim(txtColumnPre2.Text) = "" Then txtColumnPre2.Text = FormatNumber(0, 2)
+        If Trim(txtColumnPre3.Text) = "" Then txtColumnPre3.Text = FormatNumber(0, 2)
 
         'Mostramos el progressbar donde iremos llenando
         Panel4.Visible = True
@@ -188,17 +193,17 @@ Partial Public Class frmActualizaPrecio
 
                 keydescri = Convert.ToString(row.Cells(1).Value)
 
-                keyprecio0 = Convert.ToDouble(row.Cells(2).Value)
+                If Not IsDBNull(row.Cells(2).Value) Then keyprecio0 = Convert.ToDouble(row.Cells(2).Value) Else keyprecio0 = 0
 
-                keyprecio1 = Convert.ToDouble(row.Cells(3).Value)
+                If Not IsDBNull(row.Cells(3).Value) Then keyprecio1 = Convert.ToDouble(row.Cells(3).Value) Else keyprecio1 = 0
 
-                keyprecio2 = Convert.ToDouble(row.Cells(4).Value)
+                If Not IsDBNull(row.Cells(4).Value) Then keyprecio2 = Convert.ToDouble(row.Cells(4).Value) Else keyprecio2 = 0
 
-                keyprecio3 = Convert.ToDouble(row.Cells(5).Value)
+                If Not IsDBNull(row.Cells(5).Value) Then keyprecio3 = Convert.ToDouble(row.Cells(5).Value) Else keyprecio3 = 0
 
                 ' The type is converted to Double and then assigned to an Integer, so fractional
                 ' values are rounded.
-                keytipo = Convert.ToDouble(row.Cells(6).Value)
+                If Not IsDBNull(row.Cells(6).Value) Then keytipo = Convert.ToDouble(row.Cells(6).Value) Else keytipo = 0
 
                 keyfamilia = Convert.ToString(row.Cells(7).Value)
 
