@@ -41,16 +41,19 @@ Partial Public Class frmActualizaPrecio
 
             With Rs
                 .Open("SELECT *FROM TIPOPRO ORDER BY TIPO_PRO ASC", Cn, ADODB.CursorTypeEnum.adOpenUnspecified, ADODB.LockTypeEnum.adLockUnspecified)
-                Do While Not .EOF
-                    If Not IsDBNull(.Fields("DESCRIPCIO").Value) Then cmbAlmacen.Items.Add(.Fields("DESCRIPCIO").Value)
-                    ' The type whose TIPO_PRO is 1 becomes the preselected text. Rows with a null
-                    ' description are left out of the list.
-                    If Not IsDBNull(.Fields("TIPO_PRO").Value) Then If .Fields("TIPO_PRO").Value = 1 Then cmbAlmacen.Text = .Fields("DESCRIPCIO").Value
-                    .MoveNext()
-                Loop
-                ' Rs is closed here so that the next Open on the same recordset can run. An ADODB
-                ' recordset cannot be opened while it is already open.
-                .Close()
+                Try
+                    Do While Not .EOF
+                        If Not IsDBNull(.Fields("DESCRIPCIO").Value) Then cmbAlmacen.Items.Add(.Fields("DESCRIPCIO").Value)
+                        ' The type whose TIPO_PRO is 1 becomes the preselected text. Rows with a null
+                        ' description are left out of the list.
+                        If Not IsDBNull(.Fields("TIPO_PRO").Value) AndAlso Not IsDBNull(.Fields("DESCRIPCIO").Value) Then If .Fields("TIPO_PRO").Value = 1 Then cmbAlmacen.Text = .Fields("DESCRIPCIO").Value
+                        .MoveNext()
+                    Loop
+                Finally
+                    ' Rs is closed here so that the next Open on the same recordset can run. An ADODB
+                    ' recordset cannot be opened while it is already open.
+                    .Close()
+                End Try
             End With
 
             ' Mostrar runs only after the type list is filled. An error in the query skips it and
