@@ -80,10 +80,11 @@ Public Class frmAddCliente
          If FormAct = 8 Then
             If sTaller = "x" Then
                 frmPedidoTaller.txtCodigo.Text = txtCodigo.Text
+                frmPedidoTaller.RadioButton1.Checked = True
             Else
                 frmPedido.txtCodigo.Text = txtCodigo.Text
+                frmPedido.RadioButton1.Checked = True
             End If
-            frmPedido.RadioButton1.Checked = True
          End If
         xIdCed = Nothing
         xIdRif = Nothing
@@ -163,7 +164,6 @@ Public Class frmAddCliente
                 If xIdRif <> Nothing Then
                     txtCedClie.Text = xIdRif
                 End If
-                txtCedClie.Text = Nothing
                 ' For type J, the lookup is by customer code, not by ID.
                 Rs.Open("SELECT *FROM DATOCLIE WHERE CODIGO = '" & SqlTexto(txtCodigo.Text) & "'", Cn)
                 If Not Rs.EOF Then
@@ -613,6 +613,9 @@ habilita:
                 End If
             End If
         Catch ex As Exception
+            If Rs.State = 1 Then
+                Rs.Close()
+            End If
             MessageBox.Show(Err.Description)
         End Try
     End Sub
