@@ -75,8 +75,8 @@ Public Class frmAdmCheq
                 Dim dr As ADODB.Recordset
                 dr = Rs
                 ' Reversal rows carry a negative Pago, so this filter never picks them up as
-                ' payments to reverse.
-                dr.Open("Select *FROM CTAPAG_1 Where REF_PAGO = '" & Replace(Text2.Text, "'", "''") & "' and Tipo_Pago = '" & 1 & "' and Pago > '" & 0 & "'", Cn)
+                ' payments to reverse. Payments that already have a matching reversal row are skipped.
+                dr.Open("Select *FROM CTAPAG_1 Where REF_PAGO = '" & Replace(Text2.Text, "'", "''") & "' and Tipo_Pago = '" & 1 & "' and Pago > '" & 0 & "' and not exists (Select * FROM CTAPAG_1 x Where x.ID = CTAPAG_1.ID and x.REF_PAGO = CTAPAG_1.REF_PAGO and x.Tipo_Pago = CTAPAG_1.Tipo_Pago and x.Pago = -CTAPAG_1.Pago)", Cn)
                 If dr.EOF = True Then MsgBox("No puede anular cheque  ") : opcn = False
                 While dr.EOF = False
 
@@ -100,15 +100,15 @@ Public Class frmAdmCheq
                 If opcn = True Then MsgBox("Anulación satisfactoria!")
             End If
         Else
-            ' The denial message appears only when PrivELI is "N"; otherwise nothing is shown.
-            If PrivELI = "N" Then MsgBox("Acción denegada, usuario sin privilegio, comuníquese con el administrador del sistema...", MsgBoxStyle.Information)
+            ' The denial message appears whenever the modify privilege is missing.
+            MsgBox("Acción denegada, usuario sin privilegio, comuníquese con el administrador del sistema...", MsgBoxStyle.Information)
         End If
         ' Runs on every path, including a declined confirmation.
         Limpiar()
     End Sub
 
     ''' <summary>
-    ''' Binds values in order to the ? marks, all as text. The size is at least 1 so an empty value
+    ''' Binds values in order to the ? marks, as text except dates and nulls, which keep their type. The size is at least 1 so an empty value
     ''' still gets a valid size.
     ''' </summary>
     Private Sub EjecutarSQL(ByVal sql As String, ByVal ParamArray valores() As Object)
@@ -117,8 +117,14 @@ Public Class frmAdmCheq
         cmd.CommandText = sql
         cmd.CommandType = CommandTypeEnum.adCmdText
         For Each v As Object In valores
-            Dim s As String = "" & v
-            cmd.Parameters.Append(cmd.CreateParameter("", DataTypeEnum.adVarWChar, ParameterDirectionEnum.adParamInput, Math.Max(s.Length, 1), s))
+            If v Is Nothing OrElse IsDBNull(v) Then
+                cmd.Parameters.Append(cmd.CreateParameter("", DataTypeEnum.adVarWChar, ParameterDirectionEnum.adParamInput, 1, DBNull.Value))
+            ElseIf TypeOf v Is Date Then
+                cmd.Parameters.Append(cmd.CreateParameter("", DataTypeEnum.adDBTimeStamp, ParameterDirectionEnum.adParamInput, 0, v))
+            Else
+                Dim s As String = "" & v
+                cmd.Parameters.Append(cmd.CreateParameter("", DataTypeEnum.adVarWChar, ParameterDirectionEnum.adParamInput, Math.Max(s.Length, 1), s))
+            End If
         Next
         cmd.Execute()
     End Sub

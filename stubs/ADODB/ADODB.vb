@@ -29,6 +29,7 @@ Namespace ADODB
 
     Public Enum DataTypeEnum
         adVarChar = 200
+        adDBTimeStamp = 135
         adVarWChar = 202
     End Enum
 

@@ -100,4 +100,69 @@ Public Class CuentasPorPagarTests
         Assert.Equal(700.0, CDbl(Valor("SELECT SAL_FIN FROM SUCTA WHERE COD_CTA = '001'")))
         Assert.Equal("", Valor("SELECT REF_PAGO FROM CTAPAG_1 WHERE TIPO_PAGO = 0"))
     End Sub
+
+    <Fact>
+    Public Sub FacturaProveedor_ConComprobanteDePagoNoSeAnula()
+        NuevaEmpresa()
+        Dim menu = Entrar(Cajas)
+        Ejecutar("INSERT INTO GEMPRESA (COD_EMP,NOM_EMP) VALUES ('00001','ÓPTICA DEMO C.A.')",
+              "INSERT INTO PROVEEDO (COD_PROV,NOM_PROV) VALUES ('00001','LENTES DEL SUR')",
+              "INSERT INTO SUPAG (COD_PAGO,NOM_PAGO,COD_DEFI) VALUES ('00001','MERCANCIA',1)",
+              "INSERT INTO CTAPAG (ID,FECHA,COD_EMP,COD_PRO,COD_PAG,COND,FACTURA,CONTROL,DIAS,EXENTO,MONTO,IMPUESTO,IVA,NETO,OBS,FEC_FACT,Status) VALUES (1,GETDATE(),'00001','00001','00001','','F-100','00-100',30,0,500,80,16,580,'',GETDATE(),'A')",
+              "INSERT INTO CTAPAG_1 (ID,FECHA,FACTURA,CONTROL,REF_PAGO,TIPO_PAGO,NRO_PAGO,MONTO,PAGO,SALDO) VALUES (1,GETDATE(),'F-100','00-100','',0,1,580,300,280)")
+        ' The invoice, part paid by a payment order, is loaded and the user tries to void it.
+        AlAbrir(Of frmCargaFacturaProv)(
+            Sub(f)
+                Escribir(f.Text1, "1")
+                f.btAnular.PerformClick()
+            End Sub)
+        Clic(menu.rbtOtras)
+        Assert.Contains("Documento con comprobante de pago procesado, no puede ser alterado", Cajas.Textos)
+        Assert.Equal("A", Valor("SELECT Status FROM CTAPAG WHERE ID = 1"))
+    End Sub
+
+    <Fact>
+    Public Sub FacturaProveedor_NuevaTrasUnaImportadaNoQuedaImportada()
+        NuevaEmpresa()
+        Dim menu = Entrar(Cajas)
+        Ejecutar("INSERT INTO GEMPRESA (COD_EMP,NOM_EMP) VALUES ('00001','ÓPTICA DEMO C.A.')",
+              "INSERT INTO PROVEEDO (COD_PROV,NOM_PROV) VALUES ('00001','LENTES DEL SUR')",
+              "INSERT INTO SUPAG (COD_PAGO,NOM_PAGO,COD_DEFI) VALUES ('00001','MERCANCIA',1)",
+              "INSERT INTO CTAPAG (ID,FECHA,COD_EMP,COD_PRO,COD_PAG,COND,FACTURA,CONTROL,DIAS,EXENTO,MONTO,IMPUESTO,IVA,NETO,OBS,FEC_FACT,Status) VALUES (1,GETDATE(),'00001','00001','00001','B','F-100','00-100',30,0,500,80,16,580,'',GETDATE(),'A')",
+              "UPDATE CONTROL SET ID = 1")
+        ' An invoice imported from purchases is looked up (and refused), then a new one is typed in.
+        AlAbrir(Of frmCargaFacturaProv)(
+            Sub(f)
+                Escribir(f.Text1, "1")
+                f.txtCodProv.Text = "1" : f.RadioButton1.Checked = True
+                f.Combo2.SelectedIndex = 0
+                f.Text2.Text = "F-200" : f.Text3.Text = "00-200"
+                f.Text6.Text = "1000" : f.Text8.Text = "16" : f.Text9.Text = "0"
+                f.calcula()
+                f.btGuarda.PerformClick()
+            End Sub)
+        Clic(menu.rbtOtras)
+        Assert.Contains("Factura importada desde otro proceso, no puede ser alterada", Cajas.Textos)
+        Assert.Equal("", Valor("SELECT COND FROM CTAPAG WHERE FACTURA = 'F-200'"))
+    End Sub
+
+    <Fact>
+    Public Sub AnulacionDeCheque_DosVecesAsientaUnSoloReverso()
+        NuevaEmpresa()
+        Dim menu = Entrar(Cajas)
+        Ejecutar("INSERT INTO CTAPAG (ID,FECHA,COD_EMP,COD_PRO,COD_PAG,COND,FACTURA,CONTROL,DIAS,EXENTO,MONTO,IMPUESTO,NETO,FEC_FACT,Status) VALUES (1,GETDATE(),'00001','00001','00001','','F-100','00-100',30,0,500,80,580,GETDATE(),'C')",
+              "INSERT INTO CTAPAG_1 (ID,FECHA,FACTURA,CONTROL,REF_PAGO,NCTA_BANC,COD_CTABAN,TIPO_PAGO,NRO_PAGO,MONTO,PAGO,SALDO) VALUES (1,GETDATE(),'F-100','00-100','00000001','01020001000000000001','001',1,1,580,580,0)",
+              "INSERT INTO SUCTA_1 (COD_CTA,NRO_CHE,ESTADO,MONTO) VALUES ('001','00000001','PAGADO',580)")
+        ' The cheque is looked up and voided; then the same number is voided once more.
+        AlAbrir(Of frmAdmCheq)(
+            Sub(f)
+                For vez = 1 To 2
+                    Escribir(f.Text2, "00000001")
+                    f.btAnular.PerformClick()
+                Next
+            End Sub)
+        Clic(menu.rbtOperaciones)
+        Assert.Equal("ANULADO", Valor("SELECT ESTADO FROM SUCTA_1 WHERE NRO_CHE = '00000001'"))
+        Assert.Equal(-580.0, CDbl(Valor("SELECT SUM(PAGO) FROM CTAPAG_1 WHERE PAGO < 0")))
+    End Sub
 End Class
