@@ -17,11 +17,14 @@ Public Class frmAjusteInv
             Dim request As HttpWebRequest = TryCast(WebRequest.Create(Url), HttpWebRequest)
             request.CookieContainer = CookieJar
             request.UserAgent = "Mozilla/4.0 (compatible; MSIE 4.01; Windows CE; Smartphone; 176x220)"
-            Dim lector As New StreamReader(request.GetResponse.GetResponseStream)
-            Dim resultado As String = lector.ReadToEnd
-            Dim resto As String = lector.ReadToEnd
-            leerPaginaWeb = resultado
-            lector.Close()
+            Using respuesta As WebResponse = request.GetResponse
+                Using lector As New StreamReader(respuesta.GetResponseStream)
+                    Dim resultado As String = lector.ReadToEnd
+                    Dim resto As String = lector.ReadToEnd
+                    leerPaginaWeb = resultado
+                    lector.Close()
+                End Using
+            End Using
         Catch ex As Exception
         End Try
     End Function
@@ -93,6 +96,7 @@ Public Class frmAjusteInv
 
                 Rs.Open(CrearComando("SELECT *FROM AJUSTE WHERE NRO_PEDI = ?", Me.txtDocumen.Text))
 
+                Me.DataGridView1.Rows.Clear()
                 Do While Not Rs.EOF
                     I = DataGridView1.Rows.Add(1)
 
@@ -104,6 +108,8 @@ Public Class frmAjusteInv
 
                     If Not IsDBNull(Rs.Fields("DES_ARTI").Value) Then
                         Des_art = Rs.Fields("DES_ARTI").Value
+                    Else
+                        Des_art = Nothing
                     End If
 
                     If Not IsDBNull(Rs.Fields("CAN_ARTI").Value) Then
@@ -681,6 +687,15 @@ Public Class frmAjusteInv
                                 ImpuestoProducto = Rs_Art.Fields("IMPUESTO").Value
                                 Cod_prov = Rs_Art.Fields("COD_PROV").Value
 
+                            Else
+                                Exis_Ant = 0
+                                isrice = 0
+                                Costop = 0
+                                Fecha = Today
+                                Cod_Alter = Nothing
+                                Costo = 0
+                                ImpuestoProducto = 0
+                                Cod_prov = Nothing
                             End If
 
                             Rs_Art.Close()
@@ -711,9 +726,9 @@ Public Class frmAjusteInv
                                     ' in the description and alternate code are replaced with
                                     ' spaces to keep the field count and the path intact.
                                     psDes_art1 = Replace(Des_art, ";", " ")
-                                    psDes_art = Replace(psDes_art1, "/", " ")
+                                    psDes_art = Uri.EscapeDataString(If(Replace(psDes_art1, "/", " "), ""))
                                     psCod_Alter1 = Replace(Cod_Alter, ";", " ")
-                                    psCod_Alter = Replace(psCod_Alter1, "/", " ")
+                                    psCod_Alter = Uri.EscapeDataString(If(Replace(psCod_Alter1, "/", " "), ""))
 
                                     Dim xUrl, xResult, xTxtCadena As String
 
@@ -723,7 +738,7 @@ Public Class frmAjusteInv
                                         System.Net.ServicePointManager.SecurityProtocol = System.Net.SecurityProtocolType.Tls12
                                     End If
 
-                                    xTxtCadena = Globalvariables.innCod_Suc & ";" & FechaDocumento & ";AJUSTE;NO DEFINIDO;" & Me.txtDocumen.Text & ";" & psCod_Alter & ";" & Cod_Art & ";" & psDes_art & ";" & Can_All0 & ";" & Globalvariables.innCod_Usu & ";NO DEFINIDO;NO DEFINIDO"
+                                    xTxtCadena = Globalvariables.innCod_Suc & ";" & FechaDocumento & ";AJUSTE;NO DEFINIDO;" & Uri.EscapeDataString(Me.txtDocumen.Text) & ";" & psCod_Alter & ";" & Uri.EscapeDataString(Cod_Art) & ";" & psDes_art & ";" & Can_All0 & ";" & Globalvariables.innCod_Usu & ";NO DEFINIDO;NO DEFINIDO"
                                     xUrl = Globalvariables.xUrlProtocol + Globalvariables.xUrlDomain + "/ligajusticiainvtra/" + xTxtCadena
                                     xResult = leerPaginaWeb(xUrl)
 
@@ -749,7 +764,7 @@ Public Class frmAjusteInv
 
                                     psFecha = FechaDocumento1.ToString("yyyy-MM-dd")
 
-                                    xTxtCadena1 = Cod_Art & ";" & isrice & ";" & psDes_art & ";" & Costop & ";" & XcosPro & ";" & Costo & ";" & ImpuestoProducto & ";" & Globalvariables.innCod_Suc & ";" & "NA" & ";" & "NA" & ";" & "NA" & ";" & "NA" & ";" & "NA" & ";" & "1" & ";" & "NA" & ";" & "NA" & ";" & "NA" & ";" & psFecha & ";" & psFecha & ";" & psFecha & ";" & Costo & ";" & Cod_prov & ";" & "NA" & ";" & Costop & ";" & 0 & ";S;S;" & psCod_Alter & ";I;" & 1 & ";" & 0 & ";" & "NA" & ";" & 0
+                                    xTxtCadena1 = Uri.EscapeDataString(Cod_Art) & ";" & isrice & ";" & psDes_art & ";" & Costop & ";" & XcosPro & ";" & Costo & ";" & ImpuestoProducto & ";" & Globalvariables.innCod_Suc & ";" & "NA" & ";" & "NA" & ";" & "NA" & ";" & "NA" & ";" & "NA" & ";" & "1" & ";" & "NA" & ";" & "NA" & ";" & "NA" & ";" & psFecha & ";" & psFecha & ";" & psFecha & ";" & Costo & ";" & Uri.EscapeDataString(If(Cod_prov, "")) & ";" & "NA" & ";" & Costop & ";" & 0 & ";S;S;" & psCod_Alter & ";I;" & 1 & ";" & 0 & ";" & "NA" & ";" & 0
                                     xUrl1 = Globalvariables.xUrlProtocol + Globalvariables.xUrlDomain + "/ligajusticiaproducto/" + xTxtCadena1
                                     xResult1 = leerPaginaWeb(xUrl1)
 
