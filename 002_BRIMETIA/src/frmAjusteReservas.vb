@@ -56,7 +56,7 @@ Public Class frmAjusteReservas
                     ElseIf Not IsDBNull(.Fields("Can_Exis").Value) Then
                         Cn.Execute("Update PRODUCTO set Can_Rese = '" & 0 & "' where Cod_arti = '" & Replace(CodProducto, "'", "''") & "'")
                     End If
-                    If .Fields("Can_Exis").Value < 0 Then
+                    If Not IsDBNull(.Fields("Can_Exis").Value) AndAlso .Fields("Can_Exis").Value < 0 Then
                         Cn.Execute("Update PRODUCTO set Can_Exis = '" & 0 & "', Can_Rese = '" & 0 & "' where Cod_arti = '" & Replace(CodProducto, "'", "''") & "'")
                     End If
                     ' ProgressBar throws if Value goes past Maximum. The cap keeps the loop
@@ -133,6 +133,8 @@ Public Class frmAjusteReservas
             Call Limpiar()
         Catch ex As Exception
             MessageBox.Show(Err.Description)
+            If Rc.State <> ADODB.ObjectStateEnum.adStateClosed Then Rc.Close()
+            If Rs.State <> ADODB.ObjectStateEnum.adStateClosed Then Rs.Close()
         End Try
     End Sub
 

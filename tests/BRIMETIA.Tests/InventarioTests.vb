@@ -164,4 +164,40 @@ Public Class InventarioTests
         Assert.Equal("ALMACEN", t.txtAlmacen.Text)
         Assert.Single(Cajas.Textos)
     End Sub
+
+    <Fact>
+    Public Sub Depositos_ElDepositoElegidoMuestraSoloSusArticulos()
+        NuevaEmpresa()
+        Ejecutar("INSERT INTO NOM_CATE (COD_USO, COD_DEFI, DESCRIPCIO) VALUES ('08', '1', 'DEPOSITO CENTRAL')",
+                 "INSERT INTO NOM_CATE (COD_USO, COD_DEFI, DESCRIPCIO) VALUES ('08', '10', 'DEPOSITO NORTE')",
+                 "INSERT INTO DEPOSITOS (TIPO_PRO, COD_ARTI, DES_ARTI, COSTO, CAN_EXIS, COD_ALMACEN) VALUES (1, '0000001', 'LENTE DE SOL', 20, 5, '1')",
+                 "INSERT INTO DEPOSITOS (TIPO_PRO, COD_ARTI, DES_ARTI, COSTO, CAN_EXIS, COD_ALMACEN) VALUES (1, '0000002', 'ESTUCHE', 5, 3, '10')")
+        Dim menu = Entrar(Cajas)
+        Clic(menu.rbtAlmacen)
+        Dim d = Application.OpenForms.OfType(Of frmDepositoInv)().Single()
+        d.cmbAlmacen.SelectedIndex = d.cmbAlmacen.FindStringExact("DEPOSITO CENTRAL")
+        Assert.Equal({"0000001"}, d.Datalista.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells(0).Value)))
+    End Sub
+
+    <Fact>
+    Public Sub AjusteDeReservas_UnProductoSinExistenciaNoDetieneLaReconstruccion()
+        NuevaEmpresa()
+        Dim menu = Entrar(Cajas)
+        Ejecutar("INSERT INTO PRODUCTO (COD_ARTI, TIPO_PRO, DES_ARTI, INVENTARIO, CAN_EXIS, CAN_RESE) VALUES ('0000001', 1, 'LENTE DE SOL', 'I', NULL, 1)",
+                 "INSERT INTO PRODUCTO (COD_ARTI, TIPO_PRO, DES_ARTI, INVENTARIO, CAN_EXIS, CAN_RESE) VALUES ('0000002', 1, 'ESTUCHE', 'I', 10, 5)",
+                 "INSERT INTO SUORD (COD_SUC, NRO_ORDEN, STATUS_VTAS) VALUES ('001', 1, 'A')",
+                 "INSERT INTO SUORD_1 (COD_SUC, NRO_ORDEN, COD_ARTI, CAN_ARTI) VALUES ('001', 1, '0000002', 2)")
+        Dim hecho = False
+        Cajas.Dialogo = Sub(f)
+                            If TypeOf f Is frmAjusteReservas Then f.BeginInvoke(Sub()
+                                                                                      CType(f, frmAjusteReservas).Button2.PerformClick()
+                                                                                      f.Close()
+                                                                                      hecho = True
+                                                                                  End Sub)
+                        End Sub
+        Clic(menu.rbtAjusteReservas)
+        Esperar(Function() hecho)
+        Assert.Equal({"Ajuste Culminado Satisfactoramente"}, Cajas.Textos)
+        Assert.Equal(2.0, CDbl(Valor("SELECT CAN_RESE FROM PRODUCTO WHERE COD_ARTI = '0000002'")))
+    End Sub
 End Class
