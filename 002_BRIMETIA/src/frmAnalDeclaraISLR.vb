@@ -1,6 +1,7 @@
 Public Class frmAnalDeclaraISLR
     Dim xRif_Empre As String
     Dim xTotalizaExe, xTotalizaGra, xTotalizaIva, xTotalizaTot As Double
+    Dim xErrorReg As Boolean
 
     Public Sub ArchTemporal()
         Try
@@ -17,6 +18,7 @@ Public Class frmAnalDeclaraISLR
         Dim xFact_Doc, xCont_Num, xMonto_Doc, xPorc_Trib, xOrden_Que, xBase, xIva As String
         Dim yRif_Prov, yISLR, xTipo_Doc As String
         Dim xExento, xNeto, xFactura, xAlicuota As String
+        xErrorReg = False
         Try
             ' The table persists until the form closes, so rows from the previous run are cleared
             ' first.
@@ -28,7 +30,7 @@ Public Class frmAnalDeclaraISLR
             xTotalizaIva = 0
             xTotalizaTot = 0
             ' Both date bounds are inclusive, and rows with status 'B' are excluded.
-            Rs.Open("Select *From CTAPAG Where FECHA_ISLR >= '" & xfecha1 & "' and FECHA_ISLR <= '" & xFecha2 & "' and COD_EMP = '" & SqlText(xCod_Tit) & "'  and status <> 'B' ORDER BY ULT_ISLR ASC", Cn)
+            Rs.Open("Select *From CTAPAG Where FECHA_ISLR >= '" & xfecha1.ToString("yyyy-MM-dd'T'HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "' and FECHA_ISLR <= '" & xFecha2.ToString("yyyy-MM-dd'T'HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "' and COD_EMP = '" & SqlText(xCod_Tit) & "'  and status <> 'B' ORDER BY ULT_ISLR ASC", Cn)
             While Not Rs.EOF
                 If Not IsDBNull(Rs!ULT_ISLR.Value) AndAlso Rs!ULT_ISLR.Value > 0 Then
                     xFec_Fec = Rs!ID.Value
@@ -36,10 +38,12 @@ Public Class frmAnalDeclaraISLR
                     ' The period is the first six characters of ULT_ISLR, so 12345678 gives
                     ' 123456.
                     If Not IsDBNull(Rs!ULT_ISLR.Value) Then xPeriodo = Mid(Rs!ULT_ISLR.Value, 1, 6)
+                    xFecha = ""
                     If Not IsDBNull(Rs!fec_fact.Value) Then xFecha = Format(Rs!fec_fact.Value, "yyyy-MM-dd")
                     xTipo_Doc = "C"
                     xOrden_Que = "01"
 
+                    yRif_Prov = ""
                     Rc.Open("Select *FROM PROVEEDO Where cod_Prov = '" & SqlText(xFact_Doc) & "'", Cn)
                     If Not Rc.EOF Then
                         If Not IsDBNull(Rc!NRO_RIF.Value) Then yRif_Prov = Rc!NRO_RIF.Value
@@ -49,16 +53,18 @@ Public Class frmAnalDeclaraISLR
                     ' opened again.
                     Rc.Close()
 
+                    xFactura = ""
+                    xCont_Num = ""
                     If Not IsDBNull(Rs!Factura.Value) Then xFactura = Rs!Factura.Value
                     If Not IsDBNull(Rs!Control.Value) Then xCont_Num = Rs!Control.Value
                     If Not IsDBNull(Rs!ULT_ISLR.Value) Then xPorc_Trib = Rs!ULT_ISLR.Value
                     xBase = 0
                     xIva = 0
-                    xMonto_Doc = Rs!MONTO_ISLR.Value
-                    xAlicuota = Rs!iva.Value
-                    yFec_Fact = Rs!monto.Value
-                    xExento = Rs!EXENTO.Value
-                    xNeto = Rs!Neto.Value
+                    xMonto_Doc = If(IsDBNull(Rs!MONTO_ISLR.Value), "0", Rs!MONTO_ISLR.Value)
+                    xAlicuota = If(IsDBNull(Rs!iva.Value), "0", Rs!iva.Value)
+                    yFec_Fact = If(IsDBNull(Rs!monto.Value), "0", Rs!monto.Value)
+                    xExento = If(IsDBNull(Rs!EXENTO.Value), "0", Rs!EXENTO.Value)
+                    xNeto = If(IsDBNull(Rs!Neto.Value), "0", Rs!Neto.Value)
 
                     ' Only one row is written per pair of ULT_ISLR and ID.
                     Rc.Open("Select *FROM DECLARA WHERE  NRO_COMPRO = '" & SqlText(xPorc_Trib) & "' and NRO_PEDI = '" & SqlText(xFec_Fec) & "'", Cn)
@@ -78,8 +84,11 @@ Public Class frmAnalDeclaraISLR
             End While
             Rs.Close()
         Catch ex As System.Exception
-            ' On an error the loop stops early, and the totals keep whatever was summed so far.
+            ' On an error the loop stops early, and btAceptar_Click does not open the report.
             MessageBox.Show(Err.Description)
+            If Rc.State = ADODB.ObjectStateEnum.adStateOpen Then Rc.Close()
+            If Rs.State = ADODB.ObjectStateEnum.adStateOpen Then Rs.Close()
+            xErrorReg = True
         End Try
     End Sub
 
@@ -146,6 +155,7 @@ Public Class frmAnalDeclaraISLR
         ' The table must exist before ActualizaReg deletes from it and inserts into it.
         ArchTemporal()
         ActualizaReg()
+        If xErrorReg Then Exit Sub
         With rpResumenIVAProveedor
             .txtCodEmpresa.Text = xCod_Tit
             .txtExen.Text = xTotalizaExe
