@@ -8,6 +8,7 @@ Public Class frmAnalDeclaraIVA
     Dim xTotalizaGra As Double
     Dim xTotalizaIva As Double
     Dim xTotalizaTot As Double
+    Dim xErrorReg As Boolean
     ''' <summary>
     ''' Doubles single quotes so a value can sit inside a '...' SQL literal, e.g. O'Neil becomes
     ''' O''Neil.
@@ -70,6 +71,7 @@ Public Class frmAnalDeclaraIVA
 
         Dim xNom1 As String
         Dim xNom2 As String
+        xErrorReg = False
         Try
             ' DECLARA lives until the form closes, so it is emptied first or rows from an earlier
             ' run would stay.
@@ -85,13 +87,13 @@ Public Class frmAnalDeclaraIVA
             xTotalizaTot = 0
 
             'Aqui  grabo las Facturas de Proveedores (Todas tienen retencion)  
-            Rs.Open("Select *From CTAPAG Where FECHA_RETEN >= '" & xDesde & _
-                    "' and FECHA_RETEN <= '" & xHasta & _
+            Rs.Open("Select *From CTAPAG Where FECHA_RETEN >= '" & xDesde.ToString("yyyy-MM-dd'T'HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & _
+                    "' and FECHA_RETEN <= '" & xHasta.ToString("yyyy-MM-dd'T'HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & _
                     "' and COD_EMP = '" & SqlTexto(xCod_Tit) & "'  and status <> 'B' ORDER BY NRO_RETENCION ASC", Cn)
             While Not Rs.EOF
 
                 ' Rows with no retention number or a zero one are neither stored nor totalled.
-                If Not IsDBNull(Rs!NRO_RETENCION.Value) And Rs!NRO_RETENCION.Value > 0 Then
+                If Not IsDBNull(Rs!NRO_RETENCION.Value) AndAlso Rs!NRO_RETENCION.Value > 0 Then
 
 
                     xId = Rs!Id.Value
@@ -103,6 +105,7 @@ Public Class frmAnalDeclaraIVA
                         xNro_Ret = Mid(Rs!NRO_RETENCION.Value, 1, 6)
                     End If
                     
+                    xFecha_Ing = Nothing
                     If Not IsDBNull(Rs!fec_fact.Value) Then
                         xFecha_Ing = Format(Rs!fec_fact.Value, "yyyy-MM-dd")
                     End If
@@ -112,8 +115,8 @@ Public Class frmAnalDeclaraIVA
                     xTipoPago = "C"
                     xTipoProv = "01"
 
-                    ' If the supplier is missing or has no NRO_RIF, xRif keeps the value from the
-                    ' previous row.
+                    ' If the supplier is missing or has no NRO_RIF, xRif is stored as ''.
+                    xRif = Nothing
                     Rc.Open("Select *FROM PROVEEDO Where cod_Prov = '" & SqlTexto(xCod_Prov) & "'", Cn)
                     If Not Rc.EOF Then
                         If Not IsDBNull(Rc!NRO_RIF.Value) Then
@@ -125,8 +128,9 @@ Public Class frmAnalDeclaraIVA
                     End If
                     Rc.Close()
 
-                    ' Here a null FACTURA or Control leaves the previous row's value in place. The
-                    ' credit note loop resets these to Nothing instead.
+                    ' A null FACTURA or Control is stored as '', as in the credit note loop.
+                    xNro_Fact = Nothing
+                    xNro_Contr = Nothing
                     If Not IsDBNull(Rs!FACTURA.Value) Then
                         xNro_Fact = Rs!FACTURA.Value
                     End If
@@ -190,11 +194,11 @@ Public Class frmAnalDeclaraIVA
 
             ' Credit notes are read the same way, but without the status <> 'B' filter used for
             ' CTAPAG.
-            Rs.Open("Select *From CTANC Where FECHA_RETEN >= '" & xDesde & _
-                    "' and FECHA_RETEN <= '" & xHasta & _
+            Rs.Open("Select *From CTANC Where FECHA_RETEN >= '" & xDesde.ToString("yyyy-MM-dd'T'HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & _
+                    "' and FECHA_RETEN <= '" & xHasta.ToString("yyyy-MM-dd'T'HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & _
                     "' and COD_EMP = '" & SqlTexto(xCod_Tit) & "'  ORDER BY NRO_RETENCION ASC", Cn)
             While Not Rs.EOF
-                If Not IsDBNull(Rs!NRO_RETENCION.Value) And Rs!NRO_RETENCION.Value > 0 Then
+                If Not IsDBNull(Rs!NRO_RETENCION.Value) AndAlso Rs!NRO_RETENCION.Value > 0 Then
 
 
                     xId = Rs!Id.Value
@@ -204,6 +208,7 @@ Public Class frmAnalDeclaraIVA
                         xNro_Ret = Mid(Rs!NRO_RETENCION.Value, 1, 6)
                     End If
                    
+                    xFecha_Ing = Nothing
                     If Not IsDBNull(Rs!fec_fact.Value) Then
                         xFecha_Ing = Format(Rs!fec_fact.Value, "yyyy-MM-dd")
                     End If
@@ -211,6 +216,7 @@ Public Class frmAnalDeclaraIVA
                     xTipoPago = "C"
                     xTipoProv = "03"
 
+                    xRif = Nothing
                     Rc.Open("Select *FROM PROVEEDO Where cod_Prov = '" & SqlTexto(xCod_Prov) & "'", Cn)
                     If Not Rc.EOF Then
                         If Not IsDBNull(Rc!NRO_RIF.Value) Then
@@ -297,9 +303,12 @@ Public Class frmAnalDeclaraIVA
 
         Catch ex As Exception
 
-            ' Any error ends both loops. Rows already inserted and the partial totals stay, and
-            ' btAceptar_Click still opens the report.
+            ' Any error ends both loops. Rows already inserted and the partial totals stay, but
+            ' btAceptar_Click does not open the report.
             MessageBox.Show(Err.Description)
+            If Rs.State <> 0 Then Rs.Close()
+            If Rc.State <> 0 Then Rc.Close()
+            xErrorReg = True
 
         End Try
 
@@ -367,6 +376,7 @@ Public Class frmAnalDeclaraIVA
         ' The table must exist and be filled before the totals are passed to the report.
         ArchTemporal()
         ActualizaReg()
+        If xErrorReg Then Exit Sub
 
 
         With rpResumenIVAProveedor

@@ -278,6 +278,46 @@ Public Class ReportesTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub Configuracion_SinRespaldo_BorraSoloElRespaldoDeEstaSucursal()
+        NuevaEmpresa()
+        ' The backup columns as an earlier save left them; branch 002 has its own schedule.
+        Ejecutar("ALTER TABLE CONFIGFISCAL ADD stBackup float",
+                 "ALTER TABLE DBBACKUP ADD FEC_INI_PROGRAMA smalldatetime",
+                 "ALTER TABLE DBBACKUP ADD PROGRAMA NVARCHAR(10)",
+                 "INSERT INTO DBBACKUP (COD_SUC, DIR_BACKUP, FEC_BACKUP, PROGRAMA) VALUES ('002', 'C:\RESPALDO', '" & Today.ToString("yyyyMMdd") & "', 'diario')")
+        Dim menu = Entrar(Cajas)
+        Clic(menu.rbtConfiguracion)
+        Dim config = Application.OpenForms.OfType(Of BRIMETIA.frmConfgurarSistema)().Single()
+        Assert.False(config.CheckBox1.Checked)
+        config.btGuarda.PerformClick()
+        Assert.Contains("Actualización finalizada", Cajas.Textos)
+        Assert.Equal(0, CInt(Valor("SELECT COUNT(*) FROM DBBACKUP WHERE COD_SUC = '001'")))
+        Assert.Equal(1, CInt(Valor("SELECT COUNT(*) FROM DBBACKUP WHERE COD_SUC = '002'")))
+    End Sub
+
+    <Fact>
+    Public Sub DeclaracionIVA_ProveedorSinRifNoTomaElRifDelAnterior()
+        NuevaEmpresa()
+        Dim menu = Entrar(Cajas)
+        Dim hoy = "'" & Today.ToString("yyyyMMdd") & "'"
+        Ejecutar("INSERT INTO GEMPRESA (COD_EMP, NOM_EMP, RIF_EMP, COD_SUC) VALUES ('00001', 'ÓPTICA DEMO C.A.', 'J-12345678-9', '001')")
+        Ejecutar("INSERT INTO PROVEEDO (COD_PROV, NOM_PROV, NRO_RIF) VALUES ('P0001', 'LENTES DEL SUR', 'J-99999999-0')")
+        For Each f In {"1, 'P0001', 'F-100', 2026120001", "2, 'P0002', 'F-200', 2026120002"}
+            Ejecutar("INSERT INTO CTAPAG (ID, COD_PRO, FACTURA, NRO_RETENCION, FECHA, COD_EMP, COND, CONTROL, EXENTO, MONTO, IMPUESTO, IVA, NETO, IVA_RETENIDO, FEC_FACT, FECHA_RETEN, Status) " &
+                     "VALUES (" & f & ", " & hoy & ", '00001', 'C', '00-1', 0, 200, 32, 16, 232, 24, " & hoy & ", " & hoy & ", 'A')")
+        Next
+        Dim rif As Object = Nothing
+        Imprimir(Of BRIMETIA.frmAnalDeclaraIVA)(menu, menu.rbtRepIVA,
+            Sub(f)
+                f.btAceptar.PerformClick()
+                rif = Valor("SELECT RIF_PROV FROM DECLARA WHERE NRO_PEDI = '2'")
+            End Sub,
+            Sub(rp)
+            End Sub)
+        Assert.Equal("", rif)
+    End Sub
+
     ''' <summary>A plain JPEG file of the given size, as a user's logo.</summary>
     Private Shared Function Jpg(ancho As Integer, alto As Integer) As String
         Dim archivo = IO.Path.Combine(IO.Path.GetTempPath(), "logo-" & Guid.NewGuid().ToString("N") & ".jpg")
