@@ -37,9 +37,11 @@ Public Class frmAsistencia
             Else
                 MsgBox("Emplado no Existe", MsgBoxStyle.Critical)
                 xCodCargo = Nothing
+                txtCodEmp.Text = Nothing
             End If
             .Close()
         End With
+        If txtCodEmp.Text = Nothing Then Exit Sub
 
         '\\\\\\ Buscando el Cargo del Empleados \\\\\\
         Rs.Open("Select *From CArgos where Cod_Car = '" & TextoSql(xCodCargo) & "'", Cn)
@@ -149,23 +151,23 @@ Public Class frmAsistencia
             ' Hours worked are both spans added together, in minutes, divided by 60. For example,
             ' 08:00-12:00 plus 13:00-17:30 gives 240 + 270 = 510 minutes, which is 8.5 hours,
             ' shown as "8.50".
-            Totales = (DateDiff(DateInterval.Minute, FL, FS) + DateDiff(DateInterval.Minute, SL, SS)) / 60
+            Totales = (IIf(FS > FL, DateDiff(DateInterval.Minute, FL, FS), 0) + IIf(SS > SL, DateDiff(DateInterval.Minute, SL, SS), 0)) / 60
             Totales = FormatNumber(Convert.ToDouble(Totales), 2, TriState.UseDefault, TriState.UseDefault, TriState.UseDefault)
 
-            ' Splits "8.50" into h0 = 8 and h1 = 50, and "10.25" into 10 and 25. Any other length
-            ' leaves both at 0.
+            ' Splits "8.50" into h0 = 8 and h1 = 30 minutes, and "10.25" into 10 and 15. Any other
+            ' length leaves both at 0.
             If Len(Totales) = 5 Then
                 h0 = Mid(Totales, 1, 2)
-                h1 = Mid(Totales, 4, 5)
+                h1 = Mid(Totales, 4, 5) * 60 / 100
             ElseIf Len(Totales) = 4 Then
                 h0 = Mid(Totales, 1, 1)
-                h1 = Mid(Totales, 3, 4)
+                h1 = Mid(Totales, 3, 4) * 60 / 100
             End If
             If h1 > 60 Then
                 h0 = h0 + 1
                 h1 = h1 - 60
             End If
-            Totales = h0 & ":" & h1
+            Totales = h0 & ":" & Format(h1, "00")
 
             '\\\\\ Buscando si el Empleado ya esta y si no esta lo Agrega \\\\\
             Rs.Open("Select *From Asisten where Cod_Empl = '" & TextoSql(txtCodEmp.Text) & "' and Fecha = '" & Today & "'", Cn)

@@ -222,6 +222,21 @@ Public Class FormulariosTests
     End Sub
 
     <Fact>
+    Public Sub RegistroDeAsistencia_OchoHorasYMediaSeGuardanComo8_30()
+        NuevaEmpresa()
+        Dim menu = Entrar(Cajas)
+        AlAbrir(Sub(f)
+                            Dim a = CType(f, frmAsistencia)
+                            Escribir(a.txtCodEmp, "1")
+                            a.Horas0.Text = "08:00:00" : a.Horas1.Text = "12:00:00" : a.Horas2.Text = "13:00:00" : a.Horas3.Text = "17:30:00"
+                            a.btGuarda.PerformClick()
+                            a.btSalir.PerformClick()
+                        End Sub)
+        Clic(menu.rbtControlAsistencia)
+        Assert.Equal("8:30", CStr(Valor("SELECT TOTAL FROM ASISTEN_1 WHERE COD_EMPL = '00001'")))
+    End Sub
+
+    <Fact>
     Public Sub ListadoDeComisiones_MuestraLasDelDia()
         NuevaEmpresa()
         Ejecutar("INSERT INTO COMISION (COD_SUC,COD_EMP,NOMBRE,COD_CAR,STATUS,NRO_FAC,NRO_ORDEN,MON_VEN,ATENDIDO,EXAMEN,FEC_CAN) VALUES ('001','00001','VENDEDOR UNO','001','A',1,1,300,15,5,GETDATE())")
