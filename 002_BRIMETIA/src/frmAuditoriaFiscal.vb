@@ -56,6 +56,7 @@ Public Class frmAuditoriaFiscal
         ComboBox1.Text = "Proceso"
         Me.Close()
     End Sub
+
 #End Region
 
     Private Sub frmAuditoriaFiscal_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyUp
@@ -85,6 +86,8 @@ Public Class frmAuditoriaFiscal
 
         Catch ex As Exception
             MessageBox.Show(Err.Description)
+        Finally
+            If CnOleDB IsNot Nothing Then CnOleDB.Close()
         End Try
     End Sub
 
@@ -146,51 +149,51 @@ Public Class frmAuditoriaFiscal
             ' the filters use the unaccented SELECT aliases. Text that matches no item leaves the
             ' current filter in place.
             If ComboBox1.Text = "Proceso" Then
-                dv.RowFilter = String.Format("Proceso LIKE '%{0}%'", TextBox1.Text)
+                dv.RowFilter = String.Format("Proceso LIKE '%{0}%'", EscaparFiltro(TextBox1.Text))
             End If
 
             If ComboBox1.Text = "Acción" Then
-                dv.RowFilter = String.Format("Accion LIKE '%{0}%'", TextBox1.Text)
+                dv.RowFilter = String.Format("Accion LIKE '%{0}%'", EscaparFiltro(TextBox1.Text))
             End If
 
             If ComboBox1.Text = "Tipo" Then
-                dv.RowFilter = String.Format("Tipo LIKE '%{0}%'", TextBox1.Text)
+                dv.RowFilter = String.Format("Tipo LIKE '%{0}%'", EscaparFiltro(TextBox1.Text))
             End If
 
             If ComboBox1.Text = "Transacción" Then
-                dv.RowFilter = String.Format("Transaccion LIKE '%{0}%'", TextBox1.Text)
+                dv.RowFilter = String.Format("Transaccion LIKE '%{0}%'", EscaparFiltro(TextBox1.Text))
             End If
 
             If ComboBox1.Text = "Número" Then
-                dv.RowFilter = String.Format("Numero LIKE '%{0}%'", TextBox1.Text)
+                dv.RowFilter = String.Format("Numero LIKE '%{0}%'", EscaparFiltro(TextBox1.Text))
             End If
 
             If ComboBox1.Text = "Documento" Then
-                dv.RowFilter = String.Format("Documento LIKE '%{0}%'", TextBox1.Text)
+                dv.RowFilter = String.Format("Documento LIKE '%{0}%'", EscaparFiltro(TextBox1.Text))
             End If
 
             If ComboBox1.Text = "Monto" Then
-                dv.RowFilter = String.Format("Monto LIKE '%{0}%'", TextBox1.Text)
+                dv.RowFilter = String.Format("Convert(Monto, 'System.String') LIKE '%{0}%'", EscaparFiltro(TextBox1.Text))
             End If
 
             If ComboBox1.Text = "Impuesto" Then
-                dv.RowFilter = String.Format("Impuesto LIKE '%{0}%'", TextBox1.Text)
+                dv.RowFilter = String.Format("Convert(Impuesto, 'System.String') LIKE '%{0}%'", EscaparFiltro(TextBox1.Text))
             End If
 
             If ComboBox1.Text = "Total" Then
-                dv.RowFilter = String.Format("Total LIKE '%{0}%'", TextBox1.Text)
+                dv.RowFilter = String.Format("Convert(Total, 'System.String') LIKE '%{0}%'", EscaparFiltro(TextBox1.Text))
             End If
 
             If ComboBox1.Text = "Fecha Ingreso" Then
-                dv.RowFilter = String.Format("Fec_ing LIKE '%{0}%'", TextBox1.Text)
+                dv.RowFilter = String.Format("Fec_ing LIKE '%{0}%'", EscaparFiltro(TextBox1.Text))
             End If
 
             If ComboBox1.Text = "Hora Ingreso" Then
-                dv.RowFilter = String.Format("Hor_ing LIKE '%{0}%'", TextBox1.Text)
+                dv.RowFilter = String.Format("Hor_ing LIKE '%{0}%'", EscaparFiltro(TextBox1.Text))
             End If
 
             If ComboBox1.Text = "Usuario" Then
-                dv.RowFilter = String.Format("Usuario LIKE '%{0}%'", TextBox1.Text)
+                dv.RowFilter = String.Format("Usuario LIKE '%{0}%'", EscaparFiltro(TextBox1.Text))
             End If
            
         Catch ex As Exception
