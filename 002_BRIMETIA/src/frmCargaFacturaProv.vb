@@ -61,6 +61,7 @@ Public Class frmCargaFacturaProv
         TOTAL.Text = FormatNumber(0, 2)
         Label25.Text = "Fecha " & FecComp
         xCodPago = "A"
+        xCondPag = Nothing
         ' The default company applies only when none is set, so the company of the last loaded
         ' invoice carries over.
         If xCod_Tit = Nothing Then
@@ -215,6 +216,7 @@ Public Class frmCargaFacturaProv
             If Procede = False Then Limpiar()
         Catch ex As Exception
             MessageBox.Show(Err.Description)
+            If Rs.State = ObjectStateEnum.adStateOpen Then Rs.Close()
         End Try
     End Sub
 
@@ -306,9 +308,9 @@ Public Class frmCargaFacturaProv
                                     MsgBox("Factura Pagada al proveedor, no puede ser modificada", MsgBoxStyle.Information)
                                 Else
                                     If PrivMOD = "Y" Then
-                                        ' Only the listed columns change. FECHA, COND, STATUS and
-                                        ' IVA keep the values written on insert.
-                                        cn.Execute("Update CTAPAG set FEC_FACT = '" & DateTimePicker1.Value & "', COD_EMP = '" & xCod_Tit & "', COD_PRO = '" & SqlTexto(txtCodProv.Text) & "', COD_PAG = '" & xCodPago & "', FACTURA = '" & SqlTexto(Text2.Text) & "', CONTROL = '" & SqlTexto(Text3.Text) & "', DIAS = '" & Convert.ToDouble(Text4.Text) & "', EXENTO = '" & Convert.ToDouble(Text9.Text) & "', MONTO = '" & Convert.ToDouble(Text6.Text) & "', IMPUESTO = '" & Convert.ToDouble(Impuesto.Text) & "', NETO = '" & Convert.ToDouble(TOTAL.Text) & "', OBS = '" & SqlTexto(Text5.Text) & "' Where ID = '" & SqlTexto(Text1.Text) & "'")
+                                        ' Only the listed columns change. FECHA, COND and STATUS
+                                        ' keep the values written on insert.
+                                        cn.Execute("Update CTAPAG set FEC_FACT = '" & DateTimePicker1.Value & "', COD_EMP = '" & xCod_Tit & "', COD_PRO = '" & SqlTexto(txtCodProv.Text) & "', COD_PAG = '" & xCodPago & "', FACTURA = '" & SqlTexto(Text2.Text) & "', CONTROL = '" & SqlTexto(Text3.Text) & "', DIAS = '" & Convert.ToDouble(Text4.Text) & "', EXENTO = '" & Convert.ToDouble(Text9.Text) & "', MONTO = '" & Convert.ToDouble(Text6.Text) & "', IMPUESTO = '" & Convert.ToDouble(Impuesto.Text) & "', NETO = '" & Convert.ToDouble(TOTAL.Text) & "', OBS = '" & SqlTexto(Text5.Text) & "', IVA = '" & Convert.ToDouble(Text8.Text) & "' Where ID = '" & SqlTexto(Text1.Text) & "'")
                                         cn.Execute("INSERT INTO AUDITORIA (PROCESO,ACCION,TIPO,NRO_TRANSACCION,NRO_VENTA,NRO_FACTURA,MONTO,IMPUESTO,TOTAL,FEC_ING,HOR_ING,USUARIO) VALUES ('.:. Cuenta Por Pagar .:.','REGISTRO MODIFICADO','Factura','Rec-" & SqlTexto(Text1.Text) & "','" & SqlTexto(Text3.Text) & "','" & SqlTexto(Text2.Text) & "','" & Convert.ToDouble(Text6.Text) + Convert.ToDouble(Text9.Text) & "','" & Convert.ToDouble(Impuesto.Text) & "','" & Convert.ToDouble(TOTAL.Text) & "', '" & Today.ToShortDateString & "', '" & TimeOfDay.ToString("HH:mm:ss") & "', '" & innCod_Usu & "-" & innNom_Usu & "')")
                                         cn.Execute("INSERT INTO AUDITORIA (PROCESO,ACCION,TIPO,NRO_TRANSACCION,NRO_VENTA,NRO_FACTURA,MONTO,IMPUESTO,TOTAL,FEC_ING,HOR_ING,USUARIO) VALUES ('" & Text & "','REGISTRO  MODIFICADO','Factura','Rec-" & SqlTexto(Text1.Text) & "','" & SqlTexto(Text3.Text) & "','" & SqlTexto(Text2.Text) & "','" & Convert.ToDouble(Text6.Text) + Convert.ToDouble(Text9.Text) & "','" & Convert.ToDouble(Impuesto.Text) & "','" & Convert.ToDouble(TOTAL.Text) & "', '" & Today.ToShortDateString & "', '" & TimeOfDay.ToString("HH:mm:ss") & "', '" & innCod_Usu & "-" & innNom_Usu & "')")
                                         MsgBox("Registro actualizado satisfactoriamente", MsgBoxStyle.Information)
@@ -334,12 +336,14 @@ Public Class frmCargaFacturaProv
             End If
         Catch ex As Exception
             MessageBox.Show(Err.Description)
+            If Rs.State = ObjectStateEnum.adStateOpen Then Rs.Close()
         End Try
     End Sub
 
     ''' <summary>
-    ''' Voiding sets status 'B' on the ID in Text1 after confirmation and needs PrivMOD "Y". It
-    ''' writes only one audit row, with the form caption.
+    ''' Voiding sets status 'B' on the ID in Text1 after confirmation and needs PrivMOD "Y". A paid
+    ''' or vouchered document is refused, as on saving. It writes only one audit row, with the form
+    ''' caption.
     ''' </summary>
     Private Sub btAnular_Click(sender As Object, e As EventArgs) Handles btAnular.Click
         Try
@@ -348,7 +352,25 @@ Public Class frmCargaFacturaProv
             'Displays the MessageBox.
             result = MessageBox.Show("seguro en anular comprobante Nro. " & Text1.Text & " ?", " Procesando pago", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
             If result = DialogResult.Yes Then
-                If PrivMOD = "Y" Then
+                Procede = True
+                With Rs
+                    .Open("Select *FROM CTAPAG_1 Where Id = '" & SqlTexto(Text1.Text) & "'", cn, CursorTypeEnum.adOpenUnspecified, LockTypeEnum.adLockUnspecified, -1)
+                    If Not .EOF Then
+                        MsgBox("Documento con comprobante de pago procesado, no puede ser alterado", MsgBoxStyle.Information)
+                        Procede = False
+                    End If
+                    .Close()
+                End With
+                With Rs
+                    .Open("Select *FROM CTAPAG Where Id = '" & SqlTexto(Text1.Text) & "' and Status = 'C'", cn, CursorTypeEnum.adOpenUnspecified, LockTypeEnum.adLockUnspecified, -1)
+                    If Not .EOF Then
+                        MsgBox("Factura Pagada al proveedor, no puede ser modificada", MsgBoxStyle.Information)
+                        Procede = False
+                    End If
+                    .Close()
+                End With
+                If Procede = False Then
+                ElseIf PrivMOD = "Y" Then
                     cn.Execute("Update CTAPAG set Status = 'B' Where ID = '" & SqlTexto(Text1.Text) & "'")
                     cn.Execute("INSERT INTO AUDITORIA (PROCESO,ACCION,TIPO,NRO_TRANSACCION,NRO_VENTA,NRO_FACTURA,MONTO,IMPUESTO,TOTAL,FEC_ING,HOR_ING,USUARIO) VALUES ('" & Text & "','REGISTRO ANULADO','Factura','Rec-" & SqlTexto(Text1.Text) & "','" & SqlTexto(Text3.Text) & "','" & SqlTexto(Text2.Text) & "','" & Convert.ToDouble(Text6.Text) + Convert.ToDouble(Text9.Text) & "','" & Convert.ToDouble(Impuesto.Text) & "','" & Convert.ToDouble(TOTAL.Text) & "', '" & Today.ToShortDateString & "', '" & TimeOfDay.ToString("HH:mm:ss") & "', '" & innCod_Usu & "-" & innNom_Usu & "')")
                     MsgBox("Registro actualizado satisfactoriamente", MsgBoxStyle.Information)
