@@ -16,9 +16,9 @@ Partial Public Class frmCompMercancia
             ' sent with the next.
             HttpPeticion.CookieContainer = CookieJar
             HttpPeticion.UserAgent = "Mozilla/4.0 (compatible; MSIE 4.01; Windows CE; Smartphone; 176x220)"
-            Dim HttpRespuesta As System.Net.WebResponse = HttpPeticion.GetResponse()
+            Using HttpRespuesta As System.Net.WebResponse = HttpPeticion.GetResponse()
 
-            Dim sr As StreamReader = New StreamReader(HttpRespuesta.GetResponseStream)
+            Using sr As StreamReader = New StreamReader(HttpRespuesta.GetResponseStream)
             Dim Estado As String
             Estado = sr.ReadToEnd
             ' Obtenemos el texto HTML completo de la página en la variable (string) Estado
@@ -26,6 +26,8 @@ Partial Public Class frmCompMercancia
             htm2 = sr.ReadToEnd
             leerPaginaWeb = Estado
             sr.Close()
+            End Using
+            End Using
         Catch ex As Exception
 
         End Try
