@@ -72,6 +72,7 @@ Partial Public Class frmCompMercancia
                         ' Each line adds its cost times quantity less its discount, rounded to 2
                         ' decimals. For example, 10.50 x 3 - 1.50 gives 30.00.
                         Total_Art_Desc = Total_Art_Desc + FormatNumber((rsSIPEDPRE.Fields("cost_uni").Value * rsSIPEDPRE.Fields("can_arti").Value) - rsSIPEDPRE.Fields("b_desc").Value, 2)
+                        Total_Iva = Total_Iva + FormatNumber(((rsSIPEDPRE.Fields("cost_uni").Value * rsSIPEDPRE.Fields("can_arti").Value) - rsSIPEDPRE.Fields("b_desc").Value) * rsSIPEDPRE.Fields("p_impuesto").Value / 100, 2)
                         ' Total_Cost_Uni sums only the B_DESC discounts of the order, and that sum
                         ' goes to the seventh grid column.
                         Total_Cost_Uni = Total_Cost_Uni + FormatNumber(rsSIPEDPRE.Fields("b_desc").Value, 2)
@@ -79,10 +80,10 @@ Partial Public Class frmCompMercancia
                     Loop
                     rsSIPEDPRE.Close()
                     rsSIPEDPRE = Nothing
-                    ' VAT is a fixed 16% of the discounted net. For a net of 100.00 that is 16.00
-                    ' of VAT and 116.00 in total. Total_Iva is reset for each order, so the +=
-                    ' acts as a plain assignment.
-                    Total_Iva = Total_Iva + FormatNumber(Total_Art_Desc * 16 / 100, 2)
+                    ' VAT is summed per line from each line's P_IMPUESTO rate on its discounted net.
+                    ' For a net of 100.00 at 16 that is 16.00 of VAT and 116.00 in total. Total_Iva
+                    ' is reset for each order.
+                    Total_Iva = FormatNumber(Total_Iva, 2)
                     Total_Pvp_Art = FormatNumber(Total_Art_Desc + Total_Iva, 2)
                     DataGridView3.Rows.Add(Nro_Pedi, Fecha, Doc_Fact, Moneda, Total_Art_Desc, Total_Iva, Total_Cost_Uni, Total_Pvp_Art)
                     rsPre.MoveNext()
@@ -216,6 +217,7 @@ Partial Public Class frmCompMercancia
             Panel7.Visible = False
 
         Catch ex As Exception
+            If Rs.State <> ObjectStateEnum.adStateClosed Then Rs.Close()
             MessageBox.Show(Err.Description)
         End Try
     End Sub
