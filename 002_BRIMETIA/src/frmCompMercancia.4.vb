@@ -36,6 +36,8 @@ Partial Public Class frmCompMercancia
         Dim Total1 As Double
         Dim Tipo_Pro As Integer
         Dim CanMinimaInv As Integer
+        Dim Can_Recib As Double
+        Dim enTransaccion As Boolean = False
         If xPedidoProvienePrecarga = False Then
             ' validar y Actualizar Ultima Recepcion
             Bus_Ult_Recp()
@@ -77,6 +79,8 @@ Partial Public Class frmCompMercancia
                     Dim DescripAux2 As String
                     Dim proveedorAux1 As String
                     Dim proveedorAux2 As String
+                    Cn.BeginTrans()
+                    enTransaccion = True
                     For Each row As DataGridViewRow In DataGridView1.Rows
                         'comprobando valores nulos
                         Cod_Arti = Convert.ToString(row.Cells(0).Value)
@@ -105,6 +109,12 @@ Partial Public Class frmCompMercancia
                             Cant_Desc = Math.Round(Cant_Desc, 2)
                             MtoIva = Math.Round(MtoIva, 2)
                             'Buscando PVP ultimo costo/existencia
+                            Stock = 0
+                            Pev = 0
+                            ncos = 0
+                            Casa = vbNullString
+                            Clas = vbNullString
+                            sPVP = 0
 
                             With Rs
                                 .Open("SELECT *FROM PRODUCTO WHERE COD_ARTI = '" & SqlTexto(Cod_Arti) & "'", Cn,
@@ -182,10 +192,10 @@ Partial Public Class frmCompMercancia
                                     FechaHoy = fecha.ToString("yyyy-MM-dd")
 
                                     DescripAux1 = Replace(DesArti, "/", " ")
-                                    DescripAux2 = Replace(DescripAux1, ";", " ")
+                                    DescripAux2 = TextoRuta(DescripAux1)
 
                                     proveedorAux1 = Replace(txtProveedor.Text, ";", " ")
-                                    proveedorAux2 = Replace(proveedorAux1, "/", " ")
+                                    proveedorAux2 = TextoRuta(proveedorAux1)
 
                                     If xUrlSecurity = 1 Then
                                         ServicePointManager.SecurityProtocol = SecurityProtocolType.Tls12
@@ -194,12 +204,12 @@ Partial Public Class frmCompMercancia
                                                            lblUlt_Recep.Text & ";" & Cod_Arti & ";" & DescripAux2 & ";" & Can_Arti & ";" &
                                                            Pev &
                                                            ";" & Cos_Uni & ";" & Cos_Tot & ";" & Iva_Arti & ";" & MtoIva &
-                                                           ";" & Exi_Ini & ";" & txtCodProv.Text & ";" & txtFactura.Text & ";" & Maxis & ";" &
+                                                           ";" & Exi_Ini & ";" & txtCodProv.Text & ";" & TextoRuta(txtFactura.Text) & ";" & Maxis & ";" &
                                                            Fecha_American & ";null;" &
                                                            "" & xCodDivisa & ";" & xTasaVigen & ";" & Cos_Pun & ";" & Cos_Uni & ";" &
-                                                           txtControl.Text &
+                                                           TextoRuta(txtControl.Text) &
                                                            ";" & proveedorAux2 & ";" & Des_PvpArti & ";" & Cant_Desc & ";" & F_Venc & ";null;" &
-                                                           "" & innCod_Usu & ";" & Sta_Entra & ";" & txtFactura.Text & ";" & FechaHoy & ";" & Usuario
+                                                           "" & innCod_Usu & ";" & Sta_Entra & ";" & TextoRuta(txtFactura.Text) & ";" & FechaHoy & ";" & Usuario
                                     Dim Urlservidor As String = "" & xUrlProtocol & "" & xUrlDomain & "/ligajusticiasiped/" & Cadena
                                     Dim CadenaRespuesta As String = leerPaginaWeb(Urlservidor)
 
@@ -209,8 +219,13 @@ Partial Public Class frmCompMercancia
                             'Actualizacion del PVP
                             Costo_total_Entradas = Can_Arti * Cos_Uni
                             Cost_Exis = Stock * ncos
-                            Costo_total_Entradas = (Costo_total_Entradas + Cost_Exis) / (Can_Arti + Stock)
+                            If (Can_Arti + Stock) <> 0 Then
+                                Costo_total_Entradas = (Costo_total_Entradas + Cost_Exis) / (Can_Arti + Stock)
+                            Else
+                                Costo_total_Entradas = Cos_Uni
+                            End If
 
+                            Can_Recib = Can_Arti
                             Can_Arti = Can_Arti + Stock
                             If sPVP_MonEXT = vbNullString Then
                                 If xTipoMenda <> "x" Then
@@ -244,10 +259,10 @@ Partial Public Class frmCompMercancia
                                     Fecha_American = Today.ToString("yyyy-MM-dd")
                                     FechaHoy = fecha.ToString("yyyy-MM-dd")
                                     DescripAux1 = Replace(DesArti, ";", " ")
-                                    DescripAux2 = Replace(DescripAux1, "/", " ")
+                                    DescripAux2 = TextoRuta(DescripAux1)
 
                                     CodiAlteAux1 = Replace(addCodiAlte, ";", " ")
-                                    CodiAlteAux2 = Replace(CodiAlteAux1, "/", " ")
+                                    CodiAlteAux2 = TextoRuta(CodiAlteAux1)
                                     If xUrlSecurity = 1 Then
                                         ServicePointManager.SecurityProtocol = SecurityProtocolType.Tls12
                                     End If
@@ -270,7 +285,7 @@ Partial Public Class frmCompMercancia
                                 "INSERT INTO INVTRA (COD_SUC,NRO_DOC,NRO_FAC,FECHA,TRANSAC,TIPO_PRO,CAN_ARTI,COSTO,COD_ARTI,DES_ARTI,MOTIVO," &
                                 "CASA,MODELO,COLOR,LINEA,SUB_LINEA,CLASE,TIPO_VISI,USUARIO,CONTROL) VALUES ('" & innCod_Suc & "', '" & CanMinimaInv &
                                 "', '" & SqlTexto(txtFactura.Text) & "', '" & Today & "', '" &
-                                122 & "', '" & Tipo_Pro & "', '" & Can_Arti & "', '" & Pvp_Arti / Can_Arti &
+                                122 & "', '" & Tipo_Pro & "', '" & Can_Recib & "', '" & Cos_Uni &
                                 "', '" & SqlTexto(Cod_Arti) & "', '" & SqlTexto(DesArti) & "', '" &
                                 Motivo & "', '" & SqlTexto(Casa) & "', '" & Modelo & "', 'NA', 'NA', 'NA', '" & SqlTexto(Clas) & "', 'NA', '" & SqlTexto(innCod_Usu) &
                                 "', '" & SqlTexto(txtControl.Text) & "')")
@@ -342,6 +357,8 @@ Partial Public Class frmCompMercancia
                     If xPedidoProvienePrecarga = False Then
                         Cn.Execute("Update Control set Ult_N_Rece = '" & Ult_Rece & "', ID = '" & Ult_ID & "' where Cod_Suc = '" & innCod_Suc & "'")
                     End If
+                    Cn.CommitTrans()
+                    enTransaccion = False
 
 
                     MsgBox("Recepción ingresada de forma satisfactoria", vbInformation)
@@ -358,6 +375,9 @@ Partial Public Class frmCompMercancia
             End If
 
         Catch ex As Exception
+            If enTransaccion Then
+                Cn.RollbackTrans()
+            End If
             MessageBox.Show(Err.Description)
         End Try
 
@@ -365,6 +385,10 @@ Partial Public Class frmCompMercancia
 
     Private Shared Function SqlTexto(ByVal valor As String) As String
         Return Replace(valor, "'", "''")
+    End Function
+
+    Private Shared Function TextoRuta(ByVal valor As String) As String
+        Return Replace(Replace(Replace(Replace(valor, "/", " "), ";", " "), "?", " "), "#", " ")
     End Function
 
 End Class
