@@ -7,6 +7,7 @@ Partial Public Class frmCompMercancia
     ''' that receipt's lines, because stock is reversed from the grid and not from SIPED.
     ''' </summary>
     Sub Anular()
+        Dim EnTrans As Boolean = False
         Try
             Dim Msg_Sal As DialogResult
             Msg_Sal = MessageBox.Show("ADVERTENCIA... Estas seguro de anular la compra del proveedor? ", " Anulando registro", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
@@ -19,6 +20,8 @@ Partial Public Class frmCompMercancia
                 If Not Rs.EOF Then
                     Dim Can_Arti As Double
                     Dim Nro_Existen As Double
+                    Cn.BeginTrans()
+                    EnTrans = True
                     For Each Fila As DataGridViewRow In Me.DataGridView1.Rows
                         sCod_Arti = Convert.ToString(Fila.Cells(0).Value)
                         Can_Arti = Convert.ToDouble(Fila.Cells(3).Value)
@@ -46,6 +49,8 @@ Partial Public Class frmCompMercancia
                                     "(PROCESO,ACCION,TIPO,NRO_TRANSACCION,NRO_VENTA,NRO_FACTURA,MONTO,IMPUESTO,TOTAL,FEC_ING,HOR_ING,USUARIO) VALUES " & _
                                     "('" & Me.Text & "','" & "REGISTRO ANULADO" & "','" & "Factura" & "','" & "Rec-" & lblUlt_Recep.Text & "','" & Replace(txtControl.Text, "'", "''") & "','" & Replace(txtFactura.Text, "'", "''") & "','" & _
                                     Convert.ToDouble(txtGravable.Text) + Convert.ToDouble(txtExento.Text) & "','" & Convert.ToDouble(txtImpuesto.Text) & "','" & Convert.ToDouble(txtTotal.Text) & "', '" & Today.ToShortDateString & "', '" & TimeOfDay.ToString("HH:mm:ss") & "', '" & innCod_Usu & "-" & innNom_Usu & "')")
+                    Cn.CommitTrans()
+                    EnTrans = False
                     SwCtapac = True
                 Else
                     MsgBox("No se proceso la anulación. !CONSULTE CON EL ADMINISTRADOR DEL SISTEMA¡", MsgBoxStyle.Information)
@@ -58,6 +63,9 @@ Partial Public Class frmCompMercancia
                 End If
             End If
         Catch Err As Exception
+            If Rx.State <> 0 Then Rx.Close()
+            If Rs.State <> 0 Then Rs.Close()
+            If EnTrans Then Cn.RollbackTrans()
             MessageBox.Show(Microsoft.VisualBasic.Err.Description)
         End Try
     End Sub
@@ -263,6 +271,7 @@ Partial Public Class frmCompMercancia
 
             End If
         Catch Err As Exception
+            If Rs.State <> 0 Then Rs.Close()
             MessageBox.Show(Microsoft.VisualBasic.Err.Description)
         End Try
     End Sub
@@ -340,7 +349,9 @@ Partial Public Class frmCompMercancia
             End If
             Rs.Close()
         Catch Err As Exception
-            Rs.Close()
+            ' Configuración drops CONTROL.PVPMonExt while prices in foreign currency are off, so
+            ' its read above fails then; that error is left silent.
+            If Rs.State <> 0 Then Rs.Close()
         End Try
     End Sub
 End Class
