@@ -289,7 +289,7 @@ Partial Public Class frmCompMercancia
                 FormAct = 21
                 frmProveedor.ShowDialog()
 
-            ElseIf e.KeyCode = Keys.F3 Then
+            ElseIf e.KeyCode = Keys.F9 Then
                 Anular()
 
             ElseIf e.KeyCode = Keys.F12 Then

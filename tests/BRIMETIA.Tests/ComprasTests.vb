@@ -57,6 +57,33 @@ Public Class ComprasTests
     End Sub
 
     <Fact>
+    Public Sub CompraMercancia_ElKardexLlevaLoRecibidoYF9LaAnula()
+        NuevaEmpresa()
+        Ejecutar(Lente, Laboratorio)
+        Dim menu = Entrar(Cajas)
+        Cerrar()
+        Dim c = Mercancia(menu)
+        c.DataGridView1.CurrentCell = c.DataGridView1(0, 0)
+        Celda(c, c.DataGridView1, 0, 0, "0000001")
+        Celda(c, c.DataGridView1, 0, 3, "3")
+        Celda(c, c.DataGridView1, 0, 4, "50")
+        c.btGuarda.PerformClick()
+        ' The inventory movement holds the 3 received at their cost, not the stock after it.
+        Assert.Equal(3.0, CDbl(Valor("SELECT CAN_ARTI FROM INVTRA WHERE NRO_FAC = 'F-0042'")))
+        Assert.Equal(50.0, CDbl(Valor("SELECT COSTO FROM INVTRA WHERE NRO_FAC = 'F-0042'")))
+        ' Recalled and voided with its shortcut, [F9] as the button says.
+        c.txtCodProv.Text = "1"
+        Evento(c.txtCodProv, "OnValidated", EventArgs.Empty)
+        c.btBusRecep.PerformClick()
+        c.txtRecep.Text = "1"
+        c.btBusRecepcion.PerformClick()
+        Cajas.Textos.Clear()
+        Soltar(c, Keys.F9)
+        Assert.Contains("Proceso de anulación concluida satisfactoriamente", Cajas.Textos)
+        Assert.Equal(10.0, CDbl(Valor("SELECT CAN_EXIS FROM PRODUCTO WHERE COD_ARTI = '0000001'")))
+    End Sub
+
+    <Fact>
     Public Sub CompraMercancia_RecepcionInexistenteSeAvisaSinBorrarLoEscrito()
         NuevaEmpresa()
         Ejecutar(Laboratorio)
