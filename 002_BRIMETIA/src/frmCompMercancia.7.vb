@@ -276,7 +276,7 @@ Partial Public Class frmCompMercancia
                                         Cn.Execute("Insert Into CODIFICA (Tipo_Pro,Ult_Cons) Values ('" & Prod_Loc & "', '" & TextoSql(sCodArti) & "')")
                                     ElseIf Not .EOF Then
                                         If .Fields("ULT_CONS").Value < sCodArti Then
-                                            Cn.Execute("Update CODIFICA set Ult_Cons = '" & Convert.ToDouble(sCodArti) & "' Where Tipo_Pro = '" & Prod_Loc & "'")
+                                            Cn.Execute("Update CODIFICA set Ult_Cons = '" & TextoSql(sCodArti) & "' Where Tipo_Pro = '" & Prod_Loc & "'")
                                         End If
                                     End If
                                     .Close()
@@ -316,13 +316,13 @@ Partial Public Class frmCompMercancia
                         End If
                         .Close()
                     End With
+                    DataGridView1.Rows(nRow).Cells(8).Value = xPorc_IVA  'asigna % de impuesto x defecto
                     If txtTmpComp_Loc.Text = "S" Then
                         DataGridView1.Rows(nRow).Cells(5).Value = "G"
                     ElseIf txtTmpComp_Loc.Text = "N" Then
                         DataGridView1.Rows(nRow).Cells(8).Value = Nothing
                         DataGridView1.Rows(nRow).Cells(5).Value = "E"
                     End If
-                    DataGridView1.Rows(nRow).Cells(8).Value = xPorc_IVA  'asigna % de impuesto x defecto
                     DataGridView1.Rows(nRow).Cells(9).Value = Prod_Loc
                     '------------------------------------------------------------------------
                     nNro_renva = Convert.ToDouble(DataGridView1.Rows(nRow).Cells(10).Value) 'GUARDA NOMERO ASIGNADO DE CT
@@ -379,12 +379,14 @@ Partial Public Class frmCompMercancia
                 DataGridView1.CurrentCell = CeldActual
                 nDesc = Convert.ToDouble(DataGridView1.Rows(nRow).Cells(nCol).Value)
                 ' The discount is a percentage. Above 100 it is cleared and taken as 0, and P_DESC
-                ' in the temporary row keeps its previous value.
+                ' in the temporary row is set to 0 as well.
                 If nDesc > 100 Then
                     MsgBox("Descuento Supera al precio de compra...", MsgBoxStyle.Information)
                     CeldActual = DataGridView1.Rows(nRow + 1).Cells(0)
                     DataGridView1.Rows(nRow).Cells(6).Value = Nothing
                     nDesc = 0
+                    nNro_renva = Convert.ToDouble(DataGridView1.Rows(nRow).Cells(10).Value)
+                    Cn.Execute("Update SIPEDC Set  P_DESC = '" & nDesc & "' where Cod_Prov = '" & TextoSql(txtCodProv.Text) & "' and nro_fact = '" & TextoSql(txtFactura.Text) & "' and cod_arti = '" & TextoSql(sCodArti) & "' and nro_retencion = '" & nNro_renva & "'")
                     ActPr = True
                 Else
                     nNro_renva = Convert.ToDouble(DataGridView1.Rows(nRow).Cells(10).Value)
@@ -421,6 +423,8 @@ Partial Public Class frmCompMercancia
 
             End If
         Catch ex As Exception
+            If Rc.State = 1 Then Rc.Close()
+            If Rs.State = 1 Then Rs.Close()
             MsgBox(ex.Message)
         End Try
         ' True consumes Enter, so the grid's default move to the next row does not also run.
