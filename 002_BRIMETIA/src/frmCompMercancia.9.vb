@@ -49,6 +49,7 @@ Partial Public Class frmCompMercancia
                     ' An existing product must match on both the alternate code and the
                     ' description. On a match, the internal COD_ARTI replaces the spreadsheet code
                     ' in the grid row.
+                    If Rx.State <> ADODB.ObjectStateEnum.adStateClosed Then Rx.Close()
                     Rx.Open("SELECT *FROM PRODUCTO WHERE COD_ALTER = '" + Replace(CodigoAlterno, "'", "''") + "' and DES_ARTI = '" + Replace(DescripcionProducto, "'", "''") + "'", Cn)
                     If Rx.EOF = False Then
                         CodigoAlterno = Rx.Fields("COD_ARTI").Value
