@@ -120,9 +120,10 @@ Public Class frmCompSelTpoAlmacen
     End Sub
 
     Private Sub RadioButton1_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles RadioButton1.CheckedChanged
+        If Not RadioButton1.Checked Then Exit Sub
         BusAlmacen()
         ' Clearing the check lets the hidden radio be checked again later. Clearing it also raises
-        ' CheckedChanged, so the search runs a second time.
+        ' CheckedChanged, which returns at once while the radio is unchecked.
         RadioButton1.Checked = False
     End Sub
 
@@ -201,6 +202,7 @@ Public Class frmCompSelTpoAlmacen
     End Sub
 
     Private Sub RadioButton2_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles RadioButton2.CheckedChanged
+        If Not RadioButton2.Checked Then Exit Sub
         BusMarca()
         RadioButton2.Checked = False
     End Sub
