@@ -56,6 +56,7 @@ Partial Public Class frmCompServicios
         Dim Impuest1 As Double, xPrecio1 As Double
         Dim xExis1 As Double, Cano As Double, Dcto As Integer, Total1 As Double
         Dim Fabrica As String, Clase As String
+        Dim EnTransaccion As Boolean = False
 
         Bus_Ult_Recp()
         Bus_Fac_Proc()
@@ -67,6 +68,8 @@ Partial Public Class frmCompServicios
             End If
 
             If Procede = True Then
+                Cn.BeginTrans()
+                EnTransaccion = True
 
 
                 Fabrica = Nothing : Clase = Nothing
@@ -102,6 +105,7 @@ Partial Public Class frmCompServicios
 
 
                         Dim Rs As ADODB.Recordset = ConexionesBD.Rs
+                        xExis1 = 0 : xCosto_Ecu = 0
                         Rs.Open("SELECT *FROM PRODUCTO WHERE COD_ARTI = '" & Prod_AReci & "'", Cn)
 
                         If Rs.EOF = False Then
@@ -176,7 +180,7 @@ Partial Public Class frmCompServicios
                         '------------------------------ACTUALIZAR EL PRODUCTO-------------------
                         xCato_Promedio = Prod_ACant * Prod_ACost
                         xCosto_Tm = xExis1 * xCosto_Ecu
-                        xCato_Promedio = (xCato_Promedio + xCosto_Tm) / (Prod_ACant + xExis1)
+                        If (Prod_ACant + xExis1) <> 0 Then xCato_Promedio = (xCato_Promedio + xCosto_Tm) / (Prod_ACant + xExis1) Else xCato_Promedio = Prod_ACost
                         Prod_ACant = Prod_ACant + xExis1
                         If sPVP_MonEXT = Nothing Then
                             If Not xTipoMenda = "x" Then
@@ -280,11 +284,14 @@ Partial Public Class frmCompServicios
                 End If
 
                 Cn.Execute("Update Control set Ult_N_Rece = '" & Ult_Rece & "', ID = '" & Ult_ID & "' where Cod_Suc = '" & innCod_Suc & "'", , -1)
+                Cn.CommitTrans()
+                EnTransaccion = False
                 MsgBox("Recepción ingresada de forma satisfactoria", vbInformation)
                 xPrinter()
                 Limpiar()
             End If
         Catch ex As Exception
+            If EnTransaccion Then Cn.RollbackTrans()
             MessageBox.Show(Err.Description)
         End Try
 
