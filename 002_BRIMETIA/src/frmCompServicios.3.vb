@@ -196,6 +196,7 @@ Partial Public Class frmCompServicios
 
         Catch ex As Exception
             MessageBox.Show(Err.Description)
+            If Rs IsNot Nothing AndAlso Rs.State = ADODB.ObjectStateEnum.adStateOpen Then Rs.Close()
         End Try
 
     End Sub
@@ -226,7 +227,8 @@ Partial Public Class frmCompServicios
             RS1.Close()
             RS1 = Nothing
         Catch ex As Exception
-            Rs.Close()
+            MessageBox.Show(Err.Description)
+            If Rs IsNot Nothing AndAlso Rs.State = ADODB.ObjectStateEnum.adStateOpen Then Rs.Close()
         End Try
     End Sub
     Public Sub CalTotaliza()
