@@ -40,7 +40,7 @@ Partial Public Class frmCompServicios
                     FormAct = 22
                     .ShowDialog()
                 End With
-            ElseIf e.KeyCode = Keys.F3 Then
+            ElseIf e.KeyCode = Keys.F9 Then
                 Anular()
             ElseIf e.KeyCode = Keys.F12 Then
                 Guardar()
@@ -51,7 +51,7 @@ Partial Public Class frmCompServicios
                 CalTotaliza()
             End If
         Catch ex As Exception
-
+            MessageBox.Show(Err.Description)
         End Try
     End Sub
     Private Sub frmCompServicios_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
