@@ -171,6 +171,8 @@ Partial Public Class frmCompServicios
                     StaProd = False
                 ElseIf ProdDefi = False Then
                     DataGridView1.Rows(nFila).Cells(2).ReadOnly = False
+                    ' Mono keeps a cell of a read-only column read-only; the column is opened as well.
+                    DataGridView1.Columns(2).ReadOnly = False
                     ' The currency is locked once a line is accepted, since that line's cost was
                     ' already converted at the current rate.
                     If cmbMoneda.Enabled = True Then cmbMoneda.Enabled = False
@@ -221,6 +223,7 @@ Partial Public Class frmCompServicios
                 Dim xDesc As String = Convert.ToString(DataGridView1.Rows(nFila).Cells(nColumna).Value)
                 With Rs
                     .Open(CrearComando("Select *From PRODUCTO Where Cod_arti = ?", xCod))
+                    Try
                     ' Only a code not yet in PRODUCTO is registered. An existing code just gets
                     ' the tax fields set below.
                     If .EOF Then
@@ -236,7 +239,7 @@ Partial Public Class frmCompServicios
                                 Else
                                     If Not .EOF Then
                                         If .Fields!ULT_CONS.Value < xCod Then
-                                            Cn.Execute("Update CODIFICA set Ult_Cons = '" & Convert.ToDouble(xCod) & "' Where Tipo_Pro = '" & Prod_Loc & "'")
+                                            CrearComando("Update CODIFICA set Ult_Cons = ? Where Tipo_Pro = '" & Prod_Loc & "'", xCod).Execute()
                                         End If
                                     End If
                                 End If
@@ -244,7 +247,7 @@ Partial Public Class frmCompServicios
                             End With
                         End If
                         'Inserta cuando es un nuevo producto
-                        CrearComando("Insert Into PRODUCTO (Cod_Arti,Tipo_Pro,Des_Arti,Pvp_Arti,Status,Impuesto,Promocion,Cod_Suc,Linea,Sub_Linea,Clase,Grupo_Pre,Fabri_Casa,Tipo_Visi,Color,Fec_Ing,Cod_Prov,Modelo,Vtas_Grav,Comp_Grav,Cod_Alter,Hora_Ing,Can_exis,Can_Rese,Inventario,Can_Vtas,Descuento,costo,cost_prom,factor) Values (?, '" & Prod_Loc & "', ?, '" & 0 & "', 'A', '" & xPorc_IVA & "', 'N', '" & innCod_Suc & "', 'NA', 'NA', '" & Clas_Loc & "', '" & Clas_Loc & "', 'NA', 'NA', 'NA', '" & Today & "', ?, '" & Nothing & "', 'S', 'S', ?, '" & Nothing & "', '" & 0 & "', '" & 0 & "', 'I', '" & 1 & "', '" & 0 & "', '" & 0 & "', '" & 0 & "', '" & sPVPFactor & "')", xCod, xDesc, txtCodProv.Text, addCodiAlte).Execute()
+                        CrearComando("Insert Into PRODUCTO (Cod_Arti,Tipo_Pro,Des_Arti,Pvp_Arti,Status,Impuesto,Promocion,Cod_Suc,Linea,Sub_Linea,Clase,Grupo_Pre,Fabri_Casa,Tipo_Visi,Color,Fec_Ing,Cod_Prov,Modelo,Vtas_Grav,Comp_Grav,Cod_Alter,Hora_Ing,Can_exis,Can_Rese,Inventario,Can_Vtas,Descuento,costo,cost_prom,factor) Values (?, '" & Prod_Loc & "', ?, '" & 0 & "', 'A', '" & xPorc_IVA & "', 'N', '" & innCod_Suc & "', 'NA', 'NA', '" & Clas_Loc & "', '" & Clas_Loc & "', 'NA', 'NA', 'NA', '" & Today & "', ?, '" & Nothing & "', 'S', 'S', ?, '" & Nothing & "', '" & 0 & "', '" & 0 & "', 'S', '" & 1 & "', '" & 0 & "', '" & 0 & "', '" & 0 & "', '" & sPVPFactor & "')", xCod, xDesc, txtCodProv.Text, addCodiAlte).Execute()
                         ' Types 1 to 6 and 8 each have their own last-code column in CONTROL for
                         ' branch innCod_Suc. Any other type updates none.
                         If Prod_Loc = 1 Then
@@ -269,7 +272,9 @@ Partial Public Class frmCompServicios
                             CrearComando("Update CONTROL set ULT_CARGO = ? Where COD_SUC = '" & innCod_Suc & "'", xCod).Execute()
                         End If
                     End If
-                    .Close()
+                    Finally
+                        .Close()
+                    End Try
                 End With
                 ' A line entered through column 2 is always gravable at the current IVA rate.
                 DataGridView1.Rows(nFila).Cells(5).Value = "G"
@@ -292,6 +297,8 @@ Partial Public Class frmCompServicios
                 curCelda = DataGridView1.Rows(nFila + 1).Cells(0)
                 StaProd = True
             ElseIf nColumna = 5 Then
+                curCelda = DataGridView1.Rows(nFila).Cells(nColumna + 1)
+            ElseIf nColumna = 6 Then
                 curCelda = DataGridView1.Rows(nFila).Cells(nColumna + 1)
             ElseIf nColumna = 7 Then
                 curCelda = DataGridView1.Rows(nFila + 1).Cells(0)

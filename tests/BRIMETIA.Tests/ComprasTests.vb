@@ -178,4 +178,22 @@ Public Class ComprasTests
         Assert.Equal("MONTAJE", s.DataGridView1(2, 0).Value)
         Assert.Equal(69.6, CDbl(s.txtTotal.Text))
     End Sub
+
+    <Fact>
+    Public Sub CompraServicios_ServicioNuevoSeAceptaEnLaEntrada()
+        NuevaEmpresa()
+        Ejecutar(Laboratorio)
+        Dim menu = Entrar(Cajas)
+        Clic(menu.rbtServicio)
+        Dim s = BRIMETIA.My.MyProject.Forms.frmCompServicios
+        Escribir(s.txtCodProv, "1")
+        s.DataGridView1.CurrentCell = s.DataGridView1(0, 0)
+        Celda(s, s.DataGridView1, 0, 0, "SV-01")
+        Celda(s, s.DataGridView1, 0, 2, "MONTAJE NUEVO")
+        Dim codigo = CStr(s.DataGridView1(0, 0).Value)
+        ' Typed again, the service just registered is taken, not refused as an inventory product.
+        Celda(s, s.DataGridView1, 1, 0, codigo)
+        Assert.Empty(Cajas.Textos)
+        Assert.Equal("MONTAJE NUEVO", s.DataGridView1(2, 1).Value)
+    End Sub
 End Class
