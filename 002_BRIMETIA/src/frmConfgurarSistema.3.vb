@@ -191,6 +191,8 @@ Partial Public Class frmConfgurarSistema
                 Frame4.Visible = False
 
             Catch ex As Exception
+                If Rs.State <> 0 Then Rs.Close()
+                Frame4.Visible = False
                 MessageBox.Show(Err.Description)
             End Try
         ElseIf xConfigImpG = 0 Then
@@ -273,10 +275,12 @@ Partial Public Class frmConfgurarSistema
                 End If
 
                 ' The additional rate never resets untaxed products or CONTROL. Any error raised
-                ' above is dropped without a message.
+                ' above is reported in a message.
                 Frame4.Visible = False
             Catch ex As Exception
-
+                If Rs.State <> 0 Then Rs.Close()
+                Frame4.Visible = False
+                MessageBox.Show(Err.Description)
             End Try
         ElseIf xConfigImpA = 0 Then
             'ADVERTIR QUE NO PUEDEN SER 0
