@@ -16,7 +16,7 @@ Partial Public Class frmConfgurarSistema
 
     ''' <summary>
     ''' Stores the reduced VAT rate xConfigImpR in IVA row TIPO 'R', then moves every taxed product
-    ''' still on the previous rate to the new one. Errors are discarded.
+    ''' still on the previous rate to the new one. An error undoes the changes and is shown.
     ''' </summary>
     Public Sub GestionIVAreducido()
         Dim xAlicuotaANT As Double
@@ -24,10 +24,13 @@ Partial Public Class frmConfgurarSistema
         Dim s2 As Boolean
         Dim xALI_RED As String
         Dim n, m As Integer
+        Dim enTrans As Boolean
 
         ' For a Double, Nothing is 0, so this branch runs only for a nonzero reduced rate.
         If xConfigImpR <> Nothing Then
             Try
+                Cn.BeginTrans()
+                enTrans = True
                 s2 = False
                 ' T_IMP is the rate as text padded to four characters. For example, 8 becomes
                 ' "0800", 12 becomes "1200", and a four-character value is kept. Anything longer
@@ -109,8 +112,14 @@ Partial Public Class frmConfgurarSistema
                         .Close()
                     End With
                 End If
+                enTrans = False
+                Cn.CommitTrans()
                 Frame4.Visible = False
             Catch ex As Exception
+                Frame4.Visible = False
+                If Rs.State <> 0 Then Rs.Close()
+                If enTrans Then Cn.RollbackTrans()
+                MessageBox.Show(Err.Description)
             End Try
 
 
@@ -269,9 +278,8 @@ Partial Public Class frmConfgurarSistema
             If Panel6.Enabled = True Then
                 Call GestionConfgBackup()
             Else
-                ' TRUNCATE empties DBBACKUP for every branch, not only innCod_Suc, so disabling
-                ' the panel here drops all backup schedules.
-                Cn.Execute("TRUNCATE TABLE DBBACKUP")
+                ' Only the backup schedule of innCod_Suc is removed when the panel is disabled.
+                Cn.Execute("DELETE FROM DBBACKUP WHERE COD_SUC = '" & SqlTexto(innCod_Suc) & "'")
             End If
         Catch ex As Exception
             MessageBox.Show(Err.Description)
@@ -279,7 +287,7 @@ Partial Public Class frmConfgurarSistema
     End Sub
     ''' <summary>
     ''' Saves the backup folder, backup date, start date and stPrograma for innCod_Suc, inserting
-    ''' the row the first time. Any error is discarded.
+    ''' the row the first time. Any error is shown.
     ''' </summary>
     Public Sub GestionConfgBackup()
 
@@ -301,7 +309,8 @@ Partial Public Class frmConfgurarSistema
             End With
 
         Catch ex As Exception
-
+            If Rs.State <> 0 Then Rs.Close()
+            MessageBox.Show(Err.Description)
         End Try
     End Sub
     Sub AddLogo()
@@ -310,7 +319,7 @@ Partial Public Class frmConfgurarSistema
         Dim ms As New System.IO.MemoryStream()
         ' RawFormat keeps the image in the format it was loaded in rather than converting it.
         Me.PictureBox1.Image.Save(ms, Me.PictureBox1.Image.RawFormat)
-        mLogo.gFoto = ms.GetBuffer
+        mLogo.gFoto = ms.ToArray
         fLogo.Editar(mLogo)
     End Sub
 
