@@ -21,6 +21,7 @@ Partial Public Class frmConfgurarSistema
             ' recordset that is already open. Single quotes in the branch code are doubled so it
             ' stays one SQL string literal.
             .Open("SELECT *FROM CONTROL WHERE COD_SUC = '" & Replace(innCod_Suc, "'", "''") & "'", Cn)
+            Try
             If (Not .EOF) Then
                 lblRif.Text = .Fields("RIF_SUC").Value & "-" & .Fields("NOM_SUC").Value
                 RichTextBox1.Text = .Fields("DIR_SUC").Value
@@ -150,7 +151,7 @@ Partial Public Class frmConfgurarSistema
                         .Close()
                     End With
                 Catch ex As Exception
-                    xConfigImpG = 0
+                    xConfigImpR = 0
                 End Try
                 Try
                     With Rc
@@ -163,7 +164,7 @@ Partial Public Class frmConfgurarSistema
                         .Close()
                     End With
                 Catch ex As Exception
-                    xConfigImpG = 0
+                    xConfigImpA = 0
                 End Try
                 ' Each optional CONTROL column is read in its own Try. If the column is missing,
                 ' ADO raises an error when the field is looked up, and the catch keeps the default
@@ -264,7 +265,9 @@ Partial Public Class frmConfgurarSistema
             End If
             ' Close runs whether or not a row was found, which leaves Rs closed for the next
             ' caller.
-            .Close()
+            Finally
+                .Close()
+            End Try
         End With
         ' These rows are added even when CONTROL has no row for the branch. The x values are form
         ' fields that this method does not reset first, so they then show whatever the previous
