@@ -52,9 +52,9 @@ Partial Public Class frmConfgurarSistema
 
         Try
             With Rs
-                ' This reads stBackup from the first row returned, with no COD_SUC filter. The
-                ' branch-filtered value is checked again further down.
-                .Open("SELECT stBackup FROM CONFIGFISCAL", Cn)
+                ' This reads stBackup from the current branch's row. The value is checked again
+                ' further down.
+                .Open("SELECT stBackup FROM CONFIGFISCAL WHERE COD_SUC = '" & Replace(innCod_Suc, "'", "''") & "'", Cn)
                 If Not .EOF Then
                     If Not IsDBNull(.Fields("stBackup").Value) Then
                         stBackup = .Fields("stBackup").Value
@@ -101,14 +101,24 @@ Partial Public Class frmConfgurarSistema
                 .Close()
             End With
         Catch ex As Exception
-            ' Any exception in the block above runs these statements, not only a missing stBackup
-            ' column. They add stBackup, empty DBBACKUP, add two columns and drop COD_USU.
-            Cn.Execute("Alter Table CONFIGFISCAL add stBackup float")
-            ' This removes every saved backup schedule for all branches.
-            Cn.Execute("Truncate table DBBACKUP")
-            Cn.Execute("Alter Table DBBACKUP add FEC_INI_PROGRAMA smalldatetime")
-            Cn.Execute("Alter Table DBBACKUP add PROGRAMA NVARCHAR(10)")
-            Cn.Execute("Alter Table DBBACKUP DROP COLUMN COD_USU")
+            If Rc IsNot Nothing AndAlso Rc.State <> 0 Then Rc.Close()
+            If Rs IsNot Nothing AndAlso Rs.State <> 0 Then Rs.Close()
+            Dim faltaColumna As Boolean = False
+            Try
+                Cn.Execute("SELECT stBackup FROM CONFIGFISCAL WHERE 1 = 0")
+            Catch exCol As Exception
+                faltaColumna = True
+            End Try
+            If faltaColumna Then
+                ' When the stBackup column is missing, these statements add stBackup, empty
+                ' DBBACKUP, add two columns and drop COD_USU.
+                Cn.Execute("Alter Table CONFIGFISCAL add stBackup float")
+                ' This removes every saved backup schedule for all branches.
+                Cn.Execute("Truncate table DBBACKUP")
+                Cn.Execute("Alter Table DBBACKUP add FEC_INI_PROGRAMA smalldatetime")
+                Cn.Execute("Alter Table DBBACKUP add PROGRAMA NVARCHAR(10)")
+                Cn.Execute("Alter Table DBBACKUP DROP COLUMN COD_USU")
+            End If
         End Try
 
         'Busca configuracion diseño
@@ -176,7 +186,7 @@ Partial Public Class frmConfgurarSistema
                     If Not IsDBNull(.Fields("linea8").Value) Then Me.txtLinea8.Text = Convert.ToString(.Fields("linea8").Value)
 
                     'IMAGEN
-                    stLogo = .Fields("ID_LOGO").Value
+                    If Not IsDBNull(.Fields("ID_LOGO").Value) Then stLogo = .Fields("ID_LOGO").Value
                     If IsDBNull(.Fields("LOGO").Value) Then VerLogo = False
 
                     ' The branch row's stBackup overrides the checkbox set earlier. Panel6 is not
@@ -284,6 +294,7 @@ Partial Public Class frmConfgurarSistema
             If esNuevo Then rBtNuevo()
 
         Catch ex As Exception
+            If Rs IsNot Nothing AndAlso Rs.State <> 0 Then Rs.Close()
         End Try
 
     End Sub
@@ -374,6 +385,7 @@ Partial Public Class frmConfgurarSistema
                 Dim loImg As System.Drawing.Image = System.Drawing.Image.FromFile(MyFile.ToString)
                 Dim tamañoancho As Integer = loImg.Width
                 Dim tamañoalto As Integer = loImg.Height
+                loImg.Dispose()
                 ' An image is accepted only if it is at most 174 pixels wide and 102 pixels high.
                 If tamañoancho > 174 Then
                     tamañoval = False
