@@ -227,7 +227,7 @@ Partial Public Class frmConfgurarSistema
                 ' Enter in column 2 moves down the same column. Rows coded 17 to 21 get a "%"
                 ' suffix. Any "%" is stripped first, so "16%" and "16" both end as "16%".
                 If Col = 2 Then
-                    dgv_celdadgv = Me.DataGridView1.Rows(Row + 1).Cells(2)
+                    dgv_celdadgv = Me.DataGridView1.Rows(If(Row = Me.DataGridView1.Rows.Count - 1, 2, Row + 1)).Cells(2)
                     Me.DataGridView1.CurrentCell = dgv_celdadgv
                     Dim xValor As String = Convert.ToString(Me.DataGridView1.Rows(Row).Cells(Col).Value)
                     xValor = Replace(xValor, "%", Nothing)
