@@ -76,6 +76,8 @@ Partial Public Class frmConfgurarSistema
             ' Only the exact text "Si" or "No" changes a flag. "Si" stores "x" and "No" stores
             ' Nothing. Any other value, including an empty cell, leaves the previous setting in
             ' place.
+            If IsDBNull(DataGridViewRow.Cells(2).Value) Then Continue For
+
             If DataGridViewRow.Cells(0).Value = "22" And DataGridViewRow.Cells(2).Value = "Si" Then xConfigMoneda = "x" Else If DataGridViewRow.Cells(0).Value = "22" And DataGridViewRow.Cells(2).Value = "No" Then xConfigMoneda = Nothing
 
             If DataGridViewRow.Cells(0).Value = "23" And DataGridViewRow.Cells(2).Value = "Si" Then xConfigPrecio = "x" Else If DataGridViewRow.Cells(0).Value = "23" And DataGridViewRow.Cells(2).Value = "No" Then xConfigPrecio = Nothing
