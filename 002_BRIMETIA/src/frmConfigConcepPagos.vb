@@ -65,6 +65,7 @@ Public Class frmConfigConcepPagos
                 Exit Sub
             End If
         Catch ex As Exception
+            If Rs.State = 1 Then Rs.Close()
             MessageBox.Show(Err.Description)
         End Try
     End Sub
@@ -144,6 +145,7 @@ Public Class frmConfigConcepPagos
 
             Limpiar()
         Catch ex As Exception
+            If Rs.State = 1 Then Rs.Close()
             MessageBox.Show(Err.Description)
         End Try
     End Sub
@@ -198,7 +200,7 @@ Public Class frmConfigConcepPagos
         Try
             Dim xCod As String
 
-            xCod = Convert.ToString(DataGridView1.SelectedCells.Item(0).Value)
+            xCod = Convert.ToString(DataGridView1.CurrentRow.Cells(0).Value)
 
             With Rs
                 ' Reads the row back from SUPAG rather than from the grid, because the grid does
@@ -215,6 +217,7 @@ Public Class frmConfigConcepPagos
                 .Close()
             End With
         Catch ex As Exception
+            If Rs.State = 1 Then Rs.Close()
             MessageBox.Show(Err.Description)
         End Try
     End Sub
