@@ -533,6 +533,7 @@ Public Class frmConfigPrint
                 ' swallowed, leaving Text1 empty.
                 Impresora.CloseFpCtrl()
             Catch ex As Exception
+                Impresora.CloseFpCtrl()
             End Try
         End If
 
@@ -636,6 +637,7 @@ Public Class frmConfigPrint
             End If
             Impresora.CloseFpCtrl()
         Catch ex As Exception
+            Impresora.CloseFpCtrl()
             MessageBox.Show(My.Resources.texto.puertocerrado, "")
             Exit Sub
         End Try
@@ -660,6 +662,7 @@ Public Class frmConfigPrint
             End If
             Impresora.CloseFpCtrl()
         Catch ex As Exception
+            Impresora.CloseFpCtrl()
             MessageBox.Show(My.Resources.texto.puertocerrado, "")
             Exit Sub
         End Try
