@@ -86,7 +86,8 @@ Public Class frmConsAlmacenInv
     End Sub
 
     Private Sub Datalista_CellDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles Datalista.CellDoubleClick
-        Dim xCodigo As String = Convert.ToString(Datalista.SelectedCells(0).Value)
+        If e.RowIndex < 0 Then Exit Sub
+        Dim xCodigo As String = Convert.ToString(Datalista.Rows(e.RowIndex).Cells(0).Value)
 
         If FormAct = 21 Then
             With frmCompSelTpoAlmacen
