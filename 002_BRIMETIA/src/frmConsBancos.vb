@@ -50,8 +50,9 @@ Public Class frmConsBancos
     End Sub
 
     Private Sub Datalista_CellDoubleClick(sender As Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles Datalista.CellDoubleClick
-        Dim CodBanco As String = Convert.ToString(Datalista.SelectedCells(0).Value)
-        Dim NomBanco As String = Convert.ToString(Datalista.SelectedCells(1).Value)
+        If e.RowIndex < 0 Then Exit Sub
+        Dim CodBanco As String = Convert.ToString(Datalista.Rows(e.RowIndex).Cells(0).Value)
+        Dim NomBanco As String = Convert.ToString(Datalista.Rows(e.RowIndex).Cells(1).Value)
 
         ' Any other FormAct value passes nothing back and only closes.
         If FormAct = 60 Then
@@ -82,7 +83,7 @@ Public Class frmConsBancos
         Try
             ' Quotes are doubled so a typed apostrophe cannot end the filter literal. Empty text
             ' gives '%%', which lists every row again. Filter syntax errors are caught here.
-            dv.RowFilter = String.Format("NOM_BANC LIKE '%{0}%'", TextBox1.Text.Replace("'", "''"))
+            dv.RowFilter = String.Format("NOM_BANC LIKE '%{0}%'", EscaparFiltro(TextBox1.Text))
         Catch ex As Exception
             MessageBox.Show(Err.Description)
         End Try
