@@ -73,7 +73,7 @@ Public Class frmConsCargos
 
 
         Dim CodCargos As String
-        CodCargos = Convert.ToString(Datalista.SelectedCells.Item(0).Value)
+        CodCargos = Convert.ToString(Datalista.CurrentRow.Cells("COD_CAR").Value)
 
         With frmcargosemplado
             .Text1.Text = CodCargos
@@ -93,7 +93,7 @@ Public Class frmConsCargos
         Try
             ' The user's single quotes are doubled so the typed text stays inside the quoted
             ' filter literal. An empty box gives '%%', which shows every row.
-            dv.RowFilter = String.Format("DES_CAR LIKE '%{0}%'", TextBox1.Text.Replace("'", "''"))
+            dv.RowFilter = String.Format("DES_CAR LIKE '%{0}%'", EscaparFiltro(TextBox1.Text))
 
         Catch ex As Exception
             MessageBox.Show(Err.Description)
