@@ -294,6 +294,8 @@ Public Class frmConsComision
             Frame4.Visible = False
             System.Windows.Forms.Application.DoEvents()
         Catch ex As Exception
+            If Rs IsNot Nothing AndAlso (Rs.State And ObjectStateEnum.adStateOpen) <> 0 Then Rs.Close()
+            If Rx IsNot Nothing AndAlso (Rx.State And ObjectStateEnum.adStateOpen) <> 0 Then Rx.Close()
             MessageBox.Show(Err.Description)
         End Try
     End Sub
@@ -314,6 +316,7 @@ Public Class frmConsComision
 
     Private Sub frmConsComision_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Dim rcEmpl As Recordset
+        Dim xCargoUsu As String = Nothing
 
         ConectADO()
 
@@ -348,11 +351,13 @@ Public Class frmConsComision
                     ' SelectedIndexChanged, which looks up the position and builds the list during
                     ' load.
                     cmdVendedor.Text = xCodVended & "-" & xNomVended
+                    xCargoUsu = xCodCargo
                 End If
                 rcEmpl.MoveNext()
             End While
             rcEmpl.Close()
             rcEmpl = Nothing
+            xCodCargo = xCargoUsu
             ' The employee code is taken as the first 5 characters of "code-name". If no item
             ' matched the user, the text is empty and so is the code.
             xCodVended = Mid(cmdVendedor.Text, 1, 5)

@@ -263,6 +263,23 @@ Public Class VentasTests
         Assert.Equal("116", nota.txtneto6.Text)
     End Sub
 
+    ''' <summary>
+    ''' Comisiones opens on the user's own sales (DEMO, position INF), though a manager is the last employee: another
+    ''' seller's sale of today is not listed, the user's own is.
+    ''' </summary>
+    <Fact>
+    Public Sub Comisiones_ListaSoloLasVentasDelUsuario()
+        NuevaEmpresa()
+        Dim menu = Entrar(Cajas)
+        Dim hoy = Today.ToString("yyyy-MM-dd")
+        Ejecutar("INSERT INTO EMPL (COD_EMP, NOMBRE, COD_CAR, STATUS) VALUES ('00009', 'LUIS', 'GER', 'A')",
+                 "INSERT INTO VENCOM (NRO_DOC, NRO_FAC, TRANSAC, FEC_FAC, PVP_NETO, B_IMPUESTO, COD_EMP) VALUES (7, 7, 201, '" & hoy & "', 116, 16, '00005')",
+                 "INSERT INTO VENCOM (NRO_DOC, NRO_FAC, TRANSAC, FEC_FAC, PVP_NETO, B_IMPUESTO, COD_EMP) VALUES (8, 8, 201, '" & hoy & "', 116, 16, '00002')")
+        Clic(menu.rbtComi)
+        Assert.Empty(Cajas.Textos)
+        Assert.Equal(8.0, CDbl(Valor("SELECT SUM(NRO_DOC) FROM VENTEMP")))
+    End Sub
+
     ''' <summary>The product button opens the product search in Presupuesto and in the customer's credit items (Clientes).</summary>
     <Fact>
     Public Sub BuscarProducto_AbreLaConsultaEnPresupuestoYEnLosArticulosDelCliente()
