@@ -55,6 +55,8 @@ Public Class frmConsCuentaBanco
                 wFecAnula = Nothing
             End If
 
+            wNomBanc = Nothing
+            wNomEmp = Nothing
             rc.Open("SELECT *FROM SUBAN WHERE COD_BANC = '" & TextoSQL(xCuenta) & "'", cn)
             If Not rc.EOF Then
                 If Not IsDBNull(rc.Fields("NOM_BANC").Value) Then
@@ -161,7 +163,7 @@ Public Class frmConsCuentaBanco
 
 
     Private Sub Datalista_CellDoubleClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles Datalista.CellDoubleClick
-        Dim wNumCta As String = Convert.ToString(Datalista.SelectedCells(0).Value)
+        Dim wNumCta As String = Convert.ToString(Datalista.CurrentRow.Cells(0).Value)
 
         ' The code is written to frmActCuentasBancarias through its default instance before this
         ' form closes.
@@ -180,9 +182,9 @@ Public Class frmConsCuentaBanco
     Private Sub TextBox1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox1.TextChanged
 
         Try
-            ' This filters the DataView in memory, with no query to the database. A quote typed
-            ' into the box makes the expression invalid, and that error is caught below.
-            dv.RowFilter = String.Format("NOM_BANC LIKE '%{0}%'", TextBox1.Text)
+            ' This filters the DataView in memory, with no query to the database. Quotes are
+            ' doubled and wildcard characters bracketed, so the typed text is matched as written.
+            dv.RowFilter = String.Format("NOM_BANC LIKE '%{0}%'", EscaparFiltro(TextBox1.Text))
         Catch ex As Exception
             MessageBox.Show(Err.Description)
         End Try
