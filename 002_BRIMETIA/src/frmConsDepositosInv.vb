@@ -58,6 +58,7 @@ Public Class frmConsDepositosInv
 
         ' With FullRowSelect a double-click selects the whole row, and index 1 is taken to be
         ' COD_DEFI, the code sent back to the calling form.
+        If Datalista.SelectedCells.Count < 2 Then Exit Sub
         Xcod = Convert.ToString(Datalista.SelectedCells(1).Value)
 
         ' Only codes 34, 35 and 37 receive the value; any other code just closes the lookup.
@@ -97,7 +98,7 @@ Public Class frmConsDepositosInv
         Try
             ' Doubling quotes keeps an apostrophe in the search text from ending the filter
             ' literal, so a'b becomes a''b; the % on both sides matches anywhere in DESCRIPCIO.
-            dv.RowFilter = String.Format("DESCRIPCIO LIKE '%{0}%'", TextBox1.Text.Replace("'", "''"))
+            dv.RowFilter = String.Format("DESCRIPCIO LIKE '%{0}%'", EscaparFiltro(TextBox1.Text))
         Catch ex As Exception
             MessageBox.Show(Information.Err.Description)
         End Try
