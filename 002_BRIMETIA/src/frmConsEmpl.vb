@@ -80,48 +80,49 @@ Public Class frmConsEmpl
         Me.Close()
     End Sub
     Private Sub Datalista_CellDoubleClick(sender As Object, e As DataGridViewCellEventArgs) Handles Datalista.CellDoubleClick
+        If Datalista.SelectedCells.Count = 0 Then Exit Sub
         Me.Close()
         ' Each FormAct value names the calling screen; a value with no branch only closes this
         ' window.
         If FormAct = 2 Then
             With frmEmpleado
-                .txtCod_Users.Text = Datalista.SelectedCells(0).Value
+                .txtCod_Users.Text = Datalista.SelectedCells(0).OwningRow.Cells(0).Value
                 .txtCod_Users.Focus()
                 .Buscar()
             End With
         ElseIf FormAct = 80 Then
             With frmPerfilesAcceso
-                .Text1.Text = Datalista.SelectedCells(0).Value
+                .Text1.Text = Datalista.SelectedCells(0).OwningRow.Cells(0).Value
                 .RadioButton1.Checked = True
             End With
         ElseIf FormAct = 81 Then
             With frmLoginAcceso
-                .TextBox1.Text = Datalista.SelectedCells(0).Value
+                .TextBox1.Text = Datalista.SelectedCells(0).OwningRow.Cells(0).Value
                 .RadioButton1.Checked = True
             End With
         ElseIf FormAct = 82 Then
             With frmCambioClave
-                .TextBox1.Text = Datalista.SelectedCells(0).Value
+                .TextBox1.Text = Datalista.SelectedCells(0).OwningRow.Cells(0).Value
                 .RadioButton1.Checked = True
             End With
         ElseIf FormAct = 83 Then
             With frmAsistencia
-                .txtCodEmp.Text = Datalista.SelectedCells(0).Value
+                .txtCodEmp.Text = Datalista.SelectedCells(0).OwningRow.Cells(0).Value
                 .RadioButton1.Checked = True
             End With
         ElseIf FormAct = 84 Then
             With frmCompMercancia
-                .TextBox1.Text = Datalista.SelectedCells(0).Value
+                .TextBox1.Text = Datalista.SelectedCells(0).OwningRow.Cells(0).Value
                 .RadioButton2.Checked = True
             End With
         ElseIf FormAct = 85 Then
             With frmSalidasInventario
-                .TextBox1.Text = Datalista.SelectedCells(0).Value
+                .TextBox1.Text = Datalista.SelectedCells(0).OwningRow.Cells(0).Value
                 .RadioButton3.Checked = True
             End With
         ElseIf FormAct = 184 Then
             With frmListadoDetalleVentas
-                .TextBox1.Text = Datalista.SelectedCells(0).Value
+                .TextBox1.Text = Datalista.SelectedCells(0).OwningRow.Cells(0).Value
                 .RadioButton3.Checked = True
             End With
         End If
