@@ -58,8 +58,9 @@ Public Class frmConsMarcasInv
     Private Sub Datalista_CellDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles Datalista.CellDoubleClick
         Dim cCod As String
 
+        If e.RowIndex < 0 Then Exit Sub
         ' Convert.ToString turns a DBNull code into an empty string.
-        cCod = Convert.ToString(Datalista.SelectedCells(0).Value)
+        cCod = Convert.ToString(Datalista.SelectedCells(0).OwningRow.Cells(0).Value)
 
         ' FormAct picks which calling screen receives the code; any other value only closes this
         ' window.
@@ -104,7 +105,7 @@ Public Class frmConsMarcasInv
         Try
             ' Single quotes are doubled so typed text cannot end the filter string early; the % on
             ' both sides makes this a "contains" match on the description.
-            dv.RowFilter = String.Format("DESCRIPCIO LIKE '%{0}%'", TextBox1.Text.Replace("'", "''"))
+            dv.RowFilter = String.Format("DESCRIPCIO LIKE '%{0}%'", EscaparFiltro(TextBox1.Text))
         Catch ex As Exception
             MessageBox.Show(Err.Description)
         End Try
