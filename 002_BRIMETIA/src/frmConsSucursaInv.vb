@@ -53,7 +53,8 @@ Public Class frmConsSucursaInv
 
     Private Sub Datalista_CellDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles Datalista.CellDoubleClick
         Dim _CodSuc As String
-        _CodSuc = Convert.ToString(Datalista.SelectedCells(0).Value)
+        If e.RowIndex < 0 Then Exit Sub
+        _CodSuc = Convert.ToString(Datalista.Rows(e.RowIndex).Cells(0).Value)
         If FormAct = 35 Then
             With frmSalidasInventario
                 .txtCodOpcMot.Text = _CodSuc
@@ -79,7 +80,7 @@ Public Class frmConsSucursaInv
         Try
             ' Quotes are doubled so a branch name containing an apostrophe stays inside the LIKE
             ' literal. The filter runs on the loaded rows and does not query the database again.
-            dv.RowFilter = String.Format("NOM_SUC LIKE '%{0}%'", TextBox1.Text.Replace("'", "''"))
+            dv.RowFilter = String.Format("NOM_SUC LIKE '%{0}%'", EscaparFiltro(TextBox1.Text))
         Catch ex As Exception
             MessageBox.Show(Err.Description)
         End Try
