@@ -11,9 +11,9 @@ Public Class frmConsultaCliente
             ' FormAct 1, 3 and 8 choose which form gets the ID; any other value passes nothing.
             ' sTaller "x" picks the Taller variant.
             If FormAct = 1 Then
-                ' With no row selected this index throws. The Catch shows the message and the
+                ' With no row selected this line throws. The Catch shows the message and the
                 ' dialog still closes below.
-                Dim pCedula As String = Convert.ToString(Datalista.SelectedCells(1).Value)
+                Dim pCedula As String = Convert.ToString(Datalista.CurrentRow.Cells(1).Value)
                 If sTaller = "x" Then
                     With frmpresupuestoTaller
                         .txtCedula.Text = pCedula
@@ -29,7 +29,7 @@ Public Class frmConsultaCliente
             Else
 
                 If FormAct = 3 Then
-                    Dim pCedula As String = Convert.ToString(Datalista.SelectedCells(1).Value)
+                    Dim pCedula As String = Convert.ToString(Datalista.CurrentRow.Cells(1).Value)
                     With frmcliente
                         ' Drops the leading letter, which picks the document type: V12345678 gives
                         ' 12345678 and selects Nacional. A J value keeps its whole text.
@@ -55,7 +55,7 @@ Public Class frmConsultaCliente
 
                 Else
                     If FormAct = 8 Then
-                        Dim pCedula As String = Convert.ToString(Datalista.SelectedCells(1).Value)
+                        Dim pCedula As String = Convert.ToString(Datalista.CurrentRow.Cells(1).Value)
                         If sTaller = "x" Then
                             With frmPedidoTaller
                                 .txtCedula.Text = pCedula
@@ -168,26 +168,6 @@ Public Class frmConsultaCliente
             SelCliente()
         End If
     End Sub
-
-    'Escapa los caracteres especiales del texto usado en el filtro
-    Private Function EscaparFiltro(ByVal texto As String) As String
-        ' Escapes text for a DataView LIKE filter. A quote is doubled to stay inside the string
-        ' literal, and [ ] * % are wrapped in brackets so they match literally. For example,
-        ' O'NEIL becomes O''NEIL and 50% becomes 50[%]. Nothing comes back as Nothing.
-        If texto Is Nothing Then Return texto
-        Dim sb As New StringBuilder()
-        For Each c As Char In texto
-            Select Case c
-                Case "'"c
-                    sb.Append("''")
-                Case "["c, "]"c, "*"c, "%"c
-                    sb.Append("[").Append(c).Append("]")
-                Case Else
-                    sb.Append(c)
-            End Select
-        Next
-        Return sb.ToString()
-    End Function
 
     Private Sub TextBox1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox1.TextChanged
         ' filtro del dataview
