@@ -95,13 +95,13 @@ Public Class frmConsultaProveed
             ' Filters use the SQL column aliases CODIGO and PROVEEDOR, so those aliases and this
             ' text must stay in step.
             If Me.ComboBox1.Text = "Código" Then _
-                dv.RowFilter = String.Format("CODIGO LIKE '%{0}%'", TextBox1.Text.Replace("'", "''"))
+                dv.RowFilter = String.Format("CODIGO LIKE '%{0}%'", EscaparFiltro(TextBox1.Text))
 
             If Me.ComboBox1.Text = "Rif" Then _
-                dv.RowFilter = String.Format("NRO_RIF LIKE '%{0}%'", TextBox1.Text.Replace("'", "''"))
+                dv.RowFilter = String.Format("NRO_RIF LIKE '%{0}%'", EscaparFiltro(TextBox1.Text))
 
             If Me.ComboBox1.Text = "Proveedor" Then _
-                dv.RowFilter = String.Format("PROVEEDOR LIKE '%{0}%'", TextBox1.Text.Replace("'", "''"))
+                dv.RowFilter = String.Format("PROVEEDOR LIKE '%{0}%'", EscaparFiltro(TextBox1.Text))
 
         Catch ex As Exception
             MessageBox.Show(Err.Description)
@@ -123,7 +123,7 @@ Public Class frmConsultaProveed
     Private Sub Datalista_DoubleClick(sender As Object, e As EventArgs) Handles Datalista.DoubleClick
         Dim resp As String
         Try
-            resp = System.Convert.ToString(Datalista.SelectedCells.Item(0).Value)
+            resp = System.Convert.ToString(Datalista.SelectedCells.Item(0).OwningRow.Cells(0).Value)
 
             ' FormAct selects which calling screen gets the code; a value not listed here passes
             ' nothing, yet the window still closes.
