@@ -206,7 +206,8 @@ Public Class frmCuadreCaja
             Rs.Close()
         Catch ex As Exception
 
-            MessageBox.Show(Err.Description)
+            If Rs.State = ADODB.ObjectStateEnum.adStateOpen Then Rs.Close()
+            Throw
         End Try
 
 
@@ -390,6 +391,7 @@ Public Class frmCuadreCaja
                 Nomb = Rc.Fields("NOMBRE").Value
 
                 'Verifica que tipo de empleado es
+                PorVDa = 0 : PorAtes = 0 : PorEntr = 0 : PorExam = 0 : PorGeren = 0
                 AbreSql(Rx, "SELECT *FROM CARGOS WHERE COD_CAR = ?", Xcargo)
                 'Totaliza las ventas por tipo de vendedor
                 If Not Rx.EOF Then
@@ -742,7 +744,7 @@ Public Class frmCuadreCaja
             ' Values bind to the "?" marks by position. NC_Siste and Nc_Devol are fixed at '0'
             ' inside the SQL and take no argument, so any change to the column list must shift the
             ' argument list the same way.
-            EjecutaSql("Insert Into CAJA (cod_suc,Fec_Cier,Nom_Suc,Refere,Abonos,Tot_Efec,Tot_Cheq,Tot_Tarj,TOT_DIVI,Tot_VeCr,Tot_Fond,Nc_Cance,NC_Siste,Nc_Reint,Nc_Devol,Nc_Anula,NC_Consu,TOT_RETE,TOT_Depo) Values (?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, '0', ?, '0', ?, ?, ?, ?)", innCod_Suc, FormatDateTime(xFecCierre, DateFormat.ShortDate), innNom_Suc, LitNumero, LitAbonos, TotEfec, TotCheq, TotTarj, totDivi, TotNotCre, TotDep, TotRet, cTot_NC_Reintegro, cTot_NC_Anulacion, cTot_NC_Pendiente, TotVeCr, TotFond)
+            EjecutaSql("Insert Into CAJA (cod_suc,Fec_Cier,Nom_Suc,Refere,Abonos,Tot_Efec,Tot_Cheq,Tot_Tarj,TOT_DIVI,Tot_VeCr,Tot_Fond,Nc_Cance,NC_Siste,Nc_Reint,Nc_Devol,Nc_Anula,NC_Consu,TOT_RETE,TOT_Depo) Values (?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, '0', ?, '0', ?, ?, ?, ?)", innCod_Suc, FormatDateTime(xFecCierre, DateFormat.ShortDate), innNom_Suc, LitNumero, LitAbonos, TotEfec, TotCheq, TotTarj, totDivi, TotVeCr, TotFond, TotNotCre, cTot_NC_Reintegro, cTot_NC_Anulacion, cTot_NC_Pendiente, TotRet, TotDep)
 
         Catch ex As Exception
 
@@ -938,7 +940,8 @@ Public Class frmCuadreCaja
             End If
             Rs.Close()
 
-            ' When the close is blocked, the buttons come back and the work tables are dropped.
+            ' When the close is blocked, the buttons come back and the work tables are dropped and
+            ' created again.
             If Valid_Cier = False Then
 
                 Label3.Text = "Favor Espere... Procesando analisis de día"
@@ -995,10 +998,13 @@ Public Class frmCuadreCaja
                 btImprimir.Enabled = True
                 btSalir.Enabled = True
                 salir()
+                ArchTemp()
 
             End If
         Catch ex As Exception
 
+            btImprimir.Enabled = True
+            btSalir.Enabled = True
             MessageBox.Show(Err.Description)
         End Try
 
