@@ -43,6 +43,7 @@ Public Class frmCuadreDiario
         Catch ex As Exception
 
         End Try
+        If CnOleDB IsNot Nothing Then CnOleDB.Dispose()
     End Sub
 
     Private Sub frmCuadreDiario_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyUp
@@ -210,10 +211,10 @@ Public Class frmCuadreDiario
                         Else
                             xMonDivi = 0
                         End If
-                        If xLiteral.IndexOf("Efectivo") <> -1 Then
+                        If InStr(xLiteral, "Efectivo") > 0 Then
                             xdifedivis = xdifedivis + xMonDivi 'SUMANDO PARA VERIFICAR EL EFECTIVO FISICO EN DIVISA
                         End If
-                        If xLiteral.IndexOf("Gasto") <> -1 Then
+                        If InStr(xLiteral, "Gasto") > 0 Then
                             xdifedivis = xdifedivis + xMonDivi 'SUMANDO PARA VERIFICAR EL EFECTIVO FISICO EN GASTO EN CAJA PEQUEAS
                         End If
                     ElseIf xCodPagoT = "6" Then
@@ -224,7 +225,7 @@ Public Class frmCuadreDiario
                         End If
                     End If
                     xStatus = True
-                    Cn.Execute("INSERT INTO cuadre (fecha,orden,nro_pago,items_pago,items_venta,referencia,cod_pago,mon_pago) VALUES ('" & xFecCierre & "','" & xNroDocu & "','" & xNroPago & "','" & SqlTexto(xLiteral) & "','" & SqlTexto(xItem_Venta) & "','" & SqlTexto(xNota_Cons) & "'," & xCodPagoT & ", " & xMonPagsT & ")")
+                    Cn.Execute("INSERT INTO cuadre (fecha,orden,nro_pago,items_pago,items_venta,referencia,cod_pago,mon_pago) VALUES ('" & xFecCierre & "','" & xNroDocu & "','" & xNroPago & "','" & SqlTexto(xLiteral) & "','" & SqlTexto(xItem_Venta) & "','" & SqlTexto(xNota_Cons) & "','" & SqlTexto(xCodPagoT) & "', " & xMonPagsT.ToString(System.Globalization.CultureInfo.InvariantCulture) & ")")
                     .MoveNext()
                 Loop
                 .Close()
@@ -466,7 +467,7 @@ Public Class frmCuadreDiario
                 .Close()
             End With
         Catch ex As Exception
-
+            MessageBox.Show(Err.Description)
         End Try
     End Sub
 
@@ -488,7 +489,7 @@ Public Class frmCuadreDiario
                 .Close()
             End With
         Catch ex As Exception
-
+            MessageBox.Show(Err.Description)
         End Try
     End Sub
 
@@ -789,7 +790,7 @@ Public Class frmCuadreDiario
                 End If
                 CodBanco = xCodBanco
             End If
-            Cn.Execute("UPDATE PAGOS SET MON_PAGO = '" & MonPago & "', COD_PAGO = '" & xCodPago & "', LITERAL = '" & SqlTexto(Item_Pago) & "', NRO_CHEQ = '" & SqlTexto(NroCheq) & "', NRO_TARJ = '" & SqlTexto(Nro_Tajeta) & "', COD_BANCO = '" & SqlTexto(xCodBanco) & "', NOTA_CONS = '" & SqlTexto(RefCochu) & "' WHERE FEC_PAGO = '" & xFecCierre & "' and  NRO_DOCU = '" & NroDoc & "' and NRO_PAGO = '" & NroPag & "'")
+            Cn.Execute("UPDATE PAGOS SET MON_PAGO = '" & MonPago & "', COD_PAGO = '" & xCodPago & "', LITERAL = '" & SqlTexto(Item_Pago) & "', NRO_CHEQ = '" & SqlTexto(NroCheq) & "', NRO_TARJ = '" & SqlTexto(Nro_Tajeta) & "', COD_BANCO = '" & SqlTexto(CodBanco) & "', NOTA_CONS = '" & SqlTexto(RefCochu) & "' WHERE FEC_PAGO = '" & xFecCierre & "' and  NRO_DOCU = '" & NroDoc & "' and NRO_PAGO = '" & NroPag & "'")
             Call Mostrar()
             Call Limpiar()
         Catch
