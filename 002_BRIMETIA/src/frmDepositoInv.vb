@@ -90,7 +90,7 @@ Public Class frmDepositoInv
 
 #Region "Campos de filtrado"
     Private Sub cmbAlmacen_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbAlmacen.SelectedIndexChanged
-        Dim iCodDeposito As Integer
+        Dim iCodDeposito As String = "0"
 
         With Rx
             .Open("SELECT *FROM NOM_CATE WHERE COD_USO = '08' AND  DESCRIPCIO = '" & Replace(Me.cmbAlmacen.Text, "'", "''") & "'", Cn)
@@ -100,16 +100,15 @@ Public Class frmDepositoInv
             End If
             .Close()
         End With
-        ' If no category row matches, iCodDeposito stays 0. The double-sided LIKE matches any code
-        ' containing the digits, so 1 also matches 10 and 21.
-        dv.RowFilter = String.Format("COD_ALMACEN LIKE '%{0}%'", iCodDeposito)
+        ' If no category row matches, iCodDeposito stays 0. Only the exact depot code matches.
+        dv.RowFilter = String.Format("COD_ALMACEN = '{0}'", iCodDeposito)
     End Sub
 
     Private Sub TextBox1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox1.TextChanged
         ' These texts must match the ComboBox1 items exactly. Each assignment replaces the whole
         ' RowFilter, including the depot filter.
-        If ComboBox1.Text = "Código producto" Then dv.RowFilter = String.Format("COD_ARTI LIKE '%{0}%'", Replace(TextBox1.Text, "'", "''"))
-        If ComboBox1.Text = "Descripción de producto" Then dv.RowFilter = String.Format("DES_ARTI LIKE '%{0}%'", Replace(TextBox1.Text, "'", "''"))
+        If ComboBox1.Text = "Código producto" Then dv.RowFilter = String.Format("COD_ARTI LIKE '%{0}%'", EscaparFiltro(TextBox1.Text))
+        If ComboBox1.Text = "Descripción de producto" Then dv.RowFilter = String.Format("DES_ARTI LIKE '%{0}%'", EscaparFiltro(TextBox1.Text))
     End Sub
 #End Region
 
@@ -162,6 +161,7 @@ Public Class frmDepositoInv
                 Call Limpiar()
             End If
         Catch ex As Exception
+            If Rs.State <> 0 Then Rs.Close()
             MessageBox.Show(Err.Description)
         End Try
     End Sub
