@@ -91,7 +91,7 @@ Public Class frmDepurarArchivos
             Do While Not rs.EOF
                 Nro_Doc = rs.Fields("Nro_Orden").Value
                 rx.Open("Select NRO_ORDEN, FEC_ORDEN from SUORD Where NRO_ORDEN = '" & Nro_Doc & "'", cn)
-                If Not rx.EOF Then Fecha = rx.Fields("Fec_Orden").Value
+                If Not rx.EOF Then Fecha = rx.Fields("Fec_Orden").Value Else Fecha = Nothing
                 rx.Close()
                 rx.Open("Select FEC_CAMBIO, DIVISOR, ID from TASACAM Where FEC_CAMBIO = '" & Fecha & "' order by ID desc", cn)
                 If Not rx.EOF Then TASA_STOC = rx.Fields("Divisor").Value
@@ -129,6 +129,7 @@ Public Class frmDepurarArchivos
                 If Not IsDBNull(rs.Fields("Abo_Ven4").Value) Then Abo4 = rs.Fields("Abo_Ven4").Value Else Abo4 = 0
                 If Not IsDBNull(rs.Fields("Abo_Ven5").Value) Then Abo5 = rs.Fields("Abo_Ven5").Value Else Abo5 = 0
 
+                TIPO_DIVI = Nothing : TIPODIVI = Nothing
                 rx.Open("Select TIPO_DIVI, NRO_ORDEN, TASA_CAMB From SUORD_1 Where Nro_ORDEN = '" & Nro_Doc & "'", cn)
                 If Not rx.EOF Then
                     If Not IsDBNull(rx.Fields("TIPO_DIVI").Value) Then TIPO_DIVI = rx.Fields("TIPO_DIVI").Value Else TIPO_DIVI = Nothing
@@ -190,11 +191,11 @@ Public Class frmDepurarArchivos
                     If TIPO_DIVI = "x" Then
                         If Cod_Pago = 4 Then
                             rc.Open("Select CODIGO, MONEDA_LOCAL, MONEDA_PREDO From SUMON Where MONEDA_PREDO = 'x'", cn)
-                            If Not IsDBNull(rc.Fields("Codigo").Value) Then TIPODIVI = rc.Fields("Codigo").Value
+                            If Not rc.EOF AndAlso Not IsDBNull(rc.Fields("Codigo").Value) Then TIPODIVI = rc.Fields("Codigo").Value
                             rc.Close()
                             Fecha = rx.Fields("Fec_Pago").Value
                             rc.Open("Select *From TASACAM Where MONEDA_DE = '" & TIPODIVI & "' and FEC_CAMBIO <= '" & Fecha & "' order by ID desc", cn)
-                            If Not rc.EOF Then If Not IsDBNull(rc.Fields("Divisor").Value) Then Con_dolar = rc.Fields("Divisor").Value Else Con_dolar = 0
+                            If Not rc.EOF AndAlso Not IsDBNull(rc.Fields("Divisor").Value) Then Con_dolar = rc.Fields("Divisor").Value Else Con_dolar = 0
                             rc.Close()
                             TOT = TOT + (rx.Fields("Mon_Pago").Value * Con_dolar)
                         Else
@@ -207,7 +208,7 @@ Public Class frmDepurarArchivos
                         If Cod_Pago = 4 Then
                             TOT = TOT + (rx.Fields("Mon_Pago").Value)
                         Else
-                            If rx.Fields("Cod_Pago").Value <> "5" Then TOT = TOT + (rx.Fields("Mon_Pago").Value / TASA_STOC)
+                            If rx.Fields("Cod_Pago").Value <> "5" AndAlso TASA_STOC <> 0 Then TOT = TOT + (rx.Fields("Mon_Pago").Value / TASA_STOC)
                         End If
                     End If
 
@@ -245,6 +246,10 @@ Public Class frmDepurarArchivos
             ' Any error ends the recalculation for the remaining orders, but the table drops below
             ' still run.
             MessageBox.Show(Err.Description)
+            If rc.State <> 0 Then rc.Close()
+            If rx.State <> 0 Then rx.Close()
+            If Rs.State <> 0 Then Rs.Close()
+            If ProgressBar1.Maximum < ProgressBar1.Value + 47 Then ProgressBar1.Maximum = ProgressBar1.Value + 47
         End Try
 
         Try
