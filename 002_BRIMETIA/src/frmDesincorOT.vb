@@ -37,7 +37,10 @@ Public Class frmDesincorOT
         Dim rst As ADODB.Recordset
         Dim Cant_dev, CantVtaDisp, Cant_Rese As Double
         Dim StatusR As String = Nothing
+        Dim EnTrans As Boolean = False
         Try
+            Cn.BeginTrans()
+            EnTrans = True
             'Reintegro de inventario para solo pedido
             rst = Rs
             rst.Open("Select *From VENHIS Where Nro_Fac = '" & Ult_Fac & "' AND nro_doc = '" & Convert.ToDouble(Text1.Text) & "' and transac = '" & 211 & "'", Cn, ADODB.CursorTypeEnum.adOpenUnspecified, ADODB.LockTypeEnum.adLockUnspecified, ADODB.CommandTypeEnum.adCmdUnspecified)
@@ -48,6 +51,18 @@ Public Class frmDesincorOT
             End If
             rst.Close()
             rst = Nothing
+            If Procede = True Then
+                rst = Rs
+                rst.Open("Select *From SUORD where Nro_Orden = '" & SqlTexto(Text1.Text) & "'", Cn)
+                If rst.EOF = False Then
+                    If Not IsDBNull(rst.Fields("NotaCred").Value) AndAlso rst.Fields("NotaCred").Value = "D" Then
+                        MsgBox("Orden Desincorporado con Anterioridad", MsgBoxStyle.Information)
+                        Procede = False
+                    End If
+                End If
+                rst.Close()
+                rst = Nothing
+            End If
             ' Una vez reintegrado el material se verifica los pagos efectuados.
             If Procede = True Then
                 rst = Rs
@@ -146,9 +161,13 @@ Public Class frmDesincorOT
                     MsgBox("Pedido desincorporado satisfactoriamente, para emitir factura diríjase a cuenta por cobrar y busque el pedido por estado de cuenta", MsgBoxStyle.Information)
                 End If
             End If
+            Cn.CommitTrans()
+            EnTrans = False
         Catch ex As Exception
-            ' Statements already executed before an exception stay applied. Nothing here rolls
-            ' them back.
+            ' Statements already executed before an exception are rolled back, and the slip is
+            ' not printed.
+            If EnTrans Then Cn.RollbackTrans()
+            Procede = False
             MessageBox.Show(Err.Description)
         End Try
     End Sub
@@ -161,7 +180,10 @@ Public Class frmDesincorOT
         Dim ElProDev, descriptor As String
         Dim rst, rs1, rs2 As ADODB.Recordset
         Dim Cant_dev, CantVtaDisp, Cant_Rese As Double
+        Dim EnTrans As Boolean = False
         Try
+            Cn.BeginTrans()
+            EnTrans = True
             rst = Rs
             rst.Open("Select *From SUORD where Nro_Orden = '" & SqlTexto(Text1.Text) & "'", Cn)
             If rst.EOF = False Then
@@ -222,7 +244,11 @@ Public Class frmDesincorOT
                 MsgBox("Orden desincorporada satisfactoriamente")
                 Cn.Execute("INSERT INTO AUDITORIA (PROCESO,ACCION,TIPO,NRO_TRANSACCION,NRO_VENTA,NRO_FACTURA,MONTO,IMPUESTO,TOTAL,FEC_ING,HOR_ING,USUARIO) VALUES ('" & Me.Text & "','REGISTRO ACTUALIZADO','Devolución Orden','" & SqlTexto(Text1.Text) & "','" & SqlTexto(Text1.Text) & "',null,'" & txtneto7.Text & "','" & txtneto5.Text & "','" & txtneto6.Text & "', '" & Today.ToShortDateString & "', '" & TimeOfDay.ToString("HH:mm:ss") & "', '" & SqlTexto(innCod_Usu) & "-" & SqlTexto(innNom_Usu) & "')")
             End If
+            Cn.CommitTrans()
+            EnTrans = False
         Catch ex As Exception
+            If EnTrans Then Cn.RollbackTrans()
+            Procede = False
             MessageBox.Show(Err.Description)
         End Try
     End Sub
@@ -426,7 +452,14 @@ Public Class frmDesincorOT
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         'Desincorpora e imprime el comprobante
         Procede = True
-        ' Unlike btAceptar, no OPCTPODOC check is made before running the reversal.
+        ' As in btAceptar, the OPCTPODOC check is made before running the reversal.
+        If OPC_DEV = 3 AndAlso OPCTPODOC = 1 Then
+            MsgBox("Pedido sin nota de cliente, genere desincorporación", MsgBoxStyle.Information)
+            Exit Sub
+        ElseIf OPC_DEV = 4 AndAlso OPCTPODOC = 2 Then
+            MsgBox("Pedido no puede ser desincorporado, posee factura", MsgBoxStyle.Information)
+            Exit Sub
+        End If
         If OPC_DEV = 3 Then Actualiza_NE() Else If OPC_DEV = 4 Then Actualiza()
         If Procede Then
             With rpDesincorpora

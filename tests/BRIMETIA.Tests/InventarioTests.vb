@@ -200,4 +200,24 @@ Public Class InventarioTests
         Assert.Equal({"Ajuste Culminado Satisfactoramente"}, Cajas.Textos)
         Assert.Equal(2.0, CDbl(Valor("SELECT CAN_RESE FROM PRODUCTO WHERE COD_ARTI = '0000002'")))
     End Sub
+
+    <Fact>
+    Public Sub DevNotaEntrega_NoDesincorporaDosVecesLaMismaOrden()
+        NuevaEmpresa()
+        Dim menu = Entrar(Cajas)
+        Ejecutar("INSERT INTO PRODUCTO (COD_ARTI, TIPO_PRO, DES_ARTI, PVP_ARTI, INVENTARIO, CAN_EXIS, CAN_RESE) VALUES ('0000001', 1, 'LENTE DE SOL', 100, 'I', 10, 0)",
+                 "INSERT INTO SUORD (COD_SUC, NRO_ORDEN, FEC_ORDEN, NOM_CLIE, CEDULA, MON_VEN, DES_VEN, SALDO, STATUS_VTAS, NRO_FACT, FEC_FACT) VALUES ('001', 1, GETDATE(), 'ANA PEREZ', 'V12345678', 116, 0, 0, 'C', 5, GETDATE())",
+                 "INSERT INTO SUORD_1 (COD_SUC, NRO_ORDEN, COD_ARTI, CAN_ARTI, PVP_ARTI, P_IMPUESTO, B_IMPUESTO, B_DESC, PVP_BRUTO, PVP_NETO, DES_ARTI) VALUES ('001', 1, '0000001', 1, 100, 16, 16, 0, 100, 116, 'LENTE DE SOL')",
+                 "INSERT INTO PAGOS (COD_SUC, TIPO_VENTA, NRO_DOCU, NRO_PAGO, MONT_VENTA, MON_PAGO, SALDO, TIPO_PAGO, FEC_PAGO, COD_PAGO) VALUES ('001', 'OT', 1, 1, 116, 116, 0, 'E', GETDATE(), '01')")
+        For vez = 1 To 2
+            Clic(menu.rbtDesincNE)
+            Dim d = BRIMETIA.My.MyProject.Forms.frmDesincorOT
+            Escribir(d.Text1, "1")
+            d.btAceptar.PerformClick()
+            MsgBoxes.Pump()
+        Next
+        Assert.Equal({"Pedido desincorporado satisfactoriamente", "Orden Desincorporado con Anterioridad"}, Cajas.Textos)
+        Assert.Equal(11.0, CDbl(Valor("SELECT CAN_EXIS FROM PRODUCTO")))
+        Assert.Equal(2, CInt(Valor("SELECT COUNT(*) FROM PAGOS")))
+    End Sub
 End Class
