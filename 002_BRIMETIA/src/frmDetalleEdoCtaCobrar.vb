@@ -95,9 +95,8 @@ Public Class frmDetalleEdoCtaCobrar
                     Rf.Open("SELECT NRO_FAC, TIPO_DIVI, TASA_CAMB FROM SUFAC_1 WHERE NRO_FAC = '" & Factura & "'", Cn)
                     If Not Rf.EOF Then
                         If Not IsDBNull(Rf.Fields("TIPO_DIVI").Value) Then
-                            ' When no SUFAC_1 row matches, CODDIVI and tasac keep the values from
-                            ' the previous row processed. Every currency lookup below behaves the
-                            ' same way.
+                            ' When no SUFAC_1 row matches, CODDIVI falls back to VEB and tasac to
+                            ' 0. The other currency lookups below do the same.
                             CODDIVI = Rf.Fields("TIPO_DIVI").Value
                         Else
                             ' A NULL currency code falls back to VEB, and a NULL rate falls back
@@ -109,6 +108,9 @@ Public Class frmDetalleEdoCtaCobrar
                         Else
                             tasac = 0
                         End If
+                    Else
+                        CODDIVI = "VEB"
+                        tasac = 0
                     End If
                     Rf.Close()
                     Rf = Nothing
@@ -169,6 +171,9 @@ Public Class frmDetalleEdoCtaCobrar
                         Else
                             tasac = 0
                         End If
+                    Else
+                        CODDIVI = "VEB"
+                        tasac = 0
                     End If
                     Rt.Close()
                     Rt = Nothing
@@ -246,6 +251,9 @@ Public Class frmDetalleEdoCtaCobrar
                     Else
                         tasac = 0
                     End If
+                Else
+                    CODDIVI = "VEB"
+                    tasac = 0
                 End If
                 Ro_crc.Close()
                 Ro_crc = Nothing
@@ -312,6 +320,9 @@ Public Class frmDetalleEdoCtaCobrar
                     Else
                         tasac = 0
                     End If
+                Else
+                    CODDIVI = "VEB"
+                    tasac = 0
                 End If
                 Ro_Rd.Close()
                 Ro_Rd = Nothing
@@ -333,10 +344,9 @@ Public Class frmDetalleEdoCtaCobrar
 
 
                 Dim Ro_det As ADODB.Recordset = Rx
-                ' Matches on NRO_DOCU alone, so a pending payment of any customer or sale type
-                ' with this number hides the order. This keeps orders already listed as PP rows
-                ' from showing twice.
-                Ro_det.Open("Select FEC_PAGO, NRO_DOCU FROM PAGOS Where FEC_PAGO Is Null and NRO_DOCU = '" & numOrden & "'", Cn)
+                ' Matches this customer's pending OT payments with this number, which hide the
+                ' order. This keeps orders already listed as PP rows from showing twice.
+                Ro_det.Open("Select FEC_PAGO, NRO_DOCU FROM PAGOS Where FEC_PAGO Is Null and NRO_DOCU = '" & numOrden & "' and TIPO_VENTA = 'OT' and Ced_Clie = '" & SqlTexto(ced_Clie) & "'", Cn)
                 If Ro_det.EOF = True Then
                     Blnpgs = True
                 ElseIf Not Ro_det.EOF Then
@@ -401,6 +411,9 @@ Public Class frmDetalleEdoCtaCobrar
                             Else
                                 tasac = 0
                             End If
+                        Else
+                            CODDIVI = "VEB"
+                            tasac = 0
                         End If
                         Ro_Rd.Close()
                         Ro_Rd = Nothing
@@ -457,6 +470,8 @@ Public Class frmDetalleEdoCtaCobrar
         Catch ex As Exception
             ' An error anywhere stops the load at that point. The total labels are written only at
             ' the end, so they keep their earlier values.
+            If (Rs.State And ADODB.ObjectStateEnum.adStateOpen) <> 0 Then Rs.Close()
+            If (Rx.State And ADODB.ObjectStateEnum.adStateOpen) <> 0 Then Rx.Close()
             MessageBox.Show(Err.Description)
         End Try
     End Sub

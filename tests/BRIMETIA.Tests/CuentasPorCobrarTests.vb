@@ -55,6 +55,28 @@ Public Class CuentasPorCobrarTests
         Assert.Single(Cajas.Textos)
     End Sub
 
+    ''' <summary>
+    ''' Estado de Cuenta's detail of the customer lists the pending order, though another customer's invoice with
+    ''' the same number has a pending payment, and keeps it for the printout.
+    ''' </summary>
+    <Fact>
+    Public Sub DetalleEdoCta_ListaElPedidoPendiente()
+        Dim menu = Pedido()
+        Ejecutar("INSERT INTO DATOCLIE (CODIGO, CED_CLIE, NOMB_CLIE, APEL_CLIE, TELE_HAB, TIPO_CLIE) VALUES ('000000001', 'V12345678', 'ANA', 'PEREZ', '0212', 'N')",
+                 "INSERT INTO PAGOS (COD_SUC, TIPO_VENTA, NRO_DOCU, NRO_PAGO, MON_PAGO, CED_CLIE) VALUES ('001', 'VD', 1, 1, 50, 'V87654321')")
+        Clic(menu.rbtEdoCta)
+        Dim estado = BRIMETIA.My.MyProject.Forms.frmEdoCtaCobrar
+        estado.cmbTransaccion.Text = "Ordenes Pendiente por Facturas"
+        Dim celda = estado.Datalista.GetCellDisplayRectangle(2, 0, False)
+        Evento(estado.Datalista, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, celda.X + 5, celda.Y + 5, 0))
+        Evento(estado.Datalista, "OnMouseUp", New MouseEventArgs(MouseButtons.Left, 1, celda.X + 5, celda.Y + 5, 0))
+        estado.btEdoCta.PerformClick()
+        Dim detalle = BRIMETIA.My.MyProject.Forms.frmDetalleEdoCtaCobrar
+        Assert.Empty(Cajas.Textos)
+        Assert.Equal({"1", "OT", "OP"}, {0, 1, 2}.Select(Function(i) CStr(detalle.DataGridView1(i, 0).Value)))
+        Assert.Equal(116.0, CDbl(Valor("SELECT SALDO FROM S081122 WHERE NRO_DOCU = 1")))
+    End Sub
+
     ''' <summary>Dev. Pedidos: the order number and Enter list its line; Aceptar records it and frees its reservation.</summary>
     <Fact>
     Public Sub DevPedidos_ListaYDesincorporaElPedido()
