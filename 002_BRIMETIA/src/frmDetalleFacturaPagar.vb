@@ -192,6 +192,11 @@ Public Class frmDetalleFacturaPagar
                                                     "AND CONTROL = ? Order BY COD_ARTI asc"
                 End If
 
+                If strSQL Is Nothing Then
+                    CalTotaliza()
+                    Exit Sub
+                End If
+
                 ' OleDb parameters are positional, so the names are ignored and the order must
                 ' match the "?" placeholders.
                 Dim dataadapter = New OleDbDataAdapter(strSQL, CnOleDB)
