@@ -104,7 +104,11 @@ Public Class frmDetallePagos
                 'Capturo el tipo de venta que se va a imprimir
                 If Not IsDBNull(Re.Fields("TIPO_VENTA").Value) Then Tpo_Vta = Re.Fields("TIPO_VENTA").Value
                 'Conversion de moneda para la impresion del reporte------------------------
-                FechaAjusDolar = FormatDateTime(Re.Fields("FEC_PAGO").Value, DateFormat.ShortDate)
+                If Not IsDBNull(Re.Fields("FEC_PAGO").Value) Then
+                    FechaAjusDolar = FormatDateTime(Re.Fields("FEC_PAGO").Value, DateFormat.ShortDate)
+                Else
+                    FechaAjusDolar = Today
+                End If
                 PorID = Re.Fields("NRO_PAGO").Value
                 ' Each payment starts from zero, so the rate read from the detail line is not used
                 ' here.
