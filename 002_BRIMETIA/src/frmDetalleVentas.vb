@@ -348,7 +348,9 @@ Public Class frmDetalleVentas
                     End If
 
 
-                    Bus_Ent = .Fields!COD_EMP.Value
+                    If Not IsDBNull(.Fields!COD_EMP.Value) Then
+                        Bus_Ent = .Fields!COD_EMP.Value
+                    End If
 
                     If Globalvariables.Tpo_Vta = "VD" Then
                         xValFac = True
@@ -423,9 +425,8 @@ Public Class frmDetalleVentas
                     End If
 
                     Do While Not .EOF
-                        mDivHis += .Fields!Mon_Pago.Value
+                        mDivHis += .Fields!Mon_Pago.Value * TasaCambio
                         mBsHis += .Fields!Mon_Pago.Value
-                        mDivHis = mDivHis * TasaCambio
                         mDivHis = CType(FormatNumber(mDivHis, 2), Double)
 
                         .MoveNext()
@@ -453,6 +454,9 @@ Public Class frmDetalleVentas
         Catch ex As Exception
             ' Any error stops the load at that point and leaves the screen partly filled.
             MessageBox.Show(Err.Description)
+            If ConexionesBD.Rs.State = ObjectStateEnum.adStateOpen Then ConexionesBD.Rs.Close()
+            If ConexionesBD.Rx.State = ObjectStateEnum.adStateOpen Then ConexionesBD.Rx.Close()
+            If ConexionesBD.Rc.State = ObjectStateEnum.adStateOpen Then ConexionesBD.Rc.Close()
         End Try
     End Sub
     ''' <summary>
@@ -497,6 +501,7 @@ Public Class frmDetalleVentas
         Dim mIGTF As Double
         Dim mIGTFDolar As Double
         Dim xImpuestoIGTF As Double
+        Dim xBsPago As Double = mBsHis
 
         ' Reprint rights come from REIMORD in ACCESO. Only "O" allows it; a user with no row is
         ' refused.
@@ -522,7 +527,9 @@ Public Class frmDetalleVentas
                 End With
                 If mDivHis <> 0 Then
                     mIGTF = mDivHis * xImpuestoIGTF / 100
+                    mIGTFDolar = mBsHis * xImpuestoIGTF / 100
                     mIGTF = CType(FormatNumber(mIGTF, 2), Double)
+                    mIGTFDolar = CType(FormatNumber(mIGTFDolar, 2), Double)
                 End If
             End If
             '20-10-2021
@@ -531,7 +538,7 @@ Public Class frmDetalleVentas
                 ' For the local currency the amounts are scaled by the shown rate, and lbltasa
                 ' must hold a number. A rate of 0 turns them into 0.
                 mIGTFDolar = mIGTFDolar * Convert.ToDouble(lbltasa.Text)
-                mBsHis = mBsHis * Convert.ToDouble(lbltasa.Text)
+                xBsPago = xBsPago * Convert.ToDouble(lbltasa.Text)
             End If
 
             ' CON_PAGO 1 prints the delivery note whatever the print mode.
@@ -563,7 +570,7 @@ Public Class frmDetalleVentas
                     If Globalvariables.Tpo_Vta = "OT" And xValFac Then
                         Dim rp As rpFactura_SerieOT = My.Forms.rpFactura_SerieOT
                         rp.txtPagoIGTF.Text = FormatNumber(mDivHis, 2)
-                        rp.txtPagoIGTFDolar.Text = FormatNumber(mBsHis, 2)
+                        rp.txtPagoIGTFDolar.Text = FormatNumber(xBsPago, 2)
                         rp.txtTasa.Text = Convert.ToDouble(lbltasa.Text)
                         rp.txtDscto.Text = FormatNumber(xDscto, 2)
                         rp.txtExen.Text = FormatNumber(xExent, 2)
@@ -592,7 +599,7 @@ Public Class frmDetalleVentas
                             'Rutina de archivo plano
                         Else
                             ' The port comes from the global settings. CloseFpCtrl is reached
-                            ' after any open attempt unless an exception is raised.
+                            ' after any open attempt, also when an exception is raised.
                             Respuesta = Impresora.OpenFpCtrl(Globalvariables.ConexionP)               ' Se inicia la comunicación con la impresora.
                             If Respuesta Then 'Conexión realizada con Exito
                                 Respuesta = Impresora.CheckFPrinter()        ' Chequeo de impresora
@@ -613,7 +620,8 @@ Public Class frmDetalleVentas
                         End If
 
                     Catch ex As Exception
-
+                        MsgBox(ex.Message, MsgBoxStyle.Critical)
+                        Impresora.CloseFpCtrl()
                     End Try
                 End If
             End If
@@ -665,6 +673,7 @@ Public Class frmDetalleVentas
 
         '20-10-2021
         Dim xImpuestoIGTF As Double
+        Dim xBsPago As Double = mBsHis
 
 
         ' Here IGTF is worked out before the access check, and both amounts are rounded to 2
@@ -689,7 +698,7 @@ Public Class frmDetalleVentas
 
         If xMonedaLocal = "x" Then
             mIGTFDolar = mIGTFDolar * Convert.ToDouble(lbltasa.Text)
-            mBsHis = mBsHis * Convert.ToDouble(lbltasa.Text)
+            xBsPago = xBsPago * Convert.ToDouble(lbltasa.Text)
         End If
 
 
@@ -719,7 +728,7 @@ Public Class frmDetalleVentas
                 Dim rp As rpNotaCreOT = My.Forms.rpNotaCreOT
 
                 rp.txtPagoIGTF.Text = FormatNumber(mDivHis, 2)                '20-10-2021
-                rp.txtPagoIGTFDolar.Text = FormatNumber(mBsHis, 2)           '20-10-2021
+                rp.txtPagoIGTFDolar.Text = FormatNumber(xBsPago, 2)           '20-10-2021
 
                 rp.txtCodSuc.Text = Globalvariables.innCod_Suc
                 rp.txtTasa.Text = Convert.ToDouble(lbltasa.Text)
