@@ -156,6 +156,9 @@ Partial Public Class frmDevVtas
                         Else
                             cell = DataGridView1.Rows(rowIndex + 1).Cells(0)
                         End If
+                        If cell.Visible Then
+                            DataGridView1.CurrentCell = cell
+                        End If
 
                     ElseIf colIndex = 0 Then
                     ElseIf colIndex = 3 Then
@@ -442,6 +445,7 @@ Partial Public Class frmDevVtas
                     End If
                 End While
                 sArchivo.Close()
+                Nro_Cf_Tmp = Mid(Text8.Text, 34, 4)
             Catch ex As Exception
                 MsgBox("Se presento un problema al leer el archivo: " & ex.Message, MsgBoxStyle.Critical, "")
             End Try
