@@ -9,10 +9,9 @@ Partial Public Class frmDevVtas
                     Dim _Cod, _Desc As String
                     Dim _Cant As Double
                     Dim _Monto As Double
-                    ' Declared inside the loop without an initializer, so VB keeps its value
-                    ' between iterations. If no matching line is found, the check uses the
-                    ' previous ticked row's quantity, or 0 on the first.
-                    Dim Busca_Existencia_Art As Double
+                    ' Declared inside the loop and reset to 0 on each row. If no matching line
+                    ' is found, the check uses 0.
+                    Dim Busca_Existencia_Art As Double = 0
 
                     _Cod = Convert.ToString(fila.Cells(1).Value)
                     _Desc = fila.Cells(2).Value
@@ -71,7 +70,8 @@ Partial Public Class frmDevVtas
                 End If
             Next
         Catch ex As Exception
-            ' On an exception, Sw is returned as it stood at that moment.
+            ' On an exception, False is returned.
+            Sw = False
             MessageBox.Show(Err.Description)
         End Try
         Return Sw
@@ -197,10 +197,10 @@ Partial Public Class frmDevVtas
 
             Dim Rs_1 As ADODB.Recordset
             Rs_1 = ConexionesBD.Rs
-            Rs_1.Open("Select *From Sunoc where Nro_Fac = '" + Text1.Text.Replace("'", "''") + "'", Cn, ADODB.CursorTypeEnum.adOpenUnspecified, ADODB.LockTypeEnum.adLockUnspecified)
+            Rs_1.Open("Select *From Sunoc where Nro_Nota = '" & Ult_Cred & "' and Nro_Fac = '" + Text1.Text.Replace("'", "''") + "'", Cn, ADODB.CursorTypeEnum.adOpenUnspecified, ADODB.LockTypeEnum.adLockUnspecified)
             If Not Rs_1.EOF Then
-                ' Uses the first Sunoc row whose Nro_Fac equals Text1, not one keyed by the note
-                ' number, and stamps its motive and employees on every history row of this note.
+                ' Uses the Sunoc row of this note number whose Nro_Fac equals Text1, and stamps
+                ' its motive and employees on every history row of this note.
                 Cn.Execute("Update VENHIS set Motivo = '" & Texto_Sql(Rs_1.Fields("Cod_motivo").Value) & "', Cod_emp = '" & Texto_Sql(Rs_1.Fields("Cod_Emp").Value) & "', Cod_emp2 = '" & Texto_Sql(Rs_1.Fields("Cod_Emp2").Value) & "', Cod_Opt = '" & Texto_Sql(Rs_1.Fields("Cod_Opt").Value) & "', Cedula = '" & Text3.Text.Replace("'", "''") & "', Nom_Clie = '" & Text2.Text.Replace("'", "''") & "' where Nro_Doc = '" & Ult_Cred & "' and Nro_fac = '" & Ult_Fac & "'")
             End If
             Rs_1.Close()
