@@ -108,7 +108,9 @@ Partial Public Class frmDevVtas
                 Else
                     Act_InvVa = False
                 End If
-                Text4.Text = Rs.Fields("Fec_Fact").Value
+                If IsDBNull(Rs.Fields("Fec_Fact").Value) = False Then
+                    Text4.Text = Rs.Fields("Fec_Fact").Value
+                End If
                 Text1.Enabled = False
             ElseIf Rs.EOF = True Then
                 If Valic_Fac = False Then
@@ -276,6 +278,7 @@ Partial Public Class frmDevVtas
                 Exit Sub
             End If
         Catch ex As Exception
+            If Rs.State <> 0 Then Rs.Close()
             MessageBox.Show(Err.Description)
         End Try
     End Sub
@@ -304,7 +307,7 @@ Partial Public Class frmDevVtas
                 If IsDBNull(Rx.Fields("Direcc2").Value) = False Then
                     Direccion = Rx.Fields("Direcc1").Value & Space(1) + Rx.Fields("Direcc2").Value
                 Else
-                    Direccion = Rx.Fields("Direcc1").Value
+                    Direccion = Rx.Fields("Direcc1").Value & ""
                 End If
             End If
             Rx.Close()
@@ -326,6 +329,7 @@ Partial Public Class frmDevVtas
             End If
             Rx.Close()
         Catch ex As Exception
+            If Rx.State <> 0 Then Rx.Close()
             MessageBox.Show(Err.Description)
         End Try
 
