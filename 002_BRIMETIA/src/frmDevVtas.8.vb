@@ -233,14 +233,14 @@ Partial Public Class frmDevVtas
                 If FormatNumber(BaseIGTF, 0) = FormatNumber(Convert.ToDouble(txtneto6.Text), 0) Then
                     BaseIGTF = FormatNumber(BaseIGTF, 2)
                     dllBaseIGTF = FormatNumber(BaseIGTF, 2)
-                    BaseIGTF = Convert.ToString(BaseIGTF) * 100
+                    BaseIGTF = CLng(Convert.ToString(BaseIGTF) * 100)
                     miarch.WriteLine("E|U|")
                     miarch.WriteLine(BaseIGTF)
                 Else
                     BaseIGTF = FormatNumber(BaseIGTF, 2)
                     dllBaseIGTF = FormatNumber(BaseIGTF, 2)
-                    BaseIGTF = Convert.ToString(BaseIGTF) * 100
-                    miarch.WriteLine("E|B|" & BaseIGTF)
+                    BaseIGTF = CLng(Convert.ToString(BaseIGTF) * 100)
+                    miarch.WriteLine("E|B|")
                     miarch.WriteLine(BaseIGTF)
                 End If
             ElseIf sPagosDiv = 0 Then
