@@ -137,9 +137,9 @@ Partial Public Class frmDevVtas
 
 
                                 ' FormatNumber rounds and returns text, which is converted back to
-                                ' Double. Quantity keeps no decimals and price keeps two, so
+                                ' Double. Quantity keeps three decimals and price keeps two, so
                                 ' 10.456 becomes 10.46.
-                                cantidad = FormatNumber(cantidad, 0, , ,)
+                                cantidad = FormatNumber(cantidad, 3, , ,)
                                 precio = FormatNumber(precio, 2, , ,)
                                 xpre = precio
                                 xCan = cantidad
@@ -156,7 +156,7 @@ Partial Public Class frmDevVtas
                                     ' Price is sent in hundredths and left-padded to 10 digits for
                                     ' Ver_1 and Ver_3, so 12.5 becomes 1250 and then "0000001250".
                                     ' A value already longer than 10 digits is sent unpadded.
-                                    pre = Convert.ToString(xpre) * 100                  ' CONVIERTE EL DECIMAL
+                                    pre = Convert.ToString(CLng(CDbl(xpre) * 100))                  ' CONVIERTE EL DECIMAL
 
                                     If Len(pre) = 10 Then                       'PARA COMPLETAR CON 0 HASTA 10 DIGITOS
                                         pre = pre
@@ -199,7 +199,7 @@ Partial Public Class frmDevVtas
                                     End If
 
                                     ' CANTIDAD
-                                    cant = Convert.ToString(xCan) * 1000
+                                    cant = Convert.ToString(CLng(CDbl(xCan) * 1000))
 
                                     If Len(cant) = 8 Then                       'PARA COMPLETAR CON 0 HASTA 8 DIGITOS
                                         cant = cant
@@ -237,7 +237,7 @@ Partial Public Class frmDevVtas
 
                                     ' Ver_2 uses wider fields. Price is 16 digits, so 12.5 becomes
                                     ' "0000000000001250", and quantity is 17 digits.
-                                    pre = Convert.ToString(xpre) * 100                  ' CONVIERTE EL DECIMAL
+                                    pre = Convert.ToString(CLng(CDbl(xpre) * 100))                  ' CONVIERTE EL DECIMAL
 
                                     If Len(pre) = 16 Then                       'PARA COMPLETAR CON 0 HASTA 16 DIGITOS
                                         pre = pre
@@ -304,7 +304,7 @@ Partial Public Class frmDevVtas
                                     End If
 
                                     ' Cantidad
-                                    cant = Convert.ToString(xCan) * 1000
+                                    cant = Convert.ToString(CLng(CDbl(xCan) * 1000))
 
                                     If Len(cant) = 17 Then                       'PARA COMPLETAR CON 0 HASTA 17 DIGITOS
                                         cant = cant
@@ -434,7 +434,7 @@ Partial Public Class frmDevVtas
                                 BaseIGTF = FormatNumber(BaseIGTF, 2, , ,)
                                 dllBaseIGTF = FormatNumber(BaseIGTF, 2, , ,)
                                 MontoDiviFis = BaseIGTF
-                                MontoDiviFis = Convert.ToString(MontoDiviFis) * 100
+                                MontoDiviFis = Convert.ToString(CLng(CDbl(MontoDiviFis) * 100))
                                 If Len(MontoDiviFis) = 12 Then
                                     MontoDiviFis = MontoDiviFis
                                 End If
@@ -502,7 +502,7 @@ Partial Public Class frmDevVtas
             ' failures, so the next OpenFpCtrl can take it.
             Impresora.CloseFpCtrl()
         Catch ex As Exception
-
+            Impresora.CloseFpCtrl()
         End Try
         ' Timer1 fires 3 seconds after this method, whether or not printing succeeded.
         Timer1.Interval = 3000
@@ -582,6 +582,7 @@ Partial Public Class frmDevVtas
 
         Catch ex As Exception
             ' Any failure while talking to the printer ends here with the closed-port message.
+            Impresora.CloseFpCtrl()
             MessageBox.Show(My.Resources.texto.puertocerrado, "")
         End Try
 

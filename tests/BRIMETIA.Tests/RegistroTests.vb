@@ -92,14 +92,19 @@ Public Class InstalacionNuevaTests
         Assert.True(habilitado.Value)
     End Sub
 
-    ''' <summary>The fiscal printer set up, an order for the customer and the article entered; F9 opens the cash form, where the work given runs.</summary>
-    Private Function Caja(trabajo As Action(Of BRIMETIA.Form1)) As BRIMETIA.frmPedido
-        Dim menu = Entrar(Cajas)
+    ''' <summary>The HKA80 fiscal printer on COM1, firmware Ver_1.</summary>
+    Private Sub ImpresoraHKA(menu As BRIMETIA.frmMenu)
         Clic(menu.rbtPrintFiscal)
         Dim config = BRIMETIA.My.MyProject.Forms.frmConfigPrint
         config.Combo1.Text = "COM1"
         config.Combo3.Text = "Ver_1"
         config.Close()
+    End Sub
+
+    ''' <summary>The fiscal printer set up, an order for the customer and the article entered; F9 opens the cash form, where the work given runs.</summary>
+    Private Function Caja(trabajo As Action(Of BRIMETIA.Form1)) As BRIMETIA.frmPedido
+        Dim menu = Entrar(Cajas)
+        ImpresoraHKA(menu)
         Cajas.Dialogo = Sub(f)
                             If TypeOf f Is BRIMETIA.Form1 Then
                                 f.BeginInvoke(New MethodInvoker(Sub() trabajo(CType(f, BRIMETIA.Form1))))
@@ -284,11 +289,7 @@ Public Class InstalacionNuevaTests
         NuevaEmpresa()
         Ejecutar(Lente, Cliente)
         Dim menu = Entrar(Cajas)
-        Clic(menu.rbtPrintFiscal)
-        Dim config = BRIMETIA.My.MyProject.Forms.frmConfigPrint
-        config.Combo1.Text = "COM1"
-        config.Combo3.Text = "Ver_1"
-        config.Close()
+        ImpresoraHKA(menu)
         Cajas.Textos.Clear()
         Dim log = Bitacora("Tfhka.log").Length
         Cobrar(menu, 1.5, Sub(caja)
@@ -313,5 +314,25 @@ Public Class InstalacionNuevaTests
                         End Sub)
         Assert.Contains("Favor verifique maquina fiscal", Cajas.Textos)
         Assert.Equal(antes, Valor("SELECT ULT_FACT FROM CONTROL"))
+    End Sub
+
+    ''' <summary>Issue 29: a credit note for 1.5 units of an HKA80 invoice (customer with an address) reaches the printer as 1.500, not rounded to 2.</summary>
+    <Fact>
+    Public Sub NotaDeCreditoFiscal_LaCantidadFraccionariaLlegaALaImpresora()
+        NuevaEmpresa()
+        Ejecutar(Lente, Cliente, "UPDATE DATOCLIE SET DIRECC1 = 'LA CANDELARIA'")
+        Dim menu = Entrar(Cajas)
+        ImpresoraHKA(menu)
+        Cobrar(menu, 1.5, Sub(caja)
+                              caja.txtEfe.Text = caja.Pago.Text
+                              caja.btActualiza.PerformClick()
+                          End Sub)
+        Clic(menu.rbtNCFactura)
+        Dim nota = BRIMETIA.My.MyProject.Forms.frmDevVtas
+        Escribir(nota.Text1, CStr(Valor("SELECT NRO_FACT FROM SUORD")))
+        Evento(Controles(nota.DataGridView1).OfType(Of CheckBox)().First(), "OnClick", EventArgs.Empty)
+        Dim log = Bitacora("Tfhka.log").Length
+        nota.cmdaceptar.PerformClick()
+        Assert.Contains("d1" & "0000010000" & "00001500" & "0000001 LENTE DE SOL", Bitacora("Tfhka.log").Substring(log))
     End Sub
 End Class
