@@ -190,6 +190,7 @@ Public Class frmDevolucionProv
             End With
         Catch ex As Exception
             MessageBox.Show(Err.Description)
+            If Rs.State = ObjectStateEnum.adStateOpen Then Rs.Close()
         End Try
     End Sub
     ''' <summary>
@@ -357,11 +358,15 @@ Public Class frmDevolucionProv
                 ' Para Editar el dato.
                 Me.DataGridView1.CurrentCell = cell
                 ' Diriguete al siguiente elemento en esta fila
-                cell = Me.DataGridView1.Rows(row + 1).Cells(0)
+                If row = Me.DataGridView1.Rows.Count - 1 Then
+                    cell = Me.DataGridView1.Rows(0).Cells(0)
+                Else
+                    cell = Me.DataGridView1.Rows(row + 1).Cells(0)
+                End If
 
             ElseIf col = 7 Then
                 ' Vaya primera celda en la siguiente fila
-                cell = Me.DataGridView1.Rows(row + 1).Cells(0)
+                cell = Me.DataGridView1.Rows(If(row = Me.DataGridView1.Rows.Count - 1, 0, row + 1)).Cells(0)
             End If
             Me.DataGridView1.CurrentCell = cell
         Catch ex As Exception
@@ -497,9 +502,13 @@ Public Class frmDevolucionProv
     ''' </summary>
     Private Sub btGuarda_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btGuarda.Click
         Dim Pedido As String, CanDev As Double, CanAnt As Double
+        Dim Encontrada As Boolean = Procede
+        Dim EnTransaccion As Boolean = False
         Try
             QueryValidReg()
             If Procede = True Then
+                Cn.BeginTrans()
+                EnTransaccion = True
                 CrearComando("Insert Into HIDEV_0 (Cod_Suc,Nro_Dev,Fec_Dev,Hor_Dev,Cod_Causa,Motivo,Cod_Prov,Nro_Fact,Nro_Orden,Control,OBSV1,OBSV2,Tipo_Suc) values (?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ? , ?)", innCod_Suc, Ult_Dprov, Today, TimeOfDay, CAUDEV, cmbCausa.Text, txtCodProv.Text, txtFactura.Text, Convert.ToDouble(xOrdFac), xConFac, txtObservacion.Text, Nothing, Nothing).Execute()
                 For Each row As DataGridViewRow In DataGridView1.Rows
                     Pedido = Convert.ToString(row.Cells(0).Value)
@@ -534,13 +543,19 @@ Public Class frmDevolucionProv
                              "VALUES (?,'REGISTRO NUEVO','Factura',?,?,?,NULL,NULL,NULL, ?, ?, ?)", Text, lblUlt_Dev.Text, txtEntrada.Text, txtFactura.Text, Date.Today.ToShortDateString, TimeOfDay.ToString("HH:mm:ss"), innCod_Usu & "-" & innNom_Usu).Execute()
 
                 CrearComando("Update Control set NRO_DEV = ? where Cod_Suc = ?", Ult_Dprov, innCod_Suc).Execute()
+                Cn.CommitTrans()
+                EnTransaccion = False
                 ' cmdreporte reads the return number from cmbDevolucion, so it must be set before
                 ' the call.
                 cmbDevolucion.Text = Ult_Dprov
                 cmdreporte()
+                Ult_Dprov = Ult_Dprov + 1
+                lblUlt_Dev.Text = Ult_Dprov
             End If
-            Procede = True
+            Procede = Encontrada
         Catch ex As Exception
+            If Rs.State = ObjectStateEnum.adStateOpen Then Rs.Close()
+            If EnTransaccion Then Cn.RollbackTrans()
             MessageBox.Show(Err.Description)
         End Try
     End Sub
@@ -551,6 +566,7 @@ Public Class frmDevolucionProv
                 ' Lists earlier returns for the current invoice. Ascending order leaves the
                 ' highest number selected.
                 .Open(CrearComando("Select *from HIDEV_0 where Nro_FACT = ? ORDER BY NRO_DEV ASC", txtFactura.Text))
+                cmbDevolucion.Items.Clear()
                 While Not .EOF
                     cmbDevolucion.Items.Add(.Fields("NRO_DEV").Value)
                     cmbDevolucion.Text = .Fields("NRO_DEV").Value

@@ -165,4 +165,27 @@ Public Class CuentasPorPagarTests
         Assert.Equal("ANULADO", Valor("SELECT ESTADO FROM SUCTA_1 WHERE NRO_CHE = '00000001'"))
         Assert.Equal(-580.0, CDbl(Valor("SELECT SUM(PAGO) FROM CTAPAG_1 WHERE PAGO < 0")))
     End Sub
+
+    <Fact>
+    Public Sub DevolucionAProveedor_DosSeguidasLlevanNumerosDistintos()
+        NuevaEmpresa()
+        Ejecutar("INSERT INTO PROVEEDO (COD_PROV,NOM_PROV) VALUES ('00001','LENTES DEL SUR')",
+              "INSERT INTO PRODUCTO (COD_ARTI,TIPO_PRO,DES_ARTI,COSTO,CAN_EXIS,CAN_RESE) VALUES ('0000001',1,'MONTURA ACETATO',20,10,0)",
+              "INSERT INTO SIPED (COD_SUC,NRO_PEDI,COD_ARTI,DES_ARTI,CAN_ARTI,COST_UNI,P_IMPUESTO,COD_PROV,NRO_FACT,NRO_ORDEN,CONTROL,STATUS) VALUES ('001','0000001','0000001','MONTURA ACETATO',4,20,16,'00001','F-100','1','00-1',NULL)")
+        Dim menu = Entrar(Cajas)
+        ' One piece of the invoice goes back, and then one more from the same screen.
+        AlAbrir(Of frmDevolucionProv)(
+            Sub(d)
+                Escribir(d.txtCodProv, "00001")
+                Escribir(d.txtFactura, "F-100")
+                Celda(d, d.DataGridView1, 0, 0, "0000001")
+                Celda(d, d.DataGridView1, 0, 3, "1")
+                d.btGuarda.PerformClick()
+                d.btGuarda.PerformClick()
+            End Sub)
+        Clic(menu.rbtDevProvee)
+        Assert.Equal(2, CInt(Valor("SELECT COUNT(DISTINCT NRO_DEV) FROM HIDEV_0")))
+        Assert.Equal(2.0, CDbl(Valor("SELECT NRO_DEV FROM CONTROL")))
+        Assert.Equal(8.0, CDbl(Valor("SELECT CAN_EXIS FROM PRODUCTO WHERE COD_ARTI = '0000001'")))
+    End Sub
 End Class
