@@ -215,13 +215,13 @@ Public Class frmEdoCtaPagar
             If rdbOrd0.Checked Then
                 ' The date range applies only when the filter combo is set to Fecha; otherwise
                 ' every invoice with the status is listed.
-                If cmbFiltro.Text = "Fecha" Then RD1.Open("Select Id, Fecha, Cod_Emp, Cod_Pro, Factura, Control, Fec_Fact, Dias, Neto, Status FROM CTAPAG Where  Cod_Emp = '" & xCod_Tit & "' and Status = '" & "A" & "' and COD_PRO <> '" & Nothing & "' and FEC_FACT >= '" & (xFechaInicial) & "' and FEC_FACT <= '" & (xFinal) & "'", Cn)
+                If cmbFiltro.Text = "Fecha" Then RD1.Open("Select Id, Fecha, Cod_Emp, Cod_Pro, Factura, Control, Fec_Fact, Dias, Neto, Status FROM CTAPAG Where  Cod_Emp = '" & xCod_Tit & "' and Status = '" & "A" & "' and COD_PRO <> '" & Nothing & "' and FEC_FACT >= '" & Format(xFechaInicial, "yyyyMMdd") & "' and FEC_FACT <= '" & Format(xFinal, "yyyyMMdd") & "'", Cn)
                 If cmbFiltro.Text <> "Fecha" Then RD1.Open("Select Id, Fecha, Cod_Emp, Cod_Pro, Factura, Control, Fec_Fact, Dias, Neto, Status FROM CTAPAG Where  Cod_Emp = '" & xCod_Tit & "' and Status = '" & "A" & "' and  COD_PRO <> '" & Nothing & "'", Cn)
             ElseIf rdbOrd1.Checked Then
-                If cmbFiltro.Text = "Fecha" Then RD1.Open("Select Id, Fecha, Cod_Emp, Cod_Pro, Factura, Control, Fec_Fact, Dias, Neto, Status FROM CTAPAG Where  Cod_Emp = '" & xCod_Tit & "' and Status = '" & "C" & "' and COD_PRO <> '" & Nothing & "' and FEC_FACT >= '" & (xFechaInicial) & "' and FEC_FACT <= '" & (xFinal) & "'", Cn)
+                If cmbFiltro.Text = "Fecha" Then RD1.Open("Select Id, Fecha, Cod_Emp, Cod_Pro, Factura, Control, Fec_Fact, Dias, Neto, Status FROM CTAPAG Where  Cod_Emp = '" & xCod_Tit & "' and Status = '" & "C" & "' and COD_PRO <> '" & Nothing & "' and FEC_FACT >= '" & Format(xFechaInicial, "yyyyMMdd") & "' and FEC_FACT <= '" & Format(xFinal, "yyyyMMdd") & "'", Cn)
                 If cmbFiltro.Text <> "Fecha" Then RD1.Open("Select Id, Fecha, Cod_Emp, Cod_Pro, Factura, Control, Fec_Fact, Dias, Neto, Status FROM CTAPAG Where  Cod_Emp = '" & xCod_Tit & "' and Status = '" & "C" & "' and  COD_PRO <> '" & Nothing & "'", Cn)
             ElseIf rdbOrd2.Checked Then
-                If cmbFiltro.Text = "Fecha" Then RD1.Open("Select Id, Fecha, Cod_Emp, Cod_Pro, Factura, Control, Fec_Fact, Dias, Neto, Status FROM CTAPAG Where  Cod_Emp = '" & xCod_Tit & "' and Status = '" & "B" & "' and COD_PRO <> '" & Nothing & "' and FEC_FACT >= '" & (xFechaInicial) & "' and FEC_FACT <= '" & (xFinal) & "'", Cn)
+                If cmbFiltro.Text = "Fecha" Then RD1.Open("Select Id, Fecha, Cod_Emp, Cod_Pro, Factura, Control, Fec_Fact, Dias, Neto, Status FROM CTAPAG Where  Cod_Emp = '" & xCod_Tit & "' and Status = '" & "B" & "' and COD_PRO <> '" & Nothing & "' and FEC_FACT >= '" & Format(xFechaInicial, "yyyyMMdd") & "' and FEC_FACT <= '" & Format(xFinal, "yyyyMMdd") & "'", Cn)
                 If cmbFiltro.Text <> "Fecha" Then RD1.Open("Select Id, Fecha, Cod_Emp, Cod_Pro, Factura, Control, Fec_Fact, Dias, Neto, Status FROM CTAPAG Where  Cod_Emp = '" & xCod_Tit & "' and Status = '" & "B" & "' and  COD_PRO <> '" & Nothing & "'", Cn)
             End If
             While Not RD1.EOF
@@ -277,6 +277,11 @@ Public Class frmEdoCtaPagar
             Frame4.Visible = False
             Application.DoEvents()
         Catch ex As Exception
+            If Rs.State <> ADODB.ObjectStateEnum.adStateClosed Then Rs.Close()
+            If Rd.State <> ADODB.ObjectStateEnum.adStateClosed Then Rd.Close()
+            If Rc.State <> ADODB.ObjectStateEnum.adStateClosed Then Rc.Close()
+            Frame4.Visible = False
+            MessageBox.Show(Err.Description)
         End Try
 
     End Sub
@@ -320,13 +325,13 @@ Public Class frmEdoCtaPagar
                     ' Proveedor and Factura match anywhere in the value; Control and Id below use
                     ' LIKE without wildcards, so they match the whole value unless the user types
                     ' wildcards.
-                    dv.RowFilter = String.Format("Proveedor LIKE '%{0}%'", txtFiltro.Text)
+                    dv.RowFilter = String.Format("Proveedor LIKE '%{0}%'", EscaparFiltro(txtFiltro.Text))
                 Case "Factura"
-                    dv.RowFilter = String.Format("Factura LIKE '%{0}%'", txtFiltro.Text)
+                    dv.RowFilter = String.Format("Factura LIKE '%{0}%'", EscaparFiltro(txtFiltro.Text))
                 Case "Control"
-                    dv.RowFilter = "(Convert([Control], 'System.String') LIKE '" & txtFiltro.Text & "')"
+                    dv.RowFilter = "(Convert([Control], 'System.String') LIKE '" & Replace(txtFiltro.Text, "'", "''") & "')"
                 Case "Id"
-                    dv.RowFilter = "(Convert([Id], 'System.String') LIKE '" & txtFiltro.Text & "')"
+                    dv.RowFilter = "(Convert([Id], 'System.String') LIKE '" & Replace(txtFiltro.Text, "'", "''") & "')"
                 Case "Fecha"
                     ' Compares the invoice date against DateTimePicker1 only; DateTimePicker2 is
                     ' not used by this filter.
@@ -343,10 +348,10 @@ Public Class frmEdoCtaPagar
     Private Sub Datalista_CellClick(sender As Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles Datalista.CellClick
         Try
             ' RowCount above 1 means at least one data row besides the new-row placeholder.
-            If Datalista.RowCount > 1 Then
+            If Datalista.RowCount > 1 AndAlso e.RowIndex >= 0 Then
                 'Obtenemos el ID y codigo de proveedor
-                xIdDataLista = Datalista.SelectedCells(0).Value
-                xCodProDataL = Datalista.SelectedCells(3).Value
+                xIdDataLista = Datalista.Rows(e.RowIndex).Cells(0).Value
+                xCodProDataL = Datalista.Rows(e.RowIndex).Cells(3).Value
             End If
 
         Catch ex As Exception
@@ -440,6 +445,7 @@ Public Class frmEdoCtaPagar
 
             ' Only rows visible under the current filter reach the report table, and the amounts
             ' come from the grid, not from CTAPAG.
+            Cn.Execute("DELETE FROM tmpCTAPAG")
             For Each RW As DataGridViewRow In Datalista.Rows()
 
                 xID = Convert.ToDouble(RW.Cells(0).Value)
@@ -471,6 +477,8 @@ Public Class frmEdoCtaPagar
             End With
 
         Catch ex As Exception
+            If Rs.State <> ADODB.ObjectStateEnum.adStateClosed Then Rs.Close()
+            MessageBox.Show(Err.Description)
         End Try
 
     End Sub
