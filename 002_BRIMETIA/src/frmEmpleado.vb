@@ -89,7 +89,9 @@ Public Class frmEmpleado
 
             ' An employee with status E is shown read-only. Only Nuevo enables the fields again.
             If xStatus = "E" Then
+                Dim xFecDesact As Date = DateTimePicker2.Value
                 cmbStatus.Text = "Egresado"
+                DateTimePicker2.Value = xFecDesact
 
 
                 txtCod_Users.Enabled = False
@@ -108,6 +110,7 @@ Public Class frmEmpleado
 
         Catch ex As Exception
             MessageBox.Show(Err.Description)
+            If Rs.State <> ObjectStateEnum.adStateClosed Then Rs.Close()
         End Try
     End Sub
     Sub Nuevo()
@@ -135,6 +138,7 @@ Public Class frmEmpleado
 
             txtNom_Users.Text = vbNullString
             cmbCargo.Text = vbNullString
+            xCod_Cargo = vbNullString
 
             xStatus = "A"
 
@@ -193,6 +197,7 @@ Public Class frmEmpleado
 
         Catch ex As Exception
             MessageBox.Show(Err.Description)
+            If Rs.State <> ObjectStateEnum.adStateClosed Then Rs.Close()
         End Try
     End Sub
     Private Sub btConsUsers_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btConsUsers.Click

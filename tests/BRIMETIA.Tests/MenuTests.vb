@@ -77,6 +77,21 @@ Public Class MenuTests
     End Sub
 
     <Fact>
+    Public Sub Empleado_EgresadoGuardaConSuFechaDeEgreso()
+        NuevaEmpresa()
+        Ejecutar("INSERT INTO EMPL (COD_EMP, NOMBRE, COD_CAR, FEC_ING, STATUS, FEC_DESACT) VALUES ('00009', 'ANA RUIZ', 'INF', '20200110', 'E', '20230315')")
+        Dim menu = Entrar(Cajas)
+        Clic(menu.rbtVender)
+        Dim ficha = Application.OpenForms.OfType(Of BRIMETIA.frmEmpleado)().Single()
+        Escribir(ficha.txtCod_Users, "00009")
+        Assert.Equal("Egresado", ficha.cmbStatus.Text)
+        Assert.Equal(New Date(2023, 3, 15), ficha.DateTimePicker2.Value.Date)
+        ficha.btGuarda.PerformClick()
+        Assert.Contains("Registro actualizado satisfactoriamente", Cajas.Textos)
+        Assert.Equal(New Date(2023, 3, 15), CDate(Valor("SELECT FEC_DESACT FROM EMPL WHERE COD_EMP = '00009'")).Date)
+    End Sub
+
+    <Fact>
     Public Sub AnalisisIGTF_AbreSoloConIGTF()
         Dim abiertos As New List(Of Form)
         Cajas.Dialogo = Sub(f As Form)
