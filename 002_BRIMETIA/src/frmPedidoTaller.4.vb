@@ -16,9 +16,8 @@ Partial Public Class frmPedidoTaller
                 ' Only the header row with NRO_CARGA 0 is loaded.
                 rs.Open("SELECT *FROM SUORD WHERE NRO_ORDEN = '" & Replace(cmbNroOrden.Text, "'", "''") & "' AND NRO_CARGA = '" & 0 & "'", cn, ADODB.CursorTypeEnum.adOpenUnspecified, ADODB.LockTypeEnum.adLockUnspecified)
                 If rs.EOF = False Then
-                    ' xUlt_Orden is only assigned when the header row exists. Otherwise it keeps
-                    ' the value from the previous search, and that value is used for the line-item
-                    ' query below.
+                    ' xUlt_Orden is only assigned when the header row exists. Otherwise it is
+                    ' cleared below, so no line items of a previous order are loaded.
                     If IsDBNull(rs!NRO_ORDEN.Value) = False Then xUlt_Orden = rs!NRO_ORDEN.Value
                     If IsDBNull(rs!T_CLIENTE.Value) = False Then xTpoClient = rs!T_CLIENTE.Value Else xTpoClient = Nothing
                     If IsDBNull(rs!COD_EMP.Value) = False Then xCodVended = rs!COD_EMP.Value Else xCodVended = Nothing
@@ -33,6 +32,7 @@ Partial Public Class frmPedidoTaller
                     xVenMod = xCodVended : xOptMod = xCodMedico
                 ElseIf rs.EOF = True Then
                     Modifica = False
+                    xUlt_Orden = Nothing
                     MsgBox("Orden no existe", MsgBoxStyle.Information)
                 End If
                 rs.Close()
@@ -47,8 +47,8 @@ Partial Public Class frmPedidoTaller
                     If IsDBNull(rs!PVP_ARTI.Value) = False Then .Rows(thisRow).Cells(4).Value = rs!PVP_ARTI.Value Else .Rows(thisRow).Cells(4).Value = Nothing
                     ' A zero tax rate is shown as "E". Any other rate is shown as "G", with the
                     ' rate itself in column 8.
-                    If rs!P_IMPUESTO.Value = 0 Then .Rows(thisRow).Cells(5).Value = "E"
-                    If Not rs!P_IMPUESTO.Value = 0 Then
+                    If IsDBNull(rs!P_IMPUESTO.Value) OrElse rs!P_IMPUESTO.Value = 0 Then .Rows(thisRow).Cells(5).Value = "E"
+                    If Not IsDBNull(rs!P_IMPUESTO.Value) AndAlso Not rs!P_IMPUESTO.Value = 0 Then
                         .Rows(thisRow).Cells(5).Value = "G"
                         .Rows(thisRow).Cells(8).Value = rs!P_IMPUESTO.Value
                     End If
