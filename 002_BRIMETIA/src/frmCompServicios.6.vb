@@ -29,7 +29,8 @@ Partial Public Class frmCompServicios
         ' Single quotes are doubled so they stay inside the SQL literal.
         If cmbTpoBus.Text = "Entrada" Then adoRecepcion.Open("SELECT *FROM SIPEDS WHERE COD_PROV = '" & Replace(txtCodProv.Text, "'", "''") & "' AND NRO_PEDI = '" & Replace(txtRecep.Text, "'", "''") & "'", Cn) 'OK 21082013
         If cmbTpoBus.Text = "Factura" Then adoRecepcion.Open("SELECT *FROM SIPEDS WHERE COD_PROV = '" & Replace(txtCodProv.Text, "'", "''") & "' AND NRO_FACT = '" & Replace(txtRecep.Text, "'", "''") & "'", Cn) 'OK 21082013
-        ' Status_Bus starts False, so a missing receipt gets the same message as a voided one.
+        ' Status_Bus starts False, so a missing receipt gets the same message as a voided one,
+        ' but only a voided one clears the form.
         If Not adoRecepcion.EOF Then
             ' A null STATUS leaves Status as Nothing, which is not "A", so the receipt is loaded.
             If Not IsDBNull(adoRecepcion.Fields("STATUS").Value) Then Status = adoRecepcion.Fields("STATUS").Value
@@ -42,7 +43,7 @@ Partial Public Class frmCompServicios
 
         Else
             MsgBox("Recepción de mercancía anulada o no pertenece a entrada por servicio", MsgBoxStyle.Information)
-            Limpiar()
+            If Status = "A" Then Limpiar()
         End If
 
 
@@ -79,7 +80,7 @@ Partial Public Class frmCompServicios
                 Bus_Recepcion()
             Else
                 MsgBox("Recepción de mercancía anulada o no pertenece a entrada por servicio", MsgBoxStyle.Information)
-                Limpiar()
+                If Status = "A" Then Limpiar()
             End If
         End If
 

@@ -180,6 +180,21 @@ Public Class ComprasTests
     End Sub
 
     <Fact>
+    Public Sub CompraServicios_RecepcionInexistenteNoBorraLoEscrito()
+        NuevaEmpresa()
+        Ejecutar(Laboratorio)
+        Clic(Entrar(Cajas).rbtServicio)
+        Dim s = BRIMETIA.My.MyProject.Forms.frmCompServicios
+        Escribir(s.txtCodProv, "1")
+        s.txtFactura.Text = "S-0007"
+        s.btBusRecep.PerformClick()
+        s.txtRecep.Text = "5"
+        s.btBusRecepcion.PerformClick()
+        Assert.Equal({"Recepción de mercancía anulada o no pertenece a entrada por servicio"}, Cajas.Textos)
+        Assert.Equal("S-0007", s.txtFactura.Text)
+    End Sub
+
+    <Fact>
     Public Sub CompraServicios_ServicioNuevoSeAceptaEnLaEntrada()
         NuevaEmpresa()
         Ejecutar(Laboratorio)
