@@ -1446,16 +1446,16 @@ Public Class frmSalidasInventario
                                         ' ";" and "/" in the description and alternate code become
                                         ' spaces, e.g. "CAJA 10/20" becomes "CAJA 10 20".
                                         xStrinDes = Replace(xDes_Tras, ";", " ")
-                                        xStrinDesX = Replace(xStrinDes, "/", " ")
+                                        xStrinDesX = Uri.EscapeDataString(If(Replace(xStrinDes, "/", " "), ""))
 
                                         xStrinDesY = Replace(xCodAlter, ";", " ")
-                                        xStrinDesZ = Replace(xStrinDesY, "/", " ")
+                                        xStrinDesZ = Uri.EscapeDataString(If(Replace(xStrinDesY, "/", " "), ""))
                                         If xUrlSecurity = 1 Then
                                             ' This setting applies to the whole process, not just
                                             ' this request.
                                             ServicePointManager.SecurityProtocol = SecurityProtocolType.Tls12
                                         End If
-                                        xax = innCod_Suc & ";" & xFecMov & ";SALIDA;" & xMotivox & ";" & txtDocumen.Text & ";" & xStrinDesZ & ";" & xCod & ";" & xStrinDesX & ";" & Cantidad & ";" & innCod_Usu & ";" & txtDescripcion.Text & ";" & txtCliente.Text
+                                        xax = innCod_Suc & ";" & xFecMov & ";SALIDA;" & Uri.EscapeDataString(xMotivox) & ";" & Uri.EscapeDataString(txtDocumen.Text) & ";" & xStrinDesZ & ";" & Uri.EscapeDataString(xCod) & ";" & xStrinDesX & ";" & Cantidad & ";" & innCod_Usu & ";" & Uri.EscapeDataString(txtDescripcion.Text) & ";" & Uri.EscapeDataString(txtCliente.Text)
                                         StringURL = xUrlProtocol & xUrlDomain & "/ligajusticiainvtra/" & xax
                                         cookies = leerPaginaWeb(StringURL)
 
@@ -1476,7 +1476,7 @@ Public Class frmSalidasInventario
                                             ServicePointManager.SecurityProtocol = SecurityProtocolType.Tls12
                                         End If
                                         ' sExit is the stock left after this line's subtraction.
-                                        xxTermino = xCod & ";" & xTipo_Pro & ";" & xStrinDesX & ";" & xPVP & ";" & sExit & ";" & ValConvert & ";" & xImpuest & ";" & innCod_Suc & ";NA;NA;NA;NA;NA;" & 1 & ";NA;NA;NA;" & sFechReg & ";" & sFechReg & ";" & sFechReg & ";" & ValConvert & ";" & xCodProve & ";NA;" & xPVP & ";" & 0 & ";S;S;" & xStrinDesZ & ";I;" & 1 & ";" & 0 & ";NA;" & 0
+                                        xxTermino = Uri.EscapeDataString(xCod) & ";" & xTipo_Pro & ";" & xStrinDesX & ";" & xPVP & ";" & sExit & ";" & ValConvert & ";" & xImpuest & ";" & innCod_Suc & ";NA;NA;NA;NA;NA;" & 1 & ";NA;NA;NA;" & sFechReg & ";" & sFechReg & ";" & sFechReg & ";" & ValConvert & ";" & Uri.EscapeDataString(If(xCodProve, "")) & ";NA;" & xPVP & ";" & 0 & ";S;S;" & xStrinDesZ & ";I;" & 1 & ";" & 0 & ";NA;" & 0
 
                                         StringURL = xUrlProtocol & xUrlDomain & "/ligajusticiaproducto/" & xxTermino
                                         cookies = leerPaginaWeb(StringURL)
