@@ -63,7 +63,7 @@ Public Class frmConsTarjeta
 
     Private Sub TextBox1_TextChanged(sender As System.Object, e As System.EventArgs) Handles TextBox1.TextChanged
         Try
-            dv.RowFilter = String.Format("NOM_TARJ LIKE '%{0}%'", TextBox1.Text.Replace("'", "''"))
+            dv.RowFilter = String.Format("NOM_TARJ LIKE '%{0}%'", EscaparFiltro(TextBox1.Text))
         Catch ex As Exception
             MessageBox.Show(Err.Description)
         End Try
