@@ -320,37 +320,37 @@ Public Class frmEdoCtaCobrar
                     If cmbTransaccion.Text = "Ordenes Pendiente por Facturas" Or cmbTransaccion.Text = "Ordenes entregadas" Or cmbTransaccion.Text = "Facturas Abiertas sin Entregar (Parcial)" Or cmbTransaccion.Text = "Facturas a Crédito" Then
                         ' Converting to string lets LIKE work on numeric document columns. With no
                         ' wildcard in the text this matches the whole value only.
-                        dv.RowFilter = "(Convert([ORDEN], 'System.String') LIKE '" & txtFiltro.Text & "')"
+                        dv.RowFilter = "(Convert([ORDEN], 'System.String') LIKE '" & Replace(txtFiltro.Text, "'", "''") & "')"
                     ElseIf cmbTransaccion.Text = "Pagos Pendiente" Then
-                        dv.RowFilter = "(Convert([NRO_DOCU], 'System.String') LIKE '" & txtFiltro.Text & "')"
+                        dv.RowFilter = "(Convert([NRO_DOCU], 'System.String') LIKE '" & Replace(txtFiltro.Text, "'", "''") & "')"
                     ElseIf cmbTransaccion.Text = "Ventas directa" Then
-                        dv.RowFilter = "(Convert([REF], 'System.String') LIKE '" & txtFiltro.Text & "')"
+                        dv.RowFilter = "(Convert([REF], 'System.String') LIKE '" & Replace(txtFiltro.Text, "'", "''") & "')"
                     ElseIf cmbTransaccion.Text = "Notas de Crédito" Then
-                        dv.RowFilter = "(Convert([NRO_NOTA], 'System.String') LIKE '" & txtFiltro.Text & "')"
+                        dv.RowFilter = "(Convert([NRO_NOTA], 'System.String') LIKE '" & Replace(txtFiltro.Text, "'", "''") & "')"
                     End If
 
                 Case "Cédula/Rif"
                     If cmbTransaccion.Text = "Ordenes Pendiente por Facturas" Or cmbTransaccion.Text = "Ordenes entregadas" Or cmbTransaccion.Text = "Facturas Abiertas sin Entregar (Parcial)" Or cmbTransaccion.Text = "Facturas a Crédito" Then
                         ' The ID and name filters wrap the text in % so they match anywhere in the
                         ' field.
-                        dv.RowFilter = String.Format("CEDULA LIKE '%{0}%'", txtFiltro.Text)
+                        dv.RowFilter = String.Format("CEDULA LIKE '%{0}%'", EscaparFiltro(txtFiltro.Text))
                     ElseIf cmbTransaccion.Text = "Pagos Pendiente" Then
-                        dv.RowFilter = String.Format("CED_CLIE LIKE '%{0}%'", txtFiltro.Text)
+                        dv.RowFilter = String.Format("CED_CLIE LIKE '%{0}%'", EscaparFiltro(txtFiltro.Text))
                     ElseIf cmbTransaccion.Text = "Ventas directa" Then
-                        dv.RowFilter = String.Format("CEDULA LIKE '%{0}%'", txtFiltro.Text)
+                        dv.RowFilter = String.Format("CEDULA LIKE '%{0}%'", EscaparFiltro(txtFiltro.Text))
                     ElseIf cmbTransaccion.Text = "Notas de Crédito" Then
-                        dv.RowFilter = String.Format("CEDULA LIKE '%{0}%'", txtFiltro.Text)
+                        dv.RowFilter = String.Format("CEDULA LIKE '%{0}%'", EscaparFiltro(txtFiltro.Text))
                     End If
 
                 Case "Cliente"
                     If cmbTransaccion.Text = "Ordenes Pendiente por Facturas" Or cmbTransaccion.Text = "Ordenes entregadas" Or cmbTransaccion.Text = "Facturas Abiertas sin Entregar (Parcial)" Or cmbTransaccion.Text = "Facturas a Crédito" Then
-                        dv.RowFilter = String.Format("NOM_CLIE LIKE '%{0}%'", txtFiltro.Text)
+                        dv.RowFilter = String.Format("NOM_CLIE LIKE '%{0}%'", EscaparFiltro(txtFiltro.Text))
                     ElseIf cmbTransaccion.Text = "Pagos Pendiente" Then
-                        dv.RowFilter = String.Format("NOMB_CLIE LIKE '%{0}%'", txtFiltro.Text)
+                        dv.RowFilter = String.Format("NOMB_CLIE LIKE '%{0}%'", EscaparFiltro(txtFiltro.Text))
                     ElseIf cmbTransaccion.Text = "Ventas directa" Then
-                        dv.RowFilter = String.Format("NOM_CLIE LIKE '%{0}%'", txtFiltro.Text)
+                        dv.RowFilter = String.Format("NOM_CLIE LIKE '%{0}%'", EscaparFiltro(txtFiltro.Text))
                     ElseIf cmbTransaccion.Text = "Notas de Crédito" Then
-                        dv.RowFilter = String.Format("NOM_CLIE LIKE '%{0}%'", txtFiltro.Text)
+                        dv.RowFilter = String.Format("NOM_CLIE LIKE '%{0}%'", EscaparFiltro(txtFiltro.Text))
                     End If
 
             End Select
@@ -369,21 +369,22 @@ Public Class frmEdoCtaCobrar
                 ' Cells are read by position to match the SELECT order. 0 is the document and 1
                 ' the ID. In Pagos Pendiente 3 is TIPO_VENTA and 5 MON_PAGO; in the order queries
                 ' 4 is SALDO.
-                xCedCliente = Datalista.SelectedCells(1).Value
-                xDocumento = Datalista.SelectedCells(0).Value
+                Dim fila As DataGridViewRow = Datalista.SelectedCells(0).OwningRow
+                xCedCliente = fila.Cells(1).Value
+                xDocumento = fila.Cells(0).Value
                 ' Pagos Pendiente sets no Tpo_Vta in Mostrar, so it is taken here from each row.
                 If cmbTransaccion.Text = "Pagos Pendiente" Then
-                    Tpo_Vta = Datalista.SelectedCells(3).Value
-                    xMontoPago = Convert.ToDouble(Datalista.SelectedCells(5).Value)
+                    Tpo_Vta = fila.Cells(3).Value
+                    xMontoPago = Convert.ToDouble(fila.Cells(5).Value)
                     xCondicion = "PP"
                 ElseIf cmbTransaccion.Text = "Ordenes Pendiente por Facturas" Then
-                    xMontoPago = Convert.ToDouble(Datalista.SelectedCells(4).Value)
+                    xMontoPago = Convert.ToDouble(fila.Cells(4).Value)
                     xCondicion = "OP"
                 ElseIf cmbTransaccion.Text = "Facturas Abiertas sin Entregar (Parcial)" Then
-                    xMontoPago = Convert.ToDouble(Datalista.SelectedCells(4).Value)
+                    xMontoPago = Convert.ToDouble(fila.Cells(4).Value)
                     xCondicion = "FA"
                 ElseIf cmbTransaccion.Text = "Facturas a Crédito" Then
-                    xMontoPago = Convert.ToDouble(Datalista.SelectedCells(4).Value)
+                    xMontoPago = Convert.ToDouble(fila.Cells(4).Value)
                     xCondicion = "FC"
                 Else
                     xCondicion = "NA"
@@ -402,20 +403,21 @@ Public Class frmEdoCtaCobrar
         ' Mono validates every box when the form closes, this one too while no row is selected; .NET only the active control.
         If Datalista.SelectedCells.Count = 0 Then Exit Sub
         If Datalista.RowCount > 1 Then
-            xCedCliente = Datalista.SelectedCells(1).Value
-            xDocumento = Datalista.SelectedCells(0).Value
+            Dim fila As DataGridViewRow = Datalista.SelectedCells(0).OwningRow
+            xCedCliente = fila.Cells(1).Value
+            xDocumento = fila.Cells(0).Value
             If cmbTransaccion.Text = "Pagos Pendiente" Then
-                Tpo_Vta = Datalista.SelectedCells(3).Value
-                xMontoPago = Convert.ToDouble(Datalista.SelectedCells(5).Value)
+                Tpo_Vta = fila.Cells(3).Value
+                xMontoPago = Convert.ToDouble(fila.Cells(5).Value)
                 xCondicion = "PP"
             ElseIf cmbTransaccion.Text = "Ordenes Pendiente por Facturas" Then
-                xMontoPago = Convert.ToDouble(Datalista.SelectedCells(4).Value)
+                xMontoPago = Convert.ToDouble(fila.Cells(4).Value)
                 xCondicion = "OP"
             ElseIf cmbTransaccion.Text = "Facturas Abiertas sin Entregar (Parcial)" Then
-                xMontoPago = Convert.ToDouble(Datalista.SelectedCells(4).Value)
+                xMontoPago = Convert.ToDouble(fila.Cells(4).Value)
                 xCondicion = "FA"
             ElseIf cmbTransaccion.Text = "Facturas a Crédito" Then
-                xMontoPago = Convert.ToDouble(Datalista.SelectedCells(4).Value)
+                xMontoPago = Convert.ToDouble(fila.Cells(4).Value)
                 xCondicion = "FC"
             Else
                 xCondicion = "NA"

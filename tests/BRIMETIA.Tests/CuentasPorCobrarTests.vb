@@ -55,6 +55,18 @@ Public Class CuentasPorCobrarTests
         Assert.Single(Cajas.Textos)
     End Sub
 
+    ''' <summary>Estado de Cuenta's client filter takes a typed bracket as text: no error box, and no order matches it.</summary>
+    <Fact>
+    Public Sub EstadoDeCuenta_FiltraElClienteConCorchete()
+        Clic(Pedido().rbtEdoCta)
+        Dim estado = BRIMETIA.My.MyProject.Forms.frmEdoCtaCobrar
+        estado.cmbTransaccion.Text = "Ordenes Pendiente por Facturas"
+        estado.cmbFiltro.Text = "Cliente"
+        estado.txtFiltro.Text = "ANA ["
+        Assert.Empty(Cajas.Textos)
+        Assert.Empty(estado.Datalista.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow))
+    End Sub
+
     ''' <summary>
     ''' Estado de Cuenta's detail of the customer lists the pending order, though another customer's invoice with
     ''' the same number has a pending payment, and keeps it for the printout.
