@@ -343,7 +343,7 @@ Public Class frmHistoricoVentas
         ' Quotes are doubled so the text cannot break the filter expression.
         Dim texto As String = TextBox1.Text.Replace("'", "''")
         If ComboBox1.Text = "Cliente" Then
-            dv.RowFilter = String.Format("NOM_CLIE LIKE '%{0}%'", texto)
+            dv.RowFilter = String.Format("NOM_CLIE LIKE '%{0}%'", EscaparFiltro(TextBox1.Text))
         ElseIf ComboBox1.Text = "Documento" Then
             ' Without wildcards this LIKE matches the whole number exactly. Cliente alone matches
             ' any part of the name.
@@ -374,8 +374,8 @@ Public Class frmHistoricoVentas
         Try
             ' Errors are swallowed below, and htCedula is never reset. A lookup with no row keeps
             ' the previous client for the detail buttons.
-            htDocume = Convert.ToInt32(Datalista.SelectedCells(1).Value)
-            htTransa = Convert.ToInt32(Datalista.SelectedCells(4).Value)
+            htDocume = Convert.ToInt32(Datalista.SelectedCells(0).OwningRow.Cells(1).Value)
+            htTransa = Convert.ToInt32(Datalista.SelectedCells(0).OwningRow.Cells(4).Value)
             ' Any other code leaves Tpo_Vta at its previous value.
             If htTransa = 201 Then
                 Tpo_Vta = "VD"
