@@ -224,8 +224,8 @@ Partial Public Class frmOrdenPago
 
     Private Sub DataGrid1_CellDoubleClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGrid1.CellDoubleClick
         Frame3.Visible = False
-        ' The cheque number is taken from the second selected cell.
-        Text3.Text = Convert.ToString(DataGrid1.SelectedCells(1).Value)
+        ' The cheque number is taken from the second column of the selected row.
+        Text3.Text = Convert.ToString(DataGrid1.SelectedCells(0).OwningRow.Cells(1).Value)
 
     End Sub
 
@@ -233,15 +233,16 @@ Partial Public Class frmOrdenPago
 
         ' A click toggles the SI or NO mark and adds or removes the row's amounts, which keeps the
         ' totals matching the marked rows.
-        If MSFlexGrid1.SelectedCells(0).Value = "SI" Then
-            MSFlexGrid1.SelectedCells(0).Value = "NO"
-            Text5.Text = Convert.ToDouble(Text5.Text) - Convert.ToDouble(MSFlexGrid1.SelectedCells(10).Value)
-            Text8.Text = Convert.ToDouble(Text8.Text) - Convert.ToDouble(MSFlexGrid1.SelectedCells(9).Value)
+        Dim fila As DataGridViewRow = MSFlexGrid1.SelectedCells(0).OwningRow
+        If fila.Cells(0).Value = "SI" Then
+            fila.Cells(0).Value = "NO"
+            Text5.Text = Convert.ToDouble(Text5.Text) - Convert.ToDouble(fila.Cells(10).Value)
+            Text8.Text = Convert.ToDouble(Text8.Text) - Convert.ToDouble(fila.Cells(9).Value)
 
-        ElseIf MSFlexGrid1.SelectedCells(0).Value = "NO" Then
-            MSFlexGrid1.SelectedCells(0).Value = "SI"
-            Text5.Text = Convert.ToDouble(Text5.Text) + Convert.ToDouble(MSFlexGrid1.SelectedCells(10).Value)
-            Text8.Text = Convert.ToDouble(Text8.Text) + Convert.ToDouble(MSFlexGrid1.SelectedCells(9).Value)
+        ElseIf fila.Cells(0).Value = "NO" Then
+            fila.Cells(0).Value = "SI"
+            Text5.Text = Convert.ToDouble(Text5.Text) + Convert.ToDouble(fila.Cells(10).Value)
+            Text8.Text = Convert.ToDouble(Text8.Text) + Convert.ToDouble(fila.Cells(9).Value)
         Else
             ' A cell that holds neither SI nor NO leaves the totals unchanged.
             Exit Sub
@@ -274,13 +275,13 @@ Partial Public Class frmOrdenPago
 
     Private Sub Text4_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Text4.KeyPress
         If e.KeyChar = Chr(13) Then
-            Text3.Text = Convert.ToString(DataGrid1.SelectedCells(1).Value)
+            Text3.Text = Convert.ToString(DataGrid1.SelectedCells(0).OwningRow.Cells(1).Value)
         End If
 
     End Sub
 
     Private Sub Text4_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Text4.TextChanged
         ' Typing narrows the cheque list to numbers that contain the typed text anywhere.
-        dv.RowFilter = String.Format("NRO_CHE LIKE '%{0}%'", Text4.Text)
+        dv.RowFilter = String.Format("NRO_CHE LIKE '%{0}%'", EscaparFiltro(Text4.Text))
     End Sub
 End Class
