@@ -17,40 +17,40 @@ Public Class frmconsultaInv
 
     Sub SelProducto()
         Try
-            ' Reads position 1 of the selected cells. With no row selected this throws, and the
+            ' Reads column 1 of the selected row. With no row selected this throws, and the
             ' empty Catch lets the call end silently.
-            xSelCodigo = Datalista.SelectedCells(1).Value
+            xSelCodigo = Datalista.SelectedCells(0).OwningRow.Cells(1).Value
 
             ' sTaller = "x" sends the code to the workshop version of the budget and order forms.
             If FormAct = 1 Then
                 If sTaller = "x" Then
-                    frmpresupuestoTaller.DataGridView1.SelectedCells(0).Value = Datalista.SelectedCells(1).Value
+                    frmpresupuestoTaller.DataGridView1.SelectedCells(0).Value = Datalista.SelectedCells(0).OwningRow.Cells(1).Value
                 Else
-                    frmpresupuesto.DataGridView1.SelectedCells(0).Value = Datalista.SelectedCells(1).Value
+                    frmpresupuesto.DataGridView1.SelectedCells(0).Value = Datalista.SelectedCells(0).OwningRow.Cells(1).Value
                 End If
             ElseIf FormAct = 4 Then
-                frmItemFacCred.DataGridView1.SelectedCells(0).Value = Datalista.SelectedCells(1).Value
+                frmItemFacCred.DataGridView1.SelectedCells(0).Value = Datalista.SelectedCells(0).OwningRow.Cells(1).Value
             ElseIf FormAct = 7 Then
                 If sTaller = "x" Then
-                    frmPedidoTaller.DataGridView1.SelectedCells(0).Value = Datalista.SelectedCells(1).Value
+                    frmPedidoTaller.DataGridView1.SelectedCells(0).Value = Datalista.SelectedCells(0).OwningRow.Cells(1).Value
                 Else
-                    frmPedido.DataGridView1.SelectedCells(0).Value = Datalista.SelectedCells(1).Value
+                    frmPedido.DataGridView1.SelectedCells(0).Value = Datalista.SelectedCells(0).OwningRow.Cells(1).Value
                 End If
             ElseIf FormAct = 21 Then
-                frmCompMercancia.DataGridView1.SelectedCells(0).Value = Datalista.SelectedCells(1).Value
+                frmCompMercancia.DataGridView1.SelectedCells(0).Value = Datalista.SelectedCells(0).OwningRow.Cells(1).Value
             ElseIf FormAct = 22 Then
-                frmCompServicios.DataGridView1.SelectedCells(0).Value = Datalista.SelectedCells(1).Value
+                frmCompServicios.DataGridView1.SelectedCells(0).Value = Datalista.SelectedCells(0).OwningRow.Cells(1).Value
             ElseIf FormAct = 30 Then
                 BusDetalle()
             ElseIf FormAct = 32 Then
-                frmActProducto.txtCodArticulo.Text = Datalista.SelectedCells(1).Value
+                frmActProducto.txtCodArticulo.Text = Datalista.SelectedCells(0).OwningRow.Cells(1).Value
                 frmActProducto.RadioButton3.Checked = True
             ElseIf FormAct = 35 Then
-                frmSalidasInventario.DataGridView1.SelectedCells(0).Value = Datalista.SelectedCells(1).Value
+                frmSalidasInventario.DataGridView1.SelectedCells(0).Value = Datalista.SelectedCells(0).OwningRow.Cells(1).Value
             ElseIf FormAct = 36 Then
-                frmAjusteInv.DataGridView1.SelectedCells(0).Value = Datalista.SelectedCells(1).Value
+                frmAjusteInv.DataGridView1.SelectedCells(0).Value = Datalista.SelectedCells(0).OwningRow.Cells(1).Value
             ElseIf FormAct = 37 Then
-                frmEntradasInventario.DataGridView1.SelectedCells(0).Value = Datalista.SelectedCells(1).Value
+                frmEntradasInventario.DataGridView1.SelectedCells(0).Value = Datalista.SelectedCells(0).OwningRow.Cells(1).Value
             End If
 
             ' FormAct 30 keeps the form open on the detail panel. Every other caller gets FormAct
@@ -333,11 +333,11 @@ Public Class frmconsultaInv
 
     Private Sub TextBox1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox1.TextChanged
         Try
-            ' Single quotes are doubled for the RowFilter expression. '%' on both sides matches
-            ' the text anywhere in the field.
-            If ComboBox1.Text = "Descripción" Then dv.RowFilter = String.Format("DESCRIPCION LIKE '%{0}%'", Replace(TextBox1.Text, "'", "''"))
-            If ComboBox1.Text = "Código" Then dv.RowFilter = String.Format("CODIGO LIKE '%{0}%'", Replace(TextBox1.Text, "'", "''"))
-            If ComboBox1.Text = "Código Alterno" Then dv.RowFilter = String.Format("COD_ALTER LIKE '%{0}%'", Replace(TextBox1.Text, "'", "''"))
+            ' Single quotes are doubled and [ * % bracketed for the RowFilter expression. '%' on
+            ' both sides matches the text anywhere in the field.
+            If ComboBox1.Text = "Descripción" Then dv.RowFilter = String.Format("DESCRIPCION LIKE '%{0}%'", EscaparFiltro(TextBox1.Text))
+            If ComboBox1.Text = "Código" Then dv.RowFilter = String.Format("CODIGO LIKE '%{0}%'", EscaparFiltro(TextBox1.Text))
+            If ComboBox1.Text = "Código Alterno" Then dv.RowFilter = String.Format("COD_ALTER LIKE '%{0}%'", EscaparFiltro(TextBox1.Text))
 
         Catch ex As Exception
             MessageBox.Show(Err.Description)
