@@ -743,7 +743,7 @@ Public Class frmEtiquetar
 
     Private Sub txtCodMarca_TextChanged(sender As Object, e As EventArgs) Handles txtCodMarca.TextChanged
         ' Substring match on FABRI_CASA.
-        dv.RowFilter = String.Format("FABRI_CASA LIKE '%{0}%'", txtCodMarca.Text)
+        dv.RowFilter = String.Format("FABRI_CASA LIKE '%{0}%'", EscaparFiltro(txtCodMarca.Text))
     End Sub
 
     Private Sub txtCodMarca_Validated(sender As Object, e As EventArgs) Handles txtCodMarca.Validated
@@ -756,7 +756,7 @@ Public Class frmEtiquetar
 
     Private Sub txtCodArti_TextChanged(sender As Object, e As EventArgs) Handles txtCodArti.TextChanged
         ' Substring match on the product code.
-        dv.RowFilter = String.Format("CODIGO LIKE '%{0}%'", txtCodArti.Text)
+        dv.RowFilter = String.Format("CODIGO LIKE '%{0}%'", EscaparFiltro(txtCodArti.Text))
     End Sub
 
     Private Sub RadioButton1_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton1.CheckedChanged
