@@ -685,19 +685,20 @@ Public Class frmPedidoCredito
             Exit Sub
         End If
 
-        If Convert.ToString(DataGridView1.SelectedCells(1).Value) = Nothing Then
+        Dim fila As DataGridViewRow = DataGridView1.SelectedCells(0).OwningRow
+        If Convert.ToString(fila.Cells(1).Value) = Nothing Then
             MsgBox("Fila nula", MsgBoxStyle.Information)
         Else
-            If Convert.ToString(DataGridView1.SelectedCells(0).Value) = 0 Then
-                DataGridView1.SelectedCells(0).Value = 1
+            If Convert.ToString(fila.Cells(0).Value) = 0 Then
+                fila.Cells(0).Value = 1
                 lblClienteSelecio.Text = Convert.ToDouble(lblClienteSelecio.Text) + 1
                 ' Selection count and amount labels change by the row's column 4 value, so they
                 ' must mirror the flag in cell 0.
-                lblMontoFactura.Text = Convert.ToDouble(lblMontoFactura.Text) + Convert.ToDouble(DataGridView1.SelectedCells(4).Value)
-            ElseIf Convert.ToString(DataGridView1.SelectedCells(0).Value) = 1 Then
-                DataGridView1.SelectedCells(0).Value = 0
+                lblMontoFactura.Text = Convert.ToDouble(lblMontoFactura.Text) + Convert.ToDouble(fila.Cells(4).Value)
+            ElseIf Convert.ToString(fila.Cells(0).Value) = 1 Then
+                fila.Cells(0).Value = 0
                 lblClienteSelecio.Text = Convert.ToDouble(lblClienteSelecio.Text) - 1
-                lblMontoFactura.Text = Convert.ToDouble(lblMontoFactura.Text) - Convert.ToDouble(DataGridView1.SelectedCells(4).Value)
+                lblMontoFactura.Text = Convert.ToDouble(lblMontoFactura.Text) - Convert.ToDouble(fila.Cells(4).Value)
             End If
         End If
 
