@@ -104,6 +104,7 @@ Partial Public Class frmMenu
                     Cn.Execute("INSERT INTO AUDITORIA (PROCESO,ACCION,TIPO,NRO_TRANSACCION,NRO_VENTA,NRO_FACTURA,MONTO,IMPUESTO,TOTAL,FEC_ING,HOR_ING,USUARIO) VALUES ('.:. REPORTE FISCAL','Reporte X','Ok',null,null,null,null,null,null, '" & Today.ToShortDateString & "', '" & TimeOfDay.ToString("HH:mm:ss") & "', '" & Replace(innCod_Usu, "'", "''") & "-" & Replace(innNom_Usu, "'", "''") & "')")
 
                 Catch ex As Exception
+                    Impresora.CloseFpCtrl()
                     Cn.Execute("INSERT INTO AUDITORIA (PROCESO,ACCION,TIPO,NRO_TRANSACCION,NRO_VENTA,NRO_FACTURA,MONTO,IMPUESTO,TOTAL,FEC_ING,HOR_ING,USUARIO) VALUES ('.:. REPORTE FISCAL','Reporte X','Of Line',null,null,null,null,null,null, '" & Today.ToShortDateString & "', '" & TimeOfDay.ToString("HH:mm:ss") & "', '" & Replace(innCod_Usu, "'", "''") & "-" & Replace(innNom_Usu, "'", "''") & "')")
                     MessageBox.Show(My.Resources.texto.puertocerrado, "The Factory HKA - Venezuela")
 
@@ -240,6 +241,7 @@ Partial Public Class frmMenu
                     Cn.Execute("INSERT INTO AUDITORIA (PROCESO,ACCION,TIPO,NRO_TRANSACCION,NRO_VENTA,NRO_FACTURA,MONTO,IMPUESTO,TOTAL,FEC_ING,HOR_ING,USUARIO) VALUES ('.:. REPORTE FISCAL','Reporte Z','Ok',null,null,null,null,null,null, '" & Today.ToShortDateString & "', '" & TimeOfDay.ToString("HH:mm:ss") & "', '" & Replace(innCod_Usu, "'", "''") & "-" & Replace(innNom_Usu, "'", "''") & "')")
 
                 Catch ex As Exception
+                    Impresora.CloseFpCtrl()
                     Cn.Execute("INSERT INTO AUDITORIA (PROCESO,ACCION,TIPO,NRO_TRANSACCION,NRO_VENTA,NRO_FACTURA,MONTO,IMPUESTO,TOTAL,FEC_ING,HOR_ING,USUARIO) VALUES ('.:. REPORTE FISCAL','Reporte Z','Of Line',null,null,null,null,null,null, '" & Today.ToShortDateString & "', '" & TimeOfDay.ToString("HH:mm:ss") & "', '" & Replace(innCod_Usu, "'", "''") & "-" & Replace(innNom_Usu, "'", "''") & "')")
                     MessageBox.Show(My.Resources.texto.puertocerrado, "")
                 End Try
@@ -282,6 +284,7 @@ Partial Public Class frmMenu
             MsgBox("Reporte generado satisfactoriamente", MsgBoxStyle.Information)
             Frame4.Visible = False
         Catch ex As Exception
+            Impresora.CloseFpCtrl()
             Frame4.Visible = False
         End Try
     End Sub
