@@ -29,7 +29,13 @@ Namespace ADODB
 
     Public Enum DataTypeEnum
         adVarChar = 200
+        adDBTimeStamp = 135
         adVarWChar = 202
+    End Enum
+
+    Public Enum ObjectStateEnum
+        adStateClosed = 0
+        adStateOpen = 1
     End Enum
 
     Public Enum ParameterDirectionEnum
@@ -106,6 +112,28 @@ Namespace ADODB
             rs.Load(result, Me)
             Return rs
         End Function
+
+        Public Sub BeginTrans()
+            If State = 0 Then Throw AdoError.NoConnection()
+            _session.BeginTransaction()
+        End Sub
+
+        Public Sub CommitTrans()
+            EndTrans(True)
+        End Sub
+
+        Public Sub RollbackTrans()
+            EndTrans(False)
+        End Sub
+
+        Private Sub EndTrans(commit As Boolean)
+            If State = 0 Then Throw AdoError.NoConnection()
+            Try
+                _session.EndTransaction(commit)
+            Catch ex As SqlServerError
+                Throw AdoError.Provider(ex, ErrorPrefix)
+            End Try
+        End Sub
 
         Friend Function Run(sql As String, values As IList(Of Object)) As SqlResult
             If State = 0 Then Throw AdoError.NoConnection()

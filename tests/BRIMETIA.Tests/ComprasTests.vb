@@ -57,6 +57,45 @@ Public Class ComprasTests
     End Sub
 
     <Fact>
+    Public Sub CompraMercancia_ElKardexLlevaLoRecibidoYF9LaAnula()
+        NuevaEmpresa()
+        Ejecutar(Lente, Laboratorio)
+        Dim menu = Entrar(Cajas)
+        Cerrar()
+        Dim c = Mercancia(menu)
+        c.DataGridView1.CurrentCell = c.DataGridView1(0, 0)
+        Celda(c, c.DataGridView1, 0, 0, "0000001")
+        Celda(c, c.DataGridView1, 0, 3, "3")
+        Celda(c, c.DataGridView1, 0, 4, "50")
+        c.btGuarda.PerformClick()
+        ' The inventory movement holds the 3 received at their cost, not the stock after it.
+        Assert.Equal(3.0, CDbl(Valor("SELECT CAN_ARTI FROM INVTRA WHERE NRO_FAC = 'F-0042'")))
+        Assert.Equal(50.0, CDbl(Valor("SELECT COSTO FROM INVTRA WHERE NRO_FAC = 'F-0042'")))
+        ' Recalled and voided with its shortcut, [F9] as the button says.
+        c.txtCodProv.Text = "1"
+        Evento(c.txtCodProv, "OnValidated", EventArgs.Empty)
+        c.btBusRecep.PerformClick()
+        c.txtRecep.Text = "1"
+        c.btBusRecepcion.PerformClick()
+        Cajas.Textos.Clear()
+        Soltar(c, Keys.F9)
+        Assert.Contains("Proceso de anulación concluida satisfactoriamente", Cajas.Textos)
+        Assert.Equal(10.0, CDbl(Valor("SELECT CAN_EXIS FROM PRODUCTO WHERE COD_ARTI = '0000001'")))
+    End Sub
+
+    <Fact>
+    Public Sub CompraMercancia_RecepcionInexistenteSeAvisaSinBorrarLoEscrito()
+        NuevaEmpresa()
+        Ejecutar(Laboratorio)
+        Dim c = Mercancia(Entrar(Cajas))
+        c.btBusRecep.PerformClick()
+        c.txtRecep.Text = "5"
+        c.btBusRecepcion.PerformClick()
+        Assert.Equal({"Recepción de mercancía no existe"}, Cajas.Textos)
+        Assert.Equal("F-0042", c.txtFactura.Text)
+    End Sub
+
+    <Fact>
     Public Sub CompraMercancia_ProductoNuevoSeDescribeEnLaGrilla()
         NuevaEmpresa()
         Ejecutar(Laboratorio)
@@ -138,5 +177,38 @@ Public Class ComprasTests
         s.btBusRecepcion.PerformClick()
         Assert.Equal("MONTAJE", s.DataGridView1(2, 0).Value)
         Assert.Equal(69.6, CDbl(s.txtTotal.Text))
+    End Sub
+
+    <Fact>
+    Public Sub CompraServicios_RecepcionInexistenteNoBorraLoEscrito()
+        NuevaEmpresa()
+        Ejecutar(Laboratorio)
+        Clic(Entrar(Cajas).rbtServicio)
+        Dim s = BRIMETIA.My.MyProject.Forms.frmCompServicios
+        Escribir(s.txtCodProv, "1")
+        s.txtFactura.Text = "S-0007"
+        s.btBusRecep.PerformClick()
+        s.txtRecep.Text = "5"
+        s.btBusRecepcion.PerformClick()
+        Assert.Equal({"Recepción de mercancía anulada o no pertenece a entrada por servicio"}, Cajas.Textos)
+        Assert.Equal("S-0007", s.txtFactura.Text)
+    End Sub
+
+    <Fact>
+    Public Sub CompraServicios_ServicioNuevoSeAceptaEnLaEntrada()
+        NuevaEmpresa()
+        Ejecutar(Laboratorio)
+        Dim menu = Entrar(Cajas)
+        Clic(menu.rbtServicio)
+        Dim s = BRIMETIA.My.MyProject.Forms.frmCompServicios
+        Escribir(s.txtCodProv, "1")
+        s.DataGridView1.CurrentCell = s.DataGridView1(0, 0)
+        Celda(s, s.DataGridView1, 0, 0, "SV-01")
+        Celda(s, s.DataGridView1, 0, 2, "MONTAJE NUEVO")
+        Dim codigo = CStr(s.DataGridView1(0, 0).Value)
+        ' Typed again, the service just registered is taken, not refused as an inventory product.
+        Celda(s, s.DataGridView1, 1, 0, codigo)
+        Assert.Empty(Cajas.Textos)
+        Assert.Equal("MONTAJE NUEVO", s.DataGridView1(2, 1).Value)
     End Sub
 End Class

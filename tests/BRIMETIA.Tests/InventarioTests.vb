@@ -150,4 +150,74 @@ Public Class InventarioTests
         Assert.Equal({"Proceso culminado de forma satisfactorio"}, Cajas.Textos)
         Assert.Equal(10.0, CDbl(Valor("SELECT CAN_ENTRA FROM INVHIS WHERE COD_ARTI = '0000001'")))
     End Sub
+
+    <Fact>
+    Public Sub TiposDeProducto_UnCodigoQueNoExisteAvisaYLaPantallaSigueBuscando()
+        NuevaEmpresa()
+        Dim menu = Entrar(Cajas)
+        Clic(menu.rbtTipoPro)
+        Dim t = BRIMETIA.My.MyProject.Forms.frmActAlmacen
+        Escribir(t.txtCodAlmacen, "9")
+        Assert.Equal({"No existe Almacén"}, Cajas.Textos)
+        Assert.Equal("2", t.txtCodAlmacen.Text)
+        Escribir(t.txtCodAlmacen, "1")
+        Assert.Equal("ALMACEN", t.txtAlmacen.Text)
+        Assert.Single(Cajas.Textos)
+    End Sub
+
+    <Fact>
+    Public Sub Depositos_ElDepositoElegidoMuestraSoloSusArticulos()
+        NuevaEmpresa()
+        Ejecutar("INSERT INTO NOM_CATE (COD_USO, COD_DEFI, DESCRIPCIO) VALUES ('08', '1', 'DEPOSITO CENTRAL')",
+                 "INSERT INTO NOM_CATE (COD_USO, COD_DEFI, DESCRIPCIO) VALUES ('08', '10', 'DEPOSITO NORTE')",
+                 "INSERT INTO DEPOSITOS (TIPO_PRO, COD_ARTI, DES_ARTI, COSTO, CAN_EXIS, COD_ALMACEN) VALUES (1, '0000001', 'LENTE DE SOL', 20, 5, '1')",
+                 "INSERT INTO DEPOSITOS (TIPO_PRO, COD_ARTI, DES_ARTI, COSTO, CAN_EXIS, COD_ALMACEN) VALUES (1, '0000002', 'ESTUCHE', 5, 3, '10')")
+        Dim menu = Entrar(Cajas)
+        Clic(menu.rbtAlmacen)
+        Dim d = Application.OpenForms.OfType(Of frmDepositoInv)().Single()
+        d.cmbAlmacen.SelectedIndex = d.cmbAlmacen.FindStringExact("DEPOSITO CENTRAL")
+        Assert.Equal({"0000001"}, d.Datalista.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells(0).Value)))
+    End Sub
+
+    <Fact>
+    Public Sub AjusteDeReservas_UnProductoSinExistenciaNoDetieneLaReconstruccion()
+        NuevaEmpresa()
+        Dim menu = Entrar(Cajas)
+        Ejecutar("INSERT INTO PRODUCTO (COD_ARTI, TIPO_PRO, DES_ARTI, INVENTARIO, CAN_EXIS, CAN_RESE) VALUES ('0000001', 1, 'LENTE DE SOL', 'I', NULL, 1)",
+                 "INSERT INTO PRODUCTO (COD_ARTI, TIPO_PRO, DES_ARTI, INVENTARIO, CAN_EXIS, CAN_RESE) VALUES ('0000002', 1, 'ESTUCHE', 'I', 10, 5)",
+                 "INSERT INTO SUORD (COD_SUC, NRO_ORDEN, STATUS_VTAS) VALUES ('001', 1, 'A')",
+                 "INSERT INTO SUORD_1 (COD_SUC, NRO_ORDEN, COD_ARTI, CAN_ARTI) VALUES ('001', 1, '0000002', 2)")
+        Dim hecho = False
+        Cajas.Dialogo = Sub(f)
+                            If TypeOf f Is frmAjusteReservas Then f.BeginInvoke(Sub()
+                                                                                      CType(f, frmAjusteReservas).Button2.PerformClick()
+                                                                                      f.Close()
+                                                                                      hecho = True
+                                                                                  End Sub)
+                        End Sub
+        Clic(menu.rbtAjusteReservas)
+        Esperar(Function() hecho)
+        Assert.Equal({"Ajuste Culminado Satisfactoramente"}, Cajas.Textos)
+        Assert.Equal(2.0, CDbl(Valor("SELECT CAN_RESE FROM PRODUCTO WHERE COD_ARTI = '0000002'")))
+    End Sub
+
+    <Fact>
+    Public Sub DevNotaEntrega_NoDesincorporaDosVecesLaMismaOrden()
+        NuevaEmpresa()
+        Dim menu = Entrar(Cajas)
+        Ejecutar("INSERT INTO PRODUCTO (COD_ARTI, TIPO_PRO, DES_ARTI, PVP_ARTI, INVENTARIO, CAN_EXIS, CAN_RESE) VALUES ('0000001', 1, 'LENTE DE SOL', 100, 'I', 10, 0)",
+                 "INSERT INTO SUORD (COD_SUC, NRO_ORDEN, FEC_ORDEN, NOM_CLIE, CEDULA, MON_VEN, DES_VEN, SALDO, STATUS_VTAS, NRO_FACT, FEC_FACT) VALUES ('001', 1, GETDATE(), 'ANA PEREZ', 'V12345678', 116, 0, 0, 'C', 5, GETDATE())",
+                 "INSERT INTO SUORD_1 (COD_SUC, NRO_ORDEN, COD_ARTI, CAN_ARTI, PVP_ARTI, P_IMPUESTO, B_IMPUESTO, B_DESC, PVP_BRUTO, PVP_NETO, DES_ARTI) VALUES ('001', 1, '0000001', 1, 100, 16, 16, 0, 100, 116, 'LENTE DE SOL')",
+                 "INSERT INTO PAGOS (COD_SUC, TIPO_VENTA, NRO_DOCU, NRO_PAGO, MONT_VENTA, MON_PAGO, SALDO, TIPO_PAGO, FEC_PAGO, COD_PAGO) VALUES ('001', 'OT', 1, 1, 116, 116, 0, 'E', GETDATE(), '01')")
+        For vez = 1 To 2
+            Clic(menu.rbtDesincNE)
+            Dim d = BRIMETIA.My.MyProject.Forms.frmDesincorOT
+            Escribir(d.Text1, "1")
+            d.btAceptar.PerformClick()
+            MsgBoxes.Pump()
+        Next
+        Assert.Equal({"Pedido desincorporado satisfactoriamente", "Orden Desincorporado con Anterioridad"}, Cajas.Textos)
+        Assert.Equal(11.0, CDbl(Valor("SELECT CAN_EXIS FROM PRODUCTO")))
+        Assert.Equal(2, CInt(Valor("SELECT COUNT(*) FROM PAGOS")))
+    End Sub
 End Class

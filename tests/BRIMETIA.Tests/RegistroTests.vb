@@ -56,6 +56,70 @@ Public Class InstalacionNuevaTests
     Private Const Lente = "INSERT INTO PRODUCTO (COD_ARTI, TIPO_PRO, DES_ARTI, PVP_ARTI, IMPUESTO, VTAS_GRAV, INVENTARIO, CAN_EXIS, CAN_VTAS, STA_INV, COST_PROM, FABRI_CASA, COD_PROV) VALUES ('0000001', 1, 'LENTE DE SOL', 100, 16, 'S', 'I', 10, 1, 'A', 40, '01', '00001')"
     Private Const Cliente = "INSERT INTO DATOCLIE (CODIGO, CED_CLIE, NOMB_CLIE, APEL_CLIE, TIPO_CLIE, COD_EMP, TIPO_PRECIO, NOMB_RESP, CED_RESP, DIAS_CREDITO) VALUES ('000000001', 'J123456789', 'OPTICA', 'CENTRO', 'J', '00002', 0, 'ANA PEREZ', 'V12345678', 30)"
 
+    ''' <summary>Issue 29: an order with a taxable and an exempt line paid in cash; the cash audit row keeps the tax alone.</summary>
+    <Fact>
+    Public Sub Caja_AuditoriaDelIngresoGuardaSoloElImpuesto()
+        NuevaEmpresa()
+        Ejecutar(Lente, Cliente, "INSERT INTO PRODUCTO (COD_ARTI, TIPO_PRO, DES_ARTI, PVP_ARTI, IMPUESTO, VTAS_GRAV, INVENTARIO, CAN_EXIS, CAN_VTAS, STA_INV, COST_PROM, FABRI_CASA, COD_PROV) VALUES ('0000002', 1, 'ESTUCHE', 50, 0, 'N', 'I', 10, 1, 'A', 20, '01', '00001')")
+        Dim p = Caja(Sub(f)
+                         f.txtEfe.Text = "166.00"
+                         f.btActualiza.PerformClick()
+                     End Sub)
+        Celda(p, p.DataGridView1, 1, 0, "0000002")
+        p.CalTotaliza()
+        Soltar(p, Keys.F9)
+        Esperar(Function() Valor("SELECT IMPUESTO FROM AUDITORIA WHERE TIPO = 'Ingreso en Caja'") IsNot Nothing)
+        Assert.Equal(50.0, CDbl(Valor("SELECT SUM(PVP_NETO) FROM SUORD_1 WHERE P_IMPUESTO = 0")))
+        Assert.Equal(16.0, CDbl(Valor("SELECT IMPUESTO FROM AUDITORIA WHERE TIPO = 'Ingreso en Caja'")))
+    End Sub
+
+    ''' <summary>Issue 29: after a part paid in foreign currency, the cheque panel takes the cheque number.</summary>
+    <Fact>
+    Public Sub Caja_TrasLaDivisaElChequeTomaSuNumero()
+        NuevaEmpresa()
+        Ejecutar(Lente, Cliente)
+        Dim habilitado As Boolean? = Nothing
+        Dim p = Caja(Sub(f)
+                         f.txtDiv.Text = "1"
+                         f.btInsDiv.PerformClick()
+                         f.txtChe.Text = "50"
+                         f.btInsChe.PerformClick()
+                         habilitado = f.txtdoc_finan.Enabled
+                         Soltar(f, Keys.Escape)
+                     End Sub)
+        Soltar(p, Keys.F9)
+        Esperar(Function() habilitado.HasValue)
+        Assert.True(habilitado.Value)
+    End Sub
+
+    ''' <summary>The HKA80 fiscal printer on COM1, firmware Ver_1.</summary>
+    Private Sub ImpresoraHKA(menu As BRIMETIA.frmMenu)
+        Clic(menu.rbtPrintFiscal)
+        Dim config = BRIMETIA.My.MyProject.Forms.frmConfigPrint
+        config.Combo1.Text = "COM1"
+        config.Combo3.Text = "Ver_1"
+        config.Close()
+    End Sub
+
+    ''' <summary>The fiscal printer set up, an order for the customer and the article entered; F9 opens the cash form, where the work given runs.</summary>
+    Private Function Caja(trabajo As Action(Of BRIMETIA.Form1)) As BRIMETIA.frmPedido
+        Dim menu = Entrar(Cajas)
+        ImpresoraHKA(menu)
+        Cajas.Dialogo = Sub(f)
+                            If TypeOf f Is BRIMETIA.Form1 Then
+                                f.BeginInvoke(New MethodInvoker(Sub() trabajo(CType(f, BRIMETIA.Form1))))
+                            Else
+                                f.BeginInvoke(New Action(AddressOf f.Close))
+                            End If
+                        End Sub
+        Clic(menu.rbtOrdenes)
+        Dim p = BRIMETIA.My.MyProject.Forms.frmPedido
+        Escribir(p.txtCodigo, "1")
+        Celda(p, p.DataGridView1, 0, 0, "0000001")
+        p.CalTotaliza()
+        Return p
+    End Function
+
     <Fact>
     Public Sub Iva_ImpresorasYLaCajaLeenElIGTFDeLaInstalacion()
         NuevaEmpresa(conIGTF:=True)
@@ -197,5 +261,78 @@ Public Class InstalacionNuevaTests
         Assert.Equal(FormatNumber(60, 2), d.lblTotalLocal.Text)
         Assert.Equal(3.0, CDbl(Valor("SELECT cantidad FROM cuadremoneda_1 WHERE cuadremoneda_id = 3")))
         Assert.Empty(Cajas.Textos)
+    End Sub
+
+    ''' <summary>An order of the article in the given quantity goes to Form1 (F9), where the work given runs; waits until Form1 closes.</summary>
+    Private Sub Cobrar(menu As BRIMETIA.frmMenu, cantidad As Double, trabajo As Action(Of BRIMETIA.Form1))
+        Dim cerrado = False
+        Cajas.Dialogo = Sub(f)
+                            If TypeOf f Is BRIMETIA.Form1 Then f.BeginInvoke(New MethodInvoker(
+                                Sub()
+                                    AddHandler f.FormClosed, Sub() cerrado = True
+                                    trabajo(CType(f, BRIMETIA.Form1))
+                                End Sub))
+                        End Sub
+        Clic(menu.rbtOrdenes)
+        Dim p = BRIMETIA.My.MyProject.Forms.frmPedido
+        Escribir(p.txtCodigo, "1")
+        Celda(p, p.DataGridView1, 0, 0, "0000001")
+        Celda(p, p.DataGridView1, 0, 3, cantidad.ToString())
+        p.CalTotaliza()
+        Soltar(p, Keys.F9)
+        Esperar(Function() cerrado)
+    End Sub
+
+    ''' <summary>Issue 29: 1.5 units invoiced on the HKA80 printer reach it as 1.500, not rounded to 2.</summary>
+    <Fact>
+    Public Sub FacturarFiscal_LaCantidadFraccionariaLlegaALaImpresora()
+        NuevaEmpresa()
+        Ejecutar(Lente, Cliente)
+        Dim menu = Entrar(Cajas)
+        ImpresoraHKA(menu)
+        Cajas.Textos.Clear()
+        Dim log = Bitacora("Tfhka.log").Length
+        Cobrar(menu, 1.5, Sub(caja)
+                              caja.txtEfe.Text = caja.Pago.Text
+                              caja.btActualiza.PerformClick()
+                          End Sub)
+        Assert.Empty(Cajas.Textos)
+        Assert.Contains("!0000010000" & "00001500" & "0000001 LENTE DE SOL", Bitacora("Tfhka.log").Substring(log))
+    End Sub
+
+    ''' <summary>Issue 29: with the fiscal printer's port not set, Facturar says so and the invoice counter stays as it was.</summary>
+    <Fact>
+    Public Sub FacturarFiscal_SinPuertoNoAvanzaElContadorDeFacturas()
+        NuevaEmpresa()
+        Ejecutar(Lente, Cliente)
+        Dim menu = Entrar(Cajas)
+        Dim antes = Valor("SELECT ULT_FACT FROM CONTROL")
+        Cobrar(menu, 1, Sub(caja)
+                            caja.txtEfe.Text = caja.Pago.Text
+                            caja.btActualiza.PerformClick()
+                            Soltar(caja, Keys.Escape)
+                        End Sub)
+        Assert.Contains("Favor verifique maquina fiscal", Cajas.Textos)
+        Assert.Equal(antes, Valor("SELECT ULT_FACT FROM CONTROL"))
+    End Sub
+
+    ''' <summary>Issue 29: a credit note for 1.5 units of an HKA80 invoice (customer with an address) reaches the printer as 1.500, not rounded to 2.</summary>
+    <Fact>
+    Public Sub NotaDeCreditoFiscal_LaCantidadFraccionariaLlegaALaImpresora()
+        NuevaEmpresa()
+        Ejecutar(Lente, Cliente, "UPDATE DATOCLIE SET DIRECC1 = 'LA CANDELARIA'")
+        Dim menu = Entrar(Cajas)
+        ImpresoraHKA(menu)
+        Cobrar(menu, 1.5, Sub(caja)
+                              caja.txtEfe.Text = caja.Pago.Text
+                              caja.btActualiza.PerformClick()
+                          End Sub)
+        Clic(menu.rbtNCFactura)
+        Dim nota = BRIMETIA.My.MyProject.Forms.frmDevVtas
+        Escribir(nota.Text1, CStr(Valor("SELECT NRO_FACT FROM SUORD")))
+        Evento(Controles(nota.DataGridView1).OfType(Of CheckBox)().First(), "OnClick", EventArgs.Empty)
+        Dim log = Bitacora("Tfhka.log").Length
+        nota.cmdaceptar.PerformClick()
+        Assert.Contains("d1" & "0000010000" & "00001500" & "0000001 LENTE DE SOL", Bitacora("Tfhka.log").Substring(log))
     End Sub
 End Class
