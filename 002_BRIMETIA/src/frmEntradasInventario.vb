@@ -66,6 +66,7 @@ Public Class frmEntradasInventario
                     Else
                         xCosto = 0
                     End If
+                    xDescArti = Nothing
                     Rx.Open("SELECT *FROM PRODUCTO WHERE COD_ARTI = '" & SqlTexto(xCodArti) & "'", Cn, ADODB.CursorTypeEnum.adOpenUnspecified, ADODB.LockTypeEnum.adLockUnspecified)
                     If Not Rx.EOF Then
                         xDescArti = Rx.Fields("DES_ARTI").Value
@@ -106,7 +107,9 @@ Public Class frmEntradasInventario
                 End If
             ElseIf Rs.EOF Then
                 MsgBox("No existe almacén de depósito", vbInformation)
+                Rs.Close()
                 Limpiar()
+                Exit Sub
             End If
             Rs.Close()
         Catch ex As Exception
@@ -344,7 +347,7 @@ Public Class frmEntradasInventario
                         xCodArti = Convert.ToString(DataGridView1.Rows(RowIndex).Cells(0).Value)
                         xCantidad = Convert.ToDouble(DataGridView1.Rows(RowIndex).Cells(3).Value)
                         xMonDcto = Convert.ToDouble(DataGridView1.Rows(RowIndex).Cells(6).Value)
-                        Rs.Open("Select *From DEPOSITOS Where Cod_arti = '" & SqlTexto(xCodArti) & "'", Cn, ADODB.CursorTypeEnum.adOpenUnspecified, ADODB.LockTypeEnum.adLockUnspecified)
+                        Rs.Open("Select *From DEPOSITOS Where Cod_arti = '" & SqlTexto(xCodArti) & "' AND COD_ALMACEN = '" & SqlTexto(txtCodOpcMot.Text) & "'", Cn, ADODB.CursorTypeEnum.adOpenUnspecified, ADODB.LockTypeEnum.adLockUnspecified)
                         If Not Rs.EOF Then
                             If Not IsDBNull(Rs.Fields("CAN_EXIS").Value) Then
                                 xCanArti = Rs.Fields("CAN_EXIS").Value
@@ -364,7 +367,7 @@ Public Class frmEntradasInventario
                         CurrCell = DataGridView1.Rows(RowIndex).Cells(3)
                     ElseIf xCant > xCambio Then
                         MsgBox("La cantidad es superior a la existencia...", vbInformation)
-                        DataGridView1.Rows(RowIndex).Cells(3).Value = xCantidad
+                        DataGridView1.Rows(RowIndex).Cells(3).Value = Nothing
                         CurrCell = DataGridView1.Rows(RowIndex).Cells(3)
                     Else
                         CurrCell = DataGridView1.Rows(RowIndex).Cells(ColIndex + 1)
@@ -417,6 +420,7 @@ Public Class frmEntradasInventario
         Dim xPrec As Double
         Dim xCodArti As String
         Dim Tipo As Integer
+        Dim EnTrans As Boolean = False
         Try
 
             '*****************
@@ -426,13 +430,15 @@ Public Class frmEntradasInventario
                 Ok = False
             End If
             Rs.Close()
-            If ValidateChildren = True And txtDocumen.Text = Nothing Then
+            If ValidateChildren() = False Or txtDocumen.Text = Nothing Or txtCodOpcMot.Text = Nothing Then
                 MsgBox("Existen errores de carga, favor verifique los iconos en rojo", vbInformation)
                 Ok = False
             Else
                 If Ok = True Then
                     Dim Can_Exis As Double
                     Ok = False
+                    Cn.BeginTrans()
+                    EnTrans = True
                     For Each fila As DataGridViewRow In DataGridView1.Rows
                         xCodArti = Convert.ToString(fila.Cells(0).Value)
                         Det = Convert.ToString(fila.Cells(2).Value)
@@ -470,10 +476,10 @@ Public Class frmEntradasInventario
                             End If
                             Rs.Close()
                             'ACTUALIZA DEPÓSITO - BODEGA
-                            Rs.Open("Select *From DEPOSITOS Where Cod_arti = '" & SqlTexto(xCodArti) & "'", Cn, ADODB.CursorTypeEnum.adOpenUnspecified, ADODB.LockTypeEnum.adLockUnspecified)
+                            Rs.Open("Select *From DEPOSITOS Where Cod_arti = '" & SqlTexto(xCodArti) & "' AND COD_ALMACEN = '" & SqlTexto(txtCodOpcMot.Text) & "'", Cn, ADODB.CursorTypeEnum.adOpenUnspecified, ADODB.LockTypeEnum.adLockUnspecified)
                             If Not Rs.EOF Then
                                 xCantidad = Rs.Fields("CAN_EXIS").Value - xCantidad
-                                Cn.Execute("Update DEPOSITOS SET CAN_EXIS = '" & xCantidad & "', FEC_MOD = '" & Today & "' Where Cod_arti = '" & SqlTexto(xCodArti) & "'")
+                                Cn.Execute("Update DEPOSITOS SET CAN_EXIS = '" & xCantidad & "', FEC_MOD = '" & Today & "' Where Cod_arti = '" & SqlTexto(xCodArti) & "' AND COD_ALMACEN = '" & SqlTexto(txtCodOpcMot.Text) & "'")
                             End If
                             Rs.Close()
                             Ok = True
@@ -489,12 +495,23 @@ Public Class frmEntradasInventario
                                        Today & "', '" & Nothing & "', 'Reposición al Inventario', '" & SqlTexto(txtDescripcion.Text) & "', '" & _
                                        SqlTexto(txtCodOpcMot.Text) & "', '" & Nothing & "', '" & Nothing & "', '" & "N" & "', '" & Nothing & "', '" & innCod_Usu & "')")
                         Cn.Execute("Update Control set Nro_Sal = '" & SqlTexto(txtDocumen.Text) & "' Where Cod_Suc = '" & innCod_Suc & "'")
+                        Cn.CommitTrans()
+                        EnTrans = False
                         xPrinter()
                         Limpiar()
+                    Else
+                        Cn.CommitTrans()
+                        EnTrans = False
                     End If
                 End If
             End If
         Catch ex As Exception
+            If Rs.State = ADODB.ObjectStateEnum.adStateOpen Then
+                Rs.Close()
+            End If
+            If EnTrans = True Then
+                Cn.RollbackTrans()
+            End If
             MessageBox.Show(Err.Description)
         End Try
     End Sub
@@ -538,6 +555,7 @@ Public Class frmEntradasInventario
     End Sub
 
     Private Sub RadioButton1_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles RadioButton1.CheckedChanged
+        If RadioButton1.Checked = False Then Exit Sub
         BusDeposito()
         RadioButton1.Checked = False
     End Sub

@@ -93,6 +93,52 @@ Public Class InventarioTests
         Assert.Empty(Cajas.Textos)
     End Sub
 
+    ''' <summary>Ingreso a Tienda of a product kept in two depots: the chosen depot's stock is checked and lowered, the other's stays.</summary>
+    <Fact>
+    Public Sub IngresoATienda_DeUnProductoEnDosDepositosMueveSoloElElegido()
+        NuevaEmpresa()
+        Ejecutar(Producto,
+                 "INSERT INTO NOM_CATE (COD_USO, COD_DEFI, DESCRIPCIO) VALUES ('08', '1', 'DEPOSITO CENTRAL')",
+                 "INSERT INTO DEPOSITOS (TIPO_PRO, COD_ARTI, DES_ARTI, COSTO, CAN_EXIS, COD_ALMACEN) VALUES (1, '0000001', 'LENTE DE SOL', 20, 1, '10')",
+                 "INSERT INTO DEPOSITOS (TIPO_PRO, COD_ARTI, DES_ARTI, COSTO, CAN_EXIS, COD_ALMACEN) VALUES (1, '0000001', 'LENTE DE SOL', 20, 5, '1')")
+        Dim menu = Entrar(Cajas)
+        Cajas.Dialogo = Sub(f) f.BeginInvoke(New Action(AddressOf f.Close))
+        Clic(menu.rbtAlmacen)
+        Application.OpenForms.OfType(Of frmDepositoInv)().Single().btRecibir.PerformClick()
+        Dim e = BRIMETIA.My.MyProject.Forms.frmEntradasInventario
+        Escribir(e.txtCodOpcMot, "1")
+        Celda(e, e.DataGridView1, 0, 0, "0000001")
+        Celda(e, e.DataGridView1, 0, 3, "2")
+        e.btGuarda.PerformClick()
+        Assert.Empty(Cajas.Textos)
+        Assert.Equal(12.0, CDbl(Valor("SELECT CAN_EXIS FROM PRODUCTO WHERE COD_ARTI = '0000001'")))
+        Assert.Equal(3.0, CDbl(Valor("SELECT CAN_EXIS FROM DEPOSITOS WHERE COD_ALMACEN = '1'")))
+        Assert.Equal(1.0, CDbl(Valor("SELECT CAN_EXIS FROM DEPOSITOS WHERE COD_ALMACEN = '10'")))
+    End Sub
+
+    ''' <summary>Ingreso a Tienda of a product with no stock figure: the failed save leaves no detail row or depot change behind, and the screen goes on working.</summary>
+    <Fact>
+    Public Sub IngresoATienda_UnGuardadoFallidoNoDejaLaEntradaAMedias()
+        NuevaEmpresa()
+        Ejecutar("INSERT INTO PRODUCTO (COD_ARTI, TIPO_PRO, DES_ARTI, INVENTARIO, CAN_EXIS) VALUES ('0000001', 1, 'LENTE DE SOL', 'I', NULL)",
+                 "INSERT INTO NOM_CATE (COD_USO, COD_DEFI, DESCRIPCIO) VALUES ('08', '1', 'DEPOSITO CENTRAL')",
+                 "INSERT INTO DEPOSITOS (TIPO_PRO, COD_ARTI, DES_ARTI, COSTO, CAN_EXIS, COD_ALMACEN) VALUES (1, '0000001', 'LENTE DE SOL', 20, 5, '1')")
+        Dim menu = Entrar(Cajas)
+        Cajas.Dialogo = Sub(f) f.BeginInvoke(New Action(AddressOf f.Close))
+        Clic(menu.rbtAlmacen)
+        Application.OpenForms.OfType(Of frmDepositoInv)().Single().btRecibir.PerformClick()
+        Dim e = BRIMETIA.My.MyProject.Forms.frmEntradasInventario
+        Escribir(e.txtCodOpcMot, "1")
+        Celda(e, e.DataGridView1, 0, 0, "0000001")
+        Celda(e, e.DataGridView1, 0, 3, "2")
+        e.btGuarda.PerformClick()
+        Assert.Single(Cajas.Textos)
+        Assert.Equal(0, CInt(Valor("SELECT COUNT(*) FROM SALIDA_1")))
+        Assert.Equal(0, CInt(Valor("SELECT COUNT(*) FROM INVTRA")))
+        e.btRefresh.PerformClick()
+        Assert.Single(Cajas.Textos)
+    End Sub
+
     <Fact>
     Public Sub PrecioDeVenta_TrasUnFiltroSinFilasCambioGlobalSubeYGuardaLosPrecios()
         NuevaEmpresa()
