@@ -7,6 +7,11 @@ Public Class frmIngresoCajaResumen
     Dim Ord_1 As Long
 
     ''' <summary>
+    ''' True when the last ActBDTmp run finished writing all rows.
+    ''' </summary>
+    Private ActBDTmpOk As Boolean
+
+    ''' <summary>
     ''' Doubles single quotes so a value can sit inside a '...' SQL literal. Nothing passes through,
     ''' and it concatenates as an empty string.
     ''' </summary>
@@ -52,6 +57,7 @@ Public Class frmIngresoCajaResumen
         ''Limpio tablas temporales
         ''''''''''''''''''''''''''''''''''''''''''''''''''
         Dim CoP As String
+        ActBDTmpOk = False
         Try
             ' Both tables are emptied first so that printing again does not add to the previous
             ' run.
@@ -296,9 +302,11 @@ Public Class frmIngresoCajaResumen
                     End If
                 End If
 
-                ' These two values are reset for every row. The other amounts and percentages keep
-                ' their last values.
+                ' These values are reset for every row. The other values keep their last values.
                 MPor_Reten = 0
+                MPor_Iva = 0
+                MNBS_Comi = 0
+                MComG_Iva = 0
                 Tra_Banc = Nothing
                 Rs.MoveNext()
             End While
@@ -337,8 +345,11 @@ Public Class frmIngresoCajaResumen
             ' Nothing concatenates as an empty string, so those four columns receive ''.
             Cn.Execute("Insert Into Cab_Ord1 (Cod_Usu,Cod_suc,Nom_Suc,Desde,Hasta,Des_Arti,Cod_Arti,Can_Exis,Orden,Resu_Dedu,Resu_Ingr,Tota_InDe) Values ('" & innCod_Usu & "', '" & innCod_Suc & "', '" & innNom_Suc & "', '" & DateTimePicker1.Value & "', '" & DateTimePicker2.Value & "', '" & Nothing & "', '" & Nothing & "', '" & Nothing & "', '" & Nothing & "', '" & Tot_Ded & "', '" & Tot_Ing & "', '" & Tot_Ing - Tot_Ded & "' )")
 
+            ActBDTmpOk = True
         Catch EX As Exception
             MessageBox.Show(Err.Description)
+            If Rc.State = ObjectStateEnum.adStateOpen Then Rc.Close()
+            If Rs.State = ObjectStateEnum.adStateOpen Then Rs.Close()
         End Try
 
     End Sub
@@ -415,6 +426,7 @@ Public Class frmIngresoCajaResumen
         ''''''''''''''''''''
         ActBDTmp()
         ''''''''''''''''''''
+        If Not ActBDTmpOk Then Return
 
         If FormAct = 40 Then
             rpIngresoCaja.Show()

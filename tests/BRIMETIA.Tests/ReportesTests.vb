@@ -328,4 +328,17 @@ Public Class ReportesTests
         Return archivo
     End Function
 
+    ''' <summary>Ingreso en caja (resumido): a cash payment after a card payment carries none of the card's commission.</summary>
+    <Fact>
+    Public Sub IngresoCaja_ElEfectivoNoLlevaLaComisionDeLaTarjeta()
+        NuevaEmpresa()
+        Dim menu = Entrar(Cajas)
+        Ejecutar("INSERT INTO SUTAR (NOM_TARJ, POR_RETENC, POR_IMPUES) VALUES ('VISA', 3, 16)",
+                 "INSERT INTO PAGOS (TIPO_VENTA, NRO_DOCU, MON_PAGO, FEC_PAGO, COD_PAGO, LITERAL) VALUES ('1', 1, 1000, '" & Today & "', '3', 'VISA')",
+                 "INSERT INTO PAGOS (TIPO_VENTA, NRO_DOCU, MON_PAGO, FEC_PAGO, COD_PAGO, LITERAL) VALUES ('1', 2, 500, '" & Today & "', '1', 'Efectivo')")
+        Clic(menu.rbtIngreso)
+        BRIMETIA.My.MyProject.Forms.frmIngresoCajaResumen.btImprimir.PerformClick()
+        Assert.Equal(30.0, CDbl(Valor("SELECT BS_COMI FROM PAGTE1 WHERE COD_PAGO = '3'")))
+        Assert.Equal(0.0, CDbl(Valor("SELECT BS_COMI FROM PAGTE1 WHERE COD_PAGO = '1'")))
+    End Sub
 End Class
