@@ -162,8 +162,8 @@ Public Class frmItemFacCred
         Dim xNumRegistros As Integer = 0
         Try
             With Rs
-                ' Rs is shared. It has to be closed before the next Open, and it is closed only
-                ' after the last record.
+                ' Rs is shared. It has to be closed before the next Open, and it is closed
+                ' after the last record or when an error ends the load.
                 .Open(CrearComando("SELECT *FROM CARGO_1 where CODIGO = ?", lblCodigo.Text))
                 Do While Not .EOF
 
@@ -205,7 +205,7 @@ Public Class frmItemFacCred
                     End If
 
                     If Not IsDBNull(.Fields("TIPO_PRO").Value) Then
-                        DataGridView1.Rows(nRows).Cells(9).Value = .Fields("P_IMPUESTO").Value
+                        DataGridView1.Rows(nRows).Cells(9).Value = .Fields("TIPO_PRO").Value
                     Else
                         DataGridView1.Rows(nRows).Cells(9).Value = Nothing
                     End If
@@ -244,6 +244,7 @@ Public Class frmItemFacCred
             CalTotaliza()
         Catch ex As Exception
             MessageBox.Show(Err.Description)
+            If Rs.State = ADODB.ObjectStateEnum.adStateOpen Then Rs.Close()
         End Try
 
     End Sub
@@ -270,7 +271,7 @@ Public Class frmItemFacCred
     ''' so this is the grid's only delete path, and the totals are redone after it.
     ''' </summary>
     Private Sub frmItemFacCred_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyUp
-        If e.KeyCode = Keys.Delete Then
+        If e.KeyCode = Keys.Delete AndAlso DataGridView1.Focused AndAlso Not DataGridView1.IsCurrentCellInEditMode AndAlso DataGridView1.CurrentRow IsNot Nothing AndAlso Not DataGridView1.CurrentRow.IsNewRow Then
             DataGridView1.Rows.Remove(DataGridView1.CurrentRow)
             CalTotaliza()
         End If
@@ -451,7 +452,7 @@ Public Class frmItemFacCred
 
                 ' The first matching check wins: no stock, duplicate, unknown code, held ("R"),
                 ' reserved code. Every rejection blanks the row and returns to its code cell.
-                If xValueInve = "I" And xValueExis = 0 And Not nCodArticulo = "4999999" Then
+                If xValueInve = "I" And xValueExis <= 0 And Not nCodArticulo = "4999999" Then
                     MsgBox("La cantidad es superior a la existencia...", vbInformation)
                     DataGridView1.Rows(nRowIndex).Cells(0).Value = Nothing
                     DataGridView1.Rows(nRowIndex).Cells(2).Value = Nothing
@@ -555,11 +556,12 @@ Public Class frmItemFacCred
                 nPvpArti = Funciones.CalPrecio(nPvpArti)
 
                 ' With sPVPMonImp "x", a typed price for a taxable product that differs from the
-                ' catalogue price is taken as tax-inclusive. Example: 116.00 / 1.16 = 100.00.
+                ' catalogue price is taken as tax-inclusive at the rate in column 8. Example: at
+                ' 16%, 116.00 / 1.16 = 100.00.
                 If Globalvariables.sPVPMonImp = "x" And xValueExFi = "S" And Not xCelPrecio_bd = CDbl(nPvpArti) Then
                     Dim Impuesto16 As Double
 
-                    Impuesto16 = 1.16
+                    Impuesto16 = 1 + Convert.ToDouble(DataGridView1.Rows(nRowIndex).Cells(8).Value) / 100
                     nPvpArti = CStr(CDbl(nPvpArti) / Impuesto16)
 
                     nPvpArti = Math.Round(Convert.ToDouble(nPvpArti), 2)
@@ -687,11 +689,13 @@ Public Class frmItemFacCred
 
         Dim nCodArti As String
         Dim nDesArti As String
+        Dim nIngresados As Integer
 
         Try
             ' Saving replaces the lines: every stored line for this code is deleted first, then
-            ' each grid row is inserted. A failure partway leaves only the rows inserted before
-            ' it.
+            ' each grid row is inserted. A failure partway rolls everything back, so the stored
+            ' lines stay as they were.
+            Cn.BeginTrans()
             CrearComando("DELETE FROM CARGO_1 WHERE CODIGO = ?", lblCodigo.Text).Execute()
             Dim rn As DataGridViewRow
             For Each rn In DataGridView1.Rows
@@ -735,11 +739,17 @@ Public Class frmItemFacCred
                                " values (?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?)", _
                                lblCodigo.Text, Globalvariables.innCod_Suc, nCodArti, CStr(CanArt), CStr(Precio), CStr(Impuesto), CStr(nPrecio_bd), CStr(nPvPDcto), CStr(PvPDcto), CStr(nPvPBruto), CStr(nPvPNeto), CStr(Today), nDesArti).Execute()
 
-                    MsgBox("Registro ingresado satisfactoriamente", vbInformation)
+                    nIngresados += 1
 
                 End If
             Next
+            Cn.CommitTrans()
+            ' One message per stored line, shown once the transaction is closed.
+            For i As Integer = 1 To nIngresados
+                MsgBox("Registro ingresado satisfactoriamente", vbInformation)
+            Next
         Catch e1 As Exception
+            Cn.RollbackTrans()
             MessageBox.Show(Err.Description)
         End Try
     End Sub
