@@ -211,14 +211,6 @@ Public Class frmLibroVEN
                     Desc_Arti = Desc_Arti * -1
 
                     If Renglon = 251 Then
-                        Bsi_Arti = Bsi_Arti * -1
-                        Net_Arti = Net_Arti * -1
-                        Bde_Arti = Bde_Arti * -1
-                        Pde_ArtiJ = Pde_ArtiJ * -1
-                        Pde_ArtiN = Pde_ArtiN * -1
-                        BIm_ArtiJ = BIm_ArtiJ * -1
-                        Bim_ArtiN = Bim_ArtiN * -1
-                        Desc_Arti = Desc_Arti * -1
                         If Tpo_Imp = "F" Then
                             Registro2 = Rc
                             Registro2.Open("Select *from VENHIS Where Nro_FAC = '" & TextoSQL(Nro_Fact) & "' and  transac <> '" & 251 & "'", Cn)
@@ -354,13 +346,14 @@ Public Class frmLibroVEN
             Rs2.Close()
             Rs2 = Nothing
 
-            Cn.Execute("Update Cabecera set Comp_Exen = '" & Comp_Exen & "', Comp_Adic = '" & 0 & "', Comp_Redu = '" & 0 & "', Comp_Gene = '" & Comp_Gene & "', Comp_Rete = '" & Comp_Rete & "' Where cod_suc = '" & innCod_Suc & "'")
+            Cn.Execute("Update Cabecera set Comp_Exen = '" & Comp_Exen & "', Comp_Adic = '" & 0 & "', Comp_Redu = '" & 0 & "', Comp_Gene = '" & Comp_Gene & "', Comp_Rete = '" & Comp_Rete & "' Where cod_suc = '" & innCod_Suc & "' and cod_usu = '" & innCod_Usu & "'")
             Comp_Exen = 0
             Comp_Gene = 0
             Comp_Adic = 0
             Comp_Rete = 0
         Catch ex As Exception
             MessageBox.Show(Err.Description)
+            xProcede = False
         End Try
     End Sub
 
@@ -387,7 +380,9 @@ Public Class frmLibroVEN
     Private Sub btImprimir_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btImprimir.Click
         ArchTemporal()
         ActBDTemp()
+        If Not xProcede Then Exit Sub
         Compras()
+        If Not xProcede Then Exit Sub
         If Tpo_Imp = "F" Then
             rpLibroVEN.ShowDialog()
         Else

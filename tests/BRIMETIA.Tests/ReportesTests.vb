@@ -106,6 +106,19 @@ Public Class ReportesTests
     End Sub
 
     <Fact>
+    Public Sub LibroDeVentas_LlevaLaNotaDeCreditoEnNegativo()
+        NuevaEmpresa()
+        Ejecutar("INSERT INTO VENHIS (COD_SUC, NRO_DOC, NRO_FAC, TRANSAC, FEC_FAC, COD_ARTI, DES_ARTI, CAN_ARTI, PVP_BRUTO, B_DESC, P_IMPUESTO, B_IMPUESTO, PVP_NETO, CEDULA, NOM_CLIE, CONTROL) " &
+                 "VALUES ('001', 3, 15, 251, '" & Today.ToString("yyyyMMdd") & "', 'P0001', 'LENTE', 1, 100, 0, 16, 100, 116, 'V-1234567', 'PEDRO PEREZ', 16)")
+        Dim menu = Entrar(Cajas)
+        Dim libro As DataTable = Nothing
+        Imprimir(Of BRIMETIA.frmLibroVEN)(menu, menu.rbtLibroVEN,
+            Sub(f) f.btImprimir.PerformClick(),
+            Sub(rp) libro = CType(rp, BRIMETIA.rpLibroVEN).dsLibros.LibrVen.Copy())
+        Assert.Equal(-116.0, CDbl(libro.Rows.Cast(Of DataRow)().Single()("Net_Arti")))
+    End Sub
+
+    <Fact>
     Public Sub LibroDeCompras_DelMesLlevaLaFacturaDelProveedorAlLibro()
         NuevaEmpresa()
         Dim menu = Entrar(Cajas)
