@@ -128,9 +128,9 @@ Partial Public Class frmListaArticulo
             ElseIf Ord_4 = 2 Then
 
                 ' In code-range mode both bounds are inclusive, and a Text1 greater than Text2
-                ' yields no rows. Only Ord_1 = 1 opens a query here, and none of these queries has
-                ' an ORDER BY.
-                If Ord_1 = 1 And Ord_2 = 1 Then
+                ' yields no rows. Ord_1 = 1 and Ord_1 = 2 run the same queries, and none of these
+                ' queries has an ORDER BY.
+                If (Ord_1 = 1 Or Ord_1 = 2) And Ord_2 = 1 Then
 
                     If Casa_Loc = Nothing Then
                         .Open("Select *From Producto Where STATUS = 'A' and Can_Exis <> '" & 0 & "' and Tipo_pro = '" & Ord_3 & _
@@ -140,7 +140,7 @@ Partial Public Class frmListaArticulo
                         "' and Cod_arti >= '" & Texto_Sql(Text1.Text) & "' and Cod_arti <= " & "'" & Texto_Sql(Text2.Text) & "' and FABRI_CASA = '" & Texto_Sql(Casa_Loc) & "'", ConexionesBD.Cn)
                     End If
 
-                ElseIf Ord_1 = 1 And Ord_2 = 2 Then
+                ElseIf (Ord_1 = 1 Or Ord_1 = 2) And Ord_2 = 2 Then
 
                     If Casa_Loc = Nothing Then
                         .Open("Select *From Producto Where STATUS = 'A' and Can_Exis < '" & 0 & "' and Tipo_pro = '" & Ord_3 & _
@@ -150,7 +150,7 @@ Partial Public Class frmListaArticulo
                         "' and Cod_arti >= '" & Texto_Sql(Text1.Text) & "' and Cod_arti <= " & "'" & Texto_Sql(Text2.Text) & "' and FABRI_CASA = '" & Texto_Sql(Casa_Loc) & "'", ConexionesBD.Cn)
                     End If
 
-                ElseIf Ord_1 = 1 And Ord_2 = 3 Then
+                ElseIf (Ord_1 = 1 Or Ord_1 = 2) And Ord_2 = 3 Then
 
                     If Casa_Loc = Nothing Then
                         .Open("Select *From Producto Where STATUS = 'A' and Can_Exis <= '" & 0 & "' and Tipo_pro = '" & Ord_3 & _
@@ -160,7 +160,7 @@ Partial Public Class frmListaArticulo
                         "' and Cod_arti >= '" & Texto_Sql(Text1.Text) & "' and Cod_arti <= " & "'" & Texto_Sql(Text2.Text) & "' and FABRI_CASA = '" & Texto_Sql(Casa_Loc) & "'", ConexionesBD.Cn)
                     End If
 
-                ElseIf Ord_1 = 1 And Ord_2 = 4 Then
+                ElseIf (Ord_1 = 1 Or Ord_1 = 2) And Ord_2 = 4 Then
 
                     If Casa_Loc = Nothing Then
                         .Open("Select *From Producto Where STATUS = 'A' and Can_Exis = '" & 0 & "' and Tipo_pro = '" & Ord_3 & _
@@ -170,7 +170,7 @@ Partial Public Class frmListaArticulo
                         "' and Cod_arti >= '" & Texto_Sql(Text1.Text) & "' and Cod_arti <= " & "'" & Texto_Sql(Text2.Text) & "' and FABRI_CASA = '" & Texto_Sql(Casa_Loc) & "'", ConexionesBD.Cn)
                     End If
 
-                ElseIf Ord_1 = 1 And Ord_2 = 5 Then
+                ElseIf (Ord_1 = 1 Or Ord_1 = 2) And Ord_2 = 5 Then
 
                     If Casa_Loc = Nothing Then
                         .Open("Select *From Producto Where STATUS = 'A' and Can_Exis > '" & 0 & "' and Tipo_pro = '" & Ord_3 & _
@@ -180,7 +180,7 @@ Partial Public Class frmListaArticulo
                         "' and Cod_arti >= '" & Texto_Sql(Text1.Text) & "' and Cod_arti <= " & "'" & Texto_Sql(Text2.Text) & "' and FABRI_CASA = '" & Texto_Sql(Casa_Loc) & "'", ConexionesBD.Cn)
                     End If
 
-                ElseIf Ord_1 = 1 And Ord_2 = 6 Then
+                ElseIf (Ord_1 = 1 Or Ord_1 = 2) And Ord_2 = 6 Then
 
                     If Casa_Loc = Nothing Then
                         .Open("Select *From Producto Where STATUS = 'A' and Can_Exis >= '" & 0 & "' and Tipo_pro = '" & Ord_3 & _
@@ -456,8 +456,8 @@ Partial Public Class frmListaArticulo
             End While
 
             ' ConexionesBD.Rs is shared, and an ADO recordset must be closed before it can be
-            ' opened again. This line is skipped when an error occurs inside the With block, which
-            ' leaves the recordset open.
+            ' opened again. This line is skipped when an error occurs inside the With block, so
+            ' the handler below closes the recordset in that case.
             .Close()
 
 
@@ -466,6 +466,7 @@ Partial Public Class frmListaArticulo
         Catch ex As Exception
             ' Any failure ends the run here with only a message. The listing keeps whatever rows
             ' were inserted before it.
+            If ConexionesBD.Rs.State <> ObjectStateEnum.adStateClosed Then ConexionesBD.Rs.Close()
             MessageBox.Show(Err.Description)
         End Try
 

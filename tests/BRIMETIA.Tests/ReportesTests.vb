@@ -331,6 +331,29 @@ Public Class ReportesTests
         Assert.Equal("", rif)
     End Sub
 
+    ''' <summary>Listado de Productos: a code range ordered by description lists the products of the range, with a product type and without.</summary>
+    <Fact>
+    Public Sub ListadoDeProductos_RangoOrdenadoPorDescripcionListaElRango()
+        NuevaEmpresa()
+        Ejecutar("INSERT INTO PRODUCTO (COD_ARTI, TIPO_PRO, DES_ARTI, PVP_ARTI, IMPUESTO, VTAS_GRAV, INVENTARIO, CAN_EXIS, CAN_RESE, STATUS) VALUES ('0000001', 1, 'LENTE DE SOL', 100, 16, 'S', 'I', 10, 0, 'A')")
+        Dim menu = Entrar(Cajas)
+        Dim filas As New List(Of Integer)
+        Imprimir(Of BRIMETIA.frmListaArticulo)(menu, menu.rbtRepArticulo,
+            Sub(f)
+                f.Option2.Checked = True
+                f.cmbGrupo.SelectedItem = "Con rango"
+                f.Text1.Text = "0000001"
+                f.Text2.Text = "0000009"
+                f.btImprimir.PerformClick()
+                MsgBoxes.Pump()
+                f.Combo1.SelectedIndex = 0
+                f.btImprimir.PerformClick()
+            End Sub,
+            Sub(rp) filas.Add(CType(rp, BRIMETIA.rpListadoArticulo).dsListadoArticulo.Articulo.Rows.Count))
+        Assert.Empty(Cajas.Textos)
+        Assert.Equal({1, 1}, filas)
+    End Sub
+
     ''' <summary>A plain JPEG file of the given size, as a user's logo.</summary>
     Private Shared Function Jpg(ancho As Integer, alto As Integer) As String
         Dim archivo = IO.Path.Combine(IO.Path.GetTempPath(), "logo-" & Guid.NewGuid().ToString("N") & ".jpg")
