@@ -185,9 +185,9 @@ Partial Public Class frmListaArticulo
                 End If
 
             ElseIf Ord_4 = 2 Then
-                ' The code range is inclusive at both ends. Only Ord_1 = 1 opens a query here.
+                ' The code range is inclusive at both ends. Ord_1 is ignored here.
                 ' With no ORDER BY, rows come back in whatever order the database returns them.
-                If Ord_1 = 1 And Ord_2 = 1 Then
+                If Ord_2 = 1 Then
                     If Casa_Loc = vbNullString Then
                         Rs.Open("Select *From Producto" & _
                                 " Where STATUS = 'A' and Can_Exis <> '" & 0 & "'" & _
@@ -201,7 +201,7 @@ Partial Public Class frmListaArticulo
                                 " and FABRI_CASA = '" & sCasa_Loc & "'", Cn)
                     End If
 
-                ElseIf Ord_1 = 1 And Ord_2 = 2 Then
+                ElseIf Ord_2 = 2 Then
                     If Casa_Loc = vbNullString Then
                         Rs.Open("Select *From Producto" & _
                                 " Where STATUS = 'A' and Can_Exis < '" & 0 & "'" & _
@@ -214,7 +214,7 @@ Partial Public Class frmListaArticulo
                                 " and Cod_arti <= '" & sText2 & "'" & _
                                 " and FABRI_CASA = '" & sCasa_Loc & "'", Cn)
                     End If
-                ElseIf Ord_1 = 1 And Ord_2 = 3 Then
+                ElseIf Ord_2 = 3 Then
                     If Casa_Loc = vbNullString Then
                         Rs.Open("Select *From Producto" & _
                                 " Where STATUS = 'A' and Can_Exis <= '" & 0 & "'" & _
@@ -227,7 +227,7 @@ Partial Public Class frmListaArticulo
                                 " and Cod_arti <= '" & sText2 & "'" & _
                                 " and FABRI_CASA = '" & sCasa_Loc & "'", Cn)
                     End If
-                ElseIf Ord_1 = 1 And Ord_2 = 4 Then
+                ElseIf Ord_2 = 4 Then
                     If Casa_Loc = vbNullString Then
                         Rs.Open("Select *From Producto" & _
                                 " Where STATUS = 'A' and Can_Exis = '" & 0 & "'" & _
@@ -240,7 +240,7 @@ Partial Public Class frmListaArticulo
                                 " and Cod_arti <= '" & sText2 & "'" & _
                                 " and FABRI_CASA = '" & sCasa_Loc & "'", Cn)
                     End If
-                ElseIf Ord_1 = 1 And Ord_2 = 5 Then
+                ElseIf Ord_2 = 5 Then
                     If Casa_Loc = vbNullString Then
                         Rs.Open("Select *From Producto" & _
                                 " Where STATUS = 'A' and Can_Exis > '" & 0 & "'" & _
@@ -253,7 +253,7 @@ Partial Public Class frmListaArticulo
                                 " and Cod_arti <= '" & sText2 & "'" & _
                                 " and FABRI_CASA = '" & sCasa_Loc & "'", Cn)
                     End If
-                ElseIf Ord_1 = 1 And Ord_2 = 6 Then
+                ElseIf Ord_2 = 6 Then
                     If Casa_Loc = vbNullString Then
                         Rs.Open("Select *From Producto" & _
                                 " Where STATUS = 'A' and Can_Exis >= '" & 0 & "'" & _
@@ -499,10 +499,11 @@ Partial Public Class frmListaArticulo
                 Rs.MoveNext()
             End While
 
-            ' Close only runs when the loop finishes. An exception anywhere above skips it.
+            ' Close runs here when the loop finishes. After an exception the catch closes it.
             Rs.Close()
 
         Catch ex As Exception
+            If Rs.State <> 0 Then Rs.Close()
             ' Inside a Catch, Err holds the caught exception, so this shows the same message as
             ' ex.
             MessageBox.Show(Err.Description)
