@@ -350,10 +350,12 @@ Partial Public Class frmListaArticulo
                     ' Two lookups run for each product, one for the warehouse description and one
                     ' for the supplier name.
                     [ConexionesBD].[Rc].Open("SELECT *FROM TIPOPRO WHERE TIPO_PRO = '" & TpoAlmacen & "'", [ConexionesBD].[Cn], CursorTypeEnum.adOpenUnspecified, LockTypeEnum.adLockUnspecified)
-                    ' When TIPOPRO has no row for this type, Almacen is not cleared. It keeps the
-                    ' description of the previous product, or whatever it held before the loop.
+                    ' When TIPOPRO has no row for this type, Almacen is cleared, so the warehouse
+                    ' description is left empty for this product.
                     If Not [ConexionesBD].[Rc].EOF Then
                         Almacen = [ConexionesBD].[Rc].Fields("DESCRIPCIO").Value
+                    Else
+                        Almacen = ""
                     End If
                     ' Rc is reused for both lookups of every product. It must be closed before the
                     ' next Open, because ADODB refuses to open a recordset that is already open.
@@ -441,11 +443,13 @@ Partial Public Class frmListaArticulo
                     ' Without MoveNext the loop would never reach EOF.
                     .MoveNext()
                 Loop
-                ' Reached only when the loop ends normally. The Catch does not close Rs, so after
-                ' an error Rs may stay open.
+                ' Reached only when the loop ends normally. After an error the Catch closes Rs and
+                ' Rc if they are still open.
                 .Close()
             End With
         Catch ex As Exception
+            If [ConexionesBD].[Rc].State <> ObjectStateEnum.adStateClosed Then [ConexionesBD].[Rc].Close()
+            If [ConexionesBD].[Rs].State <> ObjectStateEnum.adStateClosed Then [ConexionesBD].[Rs].Close()
             ' Inside a Catch, VB sets Err from the exception, so Err.Description is its message.
             ' The error is only shown, not rethrown, so the method returns normally and the caller
             ' cannot tell from it that the report is incomplete.
