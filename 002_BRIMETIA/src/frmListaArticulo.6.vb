@@ -22,11 +22,13 @@ Partial Public Class frmListaArticulo
             ' give 6.
             Cant_Disponible = oRs.Fields("Can_Exis").Value - oRs.Fields("Can_Rese").Value
 
-            ' If no TIPOPRO row matches, Almacen keeps the description from the previous product.
+            ' If no TIPOPRO row matches, Almacen is cleared.
             TpoAlmacen = oRs.Fields("TIPO_PRO").Value
             Rc.Open("SELECT *FROM TIPOPRO WHERE TIPO_PRO = '" & TpoAlmacen & "'", Cn)
             If Not Rc.EOF Then
                 Almacen = Rc.Fields("DESCRIPCIO").Value
+            Else
+                Almacen = ""
             End If
             Rc.Close()
 
@@ -127,31 +129,31 @@ Partial Public Class frmListaArticulo
     End Sub
 
     Private Sub Combo2_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Combo2.SelectedIndexChanged
-        ' Everything is shown first so that moving away from the consolidated option restores the
-        ' controls it hid.
+        ' The controls are shown first, following the range and presentation modes, so that moving
+        ' away from the consolidated option restores the controls it hid.
         Label2.Visible = True
         Label5.Visible = True
         Label6.Visible = True
         Label8.Visible = True
         Label9.Visible = True
-        Label10.Visible = True
-        Label11.Visible = True
+        Label10.Visible = (cmbPresenta.Text = "Precio" OrElse cmbPresenta.Text = "Costo")
+        Label11.Visible = (cmbGrupo.Text = "Con rango" OrElse cmbGrupo.Text = "Ubicación" OrElse cmbGrupo.Text = "Descripción") AndAlso (cmbPresenta.Text = "Precio" OrElse cmbPresenta.Text = "Costo")
         Label2.Visible = True
         Label3.Visible = True
 
-        Label14.Visible = True
-        Label15.Visible = True
+        Label14.Visible = (cmbPresenta.Text = "Valorizado")
+        Label15.Visible = (cmbPresenta.Text = "Valorizado")
 
-        Text1.Visible = True
-        Text2.Visible = True
+        Text1.Visible = (cmbGrupo.Text = "Con rango" OrElse cmbGrupo.Text = "Ubicación" OrElse cmbGrupo.Text = "Descripción") AndAlso (cmbPresenta.Text = "Precio" OrElse cmbPresenta.Text = "Costo")
+        Text2.Visible = (cmbGrupo.Text = "Con rango" OrElse cmbGrupo.Text = "Descripción") AndAlso (cmbPresenta.Text = "Precio" OrElse cmbPresenta.Text = "Costo")
         Combo10.Visible = True
         cmbPresenta.Visible = True
         Combo1.Visible = True
         Combo7.Visible = True
 
-        Combo5.Visible = True
-        Combo4.Visible = True
-        cmbGrupo.Visible = True
+        Combo5.Visible = (cmbPresenta.Text = "Valorizado")
+        Combo4.Visible = (cmbPresenta.Text = "Valorizado")
+        cmbGrupo.Visible = (cmbPresenta.Text = "Precio" OrElse cmbPresenta.Text = "Costo")
 
         ' Ord_2 codes the stock condition 1 to 7. Option 7 is the consolidated summary and hides
         ' every other filter, because that report ignores them.
@@ -427,6 +429,8 @@ Partial Public Class frmListaArticulo
         ' relabel and disable controls that the other modes need back.
         Label11.Text = "Selección del rango"
         Label12.Text = "Producto desde"
+        Label13.Text = "Producto hasta"
+        Combo2.Enabled = True
         Combo10.Enabled = True
         cmbPresenta.Enabled = True
         Combo1.Enabled = True

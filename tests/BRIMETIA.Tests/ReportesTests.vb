@@ -354,6 +354,29 @@ Public Class ReportesTests
         Assert.Equal({1, 1}, filas)
     End Sub
 
+    ''' <summary>Listado de Productos: back from the description search to a code range, the stock condition can be chosen again and the range reads as such; the valued view keeps the grouping hidden.</summary>
+    <Fact>
+    Public Sub ListadoDeProductos_TrasLaBusquedaPorDescripcionVuelveAlRangoDeCodigos()
+        NuevaEmpresa()
+        Dim menu = Entrar(Cajas)
+        Dim condicion = False, hasta As String = Nothing, grupo = True
+        Imprimir(Of BRIMETIA.frmListaArticulo)(menu, menu.rbtRepArticulo,
+            Sub(f)
+                f.cmbGrupo.SelectedItem = "Descripción"
+                f.cmbGrupo.SelectedItem = "Con rango"
+                condicion = f.Combo2.Enabled
+                hasta = f.Label13.Text
+                f.cmbPresenta.SelectedItem = "Valorizado"
+                f.Combo2.SelectedItem = "Mayor a Cero   (>0)"
+                grupo = f.cmbGrupo.Visible
+            End Sub,
+            Sub(rp)
+            End Sub)
+        Assert.True(condicion)
+        Assert.Equal("Producto hasta", hasta)
+        Assert.False(grupo)
+    End Sub
+
     ''' <summary>A plain JPEG file of the given size, as a user's logo.</summary>
     Private Shared Function Jpg(ancho As Integer, alto As Integer) As String
         Dim archivo = IO.Path.Combine(IO.Path.GetTempPath(), "logo-" & Guid.NewGuid().ToString("N") & ".jpg")
