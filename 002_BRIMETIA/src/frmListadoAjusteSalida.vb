@@ -289,6 +289,8 @@ Public Class frmListadoAjusteSalida
 
                     If Not IsDBNull(.Fields("MOTIVO").Value) = True Then
                         MOTIVO = .Fields("MOTIVO").Value
+                    Else
+                        MOTIVO = Nothing
                     End If
 
 
@@ -330,6 +332,7 @@ Public Class frmListadoAjusteSalida
                             End If
 
 
+                            des_arti = Nothing
                             With Rx
                                 .Open("Select *From PRODUCTO Where COD_ARTI = '" & SqlTexto(cod_arti) & "'", Cn, CursorTypeEnum.adOpenUnspecified, LockTypeEnum.adLockUnspecified)
                                 If .EOF = False Then
@@ -382,6 +385,9 @@ Public Class frmListadoAjusteSalida
         Catch ex As Exception
             ' As in ajuste, a failure leaves a partial AJUSTEM and the report is still shown.
             MessageBox.Show(Err.Description)
+            If Rx.State <> ObjectStateEnum.adStateClosed Then Rx.Close()
+            If Rc.State <> ObjectStateEnum.adStateClosed Then Rc.Close()
+            If Rs.State <> ObjectStateEnum.adStateClosed Then Rs.Close()
         End Try
 
     End Sub

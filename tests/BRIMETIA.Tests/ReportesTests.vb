@@ -119,6 +119,40 @@ Public Class ReportesTests
     End Sub
 
     <Fact>
+    Public Sub VentasYOrdenes_ListaLaFacturaDirectaSinNotaDeCredito()
+        NuevaEmpresa()
+        Dim menu = Entrar(Cajas)
+        Ejecutar("INSERT INTO SUFAC (COD_SUC, NRO_FAC, FEC_FAC, CEDULA, NOM_CLIE, MON_VEN, COD_EMP) VALUES ('001', 15, '" & Today.ToString("yyyyMMdd") & "', 'V-1234567', 'PEDRO PEREZ', 100, '00001')")
+        Dim ventas As DataTable = Nothing
+        Imprimir(Of BRIMETIA.frmListadoAnaVtaOrd)(menu, menu.rbtFacOrd,
+            Sub(f) f.btImprimir.PerformClick(),
+            Sub(rp) ventas = CType(rp, BRIMETIA.rpListadoVtayOrdenes).dsListadoVentas.VENTAPRO.Copy())
+        Dim fila = ventas.Rows.Cast(Of DataRow)().Single()
+        Assert.Equal("VP", fila("Cod_Usu"))
+        Assert.Equal("VENTAS DIRECTAS", fila("Grupo"))
+    End Sub
+
+    <Fact>
+    Public Sub ListadoDeSalidas_SigueTrasUnaSalidaSinMotivo()
+        NuevaEmpresa()
+        Dim hoy = "'" & Today.ToString("yyyyMMdd") & "'"
+        Ejecutar("INSERT INTO SALIDA (COD_SUC, NRO_DOC, MOTIVO, FEC_DOC, NOM_CLIE) VALUES ('001', 1, 2, " & hoy & ", 'PEDRO PEREZ')",
+                 "INSERT INTO SALIDA (COD_SUC, NRO_DOC, MOTIVO, FEC_DOC, NOM_CLIE) VALUES ('001', 2, NULL, " & hoy & ", 'PEDRO PEREZ')",
+                 "INSERT INTO SALIDA_1 (COD_SUC, NRO_DOC, COD_ARTI, CANTIDAD, PVP_ARTI) VALUES ('001', 1, 'P0001', 1, 100)",
+                 "INSERT INTO SALIDA_1 (COD_SUC, NRO_DOC, COD_ARTI, CANTIDAD, PVP_ARTI) VALUES ('001', 2, 'P0001', 3, 100)")
+        Dim menu = Entrar(Cajas)
+        Dim salidas As DataTable = Nothing
+        Imprimir(Of BRIMETIA.frmListadoAjusteSalida)(menu, menu.rbtRepSalidas,
+            Sub(f)
+                f.ComboBox1.SelectedIndex = 1
+                f.ComboBox2.SelectedIndex = 1
+                f.btImprimir.PerformClick()
+            End Sub,
+            Sub(rp) salidas = CType(rp, BRIMETIA.rpListadoSalidas).dsListadoAjusteSalida.AJUSTEM.Copy())
+        Assert.Equal({"1", "2"}, salidas.Rows.Cast(Of DataRow)().Select(Function(r) CStr(r("NRO_PEDI"))).ToArray())
+    End Sub
+
+    <Fact>
     Public Sub LibroDeCompras_DelMesLlevaLaFacturaDelProveedorAlLibro()
         NuevaEmpresa()
         Dim menu = Entrar(Cajas)
