@@ -142,15 +142,15 @@ Public Class frmListadoAnaVtaOrd
                 End If
                 ' VP has neither OTORGADO nor NotaCred. VE has OTORGADO and VN has NotaCred, and
                 ' both are listed with zero amounts.
-                If Nota_Cred = Nothing And Rs.Fields("NotaCred").Value = Nothing Then
+                If Nota_Cred = Nothing And ("" & Rs.Fields("NotaCred").Value) = Nothing Then
                     as1 = "VP"
 
-                ElseIf Nota_Cred <> Nothing And Rs.Fields("NotaCred").Value = Nothing Then
+                ElseIf Nota_Cred <> Nothing And ("" & Rs.Fields("NotaCred").Value) = Nothing Then
                     as1 = "VE"
                     Bruto = Bruto * 0
                     Neto = Neto * 0
 
-                ElseIf Nota_Cred = Nothing And Not Rs.Fields("NotaCred").Value = Nothing Then
+                ElseIf Nota_Cred = Nothing And Not ("" & Rs.Fields("NotaCred").Value) = Nothing Then
                     as1 = "VN"
                     Bruto = Bruto * 0
                     Neto = Neto * 0
@@ -174,6 +174,8 @@ Public Class frmListadoAnaVtaOrd
         Catch ex As Exception
             ' Any failure ends the fill here, and the report still opens with the rows already
             ' written.
+            If Rc.State <> 0 Then Rc.Close()
+            If Rs.State <> 0 Then Rs.Close()
             MessageBox.Show(Err.Description)
         End Try
     End Sub
