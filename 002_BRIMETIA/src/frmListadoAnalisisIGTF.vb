@@ -101,6 +101,7 @@ Public Class frmListadoAnalisisIGTF
             Rs.Close()
 
         Catch ex As Exception
+            If Rs.State = 1 Then Rs.Close()
             MessageBox.Show(Err.Description)
         End Try
 
