@@ -182,7 +182,7 @@ Public Class frmListadoDetalleVentas
 
                     ' This lookup must run after NFac is final, because NFac is part of the merge
                     ' key.
-                    AbrirConParametros(rx, "SELECT *FROM CostoVe1 WHERE fac_nro = ? and ref_nro = ?", NFac, NDoc)
+                    AbrirConParametros(rx, "SELECT *FROM CostoVe1 WHERE fac_nro = ? and ref_nro = ? and cod_usu = ?", NFac, NDoc, innCod_Usu)
                     If rx.EOF Then
                         EjecutarConParametros("Insert Into CostoVe1 (Cod_Usu,Empleado,Cod_suc,Fac_Nro,Ref_Nro,Con_nro,Cod_Arti,Des_Arti," & _
                                     "Can_Arti,Bru_Arti,Dec_Arti,Net_Arti,Imp_Arti,Cos_Arti,Fecha,Hora,Impu_igtf,igtf,Trans,Tpo_Prod) Values (?, ?, " & _
@@ -199,8 +199,8 @@ Public Class frmListadoDetalleVentas
                         BaseImp = BaseImp + rx.Fields("Imp_Arti").Value
                         BaseDesc = BaseDesc + rx.Fields("Dec_Arti").Value
                         Desc = Desc + rx.Fields("Net_Arti").Value
-                        EjecutarConParametros("Update CostoVe1 set bru_arti = ?, Cos_Arti = ?, dec_arti = ?, net_arti = ?, imp_arti = ? WHERE fac_nro = ? and ref_nro = ?", _
-                                    Precio_Bruto, Precio_Neto, BaseDesc, Desc, BaseImp, NFac, NDoc)
+                        EjecutarConParametros("Update CostoVe1 set bru_arti = ?, Cos_Arti = ?, dec_arti = ?, net_arti = ?, imp_arti = ? WHERE fac_nro = ? and ref_nro = ? and cod_usu = ?", _
+                                    Precio_Bruto, Precio_Neto, BaseDesc, Desc, BaseImp, NFac, NDoc, innCod_Usu)
 
                     End If
                     rx.Close()
@@ -209,7 +209,9 @@ Public Class frmListadoDetalleVentas
                 rs.Close()
 
             Catch ex As Exception
-
+                MessageBox.Show(Err.Description)
+                If rx.State <> ADODB.ObjectStateEnum.adStateClosed Then rx.Close()
+                If rs.State <> ADODB.ObjectStateEnum.adStateClosed Then rs.Close()
             End Try
 
         ElseIf cmbPresenta.Text = "Costo de Venta" Then
@@ -297,6 +299,7 @@ Public Class frmListadoDetalleVentas
 
         Do While Not rs.EOF
             ExisteArti = False
+            PrecioBru = 0 : DescEmp = 0 : BaseDesc = 0 : Impu = 0 : BaseImp = 0 : PrecioNeto = 0 : Simb_Mon = Nothing
             NumTrans = rs.Fields("NRO_DOC").Value : CodArti = rs.Fields("COD_ARTI").Value
             If Ord_2 = 1 Then
                 If rs.Fields("TRANSAC").Value = 201 Then
