@@ -64,8 +64,8 @@ Public Class frmListadoEntradas
         If xValTransporte = True Then
             Me.ComboBox3.Visible = True
             Me.lblcargo.Visible = True
-            Me.ComboBox3.Items.Add(" ")
             ComboBox3.Items.Clear()
+            Me.ComboBox3.Items.Add(" ")
             ' Fills the driver combo with every employee holding the TRA job. Names are listed as
             ' stored, so duplicates can appear.
             Rs.Open("SELECT *FROM EMPL WHERE COD_CAR = 'TRA'", Cn)
@@ -237,9 +237,10 @@ Public Class frmListadoEntradas
                     xTipoDivi = Nothing
                 End If
                 ' Only VEB amounts are divided by the row's exchange rate and rounded to 2
-                ' decimals. For example, 1000 at rate 40 gives 25.00. A null rate is read as 0.0.
+                ' decimals. For example, 1000 at rate 40 gives 25.00. A null rate is read as 0.0,
+                ' and a zero rate leaves the amounts unconverted.
                 If Me.CheckBox1.Checked = True Then
-                    If xTipoDivi = "VEB" Then
+                    If xTipoDivi = "VEB" AndAlso xTasa <> 0 Then
                         xMonto = FormatNumber(xMonto / xTasa, 2)
                         xCosto = FormatNumber(xCosto / xTasa, 2)
                     End If
@@ -309,7 +310,7 @@ Public Class frmListadoEntradas
                 ' Summary: one SIPTEMP row per order number. Nro_Nc receives the user code,
                 ' Control the quantity and OBS the driver.
                 If Ord_2 = 1 And xD = True Then
-                    Rc.Open("Select *From SIPTEMP Where Nro_Pedi = '" & Replace(xNroPedi, "'", "''") & "'", Cn)
+                    Rc.Open("Select *From SIPTEMP Where Nro_Pedi = '" & Replace(xNroPedi, "'", "''") & "' and Cod_Suc = '" & innCod_Suc & "'", Cn)
                     If Rc.EOF Then
 
                         Cn.Execute("Insert Into SIPTEMP (Nro_Nc,Cod_Suc,Nro_Pedi,Fecha,Nro_Fact,Control,Cod_Prov,Nom_Prov,Monto,TP,Status_EN,OBS,Nro_orden) Values ('" & _
@@ -336,7 +337,7 @@ Public Class frmListadoEntradas
                             xMonto = xMonto + Rc.Fields("monto").Value
                             Cn.Execute("Update SIPTEMP set Control = '" & xCant & _
                                        "', Monto = '" & xMonto & _
-                                       "' where Nro_Pedi = '" & Replace(xNroPedi, "'", "''") & "'")
+                                       "' where Nro_Pedi = '" & Replace(xNroPedi, "'", "''") & "' and Cod_Suc = '" & innCod_Suc & "'")
                         End If
                     End If
                     Rc.Close()
@@ -344,7 +345,7 @@ Public Class frmListadoEntradas
                     ' Detail: one row per line. Nro_Orden is 1 on the first line of an order and 0
                     ' on later ones, so each order's first line can be told apart.
                     If Ord_2 = 2 And xD = True Then
-                        Rc.Open("Select *From SIPTEMP Where Nro_Pedi = '" & Replace(xNroPedi, "'", "''") & "'", Cn)
+                        Rc.Open("Select *From SIPTEMP Where Nro_Pedi = '" & Replace(xNroPedi, "'", "''") & "' and Cod_Suc = '" & innCod_Suc & "'", Cn)
                         If Rc.EOF Then
                             xNroControl = 1
                         End If
@@ -384,9 +385,11 @@ Public Class frmListadoEntradas
                         DateTimePicker2.Value & "'", Cn)
                 While Not Rs.EOF
                     ' From here to the end of the method, a statement that raises an error is
-                    ' skipped. Any variable it would have set keeps its previous value, possibly
-                    ' from an earlier row.
+                    ' skipped. Each row's variables are reset first, so a value that fails to
+                    ' load is left empty rather than holding an earlier row's value.
                     On Error Resume Next
+                    xNroPedi = Nothing : xFact = Nothing : xCant = 0 : xCodProv = Nothing : xNomProv = Nothing : xFecha = Nothing
+                    xMonto = 0.0 : xStaPed = Nothing : xCodArti = Nothing : xDesArti = Nothing : xCosto = 0.0
                     xNroPedi = Rs.Fields("Nro_Pedi").Value
                     xFact = Rs.Fields("Nro_Fact").Value
                     xCant = Rs.Fields("Can_Arti").Value
@@ -406,7 +409,7 @@ Public Class frmListadoEntradas
                         xStaEntrada = Nothing
                     End If
                     If Ord_2 = 1 Then
-                        Rc.Open("Select *From SIPTEMP Where Nro_Pedi = '" & Replace(xNroPedi, "'", "''") & "'", Cn)
+                        Rc.Open("Select *From SIPTEMP Where Nro_Pedi = '" & Replace(xNroPedi, "'", "''") & "' and Cod_Suc = '" & innCod_Suc & "'", Cn)
                         If Rc.EOF Then
                             ' Services write no OBS or Nro_Orden, so those columns stay null in
                             ' the summary.
@@ -429,7 +432,7 @@ Public Class frmListadoEntradas
                                 xMonto = xMonto + Rc.Fields("monto").Value
                                 Cn.Execute("Update SIPTEMP set Control = '" & xCant & _
                                            "', Monto = '" & xMonto & _
-                                           "' where Nro_Pedi = '" & Replace(xNroPedi, "'", "''") & "'")
+                                           "' where Nro_Pedi = '" & Replace(xNroPedi, "'", "''") & "' and Cod_Suc = '" & innCod_Suc & "'")
                             End If
                         End If
                         Rc.Close()
@@ -466,6 +469,8 @@ Public Class frmListadoEntradas
                             DateTimePicker2.Value & "'", Cn)
                     While Not Rs.EOF
                         On Error Resume Next
+                        xNroPedi = Nothing : xFact = Nothing : xCant = 0 : xCodProv = Nothing : xNomProv = Nothing : xFecha = Nothing
+                        xMonto = 0.0 : xStaPed = Nothing : xCodArti = Nothing : xDesArti = Nothing : xCosto = 0.0
                         xNroPedi = Rs.Fields("Nro_Pedi").Value
                         xFact = Rs.Fields("Nro_Fact").Value
                         xCant = Rs.Fields("Can_Arti").Value
@@ -483,8 +488,9 @@ Public Class frmListadoEntradas
                         Else
                             xStaEntrada = Nothing
                         End If
+                        Err.Clear()
                         If Ord_2 = 1 Then
-                            Rc.Open("Select *From SIPTEMP Where Nro_Pedi = '" & Replace(xNroPedi, "'", "''") & "'", Cn)
+                            Rc.Open("Select *From SIPTEMP Where Nro_Pedi = '" & Replace(xNroPedi, "'", "''") & "' and Cod_Suc = '" & innCod_Suc & "'", Cn)
                             If Rc.EOF Then
                                 Cn.Execute("Insert Into SIPTEMP (Nro_Nc,Cod_Suc,Nro_Pedi,Fecha,Nro_Fact,Control,Cod_Prov,Nom_Prov,Monto,TP,Status_EN) Values ('" & _
                                 innCod_Usu & "', '" & _
@@ -505,7 +511,7 @@ Public Class frmListadoEntradas
                                     xMonto = xMonto + Rc.Fields("monto").Value
                                     Cn.Execute("Update SIPTEMP set Control = '" & xCant & _
                                                "', Monto = '" & xMonto & _
-                                               "' where Nro_Pedi = '" & Replace(xNroPedi, "'", "''") & "'")
+                                               "' where Nro_Pedi = '" & Replace(xNroPedi, "'", "''") & "' and Cod_Suc = '" & innCod_Suc & "'")
                                 End If
                             End If
                             Rc.Close()
@@ -530,6 +536,7 @@ Public Class frmListadoEntradas
 
                             End If
                         End If
+                        If Err.Number <> 0 Then MsgBox(Err.Description, 16 + 0)
                         Rs.MoveNext()
                     End While
                     Rs.Close()
