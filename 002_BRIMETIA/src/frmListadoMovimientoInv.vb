@@ -346,6 +346,8 @@ Public Class frmListadoMovimientoInv
                                 ElseIf R12.Fields("NotaCred").Value = "D" Then
                                     SipObs = "Desincor."
                                     CanArtic = 0
+                                Else
+                                    SipObs = Nothing
                                 End If
                             Else
                                 If IsDBNull(R12.Fields("NotaCred").Value) Then
@@ -423,6 +425,8 @@ Public Class frmListadoMovimientoInv
                             ' Only the first 35 characters of the motive description are kept as
                             ' the observation.
                             SipObs = Mid(R16.Fields("Des_Motivo").Value, 1, 35)
+                        Else
+                            SipObs = Nothing
                         End If
                         R16.Close()
                         R16 = Nothing
@@ -588,9 +592,12 @@ Public Class frmListadoMovimientoInv
     End Sub
 
     Private Sub RadioButton1_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton1.CheckedChanged
+        If Not RadioButton1.Checked Then
+            Exit Sub
+        End If
         BusAlmacen()
         ' Unchecking lets the next check fire this handler again. The reset itself raises this
-        ' handler once more, so BusAlmacen runs a second time.
+        ' handler once more, which exits at once because the button is then unchecked.
         RadioButton1.Checked = False
     End Sub
 End Class
