@@ -146,6 +146,8 @@ Public Class frmListadoOrdenesPendiente
                     ' Discount as a percent of the sale, for example 15 off 300 gives 5.
                     If xMonVta > 0 Then
                         xPoDesc = (xBsDesc * 100) / xMonVta
+                    Else
+                        xPoDesc = 0
                     End If
                     xSalVta = Rs.Fields("Saldo").Value
 
@@ -188,6 +190,8 @@ Public Class frmListadoOrdenesPendiente
         Catch ex As Exception
             ' Any error stops the fill, and rows already inserted stay in SobTemp1.
             MessageBox.Show(Err.Description)
+            If Rc.State <> 0 Then Rc.Close()
+            If Rs.State <> 0 Then Rs.Close()
         End Try
     End Sub
     Sub Limpiar()
