@@ -74,6 +74,10 @@ Public Class frmListadodeAsistencia
 
             While Not rs.EOF
                 Dim xCodigo As String = rs.Fields("COD_EMPL").Value
+                xNomEmpl = Nothing
+                xCodCarg = Nothing
+                xDesCarg = Nothing
+                xStatusE = Nothing
                 rc.Open(Comando("SELECT *FROM EMPL WHERE COD_EMP = ?", xCodigo))
                 If Not rc.EOF Then
                     xNomEmpl = rc.Fields("NOMBRE").Value
@@ -101,6 +105,8 @@ Public Class frmListadodeAsistencia
             rs.Close()
         Catch ex As Exception
             MessageBox.Show(Err.Description)
+            If rc.State <> ADODB.ObjectStateEnum.adStateClosed Then rc.Close()
+            If rs.State <> ADODB.ObjectStateEnum.adStateClosed Then rs.Close()
         End Try
     End Sub
 
