@@ -30,7 +30,7 @@ Public Class frmLoginAcceso
             End With
 
         Catch ex As Exception
-
+            If Rs.State = ObjectStateEnum.adStateOpen Then Rs.Close()
             MsgBox(Err.Description)
 
         End Try
@@ -108,6 +108,7 @@ Public Class frmLoginAcceso
                 .Close()
             End With
         Catch ex As Exception
+            If Rs.State = ObjectStateEnum.adStateOpen Then Rs.Close()
             MsgBox(Err.Description)
         End Try
     End Sub
@@ -147,7 +148,7 @@ Public Class frmLoginAcceso
                 End If
                 .Close()
             End With
-            If ValIntFal = 4 Then
+            If ValIntFal = 4 AndAlso Not nAcceso Then
                 MsgBox("No Puede Realizar más Intentos", MsgBoxStyle.Information)
                 End
             ElseIf nAcceso Then
@@ -160,6 +161,7 @@ Public Class frmLoginAcceso
                 Me.Close()
             End If
         Catch ex As Exception
+            If Rs.State = ObjectStateEnum.adStateOpen Then Rs.Close()
             MsgBox(Err.Description)
         End Try
     End Sub

@@ -30,4 +30,25 @@ Public Class InicioTests
         Assert.Contains("Clave Invalida 1 Intento Fallido", Cajas.Textos)
         Assert.Equal(1, CInt(Valor("SELECT COUNT(*) FROM AUDITORIA WHERE ACCION = 'Inicio de Sesión Fallida, clave invalida'")))
     End Sub
+
+    <Fact>
+    Public Sub Entrar_TrasTresClavesErradas_LaCuartaCorrectaAbreElMenu()
+        NuevaEmpresa()
+        BRIMETIA.My.MyProject.Forms.frmPresentacion.Show()
+        Dim login As BRIMETIA.frmLoginAcceso = Nothing
+        Esperar(Function()
+                    login = Application.OpenForms.OfType(Of BRIMETIA.frmLoginAcceso)().FirstOrDefault()
+                    Return login IsNot Nothing AndAlso login.Visible
+                End Function)
+        ' The auditor account the login creates, with its password typed right at the fourth try.
+        login.TextBox1.Text = "00003"
+        login.busLogin()
+        For Each clave In {"uno", "dos", "tres", "SENIAT"}
+            login.TextBox3.Text = clave
+            login.Button2.PerformClick()
+        Next
+        Dim menu = BRIMETIA.My.MyProject.Forms.frmMenu
+        Esperar(Function() menu.Visible)
+        Assert.Equal("00003-SENIAT", menu.txtNomUser.Caption)
+    End Sub
 End Class
