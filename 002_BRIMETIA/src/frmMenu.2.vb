@@ -41,7 +41,7 @@ Partial Public Class frmMenu
             bandmensaje = False
         Catch Err As Exception
             bandmensaje = True
-            Rs.Close()
+            If Rs.State = ObjectStateEnum.adStateOpen Then Rs.Close()
         End Try
 
         If band = True Then
@@ -196,6 +196,7 @@ Partial Public Class frmMenu
         Try
             If e.KeyCode = Keys.F2 And ClientPanel.Visible = True Then
                 With frmAsistencia
+                    .ActiveControl = .txtCodEmp
                     .ShowDialog()
                     .txtCodEmp.Focus()
                 End With
