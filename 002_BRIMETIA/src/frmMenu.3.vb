@@ -53,11 +53,11 @@ Partial Public Class frmMenu
                 If Rs.Fields("PVPFactor").Value <= 100 Then
                     sPVPFactor = (Val(Rs.Fields("PVPFactor").Value) / 100) + 1
                 ElseIf Rs.Fields("PVPFactor").Value <= 200 Then
-                    sPVPFactor = (Val(Rs.Fields("PVPFactor").Value) / 100) + 2
+                    sPVPFactor = (Val(Rs.Fields("PVPFactor").Value) / 100) + 1
                 ElseIf Rs.Fields("PVPFactor").Value <= 300 Then
-                    sPVPFactor = (Val(Rs.Fields("PVPFactor").Value) / 100) + 3
+                    sPVPFactor = (Val(Rs.Fields("PVPFactor").Value) / 100) + 1
                 ElseIf Rs.Fields("PVPFactor").Value <= 400 Then
-                    sPVPFactor = (Val(Rs.Fields("PVPFactor").Value) / 100) + 4
+                    sPVPFactor = (Val(Rs.Fields("PVPFactor").Value) / 100) + 1
                 End If
             Catch ex As Exception
                 sPVPFactor = 0
@@ -285,7 +285,7 @@ Partial Public Class frmMenu
         Catch ex As Exception
             ' This closes the shared recordset so that the next menu action can open it again
             ' after a failure.
-            ConexionesBD.Rs.Close()
+            If ConexionesBD.Rs.State <> ADODB.ObjectStateEnum.adStateClosed Then ConexionesBD.Rs.Close()
         End Try
 
     End Sub
@@ -313,6 +313,8 @@ Partial Public Class frmMenu
                 MsgBox("Acceso Restringido, Comuníquese con el administrador del sistema", MsgBoxStyle.Information)
             End If
         Catch ex As Exception
+            If ConexionesBD.Rs.State <> ADODB.ObjectStateEnum.adStateClosed Then ConexionesBD.Rs.Close()
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -337,6 +339,8 @@ Partial Public Class frmMenu
                 MsgBox("Acceso Restringido, Comuníquese con el administrador del sistema", MsgBoxStyle.Information)
             End If
         Catch ex As Exception
+            If ConexionesBD.Rs.State <> ADODB.ObjectStateEnum.adStateClosed Then ConexionesBD.Rs.Close()
+            MsgBox(ex.Message)
         End Try
 
     End Sub
@@ -390,6 +394,8 @@ Partial Public Class frmMenu
                 MsgBox("Acceso Restringido, Comuníquese con el administrador del sistema", MsgBoxStyle.Information)
             End If
         Catch ex As Exception
+            If ConexionesBD.Rs.State <> ADODB.ObjectStateEnum.adStateClosed Then ConexionesBD.Rs.Close()
+            MsgBox(ex.Message)
         End Try
     End Sub
 

@@ -211,4 +211,20 @@ Public Class ComprasTests
         Assert.Empty(Cajas.Textos)
         Assert.Equal("MONTAJE NUEVO", s.DataGridView1(2, 1).Value)
     End Sub
+
+    <Fact>
+    Public Sub CompraMercancia_ConFactorDeGananciaSobre100PreciaAlCostoPorElFactor()
+        NuevaEmpresa()
+        ' A profit factor of 150% makes the price 2.5 times the cost, as the product form computes it.
+        Ejecutar(Lente, Laboratorio, "UPDATE CONTROL SET PVPFactor = 150")
+        Dim menu = Entrar(Cajas)
+        Cerrar()
+        Dim c = Mercancia(menu)
+        c.DataGridView1.CurrentCell = c.DataGridView1(0, 0)
+        Celda(c, c.DataGridView1, 0, 0, "0000001")
+        Celda(c, c.DataGridView1, 0, 3, "3")
+        Celda(c, c.DataGridView1, 0, 4, "50")
+        c.btGuarda.PerformClick()
+        Assert.Equal(125.0, CDbl(Valor("SELECT PVP_ARTI FROM PRODUCTO WHERE COD_ARTI = '0000001'")))
+    End Sub
 End Class
