@@ -453,6 +453,7 @@ Partial Public Class frmMenu
                 .ShowDialog()
             End With
         Catch ex As Exception
+            MsgBox(ex.Message, vbCritical)
         End Try
     End Sub
 
@@ -463,6 +464,7 @@ Partial Public Class frmMenu
                 .ShowDialog()
             End With
         Catch ex As Exception
+            MsgBox(ex.Message, vbCritical)
         End Try
     End Sub
 
@@ -483,6 +485,7 @@ Partial Public Class frmMenu
                 MsgBox("Acceso Restringido, Comuníquese con el administrador del sistema", vbInformation)
             End If
         Catch ex As Exception
+            MsgBox(ex.Message, vbCritical)
         End Try
     End Sub
 
