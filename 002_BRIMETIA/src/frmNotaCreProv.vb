@@ -150,9 +150,9 @@ Public Class frmNotaCreProv
             'Esta obteniendo los valores del cta por pagar.
             Dim Rs3 As Recordset = ConexionesBD.Rs
             Rs3.Open("Select *From CTAPAG Where Cod_Pro = '" & SinComillas(txtCodProv.Text) & "' and FACTURA = '" & SinComillas(txtFactura.Text) & "' AND NOT STATUS = 'B'", Cn)
-            ' IdCarga ties the CTAPAG_1 and CTANC rows written on save to this payable. It is left
-            ' unchanged when no row matches.
-            If Rs3.EOF = False Then IdCarga = Rs3.Fields("ID").Value
+            ' IdCarga ties the CTAPAG_1 and CTANC rows written on save to this payable. It is set
+            ' to 0 when no row matches.
+            If Rs3.EOF = False Then IdCarga = Rs3.Fields("ID").Value Else IdCarga = 0
             Rs3.Close()
             Rs3 = Nothing
         Catch ex As Exception

@@ -188,4 +188,50 @@ Public Class CuentasPorPagarTests
         Assert.Equal(2.0, CDbl(Valor("SELECT NRO_DEV FROM CONTROL")))
         Assert.Equal(8.0, CDbl(Valor("SELECT CAN_EXIS FROM PRODUCTO WHERE COD_ARTI = '0000001'")))
     End Sub
+
+    <Fact>
+    Public Sub OrdenDePago_DeFacturaDeOtraEmpresaLlevaElComprobanteDeEsa()
+        NuevaEmpresa()
+        Dim menu = Entrar(Cajas)
+        Ejecutar("INSERT INTO GEMPRESA (COD_EMP,NOM_EMP,RIF_EMP,COD_SUC,CIUDAD) VALUES ('00001','ÓPTICA DEMO C.A.','J-12345678-9','001','CARACAS')",
+              "INSERT INTO GEMPRESA (COD_EMP,NOM_EMP,RIF_EMP,COD_SUC,CIUDAD,ULT_COMP) VALUES ('00002','ÓPTICA ESTE C.A.','J-87654321-0','001','CARACAS',41)",
+              "INSERT INTO PROVEEDO (COD_PROV,NOM_PROV) VALUES ('00001','LENTES DEL SUR')",
+              "INSERT INTO SUPAG (COD_PAGO,NOM_PAGO,COD_DEFI) VALUES ('00001','MERCANCIA',1)",
+              "INSERT INTO CTAPAG (ID,FECHA,COD_EMP,COD_PRO,COD_PAG,COND,FACTURA,CONTROL,DIAS,EXENTO,MONTO,IMPUESTO,NETO,FEC_FACT,Status) VALUES (1,GETDATE(),'00002','00001','00001','C','F-100','00-100',30,0,500,80,580,GETDATE(),'A')")
+        ' The screen opens on the first company; the invoice is the second one's, paid in cash.
+        AlAbrir(Of frmOrdenPago)(
+            Sub(f)
+                Escribir(f.Text1, "1")
+                f.btAddPago.PerformClick()
+                f.Command2.PerformClick()
+            End Sub)
+        Clic(menu.rbtOPago)
+        Assert.Equal("00002-42", Valor("SELECT NOTA FROM CTAPAG_1 WHERE ID = 1"))
+        Assert.Equal(42.0, CDbl(Valor("SELECT ULT_COMP FROM GEMPRESA WHERE COD_EMP = '00002'")))
+    End Sub
+
+    <Fact>
+    Public Sub NotaCreditoProveedor_DeFacturaSinCuentaNoSeAsientaEnLaAnterior()
+        NuevaEmpresa()
+        Dim menu = Entrar(Cajas)
+        Ejecutar("INSERT INTO GEMPRESA (COD_EMP,NOM_EMP) VALUES ('00001','ÓPTICA DEMO C.A.')",
+              "INSERT INTO PROVEEDO (COD_PROV,NOM_PROV) VALUES ('00001','LENTES DEL SUR')",
+              "INSERT INTO SIPED (COD_SUC,NRO_PEDI,COD_ARTI,CAN_ARTI,COST_UNI,COST_TOT,P_IMPUESTO,B_IMPUESTO,TIPO_DIVI,TASA_CAMB,COD_PROV,NRO_FACT) VALUES ('001','0000001','0000001',4,100,400,16,64,'',0,'00001','F-100')",
+              "INSERT INTO SIPED (COD_SUC,NRO_PEDI,COD_ARTI,CAN_ARTI,COST_UNI,COST_TOT,P_IMPUESTO,B_IMPUESTO,TIPO_DIVI,TASA_CAMB,COD_PROV,NRO_FACT) VALUES ('001','0000002','0000001',4,100,400,16,64,'',0,'00001','F-200')",
+              "INSERT INTO CTAPAG (ID,FECHA,COD_EMP,COD_PRO,COD_PAG,COND,FACTURA,CONTROL,DIAS,EXENTO,MONTO,IMPUESTO,NETO,FEC_FACT,Status) VALUES (1,GETDATE(),'00001','00001','00001','','F-100','00-100',30,0,400,64,464,GETDATE(),'A')")
+        ' A note on F-100, whose payable is loaded, then one on F-200, whose payable is not yet.
+        AlAbrir(Of frmNotaCreProv)(
+            Sub(f)
+                For Each fac In {"F-100", "F-200"}
+                    Escribir(f.txtCodProv, "1")
+                    Escribir(f.txtFactura, fac)
+                    f.txtNroNota.Text = "NC-" & fac : f.txtControl.Text = "00-" & fac
+                    f.txtGravable.Text = "100" : f.Calcula()
+                    f.btGuarda.PerformClick()
+                Next
+            End Sub)
+        Clic(menu.rbtNCProvee)
+        Assert.Equal(2, CInt(Valor("SELECT COUNT(*) FROM NCPED")))
+        Assert.Equal(1, CInt(Valor("SELECT COUNT(*) FROM CTAPAG_1 WHERE ID = 1")))
+    End Sub
 End Class
