@@ -49,8 +49,8 @@ Partial Public Class frmOrdenPago
 
             i = cNum2Text.Letras(Text2.Text)
             ' Long amounts in words are split over two lines. MonC is the length minus 15. k1
-            ' keeps the first MonC-1 characters and k2 the characters after MonC. For a
-            ' 100-character text that is characters 1-84 and 86-100.
+            ' keeps the first MonC-1 characters and k2 the characters from MonC on. For a
+            ' 100-character text that is characters 1-84 and 85-100.
             If Len(i) >= 85 Then
 
                 MonC = Len(i) - 15
@@ -58,7 +58,7 @@ Partial Public Class frmOrdenPago
                 For K = 1 To Len(i)
                     If K < MonC Then
                         k1 = Mid(i, 1, K)
-                    ElseIf K > MonC Then
+                    ElseIf K >= MonC Then
                         k2 = k2 + Mid(i, K, 1)
                     End If
                 Next
@@ -82,28 +82,35 @@ Partial Public Class frmOrdenPago
                 e.Graphics.DrawString("|", miFuente, Brushes.Black, 37, 23)
 
                 ' Each cheque field takes its font size and position from the bank's PARCHEQ row.
+                miFuente.Dispose()
                 miFuente = New Font("Arial", CSng(Rp1.Fields("FontZ_Mon").Value), FontStyle.Regular)
                 e.Graphics.DrawString("## " & FormatNumber(Text2.Text) & " ##", miFuente, Brushes.Black, Rp1.Fields("COR_MON_X").Value, Rp1.Fields("COR_MON_Y").Value)
 
+                miFuente.Dispose()
                 miFuente = New Font("Arial", CSng(Rp1.Fields("FontZ_Ben").Value), FontStyle.Regular)
                 e.Graphics.DrawString("** " & Text6.Text & " **", miFuente, Brushes.Black, Rp1.Fields("COR_BEN_X").Value, Rp1.Fields("COR_BEN_Y").Value)
 
+                miFuente.Dispose()
                 miFuente = New Font("Arial", CSng(Rp1.Fields("FontZ_Cif").Value), FontStyle.Regular)
                 e.Graphics.DrawString(k1, miFuente, Brushes.Black, Rp1.Fields("COR_CAN_X").Value, Rp1.Fields("COR_CAN_Y").Value)
                 ' The second line of the amount in words is drawn 50 units left of and 20 units
                 ' below the first line.
                 e.Graphics.DrawString(k2, miFuente, Brushes.Black, Rp1.Fields("COR_CAN_X").Value - 50, Rp1.Fields("COR_CAN_Y").Value + 20)
 
+                miFuente.Dispose()
                 miFuente = New Font("Arial", CSng(Rp1.Fields("FontZ_Fec").Value), FontStyle.Regular)
                 e.Graphics.DrawString(FecCheq, miFuente, Brushes.Black, Rp1.Fields("COR_FEC_X").Value, Rp1.Fields("COR_FEC_Y").Value)
 
+                miFuente.Dispose()
                 miFuente = New Font("Arial", CSng(Rp1.Fields("FontZ_Cad").Value), FontStyle.Regular)
                 e.Graphics.DrawString(CAdu, miFuente, Brushes.Black, Rp1.Fields("COR_CAD_X").Value, Rp1.Fields("COR_CAD_Y").Value)
 
+                miFuente.Dispose()
                 miFuente = New Font("Arial", CSng(Rp1.Fields("FontZ_End").Value), FontStyle.Regular)
                 e.Graphics.DrawString(NoEnd, miFuente, Brushes.Black, Rp1.Fields("COR_END_X").Value, Rp1.Fields("COR_END_Y").Value)
 
                 'Cheques
+                miFuente.Dispose()
                 miFuente = New Font("Arial", 9, FontStyle.Regular)
                 e.Graphics.DrawString("|", miFuente, Brushes.Black, 734, 333)
                 e.Graphics.DrawString("-----", miFuente, Brushes.Black, 717, 336)
@@ -113,6 +120,7 @@ Partial Public Class frmOrdenPago
             Rp1.Close()
             Rp1 = Nothing
 
+            miFuente.Dispose()
             miFuente = New Font("Arial", 10, FontStyle.Regular)
 
             e.Graphics.DrawString(Empresa.Text, miFuente, Brushes.Black, 75, 375)
@@ -164,6 +172,7 @@ Partial Public Class frmOrdenPago
             End If
 
             If Not Dep = Nothing Then
+                desplazarX = 65
                 desplazarY = desplazarY + 15
                 e.Graphics.DrawString("Dep#. ", miFuente, Brushes.Black, desplazarX, desplazarY)
                 desplazarX = desplazarX + 60
@@ -171,6 +180,7 @@ Partial Public Class frmOrdenPago
             End If
 
             If Not Tra = Nothing Then
+                desplazarX = 65
                 desplazarY = desplazarY + 15
                 e.Graphics.DrawString("Tra#. ", miFuente, Brushes.Black, desplazarX, desplazarY)
                 desplazarX = desplazarX + 60
@@ -259,6 +269,9 @@ Partial Public Class frmOrdenPago
             desplazarY = desplazarY + 15
             If aNetoFac = 0 Then e.Graphics.DrawString("MENOS " & aNetoFac & "% DE OTRAS RETENCION SOBRE Bs. " & FormatNumber(0, 2), miFuente, Brushes.Black, desplazarX, desplazarY)
             If aNetoFac > 0 Then e.Graphics.DrawString("MENOS " & aNetoFac & "% DE OTRAS RETENCION SOBRE Bs. " & FormatNumber(xMontFac, 2), miFuente, Brushes.Black, desplazarX, desplazarY)
+            If xRetChk3 = 0 Then
+                xRetChk3 = ((xMontFac * aNetoFac) / 100)
+            End If
             desplazarX = 630
             e.Graphics.DrawString(FormatNumber(xRetChk3 * (-1), 2), miFuente, Brushes.Black, desplazarX, desplazarY)
 
@@ -335,11 +348,15 @@ Partial Public Class frmOrdenPago
             ' The cheque and the voucher always fit on one page. No second page is requested.
             e.HasMorePages = False
             Me.Frame5.Visible = False
+            miFuente.Dispose()
 
         Catch ex As System.Exception
             ' Inside a Catch block, Err holds the caught exception, so its description is the
             ' exception message.
             MessageBox.Show(Err.Description)
+            If Rx IsNot Nothing AndAlso (Rx.State And ADODB.ObjectStateEnum.adStateOpen) <> 0 Then Rx.Close()
+            e.Cancel = True
+            Me.Frame5.Visible = False
         End Try
 
     End Sub
