@@ -54,13 +54,13 @@ Partial Public Class frmOrdenPago
 
             ' Long amounts in words are split by character count, not at word boundaries. With 100
             ' characters, LenNumCh is 85: the first line gets characters 1–84 and the second gets
-            ' characters 86–100.
+            ' characters 85–100.
             If Len(NumCheque1) >= 85 Then
                 LenNumCh = Len(NumCheque1) - 15
                 For I = 1 To Len(NumCheque1)
                     If I < LenNumCh Then
                         NumCheque2 = Mid(NumCheque1, 1, I)
-                    ElseIf I > LenNumCh Then
+                    Else
                         NumOL2 = NumOL2 & Mid(NumCheque1, I, 1)
                     End If
                 Next I
@@ -82,23 +82,30 @@ Partial Public Class frmOrdenPago
 
                 ' If the bank has no PARCHEQ row, nothing is drawn but the page still completes.
                 If .EOF = False Then
+                    xFont.Dispose()
                     xFont = New System.Drawing.Font("Arial", CSng(.Fields("FontZ_Mon").Value), FontStyle.Regular)
                     e.Graphics.DrawString("## " & FormatNumber(Text2.Text) & " ##", xFont, Brushes.Black, .Fields("COR_MON_X").Value, .Fields("COR_MON_Y").Value)
+                    xFont.Dispose()
                     xFont = New System.Drawing.Font("Arial", CSng(.Fields("FontZ_Ben").Value), FontStyle.Regular)
                     e.Graphics.DrawString("** " & Text6.Text & " **", xFont, Brushes.Black, .Fields("COR_BEN_X").Value, .Fields("COR_BEN_Y").Value)
+                    xFont.Dispose()
                     xFont = New System.Drawing.Font("Arial", CSng(.Fields("FontZ_Cif").Value), FontStyle.Regular)
                     e.Graphics.DrawString(NumCheque2, xFont, Brushes.Black, .Fields("COR_CAN_X").Value, .Fields("COR_CAN_Y").Value)
                     ' The second words line starts 50 units left of and 20 units below the first.
                     e.Graphics.DrawString(NumOL2, xFont, Brushes.Black, .Fields("COR_CAN_X").Value - 50, .Fields("COR_CAN_Y").Value + 20)
+                    xFont.Dispose()
                     xFont = New System.Drawing.Font("Arial", CSng(.Fields("FontZ_Fec").Value), FontStyle.Regular)
                     e.Graphics.DrawString(FecCheq, xFont, Brushes.Black, .Fields("COR_FEC_X").Value, .Fields("COR_FEC_Y").Value)
+                    xFont.Dispose()
                     xFont = New System.Drawing.Font("Arial", CSng(.Fields("FontZ_Cad").Value), FontStyle.Regular)
                     e.Graphics.DrawString(xCadena, xFont, Brushes.Black, .Fields("COR_CAD_X").Value, .Fields("COR_CAD_Y").Value)
+                    xFont.Dispose()
                     xFont = New System.Drawing.Font("Arial", CSng(.Fields("FontZ_End").Value), FontStyle.Regular)
                     e.Graphics.DrawString(xEndoso, xFont, Brushes.Black, .Fields("COR_END_X").Value, .Fields("COR_END_Y").Value)
                 End If
 
             End With
+            xFont.Dispose()
           
             Formatos.Close()
             Formatos = Nothing
@@ -110,6 +117,9 @@ Partial Public Class frmOrdenPago
 
         Catch ex As Exception
             MessageBox.Show(Err.Description)
+            If (Rx.State And ADODB.ObjectStateEnum.adStateOpen) <> 0 Then Rx.Close()
+            e.Cancel = True
+            Frame5.Visible = False
         End Try
 
     End Sub
