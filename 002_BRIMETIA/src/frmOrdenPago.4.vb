@@ -19,8 +19,8 @@ Partial Public Class frmOrdenPago
             xRetChk2 = 0
             xRetChk3 = 0
 
-            ' DoEvents lets Frame5 repaint before drawing. If an exception is raised, Frame5 stays
-            ' visible, because it is only hidden inside the Try.
+            ' DoEvents lets Frame5 repaint before drawing. Frame5 is hidden again at the end of
+            ' the Try and in the Catch.
             Frame5.Visible = True
             Application.DoEvents()
             Dim xFacCod As String = Nothing
@@ -29,6 +29,7 @@ Partial Public Class frmOrdenPago
             Dim XX2 As Double
             Dim YY2 As Double
             Dim prfont = New System.Drawing.Font("Arial", 9, FontStyle.Regular)
+            prfont.Dispose()
             prfont = New System.Drawing.Font("Arial", 10, FontStyle.Regular)
             e.Graphics.DrawString("TRANSACCIONES BANCARIAS", prfont, System.Drawing.Brushes.Black, 153, 153)
             e.Graphics.DrawString("COMPROBANTE DE ABONO EN CUENTA. REF.# " & Text3.Text, prfont, System.Drawing.Brushes.Black, 173, 173)
@@ -77,12 +78,14 @@ Partial Public Class frmOrdenPago
 
             If xFc <> Nothing Then
                 YY2 = YY2 + 15
+                XX2 = 65
                 e.Graphics.DrawString("Dep#. ", prfont, System.Drawing.Brushes.Black, XX2, YY2)
                 XX2 = XX2 + 60
                 e.Graphics.DrawString(xFc, prfont, System.Drawing.Brushes.Black, XX2, YY2)
             End If
             If xFt <> Nothing Then
                 YY2 = YY2 + 15
+                XX2 = 65
                 e.Graphics.DrawString("Tra#. ", prfont, System.Drawing.Brushes.Black, XX2, YY2)
                 XX2 = XX2 + 60
                 e.Graphics.DrawString(xFt, prfont, System.Drawing.Brushes.Black, XX2, YY2)
@@ -187,8 +190,8 @@ Partial Public Class frmOrdenPago
             End If
 
             XX2 = 630
-            ' xRetChk3 is zeroed at the start and not computed in this method, so this line prints
-            ' 0.00 whatever aNetoFac is.
+            ' Other withholdings are taken on xMontFac at the aNetoFac rate.
+            If xRetChk3 = 0 Then xRetChk3 = xMontFac * aNetoFac / 100
             e.Graphics.DrawString(FormatNumber(xRetChk3 * -1, 2), prfont, System.Drawing.Brushes.Black, XX2, YY2)
 
             XX2 = 65
@@ -260,7 +263,10 @@ Partial Public Class frmOrdenPago
             ' The voucher is always one page.
             e.HasMorePages = False
             Frame5.Visible = False
+            prfont.Dispose()
         Catch ex As Exception
+            Frame5.Visible = False
+            e.Cancel = True
             MessageBox.Show(Err.Description)
         End Try
     End Sub
@@ -341,6 +347,8 @@ Partial Public Class frmOrdenPago
             rk.Close()
             rk = Nothing
         Catch ex As Exception
+            If Rc IsNot Nothing AndAlso Rc.State <> ObjectStateEnum.adStateClosed Then Rc.Close()
+            If Rs IsNot Nothing AndAlso Rs.State <> ObjectStateEnum.adStateClosed Then Rs.Close()
             MessageBox.Show(Err.Description)
         End Try
     End Sub
