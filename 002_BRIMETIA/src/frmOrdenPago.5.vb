@@ -16,10 +16,15 @@ Partial Public Class frmOrdenPago
                 .Open("Select *FROM CTAPAG Where Id = '" & Replace(Text1.Text, "'", "''") & "' and Status = 'A'", Cn, CursorTypeEnum.adOpenUnspecified, LockTypeEnum.adLockUnspecified)
                 If Not .EOF Then
                     'Titular de la Orden
+                    If xCod_Tit <> .Fields("Cod_Emp").Value Then
+                        Cn.Execute("Update GEMPRESA set USUARIO = null Where Cod_Emp = '" & Replace(xCod_Tit, "'", "''") & "' and USUARIO = '" & Replace(innCod_Usu, "'", "''") & "'")
+                        xCod_Tit = .Fields("Cod_Emp").Value
+                        Limpiar()
+                    End If
                     xCod_Tit = .Fields("Cod_Emp").Value
                     Ordpag = .Fields("COD_PAG").Value
-                    ' xUltComEg comes from Limpiar, so Limpiar must run before BusFactura or the
-                    ' voucher number is stale.
+                    ' xUltComEg comes from Limpiar, which runs again above when the invoice
+                    ' belongs to another company.
                     Comprobante.Text = xCod_Tit & "-" & xUltComEg
                     'Datos de la empresa
                     With Rc
@@ -166,6 +171,9 @@ Partial Public Class frmOrdenPago
             End If
         Catch ex As Exception
             MessageBox.Show(Err.Description)
+            If Rs.State <> ObjectStateEnum.adStateClosed Then Rs.Close()
+            If Rx.State <> ObjectStateEnum.adStateClosed Then Rx.Close()
+            If Rc.State <> ObjectStateEnum.adStateClosed Then Rc.Close()
         End Try
     End Sub
 
@@ -290,7 +298,12 @@ Partial Public Class frmOrdenPago
                     Procede = False
                 End If
                 If IsDBNull(.Fields("Usuario").Value) Then
-                    Cn.Execute("Update GEMPRESA set USUARIO = '" & Replace(innCod_Usu, "'", "''") & "' Where Cod_Emp = '" & Replace(xCod_Tit, "'", "''") & "'")
+                    Dim xAfectados As Object = Nothing
+                    Cn.Execute("Update GEMPRESA set USUARIO = '" & Replace(innCod_Usu, "'", "''") & "' Where Cod_Emp = '" & Replace(xCod_Tit, "'", "''") & "' and USUARIO is null", xAfectados)
+                    If CInt(xAfectados) = 0 Then
+                        MsgBox("Proceso tomado por otro usuario. Favor intente más tarde", MsgBoxStyle.Information)
+                        Procede = False
+                    End If
                 End If
 
                 If Not IsDBNull(.Fields("ULT_COMP").Value) Then
