@@ -16,8 +16,8 @@ Partial Public Class frmOrdenPago
 	''' <summary>
 	''' Saves the payment order. It checks the input, spreads up to five payment instruments over
 	''' the selected invoices, and writes withholding, adjustment and payment rows. It also updates
-	''' the account balances, audits and prints. Each Execute stands alone, so if an exception stops
-	''' the loop, the rows already written stay and Limpiar is skipped.
+	''' the account balances, audits and prints. The rows are written in one transaction, so if an
+	''' exception stops the loop, the rows already written are undone and Limpiar is skipped.
 	''' </summary>
 	Private Sub Command2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Command2.Click
 		Dim Bco1 As String
@@ -63,6 +63,7 @@ Partial Public Class frmOrdenPago
 		
 		Dim Band As Boolean
 		Dim n As MsgBoxResult
+		Dim enTrans As Boolean
 		
 		Try
 			'Definiendo variable Bandera
@@ -152,7 +153,7 @@ Partial Public Class frmOrdenPago
 			For Each xrow1 In MSFlexGrid2.Rows
 				' The cheque or transfer line, not a cash line added after it, gives the number and
 				' the amount that mark the cheque and lower the account's balance below.
-				If CLng(xrow1.Cells(0).Value) > 0 Then Text3.Text = CStr(xrow1.Cells(3).Value) : xMonPago = CDbl(xrow1.Cells(4).Value)
+				If CLng(xrow1.Cells(0).Value) > 0 Then Text3.Text = CStr(xrow1.Cells(3).Value) : xMonPago = CDbl(xrow1.Cells(4).Value) : vPago = xMonPago
 				If Mon1 = 0 Then
 					Mon1 = CDbl(xrow1.Cells(4).Value)
 					Bco1 = CStr(xrow1.Cells(1).Value)
@@ -197,6 +198,8 @@ Partial Public Class frmOrdenPago
 			Next 
 			
 			
+			Cn.BeginTrans()
+			enTrans = True
 			For Each xRow2 In MSFlexGrid1.Rows
 				' Only invoices marked "SI" in column 0 are processed.
 				If CStr(xRow2.Cells(0).Value) = "SI" Then
@@ -208,9 +211,9 @@ Partial Public Class frmOrdenPago
 					xRetChk2 = CDbl(xRow2.Cells(6).Value)
 					xRetChk3 = CDbl(xRow2.Cells(7).Value)
 					
-					' The working balance subtracts columns 5 and 6 only. The batch total below
-					' also subtracts column 7.
-					Saldo.Text = CDbl(xRow2.Cells(10).Value) - (CDbl(xRow2.Cells(5).Value) + CDbl(xRow2.Cells(6).Value))
+					' The working balance subtracts columns 5, 6 and 7, as the batch total below
+					' does.
+					Saldo.Text = CDbl(xRow2.Cells(10).Value) - (CDbl(xRow2.Cells(5).Value) + CDbl(xRow2.Cells(6).Value) + CDbl(xRow2.Cells(7).Value))
 					
 					If xOrdLote = True Then
 						Text2.Text = CDbl(xRow2.Cells(10).Value) - (xRetChk1 + xRetChk2 + xRetChk3)
@@ -267,7 +270,6 @@ Partial Public Class frmOrdenPago
 						Cn.Execute("Insert Into CTAPAG_1 (ID,FECHA,NOTA,FACTURA,CONTROL,REF_PAGO,NCTA_BANC,COD_CTABAN,TIPO_PAGO,NRO_PAGO,MONTO,PAGO,SALDO) Values ('" & SqlTexto(Text1.Text) & "', '" & FecComp & "', '" & SqlTexto(Comprobante.Text) & "', '" & SqlTexto(Factura.Text) & "', '" & SqlTexto(xConFactu) & "', '" & Nothing & "', '" & Nothing & "', '" & Nothing & "', '" & 9 & "', '" & xNroPaCTA & "', '" & CDbl(Total.Text) & "', '" & xAjusimpo & "', '" & CDbl(Total.Text) - (xAjusimpo) & "')")
 					End If
 					
-					vPago = vPago + xMonPago
 					aAbonFac = aAbonFac + CDbl(xRow2.Cells(4).Value)
 					
 					xTotAjusImp = CDbl(xRow2.Cells(10).Value) - (xRetChk1 + xRetChk2 + xRetChk3 + xAjusimpo) - CDbl(Text2.Text)
@@ -298,9 +300,9 @@ Partial Public Class frmOrdenPago
 							Combo2.Text = Cta1
 							xTpoPagoF = CLng(TpoPago1)
 	                        Text3.Text = Nro1
-	                        ' The row number is reset to the slot counter, which is at most 1,
-	                        ' before the payment row is inserted.
-	                        xNroPaCTA = NroPag1
+	                        ' The row number is advanced past the rows already written before
+	                        ' the payment row is inserted.
+	                        xNroPaCTA = xNroPaCTA + 1
 							
 							If CDbl(Saldo.Text) = Mon1 Then
 								xMonPago = Mon1
@@ -330,7 +332,7 @@ Partial Public Class frmOrdenPago
 							Combo2.Text = Cta2
 							xTpoPagoF = CLng(TpoPago2)
 	                        Text3.Text = Nro2
-	                        xNroPaCTA = NroPag2
+	                        xNroPaCTA = xNroPaCTA + 1
 							
 							If CDbl(Saldo.Text) = Mon2 Then
 								xMonPago = Mon2
@@ -358,7 +360,7 @@ Partial Public Class frmOrdenPago
 							Combo2.Text = Cta3
 							xTpoPagoF = CLng(TpoPago3)
 	                        Text3.Text = Nro3
-	                        xNroPaCTA = NroPag3
+	                        xNroPaCTA = xNroPaCTA + 1
 							
 							If CDbl(Saldo.Text) = Mon3 Then
 								xMonPago = Mon3
@@ -386,7 +388,7 @@ Partial Public Class frmOrdenPago
 							Combo2.Text = Cta4
 							xTpoPagoF = CLng(TpoPago4)
 	                        Text3.Text = Nro4
-	                        xNroPaCTA = NroPag4
+	                        xNroPaCTA = xNroPaCTA + 1
 							If CDbl(Saldo.Text) = Mon4 Then
 								xMonPago = Mon4
 								Mon4 = 0
@@ -413,7 +415,7 @@ Partial Public Class frmOrdenPago
 							Combo2.Text = Cta5
 							xTpoPagoF = CLng(TpoPago5)
 	                        Text3.Text = Nro5
-	                        xNroPaCTA = NroPag5
+	                        xNroPaCTA = xNroPaCTA + 1
 							If CDbl(Saldo.Text) = Mon5 Then
 								xMonPago = Mon5
 								Mon5 = 0
@@ -441,6 +443,8 @@ Partial Public Class frmOrdenPago
 			' In batch mode, Text2 also includes xRetChk7IVA.
 			If xOrdLote = True Then Text2.Text = (vPago) + xRetChk7IVA
 			If xOrdLote = False Then Text2.Text = (vPago)
+			Cn.CommitTrans()
+			enTrans = False
 			
 			MsgBox("Registro actualizado satisfactoriamente", MsgBoxStyle.Information)
 
@@ -473,7 +477,9 @@ Partial Public Class frmOrdenPago
 			'Fin de la impresion del cheque
 			Limpiar()
 		Catch ex As Exception
-			' Any failure only shows the message here, and the form is not cleared.
+			' Any failure shows the message here, undoes the rows written in the save loop,
+			' and the form is not cleared.
+			If enTrans Then Cn.RollbackTrans()
 			MessageBox.Show(Err.Description)
 		End Try
 
