@@ -65,9 +65,9 @@ Partial Public Class frmOrdenPago
         ' The single quote is doubled so the user code stays inside the SQL literal. Every query
         ' built from text in this form does the same.
         Rc.Open("Select *FROM GEMPRESA Where USUARIO = " & "'" & Replace(innCod_Usu, "'", "''") & "'", Cn, ADODB.CursorTypeEnum.adOpenUnspecified, ADODB.LockTypeEnum.adLockUnspecified)
-        ' This UPDATE has no WHERE. When any company row matches the current user, USUARIO is
-        ' cleared on every row of GEMPRESA.
-        If Rc.EOF = False Then Cn.Execute("Update GEMPRESA set USUARIO = null")
+        ' When any company row matches the current user, USUARIO is cleared on the rows held by
+        ' that user.
+        If Rc.EOF = False Then Cn.Execute("Update GEMPRESA set USUARIO = null Where USUARIO = " & "'" & Replace(innCod_Usu, "'", "''") & "'")
         Rc.Close()
         Rc = Nothing
         Call Limpiar()
@@ -88,6 +88,7 @@ Partial Public Class frmOrdenPago
     ''' </summary>
     Private Sub Anular_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Anular.Click
         Dim Res2 As DialogResult
+        Dim xAnulado As Boolean = False
         Dim Rs As ADODB.Recordset
         Dim Rc As ADODB.Recordset
 
@@ -127,6 +128,7 @@ Partial Public Class frmOrdenPago
                             "IMPUESTO,TOTAL,FEC_ING,HOR_ING,USUARIO) VALUES (" & "'" & Replace(Me.Text, "'", "''") & "','" & "REGISTRO ANULADO" & "','" &
                                 "Factura" & "','" & "ID-" & Replace(Text1.Text, "'", "''") & "','" & Replace(Comprobante.Text, "'", "''") & "','" & Replace(Factura.Text, "'", "''") & "','" & Convert.ToDouble(Saldo.Text) & "',NULL,'" &
                                 Convert.ToDouble(Total.Text) & "', '" & Today.ToShortDateString & "', '" & TimeOfDay.ToString("HH:mm:ss") & "', '" & Replace(innCod_Usu, "'", "''") & "-" & Replace(innNom_Usu, "'", "''") & "')")
+                        xAnulado = True
                     ElseIf PrivMOD = "N" Then
                         MsgBox("Acción denegada, usuario sin privilegio, comuníquese con el administrador del sistema...", MsgBoxStyle.Information)
                     End If
@@ -136,9 +138,11 @@ Partial Public Class frmOrdenPago
                 Rs = Nothing
             End If
 
-            ' Depends only on PrivMOD, not on whether any row was found or updated.
-            If PrivMOD = "Y" Then MsgBox("Registro actualizado satisfactoriamente", MsgBoxStyle.Information)
-            Call Limpiar()
+            ' Shown only when at least one row was updated.
+            If xAnulado Then
+                MsgBox("Registro actualizado satisfactoriamente", MsgBoxStyle.Information)
+                Call Limpiar()
+            End If
         Catch ex As Exception
             MessageBox.Show(Err.Description)
         End Try
@@ -163,7 +167,7 @@ Partial Public Class frmOrdenPago
             ' A positive Label32 locks the order against changes to any withholding.
             If Convert.ToDouble(Label32.Text) > 0 Then
                 MsgBox("No puedes modificar orden", MsgBoxStyle.Information)
-                Check1.AutoCheck = False : Exit Sub
+                Check1.Checked = False : Exit Sub
             End If
 
             If ValChk = False Then
@@ -417,11 +421,11 @@ Partial Public Class frmOrdenPago
 
                     If xRetChk7IVA < 0 Or aISLRReb = 0 Then
                         MsgBox("Sujeto no aplica para sustraendo de ISLR", MsgBoxStyle.Information)
-                        xRetChk7IVA = 0
                         Label29.Visible = False
                         ' This fires the handler again with the box unticked, and with Check2
                         ' still ticked it runs the Else branch below.
                         Check7.Checked = False
+                        xRetChk7IVA = 0
                         Exit Sub
                     End If
                     ' The sustraendo lowers the ISLR withheld, so the payable balance rises by
@@ -430,8 +434,8 @@ Partial Public Class frmOrdenPago
                 Else
                     Label29.Visible = False
                     ' Reverses the amount added above. Saldo returns to its value after the ISLR
-                    ' withholding.
-                    Saldo.Text = FormatNumber(Convert.ToDouble(Saldo.Text) - aISLRReb, 2)
+                    ' withholding. A negative xRetChk7IVA means nothing was added.
+                    If xRetChk7IVA >= 0 Then Saldo.Text = FormatNumber(Convert.ToDouble(Saldo.Text) - aISLRReb, 2)
                     xRetChk7IVA = 0
                 End If
             Else

@@ -234,4 +234,45 @@ Public Class CuentasPorPagarTests
         Assert.Equal(2, CInt(Valor("SELECT COUNT(*) FROM NCPED")))
         Assert.Equal(1, CInt(Valor("SELECT COUNT(*) FROM CTAPAG_1 WHERE ID = 1")))
     End Sub
+
+    <Fact>
+    Public Sub RetencionISLR_ImprimirTrasNuevoNoTocaLaFacturaAnterior()
+        NuevaEmpresa()
+        Dim menu = Entrar(Cajas)
+        Ejecutar("INSERT INTO GEMPRESA (COD_EMP,NOM_EMP,RIF_EMP,DIR_EMP) VALUES ('00001','ÓPTICA DEMO C.A.','J-12345678-9','CARACAS')",
+              "INSERT INTO PROVEEDO (COD_PROV,NOM_PROV,ISLR) VALUES ('00001','LENTES DEL SUR',2)",
+              "INSERT INTO SUPAG (COD_PAGO,NOM_PAGO,COD_DEFI) VALUES ('00001','MERCANCIA',1)",
+              "INSERT INTO CTAPAG (ID,FECHA,COD_EMP,COD_PRO,COD_PAG,COND,FACTURA,CONTROL,DIAS,EXENTO,MONTO,IMPUESTO,NETO,FEC_FACT,Status) VALUES (1,GETDATE(),'00001','00001','00001','','F-100','00-100',30,0,500,80,580,GETDATE(),'A')")
+        Cajas.Dialogo = Sub(d) d.BeginInvoke(New MethodInvoker(AddressOf d.Close))
+        Clic(menu.rbtRetISLR)
+        Dim f = Application.OpenForms.OfType(Of frmRetencionISLR)().Single()
+        ' The invoice is looked up, the screen cleared with Nuevo, and Imprimir pressed.
+        Escribir(f.txtCodProv, "1")
+        Escribir(f.txtDocumento, "F-100")
+        f.btNuevo.PerformClick()
+        f.btPrint.PerformClick()
+        Assert.Equal(0, CInt(Valor("SELECT COUNT(*) FROM CTAPAG WHERE ULT_ISLR IS NOT NULL")))
+    End Sub
+
+    <Fact>
+    Public Sub OrdenDePago_SustraendoQueNoAplicaNoBajaElMontoAPagar()
+        NuevaEmpresa()
+        Dim menu = Entrar(Cajas)
+        Ejecutar("INSERT INTO GEMPRESA (COD_EMP,NOM_EMP,RIF_EMP,COD_SUC,CIUDAD) VALUES ('00001','ÓPTICA DEMO C.A.','J-12345678-9','001','CARACAS')",
+              "INSERT INTO PROVEEDO (COD_PROV,NOM_PROV,ISLR,SUSTRAE) VALUES ('00001','LENTES DEL SUR',2,100)",
+              "INSERT INTO SUPAG (COD_PAGO,NOM_PAGO,COD_DEFI) VALUES ('00001','MERCANCIA',1)",
+              "INSERT INTO CTAPAG (ID,FECHA,COD_EMP,COD_PRO,COD_PAG,COND,FACTURA,CONTROL,DIAS,EXENTO,MONTO,IMPUESTO,NETO,FEC_FACT,Status) VALUES (1,GETDATE(),'00001','00001','00001','C','F-100','00-100',30,0,500,80,580,GETDATE(),'A')")
+        Dim aPagar As String = Nothing
+        ' 2% of ISLR on 500 withholds 10, below the sustraendo of 100, so the sustraendo is refused.
+        AlAbrir(Of frmOrdenPago)(
+            Sub(f)
+                Escribir(f.Text1, "1")
+                f.Check2.Checked = True
+                f.Check7.Checked = True
+                aPagar = f.Text2.Text
+            End Sub)
+        Clic(menu.rbtOPago)
+        Assert.Contains("Sujeto no aplica para sustraendo de ISLR", Cajas.Textos)
+        Assert.Equal("570.00", aPagar)
+    End Sub
 End Class
