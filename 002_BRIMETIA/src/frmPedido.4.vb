@@ -58,7 +58,9 @@ Partial Public Class frmPedido
                     End If
                     ' VB string comparison treats Nothing and "" as equal, so an empty SOB_REP or
                     ' FEC_FACT counts as absent here.
-                    If SobRepW <> Nothing And Fec_Fact = Nothing Then
+                    If TempRep = False Then
+                        ' The customer check above already refused the edit.
+                    ElseIf SobRepW <> Nothing And Fec_Fact = Nothing Then
                         If xValBtGua = False Then
                             MsgBox("Orden heredada de la orden Nro. " & SobRepW, MsgBoxStyle.Information)
                         End If
@@ -105,8 +107,9 @@ Partial Public Class frmPedido
                 cmbTCliente.Enabled = True
             End If
         Catch ex As Exception
-            ' When an error occurs before the result is set, TempRep, xDevueRes and the controls
-            ' keep their previous values.
+            ' When an error occurs before the result is set, TempRep and the controls keep their
+            ' previous values; xDevueRes is cleared so no reservation is returned for this order.
+            xDevueRes = False
             MessageBox.Show(Err.Description)
         End Try
     End Sub
@@ -122,6 +125,8 @@ Partial Public Class frmPedido
         Dim xMontoIva, xMontoDesc, xPrecNeto, xTotlRenglon As Double
         Dim xCod_Arti, xCod_Barra, xCantidad As String, xCanArti As Double
         Dim xpDesc, xpIva, xStkAct1 As Double
+        Dim datDetalle As ADODB.Recordset = Nothing
+        Dim xEnTrans As Boolean = False
         ValidUltOrden()
         Try
             Dim xSubTotal, xMontoDes, xTotalIva As Double
@@ -135,6 +140,9 @@ Partial Public Class frmPedido
             ' reserved.
             If datReg.EOF Then
                 If PrivINC = "Y" Then
+                    ' The transaction opens here, so no message box waits with it open.
+                    ConexionesBD.Cn.BeginTrans()
+                    xEnTrans = True
                     ' xSubTotal holds txtTotal, so MON_VEN and SALDO both start at the full order
                     ' total.
                     CrearComandoParam("INSERT INTO SUORD (COD_SUC,NRO_ORDEN,TIPO_ORDEN,FEC_ORDEN,FEC_OFREC,T_CLIENTE,NOM_CLIE,CEDULA,MON_VEN,DES_VEN,IMPUESTO,SALDO,COD_EMP,COD_OPT,CON_VENT,NRO_CARGA,STATUS_VTAS,CLIENTE) Values (?,?,?,?,?,?,?,?,?,?,?,?,?,?,'A','0','A',?)", innCod_Suc, Me.lblUlt_Orden.Text, xTpoLente, Today, DateTimePicker1.Value, xTpoClient, xNombrePac & " " & xApelliPac, txtCedula.Text, xSubTotal, xMontoDes, xTotalIva, xSubTotal, xCodVended, xCodMedico, xCodClient).Execute()
@@ -197,7 +205,8 @@ Partial Public Class frmPedido
                         xTotlRenglon = FormatNumber(xTotlRenglon, 2, TriState.False, TriState.UseDefault, TriState.UseDefault)
                         xTotLineaNeto = FormatNumber(xTotLineaNeto, 2, TriState.False, TriState.UseDefault, TriState.UseDefault)
                         xCanArti = Convert.ToDouble(xCantidad)
-                        Dim datDetalle As ADODB.Recordset = ConexionesBD.Rs
+                        datDetalle = ConexionesBD.Rs
+                        Dim xLineaNueva As Boolean = False
                         ' A line is inserted only when the article is not already on the order, so
                         ' a repeated article in the grid adds no second row.
                         datDetalle.Open(CrearComandoParam("SELECT *FROM SUORD_1 WHERE NRO_ORDEN = ? and COD_ARTI = ?", Me.lblUlt_Orden.Text, xCod_Arti), , ADODB.CursorTypeEnum.adOpenUnspecified, ADODB.LockTypeEnum.adLockUnspecified)
@@ -208,16 +217,17 @@ Partial Public Class frmPedido
                                 ' added or moved must keep the value list in step.
                                 CrearComandoParam("INSERT INTO SUORD_1 (COD_SUC,TIPO_ORDEN,NRO_ORDEN,COD_ARTI,CAN_ARTI,TIP_ARTI,PVP_ARTI,P_IMPUESTO,B_IMPUESTO,TIPO_DESC,B_DESC,P_DESC,PVP_BRUTO,PVP_NETO,TIPO_PRO,DES_ARTI,TIPO_DIVI,TASA_CAMB) Values (?,?,?,?,?,?,?,?,?,'0',?,?,?,?,?,?,?,?)", innCod_Suc, xTpoLente, Me.lblUlt_Orden.Text, xCod_Arti, xCanArti, xTipoPro, xPrecNeto, xpIva, xMontoIva, xMontoDesc, xpDesc, xTotlRenglon, xTotLineaNeto, xTipoDesc, xCod_Barra, xCodDivisa, xTasaVigen).Execute()
                                 If procGraba = False Then procGraba = True
+                                xLineaNueva = True
                             ElseIf PrivINC = "N" Then
                                 MsgBox("Acción denegada, usuario sin privilegio, comuníquese con el administrador del sistema...", MsgBoxStyle.Information)
                             End If
                         End If
                         datDetalle.Close()
                         datDetalle = Nothing
-                        ' The reservation runs for every grid row with an article code, whether or
-                        ' not its SUORD_1 row was inserted above. It needs either the MOD or the
+                        ' The reservation runs only for a grid row whose SUORD_1 row was inserted
+                        ' above. It needs either the MOD or the
                         ' INC privilege, while the inserts need INC.
-                        If PrivMOD = "Y" Or PrivINC = "Y" Then
+                        If xLineaNueva And (PrivMOD = "Y" Or PrivINC = "Y") Then
                             Dim datStock As ADODB.Recordset
                             datStock = ConexionesBD.Rs
                             ' Only products with INVENTARIO = 'I' are reserved. A null CAN_RESE
@@ -249,6 +259,8 @@ Partial Public Class frmPedido
                 ' message.
                 xIrDesglose = False
             End If
+            If xEnTrans = True Then ConexionesBD.Cn.CommitTrans()
+            xEnTrans = False
             If xIrDesglose = True Then
                 IraForm1()
             ElseIf xIrDesglose = False Then
@@ -261,6 +273,8 @@ Partial Public Class frmPedido
                 End If
             End If
         Catch ex As Exception
+            If datDetalle IsNot Nothing AndAlso datDetalle.State = ADODB.ObjectStateEnum.adStateOpen Then datDetalle.Close()
+            If xEnTrans = True Then ConexionesBD.Cn.RollbackTrans()
             MessageBox.Show(Err.Description)
         End Try
     End Sub

@@ -185,6 +185,45 @@ Public Class VentasTests
     End Sub
 
     ''' <summary>
+    ''' A saved order reopened, its quantity cell clicked (which returns the order's reservation) and raised from 1
+    ''' to 2, and saved again (F10): 2 stay reserved.
+    ''' </summary>
+    <Fact>
+    Public Sub FacturarPedido_PedidoModificadoReservaLaNuevaCantidad()
+        Guardar()
+        Dim p = BRIMETIA.My.MyProject.Forms.frmPedido
+        Refrescar(p, p.DataGridView1)
+        Escribir(p.txtCodigo, "1")
+        p.cmbNroOrden.SelectedIndex = 0
+        p.DataGridView1.CurrentCell = p.DataGridView1(3, 0)
+        Evento(p.DataGridView1, "OnCellClick", New DataGridViewCellEventArgs(3, 0))
+        Celda(p, p.DataGridView1, 0, 3, "2")
+        Soltar(p, Keys.F10)
+        Assert.Equal({"Orden Actualizada satisfactoriamente"}, Cajas.Textos)
+        Assert.Equal(2.0, CDbl(Valor("SELECT CAN_RESE FROM PRODUCTO")))
+    End Sub
+
+    ''' <summary>
+    ''' A saved order chosen in the order list, then another customer's code typed with a line and F10: the order
+    ''' belongs to the first customer and is left as it was.
+    ''' </summary>
+    <Fact>
+    Public Sub FacturarPedido_PedidoDeOtroClienteNoSeActualiza()
+        Guardar()
+        Ejecutar("INSERT INTO DATOCLIE (CODIGO, CED_CLIE, NOMB_CLIE, APEL_CLIE, DIRECC1, TIPO_CLIE, COD_EMP, TIPO_PRECIO) VALUES ('000000002', 'V87654321', 'LUIS', 'GOMEZ', 'CHACAO', 'N', '00002', 0)")
+        Dim p = BRIMETIA.My.MyProject.Forms.frmPedido
+        Refrescar(p, p.DataGridView1)
+        Escribir(p.txtCodigo, "1")
+        p.cmbNroOrden.SelectedIndex = 0
+        Escribir(p.txtCodigo, "2")
+        Celda(p, p.DataGridView1, 0, 0, "0000001")
+        p.CalTotaliza()
+        Soltar(p, Keys.F10)
+        Assert.Equal({"Pedido que intentas actualizar pertenece a: V12345678-ANA PEREZ", "No se Actualizaron los registros"}, Cajas.Textos)
+        Assert.Equal("000000001", Valor("SELECT CLIENTE FROM SUORD"))
+    End Sub
+
+    ''' <summary>
     ''' With the workshop mode switched on in Configuración, its order form saves and prints an order (F10), the
     ''' customer typed again reopens it (issue 26.6) and F2 clears it (issue 25.3).
     ''' </summary>
