@@ -4,6 +4,9 @@ Imports DevExpress.Utils
 Partial Public Class frmPedido
     Inherits System.Windows.Forms.Form
 
+    ' Set once DevuelveRese has returned the loaded order's reservation, so a save does not return it again.
+    Private xReseDevuelta As Boolean
+
     Sub UpdatRegBD()
         Dim xCanti As Double
         Dim xCantidad As String
@@ -20,6 +23,7 @@ Partial Public Class frmPedido
         Dim xActualiza As Boolean = False
         Dim xTipoPro As String
         Dim xSaldoNvo As Double
+        Dim xCantAnt As Double
 
         DataGridView1.Focus()
         Dim dgvCell As DataGridViewCell = DataGridView1.CurrentCell
@@ -122,7 +126,10 @@ Partial Public Class frmPedido
 
                     ' A missing line is inserted first and then read again below, so newly
                     ' inserted lines also go through the update and reservation steps.
-                    If Rs.EOF Then
+                    xCantAnt = 0
+                    If Not Rs.EOF Then
+                        If Not IsDBNull(Rs.Fields("CAN_ARTI").Value) And Not xReseDevuelta Then xCantAnt = Rs.Fields("CAN_ARTI").Value
+                    ElseIf PrivMOD = "Y" Or PrivINC = "Y" Then
                         CreaComando("INSERT INTO SUORD_1 (COD_SUC,TIPO_ORDEN,NRO_ORDEN,COD_ARTI,CAN_ARTI,TIP_ARTI,PVP_ARTI,P_IMPUESTO,B_IMPUESTO,TIPO_DESC,B_DESC,P_DESC,PVP_BRUTO,PVP_NETO,TIPO_PRO,DES_ARTI,TIPO_DIVI,TASA_CAMB) " & _
                                     "Values (?,?,?,?,?,?,?,?,?,'0',?,?,?,?,?,?,?,?)", _
                                     Globalvariables.innCod_Suc, xTpoLente, lblUlt_Orden.Text, xCodigo, xCanti, xTipoPro, xPrecio, xDscto2, xMtoImpto, xMtoDscto, xDscto1, xMtoBruto, xMtoNeto, XcodImpto, xEsta, xCodDivisa, xTasaVigen).Execute()
@@ -134,7 +141,7 @@ Partial Public Class frmPedido
                     If Not Rs.EOF Then
                         If PrivMOD = "Y" Then
                             ' Rows marked "Eliminando" by the Delete key carry quantity 0, so the
-                            ' stock changes made for them move nothing.
+                            ' stock changes made for them release their stored quantity.
                             If xEsta = "Eliminando" Then
                                 CreaComando("DELETE FROM SUORD_1 WHERE NRO_ORDEN = ? and COD_ARTI = ?", lblUlt_Orden.Text, xCodigo).Execute()
                                 If Not xActualiza Then
@@ -148,9 +155,9 @@ Partial Public Class frmPedido
                                 End If
                             End If
 
-                            ' This has no INVENTARIO filter, unlike the re-reservation below,
-                            ' which only applies to 'I' articles.
-                            CreaComando("Update Producto set CAN_RESE = CAN_RESE - ? WHERE COD_ARTI = ?", xCanti, xCodigo).Execute()
+                            ' The stored quantity is released here, unless DevuelveRese already did,
+                            ' and like the re-reservation below, it only applies to 'I' articles.
+                            CreaComando("Update Producto set CAN_RESE = CAN_RESE - ? WHERE COD_ARTI = ? and INVENTARIO = 'I'", xCantAnt, xCodigo).Execute()
 
                         ElseIf PrivMOD = "N" Then
                             MsgBox("Acción denegada, usuario sin privilegio, comuníquese con el administrador del sistema...", MsgBoxStyle.Information)
@@ -186,6 +193,7 @@ Partial Public Class frmPedido
                     Can_Rese = 0
                 End If
             Next row
+            xReseDevuelta = False
 
             ' Payment takes priority over printing. Printing or confirming happens only when
             ' something was written, and a new order is printed while a modified one only shows a
@@ -203,6 +211,7 @@ Partial Public Class frmPedido
             End If
         Catch ex As Exception
             MessageBox.Show(Err.Description)
+            If Rs.State = ObjectStateEnum.adStateOpen Then Rs.Close()
         End Try
     End Sub 'guarda cambios del model
 
@@ -243,6 +252,7 @@ Partial Public Class frmPedido
             Next row
             ' Cleared only when every row was processed without an error.
             xDevueRes = False
+            xReseDevuelta = True
         Catch ex As Exception
             MessageBox.Show(Err.Description)
         End Try

@@ -545,6 +545,7 @@ Partial Public Class frmPedido
         ' not mix in.
         DataGridView1.Rows.Clear()
         xValBtGua = False
+        xReseDevuelta = False
 
         If Not cmbNroOrden.Text = Nothing Then
             BusOrden()
