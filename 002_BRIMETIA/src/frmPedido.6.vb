@@ -237,7 +237,7 @@ Partial Public Class frmPedido
                     ' then held by inventory. Only the first one that fails is reported. Code
                     ' 4999999 skips both stock checks. Each failure clears the row so no stale
                     ' price or total is left.
-                    If xValueInve = "I" And xValueExis = 0 And Not (Cod_Art = "4999999") Then
+                    If xValueInve = "I" And xValueExis <= 0 And Not (Cod_Art = "4999999") Then
                         MsgBox("La cantidad es superior a la existencia...", MsgBoxStyle.Information)
                         DataGridView1.Rows(rowIndex).Cells(0).Value = Nothing
                         DataGridView1.Rows(rowIndex).Cells(2).Value = Nothing
@@ -307,8 +307,10 @@ Partial Public Class frmPedido
 
                 ElseIf colIndex = 3 Then
                     Dim xCantArti As Double
-                    ' When the stored availability is 0, stock is read again for this row's code
-                    ' before the quantity is checked against it.
+                    ' Stock is read again for this row's code before the quantity is checked
+                    ' against it.
+                    xValueExis = 0
+                    xValueInve = Nothing
                     If xValueExis = 0 Then
                         Dim xCodigoArti As String
                         xCodigoArti = Convert.ToString(DataGridView1.Rows(rowIndex).Cells(0).Value)
@@ -357,7 +359,7 @@ Partial Public Class frmPedido
                         If xCanti > xValueExis _
                             And xValueInve = "I" Then
                             MsgBox("La cantidad es superior a la existencia...", MsgBoxStyle.Information)
-                            DataGridView1.Rows(rowIndex).Cells(3).Value = xCantArti
+                            DataGridView1.Rows(rowIndex).Cells(3).Value = xValueExis
                             dgvCell = DataGridView1.Rows(rowIndex).Cells(3)
                         Else
                             dgvCell = DataGridView1.Rows(rowIndex).Cells(colIndex + 1)
@@ -375,13 +377,13 @@ Partial Public Class frmPedido
                     Dim xPrecio_vta As String
                     xPrecio_vta = Convert.ToString(DataGridView1.Rows(rowIndex).Cells(colIndex).Value)
                     xPrecio_vta = CalPrecio(xPrecio_vta)
-                    ' A typed price is treated as tax-included and reduced by a fixed 1.16 (116
-                    ' becomes 100), not by the product's rate. It is skipped when the price still
+                    ' A typed price is treated as tax-included and reduced by the row's tax rate
+                    ' (at 16, 116 becomes 100). It is skipped when the price still
                     ' equals the converted database price, which has already had tax removed, so
                     ' that price is not divided twice.
                     If sPVPMonImp = "x" And xValueExFi = "S" And Not xCelPrecio_bd = CDbl(xPrecio_vta) Then
                         Dim xImp As Double
-                        xImp = 1.16
+                        xImp = Convert.ToDouble(DataGridView1.Rows(rowIndex).Cells(8).Value) / 100 + 1
                         xPrecio_vta = CDbl(xPrecio_vta) / xImp
                         xPrecio_vta = Math.Round(Convert.ToDouble(xPrecio_vta), 2)
                     End If
@@ -457,6 +459,7 @@ Partial Public Class frmPedido
             End If
 
         Catch ex As Exception
+            If Rs.State <> 0 Then Rs.Close()
             MsgBox(ex.Message)
         End Try
 
@@ -562,6 +565,7 @@ Partial Public Class frmPedido
     End Sub
 
     Private Sub RadioButton1_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles RadioButton1.CheckedChanged
+        If RadioButton1.Checked = False Then Exit Sub
         ConsCliente()
         RadioButton1.Checked = False
     End Sub

@@ -223,6 +223,16 @@ Public Class VentasTests
         Assert.Equal("000000001", Valor("SELECT CLIENTE FROM SUORD"))
     End Sub
 
+    ''' <summary>An article whose stock is all reserved (10 on hand, 12 reserved) is refused on its code.</summary>
+    <Fact>
+    Public Sub FacturarPedido_ArticuloSinExistenciaDisponibleSeRechaza()
+        Dim menu = Empresa()
+        Ejecutar("UPDATE PRODUCTO SET CAN_RESE = 12")
+        Dim p = Pedir(menu)
+        Assert.Equal({"La cantidad es superior a la existencia..."}, Cajas.Textos)
+        Assert.Null(p.DataGridView1.Rows(0).Cells(0).Value)
+    End Sub
+
     ''' <summary>
     ''' With the workshop mode switched on in Configuración, its order form saves and prints an order (F10), the
     ''' customer typed again reopens it (issue 26.6) and F2 clears it (issue 25.3).
