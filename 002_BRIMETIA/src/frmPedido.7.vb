@@ -83,7 +83,7 @@ Partial Public Class frmPedido
     End Sub
 
     Private Sub btActualiza_Click(sender As System.Object, e As System.EventArgs) Handles btActualiza.Click
-        If ValidateChildren() And (txtCedula.Text = vbNullString Or txtpaciente.Text = vbNullString Or cmbAsesor.Text = vbNullString) Then
+        If Not ValidateChildren() Or (txtCedula.Text = vbNullString Or txtpaciente.Text = vbNullString Or cmbAsesor.Text = vbNullString) Then
             MsgBox("Existen errores de carga, favor verifique los iconos en rojo", MsgBoxStyle.Information)
         Else
             ' GrabaRegBD runs only if TempRep is True after ValidBusOrden.
