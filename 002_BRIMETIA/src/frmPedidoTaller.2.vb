@@ -37,10 +37,10 @@ Partial Public Class frmPedidoTaller
         ' False here keeps this save apart from the send-to-sale path in bTF9, which sets it True.
         xIrDesglose = False
 
-        If ValidateChildren() = True And txtSiniestro.Text = vbNullString And (txtCodigo.Text = vbNullString Or txtpaciente.Text = vbNullString Or cmbAsesor.Text = vbNullString) Then
+        If ValidateChildren() = False Or (txtSiniestro.Text = vbNullString And (txtCodigo.Text = vbNullString Or txtpaciente.Text = vbNullString Or cmbAsesor.Text = vbNullString)) Then
             MsgBox("Existen errores de carga, favor verifique los iconos en rojo", MsgBoxStyle.Information)
             Exit Sub
-        ElseIf ValidateChildren() = True And txtSiniestro.Text <> vbNullString And (txtCodigo.Text = vbNullString Or txtpaciente.Text = vbNullString Or cmbAsesor.Text = vbNullString Or txtSeguro.Text = vbNullString Or txtPlaca.Text = vbNullString Or txtpoliza.Text = vbNullString) Then
+        ElseIf txtSiniestro.Text <> vbNullString And (txtCodigo.Text = vbNullString Or txtpaciente.Text = vbNullString Or cmbAsesor.Text = vbNullString Or txtSeguro.Text = vbNullString Or txtPlaca.Text = vbNullString Or txtpoliza.Text = vbNullString) Then
             MsgBox("Existen errores de carga, favor verifique los iconos en rojo", MsgBoxStyle.Information)
             Exit Sub
         End If
@@ -68,7 +68,7 @@ Partial Public Class frmPedidoTaller
         With rs
             ' Single quotes are doubled so the user code stays inside the SQL string literal.
             .Open("Select *From ACCESO Where Usuario = '" & Replace(innCod_Usu, "'", "''") & "'", cn, CursorTypeEnum.adOpenUnspecified, LockTypeEnum.adLockUnspecified)
-            If .EOF = False Then
+            If .EOF = False AndAlso IsDBNull(.Fields("CAJA").Value) = False Then
                 xArea = .Fields("CAJA").Value
             End If
             .Close()
@@ -83,10 +83,10 @@ Partial Public Class frmPedidoTaller
             ' This branch does not check the claim number, so customer code, name and advisor are
             ' required in every case. The next branch adds insurer, plate and policy when a claim
             ' number is present.
-            If ValidateChildren() = True And (txtCodigo.Text = vbNullString Or txtpaciente.Text = vbNullString Or cmbAsesor.Text = vbNullString) Then
+            If ValidateChildren() = False Or (txtCodigo.Text = vbNullString Or txtpaciente.Text = vbNullString Or cmbAsesor.Text = vbNullString) Then
                 MsgBox("Existen errores de carga, favor verifique los iconos en rojo", MsgBoxStyle.Information)
                 Exit Sub
-            ElseIf ValidateChildren() = True And txtSiniestro.Text <> vbNullString And (txtCodigo.Text = vbNullString Or txtpaciente.Text = vbNullString Or cmbAsesor.Text = vbNullString Or txtSeguro.Text = vbNullString Or txtPlaca.Text = vbNullString Or txtpoliza.Text = vbNullString) Then
+            ElseIf txtSiniestro.Text <> vbNullString And (txtCodigo.Text = vbNullString Or txtpaciente.Text = vbNullString Or cmbAsesor.Text = vbNullString Or txtSeguro.Text = vbNullString Or txtPlaca.Text = vbNullString Or txtpoliza.Text = vbNullString) Then
                 MsgBox("Existen errores de carga, favor verifique los iconos en rojo", MsgBoxStyle.Information)
                 Exit Sub
             End If
