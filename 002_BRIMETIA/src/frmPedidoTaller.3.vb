@@ -12,6 +12,11 @@ Partial Public Class frmPedidoTaller
         xPrecio = Nothing
         xCodiDecli = Nothing
         xRifClien = Nothing
+        xNombrePac = Nothing
+        xApelliPac = Nothing
+        xCodVended = Nothing
+        xCodClient = Nothing
+        txtpaciente.Text = Nothing
         Try
             ' Left-pads the code with zeros to 9 characters, so "123" becomes "000000123". Codes
             ' of 9 or more characters and empty text are left unchanged.
@@ -249,6 +254,7 @@ Partial Public Class frmPedidoTaller
         Dim xSubTot As Double
         Dim xDesc As Double
         Dim Montot As Double
+        Dim xNomOptome As String = Nothing
         Try
             ' The typed password is passed through ENCRIPTAR, and the Clave table is searched for
             ' the resulting Encripta1 value.
@@ -259,10 +265,9 @@ Partial Public Class frmPedidoTaller
                     CodigoUsuario = .Fields("USUARIO").Value
                     With Rx
                         .Open("Select *FROM ACCESO Where Usuario = '" & Replace(CodigoUsuario, "'", "''") & "'", cn, CursorTypeEnum.adOpenUnspecified, LockTypeEnum.adLockUnspecified)
-                        ' "O" authorizes and "R" rejects. Any other value leaves xAutorizaVendor
-                        ' as it was. If ACCESO has no row for the user, reading Fields raises an
-                        ' error, so the panel stays open with the password still typed.
-                        If .Fields("AUTDESC").Value = "O" Then
+                        ' "O" authorizes; "R" or no ACCESO row for the user rejects. Any other
+                        ' value leaves xAutorizaVendor as it was.
+                        If Not .EOF AndAlso .Fields("AUTDESC").Value = "O" Then
                             If miColumna = 4 Then
                                 Me.DataGridView1.Rows(miFila).Cells(4).ReadOnly = False
                             End If
@@ -283,7 +288,7 @@ Partial Public Class frmPedidoTaller
                                 CalTotaliza()
                             End If
                             xAutorizaVendor = True
-                        ElseIf .Fields("AUTDESC").Value = "R" Then
+                        ElseIf .EOF OrElse .Fields("AUTDESC").Value = "R" Then
                             MsgBox("Usuario no Autorizado", MsgBoxStyle.Critical)
                             ' On a rejected or unknown password, quantity is locked again and, on
                             ' column 7, the discount percent is reset to 0.
@@ -350,11 +355,11 @@ Partial Public Class frmPedidoTaller
                             xCodMedico = Nothing
                         End If
                         If Not IsDBNull(.Fields("NOMBRE").Value) Then
-                            ' The name read for the optometrist goes into xNomVended, the same
-                            ' field the advisor name uses.
-                            xNomVended = .Fields("NOMBRE").Value
+                            ' The name read for the optometrist goes into its own local value,
+                            ' apart from the advisor name.
+                            xNomOptome = .Fields("NOMBRE").Value
                         Else
-                            xNomVended = Nothing
+                            xNomOptome = Nothing
                         End If
                     End If
                     .Close()
@@ -367,6 +372,12 @@ Partial Public Class frmPedidoTaller
             Me.DataGridView1.Focus()
 
         Catch ex As Exception
+            If Rx.State = ObjectStateEnum.adStateOpen Then
+                Rx.Close()
+            End If
+            If Rc.State = ObjectStateEnum.adStateOpen Then
+                Rc.Close()
+            End If
             MessageBox.Show(Err.Description)
         End Try
     End Sub
