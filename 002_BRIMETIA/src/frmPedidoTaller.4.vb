@@ -2,6 +2,7 @@ Partial Public Class frmPedidoTaller
     Inherits System.Windows.Forms.Form
 
     Public Sub BusOrden()
+        xReseDevuelta = False
         If DataGridView1.Enabled = False Then
             DataGridView1.Enabled = True
         End If

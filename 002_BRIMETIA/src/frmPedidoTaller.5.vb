@@ -18,6 +18,7 @@ Partial Public Class frmPedidoTaller
         Dim fila = currentCell.RowIndex
 
         Dim accion As Boolean = False
+        Dim xEnTrans As Boolean = False
         'Opción para validar último Nro. de Orden
         If Not Modifica Then ValidUltOrden()
 
@@ -41,6 +42,9 @@ Partial Public Class frmPedidoTaller
             Rs.Open("SELECT *FROM SUORD WHERE NRO_ORDEN = '" & SqlText(lblUlt_Orden.Text) & "' and CEDULA = '" & txtCedula.Text.Replace("'", "''") & "'", ConexionesBD.Cn)
             If Rs.EOF Then
                 If PrivINC = "Y" Then
+                    ' A new order is saved whole or not at all.
+                    Cn.BeginTrans()
+                    xEnTrans = True
                     Cn.Execute("INSERT INTO SUORD (COD_SUC,NRO_ORDEN,TIPO_ORDEN,FEC_ORDEN,FEC_OFREC,T_CLIENTE,NOM_CLIE,CEDULA,MON_VEN,DES_VEN,IMPUESTO,SALDO,COD_EMP,COD_OPT,CON_VENT,NRO_CARGA,STATUS_VTAS,CLIENTE) Values ('" _
                 & SqlText(innCod_Suc) & "','" & SqlText(lblUlt_Orden.Text) & "','" & xTpoLente & "','" & Today() & "','" & DateTimePicker1.Value & "','" & SqlText(xTpoClient) & "','" & SqlText(xNombrePac _
                 & " " & xApelliPac) & "','" & txtCedula.Text.Replace("'", "''") & "','" & MonVenta & "','" & DesVenta & "','" & ImpVenta & "','" & MonVenta & "','" & SqlText(xCodVended) & "','" & SqlText(xCodMedico) & "','" & "A" _
@@ -138,10 +142,14 @@ Partial Public Class frmPedidoTaller
                         End If
                     ElseIf Not Rs.EOF Then
                         If PrivMOD = "Y" Then
+                            Dim CantAnt As Double = 0
+                            If Not IsDBNull(Rs.Fields("CAN_ARTI").Value) And Not xReseDevuelta Then CantAnt = Convert.ToDouble(Rs.Fields("CAN_ARTI").Value)
                             If mEstatus = "Eliminando" Then
+                                mCant = -CantAnt
                                 Cn.Execute("DELETE FROM SUORD_1 WHERE NRO_ORDEN = '" & SqlText(lblUlt_Orden.Text) & "' and COD_ARTI = '" & mCodigo & "'")
                                 If accion = False Then accion = True
                             Else
+                                mCant = Convert.ToDouble(mCantTxt) - CantAnt
                                 Cn.Execute("Update SUORD_1 SET CAN_ARTI = '" & Convert.ToDouble(mCantTxt) _
                         & "', PVP_ARTI = '" & mPvpNeto & "', P_IMPUESTO = '" & mImpArti & "', B_IMPUESTO = '" & mBasDesc & "', B_DESC = '" & mDescArti _
                         & "', P_DESC = '" & mBasImp & "', PVP_BRUTO = '" & ImpArti & "', PVP_NETO = '" & TotDesItem & "' WHERE NRO_ORDEN = '" & SqlText(lblUlt_Orden.Text) _
@@ -183,8 +191,11 @@ Partial Public Class frmPedidoTaller
                     CantRese = Nothing
                 End If
             Next
+            xReseDevuelta = False
 
             GrabaSiniestro()
+            If xEnTrans Then Cn.CommitTrans()
+            xEnTrans = False
 
             If xIrDesglose = True Then
                 IraForm1()
@@ -199,6 +210,8 @@ Partial Public Class frmPedidoTaller
             End If
 
         Catch ex As Exception
+            If Rs.State = ObjectStateEnum.adStateOpen Then Rs.Close()
+            If xEnTrans Then Cn.RollbackTrans()
             MessageBox.Show(Err.Description)
         End Try
 
@@ -218,6 +231,9 @@ Partial Public Class frmPedidoTaller
         CreaComando("INSERT INTO SUASEG (COD_SEG,PLACA,BENEFICIARIO,POLIZA,SINIESTRO,INFORME,NRO_ORDEN) VALUES (?,?,?,?,?,?,?)", _
                     txtCodSeguro.Text, txtCodPlaca.Text, xNombrePac & " " & xApelliPac, txtpoliza.Text, txtSiniestro.Text, RichTextBox1.Text, lblUlt_Orden.Text).Execute()
     End Sub
+
+    ' Set once DevuelveRese has returned the loaded order's reservation, so a save does not return it again.
+    Private xReseDevuelta As Boolean
 
     ''' <summary>
     ''' Removes each grid row's quantity from the article's reserved stock.
@@ -239,6 +255,7 @@ Partial Public Class frmPedidoTaller
                 Rs.Close()
             Next row
             xDevueRes = False
+            xReseDevuelta = True
         Catch ex As Exception
             MessageBox.Show(Err.Description)
         End Try
