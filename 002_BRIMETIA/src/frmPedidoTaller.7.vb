@@ -122,6 +122,7 @@ Partial Public Class frmPedidoTaller
                     ' Builds "make model", for example MARCA "Ford" and MODELO "Focus" give "Ford
                     ' Focus".
                     txtPlaca.Text = (Rs.Fields("MARCA").Value) & " "
+                Else : txtPlaca.Text = ""
                 End If
                 If Not IsDBNull(Rs.Fields("MODELO").Value) Then
                     txtPlaca.Text = txtPlaca.Text & Rs.Fields("MODELO").Value
@@ -162,7 +163,9 @@ Partial Public Class frmPedidoTaller
             If Not IsDBNull(Rs.Fields("POLIZA").Value) Then
                 txtpoliza.Text = Rs.Fields("POLIZA").Value
             End If
-            RichTextBox1.Text = Rs.Fields("INFORME").Value
+            If Not IsDBNull(Rs.Fields("INFORME").Value) Then
+                RichTextBox1.Text = Rs.Fields("INFORME").Value
+            End If
         End If
         Rs.Close()
         ' Selected whether or not an insurance row was found.
