@@ -52,7 +52,7 @@ Public Class frmPresentacion
                             For nPosi = 1 To nLen
                                 cInstanciaSQL = Mid(CadLinea, nTamServer, nPosi)
                             Next
-                            flagInstancia = False
+                            flagUser = False
                         End If
                     End If
                     If flagPass Then
