@@ -5,7 +5,7 @@
 Public Class frmProcesoEgreso
     ''' <summary>
     ''' xCod_Ban and xCod_Cta change only when an account is picked in Combo4 or an entry is loaded.
-    ''' Limpiar never resets them, so a cash entry saves whatever values they last held. xCodPago is
+    ''' Limpiar clears them, so a cash entry saves them empty. xCodPago is
     ''' set only by Combo2_SelectedIndexChanged.
     ''' </summary>
     Dim xCodPago, xCod_Ban, xCod_Cta As String
@@ -61,6 +61,7 @@ Public Class frmProcesoEgreso
                     If Not IsDBNull(.Fields("persona").Value) Then
                         Razon.Text = .Fields("persona").Value
                     End If
+                Else
                     MsgBox("No Disponible", MsgBoxStyle.Information)
                     Call Limpiar()
                 End If
@@ -77,6 +78,7 @@ Public Class frmProcesoEgreso
                 .Close()
             End With
         Catch ex As Exception
+            If Rc.State = 1 Then Rc.Close()
             MessageBox.Show(Err.Description)
         End Try
     End Sub
@@ -128,6 +130,8 @@ Public Class frmProcesoEgreso
             ' If this changes the selection, Combo3_SelectedIndexChanged runs and disables Combo4.
             Combo3.Text = "Efectivo"
             Combo4.Text = Nothing
+            xCod_Ban = Nothing
+            xCod_Cta = Nothing
             Call IdCarga()
             ' For strings this is true for both Nothing and an empty string. The company last
             ' chosen therefore survives a reset.
@@ -223,7 +227,7 @@ Public Class frmProcesoEgreso
                     nPago = 1
                 Else
                     If Not .EOF Then
-                        nPago = .Fields("Nro_Pago").Value
+                        nPago = .Fields("Nro_Pago").Value + 1
                     End If
                 End If
                 .Close()
@@ -283,6 +287,7 @@ Public Class frmProcesoEgreso
                 End If
             End With
         Catch ex As Exception
+            If Rs.State = 1 Then Rs.Close()
             MessageBox.Show(Err.Description)
         End Try
     End Sub
@@ -331,6 +336,7 @@ Salta:
                 Call Limpiar()
             End With
         Catch ex As Exception
+            If Rs.State = 1 Then Rs.Close()
             MessageBox.Show(Err.Description)
         End Try
     End Sub
