@@ -49,7 +49,7 @@ Public Class frmRecepcionOrdenes
             Dim Hora_Ent As String = System.Convert.ToString(Fila.Cells(5).Value)
             ' Convert.ToString turns an empty cell into an empty string, and VB compares Nothing
             ' as an empty string, so rows with no order number are skipped.
-            If Nro_OT <> Nothing Then
+            If Nro_OT <> Nothing AndAlso Fec_Ent <> Nothing AndAlso Hora_Ent <> Nothing Then
                 Dim CmdEnvio As New ADODB.Command
                 CmdEnvio.ActiveConnection = Cn
                 ' The envelope is stamped first and the order status is set second, both keyed on
@@ -143,6 +143,8 @@ Public Class frmRecepcionOrdenes
                             End If
                         Else
                             Status = "No Existe"
+                            Me.DataGridView1.Rows(row).Cells(4).Value = Nothing
+                            Me.DataGridView1.Rows(row).Cells(5).Value = Nothing
                             MsgBox("La orden no Existe, verifique que haya sido enviado y cerrado", MsgBoxStyle.Information)
                         End If
                         ' The shared recordset has to be closed here, or the next Open on Enter
