@@ -14,6 +14,10 @@ Public Class frmRetencionISLR
             Dim xMonRete As Double
             Dim xNumRet As String
             Dim xNum As Long
+            If xIDFact = 0 Then
+                MsgBox("Factura no cargada", MsgBoxStyle.Information)
+                Exit Sub
+            End If
             ' Runs only when the invoice has no saved voucher. A voucher loaded by BusFactura is
             ' reprinted without drawing a new number.
             If xValIVA = False Then
@@ -90,6 +94,7 @@ Public Class frmRetencionISLR
             txtDocumento.Text = Nothing
             DateTimePicker1.Value = Today
             lblComprobante.Text = Nothing
+            xIDFact = 0
             lblNroFac.Text = Nothing
             lblNroCon.Text = Nothing
             lblPorRete.Text = FormatNumber(0, 0) & "%"
