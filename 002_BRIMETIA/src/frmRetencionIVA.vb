@@ -17,6 +17,7 @@ Public Class frmRetencionIVA
     End Function
 
     Public Sub GenRetIvaFa()
+        If lblNroFac.Text = Nothing Then Exit Sub
         Try
             Dim xComEMp As String
             Dim ID As Long
@@ -46,7 +47,7 @@ Public Class frmRetencionIVA
 
                 Dim IVARETEN As Double
                 IVARETEN = Convert.ToDouble(lblRetenG.Text)
-                Cn.Execute("Update CTAPAG Set FEC_FACT = '" & DateTimePicker1.Value & "', Fecha_Reten = '" & Today & "', Nro_Retencion = '" & ID & "', IVA_Retenido = '" & IVARETEN & "'  Where ID = '" & xIDFact & "'")
+                Cn.Execute("Update CTAPAG Set Fecha_Reten = '" & Today & "', Nro_Retencion = '" & ID & "', IVA_Retenido = '" & IVARETEN & "'  Where ID = '" & xIDFact & "'")
                 Cn.Execute("Update GEMPRESA Set Ult_Retencion = '" & xComIVA & "' Where Cod_Emp = '" & xCod_Tit & "'")
                 Cn.Execute("INSERT INTO AUDITORIA (PROCESO,ACCION,TIPO,NRO_TRANSACCION,NRO_VENTA,NRO_FACTURA,MONTO,IMPUESTO,TOTAL,FEC_ING,HOR_ING,USUARIO) VALUES ('" & Me.Text & "','PLANILLA GENERADA','" & cmbtipoent.Text & "','" & SqlTexto(txtDocumento.Text) & "','','" & SqlTexto(lblNroCon.Text) & "','" & Convert.ToDouble(lblGrabableG.Text) + Convert.ToDouble(lblExento.Text) & "','" & Convert.ToDouble(lblImpuestoG.Text) & "','" & Convert.ToDouble(lblTotal.Text) & "', '" & Today.ToShortDateString() & "', '" & TimeOfDay.ToString("HH:mm:ss") & "', '" & innCod_Usu & "-" & innNom_Usu & "')")
             End If
@@ -72,6 +73,7 @@ Public Class frmRetencionIVA
     End Sub
 
     Public Sub GenRetIvaNc()
+        If lblNroCre.Text = Nothing Then Exit Sub
         Try
             Dim xComEMp As String
             Dim ID As Long
@@ -101,7 +103,7 @@ Public Class frmRetencionIVA
 
                 Dim IVARETEN As Double
                 IVARETEN = Convert.ToDouble(lblRetenG.Text)
-                Cn.Execute("Update CTANC Set FEC_NC = '" & DateTimePicker1.Value & "', Fecha_Reten = '" & Today & "', Nro_Retencion = '" & ID & "', IVA_Retenido = '" & IVARETEN & "'  Where ID = '" & xIDFact & "'")
+                Cn.Execute("Update CTANC Set Fecha_Reten = '" & Today & "', Nro_Retencion = '" & ID & "', IVA_Retenido = '" & IVARETEN & "'  Where ID = '" & xIDFact & "'")
                 Cn.Execute("Update GEMPRESA Set Ult_Retencion = '" & xComIVA & "' Where Cod_Emp = '" & xCod_Tit & "'")
             End If
 

@@ -275,4 +275,24 @@ Public Class CuentasPorPagarTests
         Assert.Contains("Sujeto no aplica para sustraendo de ISLR", Cajas.Textos)
         Assert.Equal("570.00", aPagar)
     End Sub
+
+    <Fact>
+    Public Sub RetencionIVA_SiNoSeAceptaLaNuevaFechaLaFacturaLaConserva()
+        NuevaEmpresa()
+        Dim menu = Entrar(Cajas)
+        Ejecutar("INSERT INTO GEMPRESA (COD_EMP,NOM_EMP,RIF_EMP,DIR_EMP) VALUES ('00001','ÓPTICA DEMO C.A.','J-12345678-9','CARACAS')",
+              "INSERT INTO PROVEEDO (COD_PROV,NOM_PROV,PORC_RET) VALUES ('00001','LENTES DEL SUR',75)",
+              "INSERT INTO CTAPAG (ID,FECHA,COD_EMP,COD_PRO,COD_PAG,COND,FACTURA,CONTROL,DIAS,EXENTO,MONTO,IMPUESTO,NETO,FEC_FACT,Status) VALUES (1,GETDATE(),'00001','00001','00001','','F-100','00-100',30,0,500,80,580,GETDATE(),'A')")
+        Cajas.Dialogo = Sub(d) d.BeginInvoke(New MethodInvoker(AddressOf d.Close))
+        Clic(menu.rbtRetIVA)
+        Dim f = Application.OpenForms.OfType(Of frmRetencionIVA)().Single()
+        ' The retention is made with another date, and the user answers No to changing the invoice's.
+        Escribir(f.txtCodProv, "1")
+        Escribir(f.txtDocumento, "F-100")
+        f.DateTimePicker1.Value = Today.AddDays(-5)
+        Cajas.Respuestas.Enqueue(DialogResult.No)
+        f.btPrint.PerformClick()
+        Assert.Contains("Deseas Actualizar fecha de factura..?", Cajas.Textos)
+        Assert.Equal(Today, CDate(Valor("SELECT FEC_FACT FROM CTAPAG WHERE ID = 1")).Date)
+    End Sub
 End Class
