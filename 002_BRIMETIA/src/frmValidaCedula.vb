@@ -11,6 +11,10 @@ Public Class frmValidaCedula
 
         Dim Page As String = "http://www.cne.gob.ve/web/registro_electoral/ce.php?nacionalidad=" + xValNacClie + "&cedula=" + xValCedClie
         Dim html As String = leerPaginaWeb(Page)
+        If html Is Nothing Then
+            Me.Close()
+            Return
+        End If
         getCedula(html)
 
 
@@ -20,14 +24,17 @@ Public Class frmValidaCedula
             Dim http As HttpWebRequest = WebRequest.Create(Url)
             http.CookieContainer = CookieJar
             http.UserAgent = "Mozilla/4.0 (compatible; MSIE 4.01; Windows CE; Smartphone; 176x220)"
-            Dim respuesta As StreamReader = New StreamReader(http.GetResponse().GetResponseStream())
-            Dim html As String = respuesta.ReadToEnd()
-            Dim datos As String = respuesta.ReadToEnd()
-            leerPaginaWeb = html
-            respuesta.Close()
+            Using resp As WebResponse = http.GetResponse()
+                Using respuesta As StreamReader = New StreamReader(resp.GetResponseStream())
+                    Dim html As String = respuesta.ReadToEnd()
+                    Dim datos As String = respuesta.ReadToEnd()
+                    leerPaginaWeb = html
+                    respuesta.Close()
+                End Using
+            End Using
         Catch e As Exception
             MessageBox.Show(Err.Description)
-            Return False
+            Return Nothing
         End Try
     End Function
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
