@@ -14,12 +14,15 @@ Public Class frmValidaRif
             Dim http As HttpWebRequest = WebRequest.Create(Url)
             http.CookieContainer = CookieJar   ' se envian las cookies 
             http.UserAgent = "Mozilla/4.0 (compatible; MSIE 4.01; Windows CE; Smartphone; 176x220)"
-            Dim respuesta As StreamReader = New StreamReader(http.GetResponse().GetResponseStream())
+            Using resp As WebResponse = http.GetResponse()
+            Using respuesta As StreamReader = New StreamReader(resp.GetResponseStream())
             Dim html As String = respuesta.ReadToEnd()
             Dim datos As String = respuesta.ReadToEnd()
             leerPaginaWeb = html
 
             respuesta.Close()
+            End Using
+            End Using
 
         Catch e As Exception
             MessageBox.Show(Err.Description)
@@ -51,8 +54,8 @@ Public Class frmValidaRif
             ServicePointManager.SecurityProtocol = DirectCast(3072, SecurityProtocolType)
             ' imagen del captcha
             Dim pagina As HttpWebRequest = WebRequest.Create("https://contribuyente.seniat.gob.ve/BuscaRif/Captcha.jpg")
-            Dim response As HttpWebResponse = pagina.GetResponse
             pagina.UserAgent = "Mozilla/4.0 (compatible; MSIE 4.01; Windows CE; Smartphone; 176x220)"
+            Dim response As HttpWebResponse = pagina.GetResponse
             ' Cookies from the captcha response are stored in CookieJar, which leerPaginaWeb sends
             ' with the query, so both requests carry the same cookies.
             SaveIncomingCookies(pagina.GetResponse, cookies)
@@ -108,6 +111,7 @@ Public Class frmValidaRif
             Digitos = Nothing
 
             Inicio = InStr(html, "este contribuyente requiere la")
+            If Inicio > 0 Then
             Inicio = Inicio + 40
             Final = Inicio + 8
             For Actual = Inicio To Final
@@ -119,6 +123,7 @@ Public Class frmValidaRif
 
             Retroiva = Replace(Digitos, "%", "")
             IvaAEvaluar = FormatNumber(Convert.ToDouble(Retroiva), 0)
+            End If
 
 
             Dim campo As String
@@ -211,6 +216,7 @@ Public Class frmValidaRif
             End If
 
             Dim html As String = leerPaginaWeb(pagina)
+            If html Is Nothing Then Exit Try
             StringURL = html
 
             If xVarP_Rif <> Nothing Then
