@@ -41,13 +41,16 @@ Public Class frmValidaTasaBCV
             ' instance.
             request.CookieContainer = CookieJar
             request.UserAgent = "Mozilla/4.0 (compatible; MSIE 4.01; Windows CE; Smartphone; 176x220)"
-            Dim reader As StreamReader = New StreamReader(request.GetResponse.GetResponseStream)
+            Using response As WebResponse = request.GetResponse
+            Using reader As StreamReader = New StreamReader(response.GetResponseStream)
             Dim html As String = reader.ReadToEnd
 
             Dim data As String = reader.ReadToEnd
 
             leerPaginaWeb = html
             reader.Close()
+            End Using
+            End Using
         Catch ex As Exception
             MessageBox.Show(Err.Description)
             Return False
@@ -125,10 +128,12 @@ Public Class frmValidaTasaBCV
             ' which es-MX writes as "36.36600000".
             If Decimal.TryParse(valor, NumberStyles.Number, ci, da) Then
                 valorNormalizado = da.ToString("N8", New CultureInfo("es-MX"))
+            Else
+                Throw New FormatException()
             End If
 
             ' The target form always receives the rate rounded to three decimals, e.g. 36.366.
-            frmTasaCambiaria.Text1.Text = FormatNumber(System.Convert.ToDouble(valorNormalizado), 3, , , )
+            frmTasaCambiaria.Text1.Text = FormatNumber(System.Convert.ToDouble(valorNormalizado, New CultureInfo("es-MX")), 3, , , )
 
             ' Closing is reached only when nothing above threw.
             Me.Close()
