@@ -105,6 +105,7 @@ Public Class frmcargosemplado
             Dim OptometristaNew As Double
             Dim GerenteNew As Double
             Dim ventaDirectaNew As Double
+            Dim Guardado As Boolean
 
             ' Saving stops here only when ValidateChildren returns True and either the code or the
             ' description is empty.
@@ -134,6 +135,7 @@ Public Class frmcargosemplado
                         ' and the code as NRO_TRANSACCION. The date follows the current culture's
                         ' short format.
                         Cn.Execute("INSERT INTO AUDITORIA (PROCESO,ACCION,TIPO,NRO_TRANSACCION,NRO_VENTA,NRO_FACTURA,MONTO,IMPUESTO,TOTAL,FEC_ING,HOR_ING,USUARIO) VALUES ('" & Text & "','REGISTRO NUEVO','" & SqlTexto(Text2.Text) & "','" & SqlTexto(Text1.Text) & "',null,null,null,null,null, '" & Today.ToShortDateString & "', '" & TimeOfDay.ToString("HH:mm:ss") & "', '" & SqlTexto(innCod_Usu) & "-" & SqlTexto(innNom_Usu) & "')")
+                        Guardado = True
 
                     ElseIf PrivINC = "N" Then
                         MsgBox("Acción denegada, usuario sin privilegio, comuníquese con el administrador del sistema...", MsgBoxStyle.Information)
@@ -145,6 +147,7 @@ Public Class frmcargosemplado
                         ' stored sum stays equal to its two parts.
                         Cn.Execute("Update CARGOS set Des_car = '" & SqlTexto(Text2.Text) & "', Atendido = '" & AtendidoNew & "', Entregado = '" & EntregadoNew & "', Aten_Entr = '" & (AtendidoNew + EntregadoNew) & "', V_Directa = '" & ventaDirectaNew & "', Examen_opt = '" & OptometristaNew & "', Gerente = '" & GerenteNew & "', autor_Dsct = '" & 0 & "' Where Cod_Car = '" & SqlTexto(Text1.Text) & "'")
                         Cn.Execute("INSERT INTO AUDITORIA (PROCESO,ACCION,TIPO,NRO_TRANSACCION,NRO_VENTA,NRO_FACTURA,MONTO,IMPUESTO,TOTAL,FEC_ING,HOR_ING,USUARIO) VALUES ('" & Text & "','REGISTRO MODIFICADO','" & SqlTexto(Text2.Text) & "','" & SqlTexto(Text1.Text) & "',null,null,null,null,null, '" & Today.ToShortDateString & "', '" & TimeOfDay.ToString("HH:mm:ss") & "', '" & SqlTexto(innCod_Usu) & "-" & SqlTexto(innNom_Usu) & "')")
+                        Guardado = True
                     ElseIf PrivMOD = "N" Then
                         MsgBox("Acción denegada, usuario sin privilegio, comuníquese con el administrador del sistema...", MsgBoxStyle.Information)
                     End If
@@ -152,11 +155,12 @@ Public Class frmcargosemplado
                 .Close()
             End With
 
-            If PrivINC = "Y" Or PrivMOD = "Y" Then
+            If Guardado Then
                 MsgBox("Registro Actualizado", MsgBoxStyle.Information)
                 Call Limpiar()
             End If
         Catch ex As Exception
+            If Rs.State <> 0 Then Rs.Close()
             MessageBox.Show(Err.Description)
         End Try
     End Sub

@@ -111,4 +111,26 @@ Public Class MenuTests
         Clic(menu.rbtIGTF)
         Assert.Single(abiertos.OfType(Of BRIMETIA.frmListadoAnalisisIGTF)())
     End Sub
+
+    <Fact>
+    Public Sub Cargos_NuevoSinPrivilegioDeIncluirNoSeDaPorGuardado()
+        NuevaEmpresa()
+        Ejecutar("UPDATE CLAVE SET INCLUIR = 'N' WHERE USUARIO = '00002'")
+        Dim menu = Entrar(Cajas)
+        Dim codigo As String = Nothing
+        Cajas.Dialogo = Sub(f)
+                            Dim c = TryCast(f, BRIMETIA.frmcargosemplado)
+                            If c IsNot Nothing Then c.BeginInvoke(New MethodInvoker(Sub()
+                                                                                      c.Text1.Text = "XYZ"
+                                                                                      c.Text2.Text = "ASESOR"
+                                                                                      c.btGuarda.PerformClick()
+                                                                                      codigo = c.Text1.Text
+                                                                                      c.Close()
+                                                                                  End Sub))
+                        End Sub
+        Clic(menu.rbtCargorEmpl)
+        Esperar(Function() codigo IsNot Nothing)
+        Assert.Equal({"Acción denegada, usuario sin privilegio, comuníquese con el administrador del sistema..."}, Cajas.Textos)
+        Assert.Equal("XYZ", codigo)
+    End Sub
 End Class
