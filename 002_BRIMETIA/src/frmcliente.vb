@@ -219,6 +219,7 @@ Public Class frmcliente
         End If
         Try
             Rs.Open("Select *FROM DATOCLIE WHERE CED_CLIE = '" & SqlTexto(miBusCed) & "'", Cn, CursorTypeEnum.adOpenUnspecified, LockTypeEnum.adLockUnspecified)
+            Dim xNuevo As Boolean = Rs.EOF
             If Not Rs.EOF Then
                 If Not IsDBNull(Rs.Fields("CODIGO").Value) Then
                     txtcodigo.Text = Rs.Fields("CODIGO").Value
@@ -375,6 +376,8 @@ Public Class frmcliente
 
             End If
             Rs.Close()
+            ' An ID with no record is a new customer: the next code is proposed, as LimpiarReg does.
+            If xNuevo Then CodClie()
 
             ' When no code is shown, one is assigned now and written to both DATOCLIE and CONTROL,
             ' so the counter advances even if the form is never saved.
@@ -478,6 +481,7 @@ Public Class frmcliente
         ' The masked phone boxes take "" (a MaskedTextBox under Mono fails on Nothing).
         txtOcupacion.Text = Nothing : txtTelefono.Text = "" : txtFax.Text = "" : txtCorreo.Text = Nothing
         txtRif.Text = Nothing : txtEmpresa.Text = Nothing : txtDireccion.Text = Nothing
+        CedIngrAnt = Nothing
         txtDiacred.Text = 0 : txtIva.Text = 0 : txtIslr.Text = 0 : txtLimitecred.Text = 0 : txtCanDetal.Text = 0
         txtCanCred.Text = 0 : txtVtaDetal.Text = FormatNumber(0, 2) : txtVtaCred.Text = FormatNumber(0, 2)
         txtSalDetal.Text = FormatNumber(0, 2) : txtSalCred.Text = FormatNumber(0, 2)
@@ -549,7 +553,7 @@ Public Class frmcliente
     Private Sub btGuarda_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btGuarda.Click
         ' And, unlike AndAlso, always runs ValidateChildren, so the Validated handlers refresh
         ' every error icon before the required fields are checked.
-        If Me.ValidateChildren And (txtNombre.Text = Nothing Or txtApellido.Text = Nothing Or txtDireccion.Text = Nothing Or txtCedula.Text = Nothing Or txtTelefono.Text = Nothing Or cmbGenero.Text = Nothing) Then
+        If Me.ValidateChildren And (txtNombre.Text = Nothing Or txtApellido.Text = Nothing Or txtDireccion.Text = Nothing Or txtCedula.Text = Nothing Or txtTelefono.Text = "(    )   -" Or cmbGenero.Text = Nothing) Then
             MsgBox("Existen errores de carga, favor verifique los iconos en rojo", MsgBoxStyle.Information)
             Exit Sub '	Revisar campos obligatorios
         End If
@@ -558,9 +562,8 @@ Public Class frmcliente
         Dim MiTelOfi As String
         Dim delicl As Integer
 
-        ' On insert NAC_CLIE gets the first ten characters of the person type, e.g. "Extranjero"
-        ' or "Nacional". On update it gets TpoPerso instead.
-        MiTelOfi = Mid(cmbtipoclie.Text, 1, 10)
+        ' NAC_CLIE gets TpoPerso on both insert and update.
+        MiTelOfi = TpoPerso
         ' TIPO_CLIE is J when a RIF was entered, N otherwise.
         If txtRif.Text = Nothing Then
             miNacClie = "N"
@@ -866,7 +869,7 @@ Public Class frmcliente
                 If cmbtipoclie.Text = "Extranjero Pasaporte" Then
                     Label4.Text = "Pasaporte"
                     xNacClie = "P"
-                    TpoPerso = "EXTRANJERO"
+                    TpoPerso = "PASAPORTE"
                 End If
             End If
         End If

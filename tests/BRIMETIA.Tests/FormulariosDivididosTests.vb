@@ -148,4 +148,56 @@ Public Class FormulariosDivididosTests
         Assert.Equal("000000002", p.txtCodigo.Text)
         Assert.Equal("LUIS", Valor("SELECT NOMB_CLIE FROM DATOCLIE WHERE CODIGO = '000000002'"))
     End Sub
+
+    ''' <summary>Clientes: an ID with no record, entered after another customer was loaded, is saved as a new customer, not over the loaded one.</summary>
+    <Fact>
+    Public Sub Cliente_CedulaNuevaNoSobrescribeAlClienteCargado()
+        NuevaEmpresa()
+        Ejecutar("INSERT INTO DATOCLIE (CODIGO, CED_CLIE, NAC_CLIE, NOMB_CLIE, APEL_CLIE, DIRECC1, TELE_HAB, SEXO, TIPO_CLIE) VALUES ('000000007', 'V12345678', 'VENEZOLANO', 'ANA', 'PEREZ', 'CARACAS', '(0212)555-1234', 'F', 'N')")
+        Dim menu = Entrar(Cajas)
+        Clic(menu.rbtClientes)
+        Dim f = BRIMETIA.My.MyProject.Forms.frmcliente
+        Escribir(f.txtCedula, "12345678")
+        Assert.Equal("000000007", f.txtcodigo.Text)
+        Escribir(f.txtCedula, "87654321")
+        f.txtNombre.Text = "LUIS" : f.txtApellido.Text = "GOMEZ"
+        f.btGuarda.PerformClick()
+        Assert.Equal("ANA", Valor("SELECT NOMB_CLIE FROM DATOCLIE WHERE CED_CLIE = 'V12345678'"))
+        Assert.Equal("LUIS", Valor("SELECT NOMB_CLIE FROM DATOCLIE WHERE CED_CLIE = 'V87654321'"))
+    End Sub
+
+    ''' <summary>Clientes: a passport customer, saved and looked up again, comes back as a passport customer.</summary>
+    <Fact>
+    Public Sub Cliente_PasaporteVuelveComoPasaporte()
+        NuevaEmpresa()
+        Dim menu = Entrar(Cajas)
+        Clic(menu.rbtClientes)
+        Dim f = BRIMETIA.My.MyProject.Forms.frmcliente
+        f.cmbtipoclie.Text = "Extranjero Pasaporte"
+        Escribir(f.txtCedula, "1234567")
+        f.txtNombre.Text = "JOHN" : f.txtApellido.Text = "SMITH" : f.txtDireccion.Text = "CARACAS"
+        f.txtTelefono.Text = "(0212)555-1234" : f.cmbGenero.Text = "Hombre"
+        f.btGuarda.PerformClick()
+        f.cmbtipoclie.Text = "Extranjero Pasaporte"
+        Escribir(f.txtCedula, "1234567")
+        Assert.Equal("JOHN", f.txtNombre.Text)
+        Assert.Equal("Extranjero Pasaporte", f.cmbtipoclie.Text)
+    End Sub
+
+    ''' <summary>Presupuesto: a quantity edited on an earlier line is checked against that line's own stock, and an excess is not kept.</summary>
+    <Fact>
+    Public Sub Presupuesto_CantidadSeComparaConLaExistenciaDeSuLinea()
+        NuevaEmpresa()
+        Ejecutar(Lente, "INSERT INTO PRODUCTO (COD_ARTI, TIPO_PRO, DES_ARTI, PVP_ARTI, IMPUESTO, VTAS_GRAV, INVENTARIO, CAN_EXIS, CAN_VTAS, STA_INV) VALUES ('0000002', 1, 'ESTUCHE', 10, 16, 'S', 'I', 100, 1, 'A')")
+        Dim menu = Entrar(Cajas)
+        Clic(menu.rbtPresupuesto)
+        Dim p = BRIMETIA.My.MyProject.Forms.frmpresupuesto
+        Esperar(Function() p.Visible)
+        Celda(p, p.DataGridView1, 0, 0, "0000001")
+        Celda(p, p.DataGridView1, 1, 0, "0000002")
+        Cajas.Textos.Clear()
+        Celda(p, p.DataGridView1, 0, 3, "50")
+        Assert.Equal({"La cantidad es superior a la existencia..."}, Cajas.Textos)
+        Assert.Null(p.DataGridView1.Rows(0).Cells(3).Value)
+    End Sub
 End Class
