@@ -317,7 +317,7 @@ Public Class frmconsultaInv
             Datalista.Columns(4).DefaultCellStyle.Alignment = DataGridViewContentAlignment.TopRight
             Datalista.Columns(5).DefaultCellStyle.Alignment = DataGridViewContentAlignment.TopRight
 
-            Datalista.Columns(3).DefaultCellStyle.Format = "N2"
+            Datalista.Columns(4).DefaultCellStyle.Format = "N2"
 
         Catch ex As Exception
             MessageBox.Show(Err.Description)
