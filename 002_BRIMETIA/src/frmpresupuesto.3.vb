@@ -83,10 +83,10 @@ Partial Public Class frmpresupuesto
                 Else
                     xRazonClie = Nothing
                 End If
-                If Not IsDBNull(Rs.Fields("TIPO_CLIE").Value) Then
+                If Not IsDBNull(Rs.Fields("TIPO_CLIE").Value) AndAlso Trim(Rs.Fields("TIPO_CLIE").Value) <> "" Then
                     xTpoClie = Rs.Fields("TIPO_CLIE").Value
                 Else
-                    xTpoClie = Nothing
+                    xTpoClie = "N"
                 End If
                 If Not IsDBNull(Rs.Fields("DIRECC1").Value) Then
                     xDirClie = Rs.Fields("DIRECC1").Value
@@ -113,8 +113,8 @@ Partial Public Class frmpresupuesto
                     End If
                 End If
 
-                ' Only "N" and "J" update the type combo and the name label. Any other value,
-                ' including Nothing from a null TIPO_CLIE, leaves both as they were.
+                ' Only "N" and "J" update the type combo and the name label. A null or empty
+                ' TIPO_CLIE is taken as "N"; any other value leaves both as they were.
                 If xTpoClie = "N" Then
                     cmdTpoCliente.Text = "Natural"
                     lblCliente.Text = xCedClie & " " & xNomClie & " " & xApelClie
@@ -288,12 +288,12 @@ Partial Public Class frmpresupuesto
                     .Open("Select *FROM ACCESO Where Usuario = '" & Replace(xUsu, "'", "''") & "'", Cn, ADODB.CursorTypeEnum.adOpenUnspecified, ADODB.LockTypeEnum.adLockUnspecified)
                 End With
                 ' "O" unlocks the price cell (column 4) only when it is the current column, and
-                ' "R" relocks it. Any other AUTDESC value changes nothing.
-                If Rx.Fields("AUTDESC").Value = "O" Then
+                ' "R" or no ACCESO row relocks it. Any other AUTDESC value changes nothing.
+                If Rx.EOF <> True AndAlso Rx.Fields("AUTDESC").Value = "O" Then
                     If xcolumna = 4 Then
                         DataGridView1.Rows(xfila).Cells(4).ReadOnly = False
                     End If
-                ElseIf Rx.Fields("AUTDESC").Value = "R" Then
+                ElseIf Rx.EOF OrElse Rx.Fields("AUTDESC").Value = "R" Then
                     MsgBox("Usuario no Autorizado", MsgBoxStyle.Critical)
                     DataGridView1.Rows(xfila).Cells(4).ReadOnly = True
                 End If
@@ -466,11 +466,11 @@ Partial Public Class frmpresupuesto
                 ' A zero tax percent marks the line "E" and leaves column 8 empty on the new row,
                 ' which CalTotaliza reads as 0 (exempt). A nonzero percent marks it "G" and copies
                 ' the percent into column 8.
-                If Rs.Fields("P_IMPUESTO").Value = 0 Then
+                If IsDBNull(Rs.Fields("P_IMPUESTO").Value) OrElse Rs.Fields("P_IMPUESTO").Value = 0 Then
                     DataGridView1.Rows(xFila2).Cells(5).Value = "E"
                 End If
 
-                If Not Rs.Fields("P_IMPUESTO").Value = 0 Then
+                If Not IsDBNull(Rs.Fields("P_IMPUESTO").Value) AndAlso Not Rs.Fields("P_IMPUESTO").Value = 0 Then
                     DataGridView1.Rows(xFila2).Cells(5).Value = "G"
                     DataGridView1.Rows(xFila2).Cells(8).Value = Rs.Fields("P_IMPUESTO").Value
                 End If
@@ -522,6 +522,7 @@ Partial Public Class frmpresupuesto
             Rs.Close()
 
         Catch ex As Exception
+            If Rs.State <> ADODB.ObjectStateEnum.adStateClosed Then Rs.Close()
             MessageBox.Show(Err.Description)
         End Try
     End Sub
