@@ -112,10 +112,10 @@ Partial Public Class frmpresupuesto
                             DataGridView1.Rows(index_fil).Cells(3).Value = Nothing
                         End If
 
-                        ' Converts the stored price with xTasaVigen only when the stored-price
-                        ' flag and the selected-currency flag differ. Example: 100 with a rate of
-                        ' 4 becomes 25 when divided, or 400 when multiplied. Matching flags leave
-                        ' the price as stored.
+                        ' Converts the stored price with xTasaVigen only when the stored currency
+                        ' differs from the selected one: sPVP_MonEXT "x" marks prices stored in the
+                        ' foreign currency, xTipoMenda "x" the local one. Example: 100 with a rate
+                        ' of 4 becomes 25 when divided, or 400 when multiplied.
                         If sPVP_MonEXT = "" Then
                             If xTipoMenda = "x" Then
                                 xPvp = xPvp
@@ -177,7 +177,7 @@ Partial Public Class frmpresupuesto
                     ' code. A code that is not found leaves xValueInve empty, so it skips the
                     ' stock check and reaches the not-found branch. Code 4999999 is kept out of
                     ' the stock and held checks so that it reaches its own rejection below.
-                    If xValueInve = "I" And xValueExis = 0 And Not xXCodigo = "4999999" Then
+                    If xValueInve = "I" And xValueExis <= 0 And Not xXCodigo = "4999999" Then
                         MsgBox("La cantidad es superior a la existencia...", MsgBoxStyle.Information)
                         DataGridView1.Rows(index_fil).Cells(0).Value = Nothing
                         DataGridView1.Rows(index_fil).Cells(2).Value = Nothing
@@ -277,8 +277,10 @@ Partial Public Class frmpresupuesto
                     MiCelda = DataGridView1.Rows(index_fil).Cells(index_col + 1)
                 ElseIf index_col = 3 Then
 
-                    ' xValueExis is 0 when the code was not looked up on this pass, so stock is
-                    ' re-read for the row's code before the quantity is checked.
+                    ' Stock and the inventory flag are cleared and re-read for the row's code
+                    ' before the quantity is checked.
+                    xValueExis = 0
+                    xValueInve = Nothing
                     If xValueExis = 0 Then
                         xCel = Convert.ToString(DataGridView1.Rows(index_fil).Cells(0).Value)
                         xCantidad = Convert.ToDouble(DataGridView1.Rows(index_fil).Cells(3).Value)
@@ -317,7 +319,7 @@ Partial Public Class frmpresupuesto
 
                     ElseIf xCanpre > xValueExis And xValueInve = "I" Then
                         MsgBox("La cantidad es superior a la existencia...", MsgBoxStyle.Information)
-                        DataGridView1.Rows(index_fil).Cells(3).Value = xCantidad
+                        DataGridView1.Rows(index_fil).Cells(3).Value = Nothing
                         MiCelda = DataGridView1.Rows(index_fil).Cells(3)
                     Else
                         MiCelda = DataGridView1.Rows(index_fil).Cells(index_col + 1)
@@ -334,11 +336,11 @@ Partial Public Class frmpresupuesto
                     xPvp = CalPrecio(xPvp)
 
                     ' A price typed over the looked-up one is treated as tax-included and divided
-                    ' by a fixed 1.16 rather than by the product's own rate. Example: 116 becomes
+                    ' by one plus the row's own rate. Example: at 16, 116 becomes
                     ' 100. A price equal to xCelPrecio_bd is left alone, since it was already
                     ' adjusted at lookup.
                     If sPVPMonImp = "x" And xValueExFi = "S" And xCelPrecio_bd <> xPvp Then
-                        xImpuAdi = 1.16
+                        xImpuAdi = (Convert.ToDouble(DataGridView1.Rows(index_fil).Cells(8).Value) / 100) + 1
                         xPvp = xPvp / xImpuAdi
                         xPvp = Math.Round(Convert.ToDouble(xPvp), 2)
                     End If
@@ -409,6 +411,7 @@ Partial Public Class frmpresupuesto
             End If
 
         Catch ex As Exception
+            If Rs.State <> ObjectStateEnum.adStateClosed Then Rs.Close()
             MsgBox(ex.Message)
         End Try
         ' Always returns True once the grid has the Enter key, even after an error was shown, so
@@ -463,6 +466,7 @@ Partial Public Class frmpresupuesto
             Label12.Text = "Total " & xSimbolo
             Mostrar_Tasa()
         Catch ex As Exception
+            If Rc.State <> ObjectStateEnum.adStateClosed Then Rc.Close()
             MessageBox.Show(Err.Description)
         End Try
     End Sub
