@@ -32,6 +32,7 @@ Partial Public Class frmpresupuestoTaller
         Dim xfila As DataGridViewRow
         Dim xArticulo As Boolean
         Dim xCodigo As String
+        Dim xEnTrans As Boolean = False
 
         Try
 
@@ -101,6 +102,9 @@ Partial Public Class frmpresupuestoTaller
                     xMontoGrabable = Convert.ToDouble(txtTotal.Text)
                     xImport = Convert.ToDouble(txtDescuento.Text)
                     xCant = Convert.ToDouble(txtImpuesto.Text)
+
+                    Cn.BeginTrans()
+                    xEnTrans = True
 
                     '    'GUARDAR EN EL MAESTRO DE PRESUPUESTO
 
@@ -255,9 +259,9 @@ Partial Public Class frmpresupuestoTaller
                         ' Rows without a code are not stored. Their amounts are still computed
                         ' above.
                         If xCodArticulo <> Nothing Then
-                            ' COD_SUC is written as the fixed "TAM", not innCod_Suc. TIPO_PRO
+                            ' COD_SUC is written as innCod_Suc, as in the header. TIPO_PRO
                             ' receives the public price from column 9.
-                            Cn.Execute("INSERT INTO SUPRE_1 (COD_SUC,NRO_PRE,COD_ARTI,CAN_ARTI,PRE_ARTI,P_IMPUESTO,B_IMPUESTO,TIPO_DESC,B_DESC,P_DESC,PVP_BRUTO,PVP_NETO,TIPO_SUC,TOTAL_NETO,TIPO_PRO,DES_ARTI,TIPO_DIVI,TASA_CAMB) VALUES ('" & "TAM" &
+                            Cn.Execute("INSERT INTO SUPRE_1 (COD_SUC,NRO_PRE,COD_ARTI,CAN_ARTI,PRE_ARTI,P_IMPUESTO,B_IMPUESTO,TIPO_DESC,B_DESC,P_DESC,PVP_BRUTO,PVP_NETO,TIPO_SUC,TOTAL_NETO,TIPO_PRO,DES_ARTI,TIPO_DIVI,TASA_CAMB) VALUES ('" & SqlTexto(innCod_Suc) &
                                     "', '" & xUlt_Presu &
                                     "', '" & SqlTexto(xCodArticulo) &
                                     "', '" & xCant &
@@ -280,6 +284,9 @@ Partial Public Class frmpresupuestoTaller
                     '    'ESTO ES EL ACTUALIZAR ULTIMO PRESUPUESTO AQUI*/
 
                     Cn.Execute("UPDATE CONTROL SET ULT_PRESU = '" & (xUlt_Presu) & "' WHERE COD_SUC = '" & SqlTexto(innCod_Suc) & "'")
+
+                    Cn.CommitTrans()
+                    xEnTrans = False
 
                     ' Keeps xUlt_Presu on the saved number. A repeat call then hits the existing
                     ' header and shows the already-saved message instead of inserting again.
@@ -305,6 +312,8 @@ Partial Public Class frmpresupuestoTaller
             Rs.Close()
 
         Catch ex As Exception
+            If xEnTrans Then Cn.RollbackTrans()
+            If Rs.State <> 0 Then Rs.Close()
             MessageBox.Show(Err.Description)
 
         End Try
