@@ -66,7 +66,7 @@ Partial Public Class frmpresupuestoTaller
         Catch ex As Exception
             ' Closes the shared recordset on failure so the next Open on Rs does not find it still
             ' open.
-            Rs.Close()
+            If Rs.State <> 0 Then Rs.Close()
         End Try
 
     End Sub
@@ -151,12 +151,12 @@ Partial Public Class frmpresupuestoTaller
                     Else
                         xRazonClie = Nothing
                     End If
-                    ' This second read overrides the "N" default set above. A null TIPO_CLIE ends
-                    ' up Nothing, so neither branch below sets the type or lblCliente.
-                    If Not IsDBNull(.Fields("TIPO_CLIE").Value) Then
+                    ' This second read repeats the one above. A null or empty TIPO_CLIE is
+                    ' taken as "N".
+                    If Not IsDBNull(.Fields("TIPO_CLIE").Value) AndAlso Trim(.Fields("TIPO_CLIE").Value) <> "" Then
                         xTpoClie = Rs.Fields("TIPO_CLIE").Value
                     Else
-                        xTpoClie = Nothing
+                        xTpoClie = "N"
                     End If
                     If Not IsDBNull(.Fields("DIRECC1").Value) Then
                         xDirClie = Rs.Fields("DIRECC1").Value
@@ -345,14 +345,14 @@ Partial Public Class frmpresupuestoTaller
                     xUsuarAut = .Fields("USUARIO").Value
                     With Rx
                         .Open("Select *FROM ACCESO Where Usuario = '" & Replace(xUsuarAut, "'", "''") & "'", Cn)
-                        If .Fields("AUTDESC").Value = "O" Then
+                        If Not .EOF AndAlso .Fields("AUTDESC").Value = "O" Then
                             ' "O" unlocks the price only when the cursor is on column 4. Other
                             ' columns are left as they are.
                             If col = 4 Then
                                 DataGridView1.Rows(fil).Cells(4).ReadOnly = False
                             End If
                         ' Any AUTDESC other than "O" or "R" changes nothing.
-                        ElseIf .Fields("AUTDESC").Value = "R" Then
+                        ElseIf .EOF OrElse .Fields("AUTDESC").Value = "R" Then
                             MsgBox("Usuario no Autorizado", MsgBoxStyle.Critical)
                             DataGridView1.Rows(fil).Cells(4).ReadOnly = True
                         End If
