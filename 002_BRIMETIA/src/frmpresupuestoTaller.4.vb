@@ -65,8 +65,8 @@ Partial Public Class frmpresupuestoTaller
                     ' A zero tax rate marks the line exempt ("E"); any other rate marks it taxable
                     ' ("G") and keeps the rate in column 8, so CalTotaliza can split exempt and
                     ' taxable amounts.
-                    If .Fields("P_IMPUESTO").Value = 0 Then DataGridView1.Rows(nw).Cells(5).Value = "E"
-                    If Not .Fields("P_IMPUESTO").Value = 0 Then DataGridView1.Rows(nw).Cells(5).Value = "G" : DataGridView1.Rows(nw).Cells(8).Value = .Fields("P_IMPUESTO").Value
+                    If IsDBNull(.Fields("P_IMPUESTO").Value) OrElse .Fields("P_IMPUESTO").Value = 0 Then DataGridView1.Rows(nw).Cells(5).Value = "E"
+                    If Not IsDBNull(.Fields("P_IMPUESTO").Value) AndAlso Not .Fields("P_IMPUESTO").Value = 0 Then DataGridView1.Rows(nw).Cells(5).Value = "G" : DataGridView1.Rows(nw).Cells(8).Value = .Fields("P_IMPUESTO").Value
                     If Not IsDBNull(.Fields("P_DESC").Value) Then DataGridView1.Rows(nw).Cells(6).Value = .Fields("P_DESC").Value Else DataGridView1.Rows(nw).Cells(6).Value = Nothing
                     If Not IsDBNull(.Fields("PVP_NETO").Value) Then DataGridView1.Rows(nw).Cells(7).Value = .Fields("PVP_NETO").Value Else DataGridView1.Rows(nw).Cells(7).Value = Nothing
                     If Not IsDBNull(.Fields("TIPO_PRO").Value) Then DataGridView1.Rows(nw).Cells(9).Value = .Fields("TIPO_PRO").Value Else DataGridView1.Rows(nw).Cells(9).Value = Nothing
@@ -89,6 +89,7 @@ Partial Public Class frmpresupuestoTaller
                 .Close()
             End With
         Catch ex As Exception
+            If Rs.State <> ObjectStateEnum.adStateClosed Then Rs.Close()
             MessageBox.Show(Err.Description)
         End Try
     End Sub
