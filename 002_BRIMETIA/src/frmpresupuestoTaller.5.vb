@@ -73,7 +73,7 @@ Partial Public Class frmpresupuestoTaller
                         If RowIndex <> fila Then
                             ptxt = Convert.ToString(xRow.Cells(0).Value)
                             If ptxt = sBcode Then
-                                xFlag_Prod_Se = True
+                                xFlag_Prod_Se = False
                             End If
                         End If
                         fila = fila + 1
@@ -268,6 +268,7 @@ Partial Public Class frmpresupuestoTaller
 
                     ' Stock is re-read only when the cached availability is zero, for example
                     ' after a code whose lookup found no row.
+                    Pr_Exento = Convert.ToDouble(DataGridView1.Rows(RowIndex).Cells(6).Value)
                     If xValueExis = 0 Then ' cuando ya se han vendido todas las existencias este if lo obliga a que no deje capturar una cantidad 
                         sBcode = Convert.ToString(DataGridView1.Rows(RowIndex).Cells(0).Value)
                         xcan_Exist = Convert.ToDouble(DataGridView1.Rows(RowIndex).Cells(3).Value)
@@ -315,11 +316,11 @@ Partial Public Class frmpresupuestoTaller
                     xPvp_Arti = Convert.ToString(DataGridView1.Rows(RowIndex).Cells(ColumnIndex).Value)
                     ' This step applies only when the user typed a price different from
                     ' xCelPrecio_bd. It treats the typed price as tax-included and divides by
-                    ' 1.16, so 116 becomes 100.00. xValueExFi still holds the value from the last
-                    ' product looked up.
+                    ' one plus the line's tax rate, so 116 at 16 % becomes 100.00. xValueExFi
+                    ' still holds the value from the last product looked up.
                     xPvp_Arti = Funciones.CalPrecio(xPvp_Arti)
                     If Globalvariables.sPVPMonImp = "x" And xValueExFi = "S" And xCelPrecio_bd <> CDbl(xPvp_Arti) Then ' xValueExFi exento de itbms
-                        xTcItbms = 1.16
+                        xTcItbms = (Convert.ToDouble(DataGridView1.Rows(RowIndex).Cells(8).Value) / 100) + 1
                         xPvp_Arti = CDbl(xPvp_Arti) / xTcItbms ' Calculo iverso al Precio
                         xPvp_Arti = Math.Round(Convert.ToDouble(xPvp_Arti), 2)
                     End If
@@ -378,6 +379,7 @@ Partial Public Class frmpresupuestoTaller
                 CalTotaliza()
             End If
         Catch ex As Exception
+            If Rs IsNot Nothing AndAlso (Rs.State And ADODB.ObjectStateEnum.adStateOpen) <> 0 Then Rs.Close()
             MsgBox(ex.Message)
 
         End Try
@@ -452,6 +454,7 @@ Partial Public Class frmpresupuestoTaller
             Mostrar_Tasa()
 
         Catch ex As Exception
+            If RC IsNot Nothing AndAlso (RC.State And ADODB.ObjectStateEnum.adStateOpen) <> 0 Then RC.Close()
             MessageBox.Show(Err.Description)
         End Try
 
