@@ -36,6 +36,8 @@ Partial Public Class frmpresupuestoTaller
             Mostrar_Tasa()
         Catch ex As Exception
             MessageBox.Show(Err.Description)
+        Finally
+            If Rc.State <> ObjectStateEnum.adStateClosed Then Rc.Close()
         End Try
 
 
