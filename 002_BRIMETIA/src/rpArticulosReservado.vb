@@ -34,7 +34,7 @@ Public Class rpArticulosReservado
         Call bdTemporal()
         Try
             Dim sTexto As String = Nothing
-            sTexto = "SELECT *FROM Articulo"
+            sTexto = "SELECT *FROM Articulo WHERE Cod_Usu = '" & TextoSQL(innCod_Usu) & "'"
             Dim da As New OleDbDataAdapter(sTexto, CnOleDB)
             dsListadoArticulo.Articulo.Clear()
             ' The table name must match the BindingSource DataMember "Articulo".
@@ -58,12 +58,12 @@ Public Class rpArticulosReservado
         Dim CantReserva As Integer
         Try
             ' If the table already exists, the error is ignored and the existing table is reused;
-            ' the DELETE below then clears any rows left from an earlier run.
+            ' the DELETE below then clears this user's rows left from an earlier run.
             Cn.Execute("CREATE TABLE Articulo (Cod_Suc NVARCHAR(05) ,Cod_Usu nVARCHAR(05) ,Rif_Suc VARCHAR(15) ,Nom_Suc VARCHAR(100) ,Tipo_Pro FLOAT ,Cod_arti VARCHAR(7) ,Des_Arti VARCHAR(250) ,Pvp_Arti FLOAT ,Iva_Arti FLOAT ,Can_Exis FLOAT ,Costo FLOAT ,Linea VARCHAR(30) ,SUBLI VARCHAR(30) ,PROVEEDOR VARCHAR(50) ,Nro_Doc VARCHAR(7) ,Nro_Fac VARCHAR(15) ,Fecha smalldatetime ,Mot VARCHAR(02) ,Obs varchar(50) ,Moneda varchar(3) ,Trans FLOAT ,Can_Rese float )")
         Catch ex As Exception
         End Try
         Try
-            Cn.Execute("DELETE FROM Articulo")
+            Cn.Execute("DELETE FROM Articulo WHERE Cod_Usu = '" & TextoSQL(innCod_Usu) & "'")
             Rs.Open("Select Nro_Orden, Status_Vtas From SUORD Where STATUS_VTAS = 'A' order by Nro_Orden asc", Cn)
             Do While Not Rs.EOF
                 Nro_Orden = Rs!Nro_Orden
