@@ -14,6 +14,7 @@ Public Class rpDetallePagos
     ''' because Mostrar reads them during Load.
     ''' </summary>
     Private Sub rpDetallePagos_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+        Me.KeyPreview = True
         Try
             CnOleDB = New System.Data.OleDb.OleDbConnection
             CnOleDB.ConnectionString = "Provider=SQLOLEDB.1;driver={SQL Server};server=" & Globalvariables.NomServer & "\" & Globalvariables.cInstanciaSQL & ";uid=" & Globalvariables.cUserConexion & ";pwd=" & Globalvariables.cUserPassword & ";database=RALLELIA"
