@@ -360,7 +360,7 @@ Public Class rpFactura_SerieOT
                 If Not IsDBNull(rs_SUASEG.Fields("COD_SEG").Value) Then COD_SEG = rs_SUASEG.Fields("COD_SEG").Value
                 If Not IsDBNull(rs_SUASEG.Fields("PLACA").Value) Then PLACA = rs_SUASEG.Fields("PLACA").Value
 
-                INFORME = rs_SUASEG.Fields("INFORME").Value
+                If Not IsDBNull(rs_SUASEG.Fields("INFORME").Value) Then INFORME = rs_SUASEG.Fields("INFORME").Value
 
                 ' After this lookup, COD_SEG holds the insurer name when SUSEG has the code;
                 ' otherwise it keeps the code. The insert takes the raw code from rs_SUASEG and
