@@ -29,6 +29,8 @@ Public Class rpListadoAjuste
 
         Catch ex As Exception
             MessageBox.Show(Err.Description)
+        Finally
+            If CnOleDB IsNot Nothing Then CnOleDB.Close()
         End Try
 
     End Sub
