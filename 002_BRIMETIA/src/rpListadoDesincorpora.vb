@@ -16,6 +16,8 @@ Partial Public Class rpListadoDesincorpora
             Call Mostrar()
         Catch ex As Exception
             MessageBox.Show(Err.Description)
+        Finally
+            If CnOleDB IsNot Nothing Then CnOleDB.Close()
         End Try
     End Sub
     Sub Mostrar()
