@@ -16,6 +16,8 @@ Public Class rpListadoProveedor
             Mostrar()
         Catch ex As Exception
             MessageBox.Show(Err.Description)
+        Finally
+            If CnOleDB IsNot Nothing Then CnOleDB.Dispose()
         End Try
     End Sub
     Sub Mostrar()
