@@ -331,8 +331,8 @@ Public Class rpNotaCreOT
             ''''GRABAR EN TABLA TOTALIZA '''''''''
             ''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
             Dim xIvaT As String
-            ' Any conversion or SQL error up to the insert lands in the empty Catch below, so no
-            ' totals row is written and the report shows no totals for this note.
+            ' Any conversion or SQL error up to the insert lands in the Catch below, which shows the
+            ' message; no totals row is written and the report shows no totals for this note.
             Try
                 xIvaT = Replace(Globalvariables.IVA, "%", "")
                 'Calculo de impuesto
@@ -376,6 +376,7 @@ Public Class rpNotaCreOT
                 Cn.Execute("Insert Into Totaliza(DOCUMENTO,EXENTO,EXENTO2,GRAVABLE,GRAVABLE2,DESCUENTO,DESCUENTO2,IMPUESTO,IMPUESTO2,Total,Total2,P_IGTF,B_IGTF,PAGO_IGTF,D_IGTF,PAGO_IGTFDola,ActIGTF) Values ('" & Convert.ToDouble(txtNota.Text) & "','" & Convert.ToDouble(txtExen.Text) & "','" & Convert.ToDouble(txtExen2.Text) & "','" & Convert.ToDouble(txtGrab.Text) & "','" & Convert.ToDouble(txtGrab2.Text) & "','" & Convert.ToDouble(txtDscto.Text) & "','" & Convert.ToDouble(txtDscto2.Text) & "','" & Convert.ToDouble(txtImpu.Text) & "','" & Convert.ToDouble(txtImpu2.Text) & "','" & Convert.ToDouble(txtTotal.Text) & "','" & Convert.ToDouble(txtTotal2.Text) & "','" & xP_IGTF & "','" & xD_IGTF & "','" & Convert.ToDouble(txtPagoIGTF.Text) & "','" & xMoneda & "','" & Convert.ToDouble(txtPagoIGTFDolar.Text) & "','" & TextoSQL(Globalvariables.sIGTF) & "')")
 
             Catch ex As Exception
+                MessageBox.Show(ex.Message)
             End Try
 
             'Actualiza Tabla de Detalle
@@ -395,6 +396,8 @@ Public Class rpNotaCreOT
                         .Open("SELECT *FROM PRODUCTO Where COD_ARTI = '" & TextoSQL(xCodPro) & "'", Cn, ADODB.CursorTypeEnum.adOpenUnspecified, ADODB.LockTypeEnum.adLockUnspecified)
                         If .EOF = False Then
                             xDesPro = .Fields("DES_ARTI").Value
+                        Else
+                            xDesPro = Nothing
                         End If
                         .Close()
                     End With
@@ -408,7 +411,9 @@ Public Class rpNotaCreOT
             End With
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
+            If Rx.State = ADODB.ObjectStateEnum.adStateOpen Then Rx.Close()
+            If Rs.State = ADODB.ObjectStateEnum.adStateOpen Then Rs.Close()
         End Try
 
     End Sub
