@@ -211,12 +211,12 @@ Public Class rpNotaEntrega
 
                 ' With no CONFIGFISCAL row for the branch, the margins keep 0 and the paper fields
                 ' keep Nothing. The defaults then apply below.
-                xMargTop = Rs!MARGEN_SUPN.Value
-                xMargBot = Rs!MARGEN_INFN.Value
-                xMargLef = Rs!MARGEN_IZQN.Value
-                xMargRig = Rs!MARGEN_DERN.Value
-                xTpoPape = Rs!TIPO_PAPELN.Value
-                xForPape = Rs!FORMA_PAPELN.Value
+                If Not IsDBNull(Rs!MARGEN_SUPN.Value) Then xMargTop = Rs!MARGEN_SUPN.Value
+                If Not IsDBNull(Rs!MARGEN_INFN.Value) Then xMargBot = Rs!MARGEN_INFN.Value
+                If Not IsDBNull(Rs!MARGEN_IZQN.Value) Then xMargLef = Rs!MARGEN_IZQN.Value
+                If Not IsDBNull(Rs!MARGEN_DERN.Value) Then xMargRig = Rs!MARGEN_DERN.Value
+                If Not IsDBNull(Rs!TIPO_PAPELN.Value) Then xTpoPape = Rs!TIPO_PAPELN.Value
+                If Not IsDBNull(Rs!FORMA_PAPELN.Value) Then xForPape = Rs!FORMA_PAPELN.Value
 
             End If
 
@@ -295,7 +295,7 @@ Public Class rpNotaEntrega
                     End If
 
                     Rc.Open("SELECT *FROM SUSEG WHERE COD_SEG = '" & SqlTexto(nomseg) & "'", Cn)
-                    If Not Rc.EOF Then
+                    If Not Rc.EOF AndAlso Not IsDBNull(Rc!NOM_SEG.Value) Then
                         nomseg = Rc!NOM_SEG.Value
                     End If
                     Rc.Close()
@@ -337,11 +337,14 @@ Public Class rpNotaEntrega
                 Rs.Close()
 
             Catch ex As Exception
-
+                If Rc.State <> 0 Then Rc.Close()
+                If Rs.State <> 0 Then Rs.Close()
+                MessageBox.Show(ex.Message)
             End Try
 
         Catch ex As Exception
-
+            If Rs.State <> 0 Then Rs.Close()
+            MessageBox.Show(ex.Message)
         End Try
 
     End Sub
