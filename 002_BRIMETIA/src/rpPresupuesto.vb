@@ -85,7 +85,7 @@ Public Class rpPresupuesto
         Sql92 = "SELECT *FROM EMPL WHERE COD_EMP = ?"
         Dim DtAdap92 As New OleDbDataAdapter(Sql92, CnOleDB)
         DtAdap92.SelectCommand.Parameters.AddWithValue("@COD_EMP", txtCodEmp.Text)
-        Me.dsPresupuesto.SUMON.Clear()
+        Me.dsPresupuesto.EMPL.Clear()
         DtAdap92.Fill(Me.dsPresupuesto, "EMPL")
 
         Dim Sql93 As String = Nothing
@@ -206,6 +206,8 @@ Public Class rpPresupuesto
       End With
 
     Catch ex As Exception
+      If Rs.State = ADODB.ObjectStateEnum.adStateOpen Then Rs.Close()
+      MessageBox.Show(ex.Message)
     End Try
 
     '-----------------------------FIN MODIFICACION----------
