@@ -37,6 +37,7 @@ Public Class rpReintegro
             Dim v, nom
             Do While Not Rs.EOF
                 v = Rs.Fields("COD_ARTI").Value
+                nom = Nothing
                 Rx.Open("SELECT *FROM PRODUCTO Where COD_ARTI = '" & Replace(Convert.ToString(v), "'", "''") & "'", Cn)
                 If Not Rx.EOF Then
                     nom = Rx.Fields("DES_ARTI").Value
