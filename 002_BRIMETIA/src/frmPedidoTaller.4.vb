@@ -90,6 +90,8 @@ Partial Public Class frmPedidoTaller
                 If Modifica = True Then ValidSaldos()
                 BuscaSiniestro()
             Catch ex As Exception
+                If rs.State = ADODB.ObjectStateEnum.adStateOpen Then rs.Close()
+                If rx.State = ADODB.ObjectStateEnum.adStateOpen Then rx.Close()
                 MessageBox.Show(Err.Description)
             End Try
             Exit Sub
@@ -205,6 +207,8 @@ Partial Public Class frmPedidoTaller
                         End If
                     Else : TempRep = True
                     End If
+                    ' The customer check above wins over the branches that re-allow the edit.
+                    If xValBtGua = True And Not txtCedula.Text = xCedula Then TempRep = False
                 ElseIf rs.EOF = True Then
                     TempRep = True
                 End If
@@ -212,7 +216,7 @@ Partial Public Class frmPedidoTaller
 
             End If
             ' TempRep alone decides whether the grid and the advisor and client-type combos can be
-            ' edited. xDevueRes reports the same result to callers.
+            ' edited. xDevueRes reports the same result to callers, and is cleared on an error.
             If TempRep = False Then
                 xDevueRes = False
                 DataGridView1.Enabled = False
@@ -223,6 +227,7 @@ Partial Public Class frmPedidoTaller
                 cmbAsesor.Enabled = True : cmbTCliente.Enabled = True
             End If
         Catch ex As Exception
+            xDevueRes = False
             MessageBox.Show(Err.Description)
         End Try
 
