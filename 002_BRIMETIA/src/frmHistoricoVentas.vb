@@ -340,10 +340,10 @@ Public Class frmHistoricoVentas
     End Sub
 
     Private Sub TextBox1_TextChanged(sender As System.Object, e As System.EventArgs) Handles TextBox1.TextChanged
-        ' Quotes are doubled so the text cannot break the filter expression.
-        Dim texto As String = TextBox1.Text.Replace("'", "''")
+        ' Quotes are doubled and pattern characters bracketed so the text cannot break the filter expression.
+        Dim texto As String = EscaparFiltro(TextBox1.Text)
         If ComboBox1.Text = "Cliente" Then
-            dv.RowFilter = String.Format("NOM_CLIE LIKE '%{0}%'", EscaparFiltro(TextBox1.Text))
+            dv.RowFilter = String.Format("NOM_CLIE LIKE '%{0}%'", texto)
         ElseIf ComboBox1.Text = "Documento" Then
             ' Without wildcards this LIKE matches the whole number exactly. Cliente alone matches
             ' any part of the name.
@@ -372,8 +372,9 @@ Public Class frmHistoricoVentas
         Dim cedula As Integer = 0
         Dim tp_docume As String = Nothing
         Try
-            ' Errors are swallowed below, and htCedula is never reset. A lookup with no row keeps
-            ' the previous client for the detail buttons.
+            ' An error below clears the document and client, and a lookup with no row leaves the
+            ' client empty for the detail buttons.
+            htCedula = Nothing
             htDocume = Convert.ToInt32(Datalista.SelectedCells(0).OwningRow.Cells(1).Value)
             htTransa = Convert.ToInt32(Datalista.SelectedCells(0).OwningRow.Cells(4).Value)
             ' Any other code leaves Tpo_Vta at its previous value.
@@ -423,6 +424,9 @@ Public Class frmHistoricoVentas
                 Rs.Close()
             End If
         Catch ex As Exception
+            If Rs.State = ADODB.ObjectStateEnum.adStateOpen Then Rs.Close()
+            htDocume = 0
+            htCedula = Nothing
         End Try
 
     End Sub
