@@ -98,10 +98,14 @@ Partial Public Class frmMenu
                     'Aquí preguntamos si se selecciono que SI.
                     If result = Windows.Forms.DialogResult.Yes Then
                         Respuesta = Impresora.OpenFpCtrl(ConexionP)
-                        Impresora.PrintXReport()
+                        If Respuesta Then
+                            Impresora.PrintXReport()
+                            Cn.Execute("INSERT INTO AUDITORIA (PROCESO,ACCION,TIPO,NRO_TRANSACCION,NRO_VENTA,NRO_FACTURA,MONTO,IMPUESTO,TOTAL,FEC_ING,HOR_ING,USUARIO) VALUES ('.:. REPORTE FISCAL','Reporte X','Ok',null,null,null,null,null,null, '" & Today.ToShortDateString & "', '" & TimeOfDay.ToString("HH:mm:ss") & "', '" & Replace(innCod_Usu, "'", "''") & "-" & Replace(innNom_Usu, "'", "''") & "')")
+                        Else
+                            MsgBox(My.Resources.texto.errorPort, MsgBoxStyle.Critical)
+                        End If
                         Impresora.CloseFpCtrl()
                     End If
-                    Cn.Execute("INSERT INTO AUDITORIA (PROCESO,ACCION,TIPO,NRO_TRANSACCION,NRO_VENTA,NRO_FACTURA,MONTO,IMPUESTO,TOTAL,FEC_ING,HOR_ING,USUARIO) VALUES ('.:. REPORTE FISCAL','Reporte X','Ok',null,null,null,null,null,null, '" & Today.ToShortDateString & "', '" & TimeOfDay.ToString("HH:mm:ss") & "', '" & Replace(innCod_Usu, "'", "''") & "-" & Replace(innNom_Usu, "'", "''") & "')")
 
                 Catch ex As Exception
                     Impresora.CloseFpCtrl()
@@ -236,9 +240,9 @@ Partial Public Class frmMenu
                         Application.DoEvents()
                         Timer1.Interval = 1000
                         Timer1.Enabled = True
+                        Cn.Execute("INSERT INTO AUDITORIA (PROCESO,ACCION,TIPO,NRO_TRANSACCION,NRO_VENTA,NRO_FACTURA,MONTO,IMPUESTO,TOTAL,FEC_ING,HOR_ING,USUARIO) VALUES ('.:. REPORTE FISCAL','Reporte Z','Ok',null,null,null,null,null,null, '" & Today.ToShortDateString & "', '" & TimeOfDay.ToString("HH:mm:ss") & "', '" & Replace(innCod_Usu, "'", "''") & "-" & Replace(innNom_Usu, "'", "''") & "')")
 
                     End If
-                    Cn.Execute("INSERT INTO AUDITORIA (PROCESO,ACCION,TIPO,NRO_TRANSACCION,NRO_VENTA,NRO_FACTURA,MONTO,IMPUESTO,TOTAL,FEC_ING,HOR_ING,USUARIO) VALUES ('.:. REPORTE FISCAL','Reporte Z','Ok',null,null,null,null,null,null, '" & Today.ToShortDateString & "', '" & TimeOfDay.ToString("HH:mm:ss") & "', '" & Replace(innCod_Usu, "'", "''") & "-" & Replace(innNom_Usu, "'", "''") & "')")
 
                 Catch ex As Exception
                     Impresora.CloseFpCtrl()
@@ -281,11 +285,12 @@ Partial Public Class frmMenu
             Impresora.CloseFpCtrl()
             ProgressBar1.Value += 1
             Application.DoEvents()
-            MsgBox("Reporte generado satisfactoriamente", MsgBoxStyle.Information)
+            If Respuesta Then MsgBox("Reporte generado satisfactoriamente", MsgBoxStyle.Information)
             Frame4.Visible = False
         Catch ex As Exception
             Impresora.CloseFpCtrl()
             Frame4.Visible = False
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
 
@@ -365,6 +370,8 @@ Partial Public Class frmMenu
         Catch ex As Exception
             ' Any failure while reading, parsing or updating lands here. The panel is hidden so
             ' the form does not stay in the busy state.
+            srReader.Close()
+            If System.IO.File.Exists(filename) Then System.IO.File.Delete(filename)
             MsgBox("Se presento un problema al leer el archivo: " & ex.Message, MsgBoxStyle.Critical, "")
             Frame4.Visible = False
         End Try

@@ -69,7 +69,10 @@ Public Class DispositivosTests
 
         Cajas.Respuestas.Enqueue(DialogResult.Yes)
         Clic(menu.rbtReporteZ)
-        Esperar(Function() Cajas.Textos.Contains("Reporte generado satisfactoriamente"))
+        ' The port error shows when the Z is asked for and again when the timer would print it.
+        Esperar(Function() Cajas.Textos.Where(Function(t) t = BRIMETIA.My.Resources.texto.errorPort).Count() = 2)
+        MsgBoxes.Pump(20)
+        Assert.DoesNotContain("Reporte generado satisfactoriamente", Cajas.Textos)
         Assert.Equal(1, CInt(Valor("SELECT COUNT(*) FROM VENHIS WHERE NROZ IS NULL")))
 
         Clic(menu.rbtPrintFiscal)
