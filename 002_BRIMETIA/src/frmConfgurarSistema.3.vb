@@ -11,16 +11,15 @@ Partial Public Class frmConfgurarSistema
         ' The raw percentage is what gets stored. The multiplier in sPVPFactor is derived only in
         ' memory below.
         ConexionesBD.Cn.Execute("Update CONTROL set PVPFactor = '" & xConfigFactor & "' Where Cod_Suc = '" & Replace(innCod_Suc, "'", "''") & "'")
-        ' Each 100-point band adds its band number on top of percent/100. For example, 50 gives
-        ' 1.5, 150 gives 3.5 and 400 gives 8.
+        ' The multiplier is percent/100 + 1. For example, 50 gives 1.5, 150 gives 2.5 and 400 gives 5.
         If xConfigFactor <= 100 Then
             sPVPFactor = Val(xConfigFactor) / 100 + 1
         ElseIf xConfigFactor <= 200 Then
-            sPVPFactor = Val(xConfigFactor) / 100 + 2
+            sPVPFactor = Val(xConfigFactor) / 100 + 1
         ElseIf xConfigFactor <= 300 Then
-            sPVPFactor = Val(xConfigFactor) / 100 + 3
+            sPVPFactor = Val(xConfigFactor) / 100 + 1
         ElseIf xConfigFactor <= 400 Then
-            sPVPFactor = Val(xConfigFactor) / 100 + 4
+            sPVPFactor = Val(xConfigFactor) / 100 + 1
         End If
     End Sub
 
