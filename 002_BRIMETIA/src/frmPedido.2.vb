@@ -29,7 +29,7 @@ Partial Public Class frmPedido
         If xValVisiMe = True Then
             Panel9.Visible = True
         Else
-            If ValidateChildren() = True And (txtCodigo.Text = Nothing Or txtpaciente.Text = Nothing Or cmbAsesor.Text = Nothing) Then
+            If ValidateChildren() = False Or (txtCodigo.Text = Nothing Or txtpaciente.Text = Nothing Or cmbAsesor.Text = Nothing) Then
                 MsgBox("Existen errores de carga, favor verifique los iconos en rojo", MsgBoxStyle.Information)
             Else
                 xValBtGua = True
@@ -66,7 +66,7 @@ Partial Public Class frmPedido
         With Rs
             ' Quotes are doubled so the user code stays inside the SQL literal.
             .Open("Select *From ACCESO Where Usuario = '" & Replace(Globalvariables.innCod_Usu, "'", "''") & "'", Cn, CursorTypeEnum.adOpenUnspecified, LockTypeEnum.adLockUnspecified)
-            If Not .EOF Then
+            If Not .EOF AndAlso Not IsDBNull(Rs.Fields("CAJA").Value) Then
                 xValCaja = Rs.Fields("CAJA").Value
             End If
             .Close()
@@ -87,7 +87,7 @@ Partial Public Class frmPedido
             If xValVisiMe = True Then
                 Panel9.Visible = True
             Else
-                If ValidateChildren() = True And (txtCodigo.Text = Nothing Or txtpaciente.Text = Nothing Or cmbAsesor.Text = Nothing) Then
+                If ValidateChildren() = False Or (txtCodigo.Text = Nothing Or txtpaciente.Text = Nothing Or cmbAsesor.Text = Nothing) Then
                     MsgBox("Existen errores de carga, favor verifique los iconos en rojo", MsgBoxStyle.Information)
                 Else
                     xValBtGua = True
@@ -274,8 +274,13 @@ Partial Public Class frmPedido
         Dim xSqlClientes As String = Nothing
         Dim xSqlORDEN As String = Nothing
 
-        ' Cleared so a natural client never keeps the ID of the previous legal client.
+        ' Cleared so a client never keeps the ID, name, code or advisor of the previous one.
         xRifClien = Nothing
+        xNombrePac = Nothing
+        xApelliPac = Nothing
+        xCodVended = Nothing
+        xCodClient = Nothing
+        txtpaciente.Text = Nothing
         Try
             Dim xDescripcClien As String
             Dim xCodClientAll As String
@@ -331,8 +336,7 @@ Partial Public Class frmPedido
 
                 If Not .EOF Then
 
-                    ' Without an Else, a null name or surname keeps the value from the previous
-                    ' lookup.
+                    ' A null name or surname stays empty, as cleared above.
                     If Not IsDBNull(.Fields("NOMB_CLIE").Value) Then
                         xNombrePac = .Fields("NOMB_CLIE").Value
                     End If
