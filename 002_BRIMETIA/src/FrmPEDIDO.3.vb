@@ -349,6 +349,8 @@ Partial Public Class frmPedido
                 ValidSaldos()
             End If
         Catch ex As Exception
+            If Rx.State <> ObjectStateEnum.adStateClosed Then Rx.Close()
+            If Rs.State <> ObjectStateEnum.adStateClosed Then Rs.Close()
             MessageBox.Show(Err.Description)
         End Try
     End Sub
