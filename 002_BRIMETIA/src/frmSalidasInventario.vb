@@ -1409,9 +1409,8 @@ Public Class frmSalidasInventario
                                 'y sumar o restar si está registrado
                                 '***********************************************************
                                 If xCodSalida = "06" Then
-                                    ' DEPOSITOS rows are matched by product code only; COD_ALMACEN
-                                    ' is written only when the row is first inserted.
-                                    Rs.Open("Select *From DEPOSITOS Where Cod_arti = '" & SqlTexto(xCod) & "'", Cn)
+                                    ' DEPOSITOS rows are matched by product code and the chosen depot.
+                                    Rs.Open("Select *From DEPOSITOS Where Cod_arti = '" & SqlTexto(xCod) & "' AND COD_ALMACEN = '" & SqlTexto(txtCodOpcMot.Text) & "'", Cn)
                                     If Rs.EOF Then
                                         Cn.Execute("Insert into DEPOSITOS (TIPO_PRO,COD_ARTI,COD_ALTER,DES_ARTI,COSTO,CAN_EXIS,FABRI_CASA,COD_ALMACEN,FEC_ING,COD_USU) values ('" & xTypeProd & "', '" & SqlTexto(xCod) & "', '" & SqlTexto(xCodAlter) & "', '" & SqlTexto(xDes_Tras) & "', '" & xPrecio & "', '" & xCanArti & "', '" & SqlTexto(xCasaFabri) & "', '" & SqlTexto(txtCodOpcMot.Text) & "', '" & Today & "', '" & innCod_Usu & "')")
 
@@ -1419,7 +1418,7 @@ Public Class frmSalidasInventario
                                         ' An existing row gets the quantity added, e.g. 5 in
                                         ' DEPOSITOS plus 3 withdrawn gives 8.
                                         xCanArti = xCanArti + Rs.Fields("CAN_EXIS").Value
-                                        Cn.Execute("Update DEPOSITOS SET CAN_EXIS = '" & xCanArti & "', FEC_MOD = '" & Today & "' Where Cod_arti = '" & SqlTexto(xCod) & "'")
+                                        Cn.Execute("Update DEPOSITOS SET CAN_EXIS = '" & xCanArti & "', FEC_MOD = '" & Today & "' Where Cod_arti = '" & SqlTexto(xCod) & "' AND COD_ALMACEN = '" & SqlTexto(txtCodOpcMot.Text) & "'")
                                     End If
                                     With Rs
                                         .Close()
@@ -1600,15 +1599,17 @@ Public Class frmSalidasInventario
 
     ''' <summary>
     ''' These hidden buttons change only from code. Setting Checked back to False raises this event
-    ''' again, so the lookup runs a second time.
+    ''' again, which then returns at once.
     ''' </summary>
     Private Sub RadioButton1_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles RadioButton1.CheckedChanged
+        If RadioButton1.Checked = False Then Exit Sub
         Call BusDeposito()
         RadioButton1.Checked = False
 
     End Sub
 
     Private Sub RadioButton2_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles RadioButton2.CheckedChanged
+        If RadioButton2.Checked = False Then Exit Sub
         Call BusSucursal()
         RadioButton2.Checked = False
 

@@ -68,6 +68,28 @@ Public Class InventarioTests
         Assert.Empty(Cajas.Textos)
     End Sub
 
+    ''' <summary>Salidas to a depot of a product kept in two depots: only the chosen depot's stock grows.</summary>
+    <Fact>
+    Public Sub Salidas_AUnDepositoDeDosSumaSoloAlElegido()
+        NuevaEmpresa()
+        Ejecutar(Producto,
+                 "INSERT INTO NOM_CATE (COD_USO, COD_DEFI, DESCRIPCIO) VALUES ('08', '1', 'DEPOSITO CENTRAL')",
+                 "INSERT INTO DEPOSITOS (TIPO_PRO, COD_ARTI, DES_ARTI, COSTO, CAN_EXIS, COD_ALMACEN) VALUES (1, '0000001', 'LENTE DE SOL', 20, 1, '10')",
+                 "INSERT INTO DEPOSITOS (TIPO_PRO, COD_ARTI, DES_ARTI, COSTO, CAN_EXIS, COD_ALMACEN) VALUES (1, '0000001', 'LENTE DE SOL', 20, 5, '1')")
+        Dim menu = Entrar(Cajas)
+        Cajas.Dialogo = Sub(f) f.BeginInvoke(New Action(AddressOf f.Close))
+        Clic(menu.rbtSalidas)
+        Dim s = BRIMETIA.My.MyProject.Forms.frmSalidasInventario
+        Escribir(s.txtCodOpcMot, "1")
+        Celda(s, s.DataGridView1, 0, 0, "0000001")
+        Celda(s, s.DataGridView1, 0, 3, "2")
+        s.btGuarda.PerformClick()
+        Assert.Empty(Cajas.Textos)
+        Assert.Equal(8.0, CDbl(Valor("SELECT CAN_EXIS FROM PRODUCTO WHERE COD_ARTI = '0000001'")))
+        Assert.Equal(7.0, CDbl(Valor("SELECT CAN_EXIS FROM DEPOSITOS WHERE COD_ALMACEN = '1'")))
+        Assert.Equal(1.0, CDbl(Valor("SELECT CAN_EXIS FROM DEPOSITOS WHERE COD_ALMACEN = '10'")))
+    End Sub
+
     <Fact>
     Public Sub IngresoATienda_PasaDelDepositoALaTiendaYRecuperaLaEntrada()
         NuevaEmpresa()
