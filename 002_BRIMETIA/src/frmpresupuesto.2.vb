@@ -20,6 +20,7 @@ Partial Public Class frmpresupuesto
 
         Dim xColumna As Integer = cell.ColumnIndex
         Dim xFila As Integer = cell.RowIndex
+        Dim xEnTrans As Boolean = False
 
         Try
             If Globalvariables.sTaller = "x" Then
@@ -76,6 +77,9 @@ Partial Public Class frmpresupuesto
                         xDesc = Convert.ToDouble(txtDescuento.Text)
                         xIVA = Convert.ToDouble(txtImpuesto.Text)
 
+                        CN.BeginTrans()
+                        xEnTrans = True
+
                         ' Natural clients store ID plus name and surname; "J" clients store the
                         ' RIF and the company name.
                         If xTpoClie = "N" Then
@@ -125,7 +129,7 @@ Partial Public Class frmpresupuesto
                             ' computed but not stored.
                             If xCodi <> Nothing Then
 
-                                CN.Execute("INSERT INTO SUPRE_1 (COD_SUC,NRO_PRE,COD_ARTI,CAN_ARTI,PRE_ARTI,P_IMPUESTO,B_IMPUESTO,TIPO_DESC,B_DESC,P_DESC,PVP_BRUTO,PVP_NETO,TIPO_SUC,TOTAL_NETO,TIPO_PRO,DES_ARTI,TIPO_DIVI,TASA_CAMB) VALUES ('TAM', '" & xUlt_Presu & "', '" & EscaparSql(xCodi) & "', '" & xTotal & "', '" & xPdesc & "', '" & xPIVA & "', '" & xIvaArti & "', '" & 0 & "', '" & xDesc & "', '" & xMonto & "', '" & xBases & "', '" & xNeto & "', NULL, NULL, '" & xTota & "', '" & EscaparSql(xDesc_cat) & "', '" & EscaparSql(xCodDivisa) & "', '" & xTasaVigen & "')")
+                                CN.Execute("INSERT INTO SUPRE_1 (COD_SUC,NRO_PRE,COD_ARTI,CAN_ARTI,PRE_ARTI,P_IMPUESTO,B_IMPUESTO,TIPO_DESC,B_DESC,P_DESC,PVP_BRUTO,PVP_NETO,TIPO_SUC,TOTAL_NETO,TIPO_PRO,DES_ARTI,TIPO_DIVI,TASA_CAMB) VALUES ('" & EscaparSql(innCod_Suc) & "', '" & xUlt_Presu & "', '" & EscaparSql(xCodi) & "', '" & xTotal & "', '" & xPdesc & "', '" & xPIVA & "', '" & xIvaArti & "', '" & 0 & "', '" & xDesc & "', '" & xMonto & "', '" & xBases & "', '" & xNeto & "', NULL, NULL, '" & xTota & "', '" & EscaparSql(xDesc_cat) & "', '" & EscaparSql(xCodDivisa) & "', '" & xTasaVigen & "')")
                             End If
 
                         Next
@@ -133,6 +137,9 @@ Partial Public Class frmpresupuesto
                         ' The stored counter is advanced only after the header, audit and lines
                         ' are written, so the next Limpiar shows the number after this one.
                         CN.Execute("UPDATE CONTROL SET ULT_PRESU = '" & xUlt_Presu & "' WHERE COD_SUC = '" & EscaparSql(innCod_Suc) & "'")
+
+                        CN.CommitTrans()
+                        xEnTrans = False
 
                         ' Clearing the flag keeps ValidUltPresu from running again on later
                         ' attempts until Limpiar sets it back.
@@ -151,6 +158,8 @@ Partial Public Class frmpresupuesto
             End With
 
         Catch ex As Exception
+            If xEnTrans Then CN.RollbackTrans()
+            If RS.State <> 0 Then RS.Close()
             MessageBox.Show(Err.Description)
         End Try
 
