@@ -106,6 +106,53 @@ Public Class ReportesTests
     End Sub
 
     <Fact>
+    Public Sub LibroDeVentas_LlevaLaNotaDeCreditoEnNegativo()
+        NuevaEmpresa()
+        Ejecutar("INSERT INTO VENHIS (COD_SUC, NRO_DOC, NRO_FAC, TRANSAC, FEC_FAC, COD_ARTI, DES_ARTI, CAN_ARTI, PVP_BRUTO, B_DESC, P_IMPUESTO, B_IMPUESTO, PVP_NETO, CEDULA, NOM_CLIE, CONTROL) " &
+                 "VALUES ('001', 3, 15, 251, '" & Today.ToString("yyyyMMdd") & "', 'P0001', 'LENTE', 1, 100, 0, 16, 100, 116, 'V-1234567', 'PEDRO PEREZ', 16)")
+        Dim menu = Entrar(Cajas)
+        Dim libro As DataTable = Nothing
+        Imprimir(Of BRIMETIA.frmLibroVEN)(menu, menu.rbtLibroVEN,
+            Sub(f) f.btImprimir.PerformClick(),
+            Sub(rp) libro = CType(rp, BRIMETIA.rpLibroVEN).dsLibros.LibrVen.Copy())
+        Assert.Equal(-116.0, CDbl(libro.Rows.Cast(Of DataRow)().Single()("Net_Arti")))
+    End Sub
+
+    <Fact>
+    Public Sub VentasYOrdenes_ListaLaFacturaDirectaSinNotaDeCredito()
+        NuevaEmpresa()
+        Dim menu = Entrar(Cajas)
+        Ejecutar("INSERT INTO SUFAC (COD_SUC, NRO_FAC, FEC_FAC, CEDULA, NOM_CLIE, MON_VEN, COD_EMP) VALUES ('001', 15, '" & Today.ToString("yyyyMMdd") & "', 'V-1234567', 'PEDRO PEREZ', 100, '00001')")
+        Dim ventas As DataTable = Nothing
+        Imprimir(Of BRIMETIA.frmListadoAnaVtaOrd)(menu, menu.rbtFacOrd,
+            Sub(f) f.btImprimir.PerformClick(),
+            Sub(rp) ventas = CType(rp, BRIMETIA.rpListadoVtayOrdenes).dsListadoVentas.VENTAPRO.Copy())
+        Dim fila = ventas.Rows.Cast(Of DataRow)().Single()
+        Assert.Equal("VP", fila("Cod_Usu"))
+        Assert.Equal("VENTAS DIRECTAS", fila("Grupo"))
+    End Sub
+
+    <Fact>
+    Public Sub ListadoDeSalidas_SigueTrasUnaSalidaSinMotivo()
+        NuevaEmpresa()
+        Dim hoy = "'" & Today.ToString("yyyyMMdd") & "'"
+        Ejecutar("INSERT INTO SALIDA (COD_SUC, NRO_DOC, MOTIVO, FEC_DOC, NOM_CLIE) VALUES ('001', 1, 2, " & hoy & ", 'PEDRO PEREZ')",
+                 "INSERT INTO SALIDA (COD_SUC, NRO_DOC, MOTIVO, FEC_DOC, NOM_CLIE) VALUES ('001', 2, NULL, " & hoy & ", 'PEDRO PEREZ')",
+                 "INSERT INTO SALIDA_1 (COD_SUC, NRO_DOC, COD_ARTI, CANTIDAD, PVP_ARTI) VALUES ('001', 1, 'P0001', 1, 100)",
+                 "INSERT INTO SALIDA_1 (COD_SUC, NRO_DOC, COD_ARTI, CANTIDAD, PVP_ARTI) VALUES ('001', 2, 'P0001', 3, 100)")
+        Dim menu = Entrar(Cajas)
+        Dim salidas As DataTable = Nothing
+        Imprimir(Of BRIMETIA.frmListadoAjusteSalida)(menu, menu.rbtRepSalidas,
+            Sub(f)
+                f.ComboBox1.SelectedIndex = 1
+                f.ComboBox2.SelectedIndex = 1
+                f.btImprimir.PerformClick()
+            End Sub,
+            Sub(rp) salidas = CType(rp, BRIMETIA.rpListadoSalidas).dsListadoAjusteSalida.AJUSTEM.Copy())
+        Assert.Equal({"1", "2"}, salidas.Rows.Cast(Of DataRow)().Select(Function(r) CStr(r("NRO_PEDI"))).ToArray())
+    End Sub
+
+    <Fact>
     Public Sub LibroDeCompras_DelMesLlevaLaFacturaDelProveedorAlLibro()
         NuevaEmpresa()
         Dim menu = Entrar(Cajas)
@@ -318,6 +365,52 @@ Public Class ReportesTests
         Assert.Equal("", rif)
     End Sub
 
+    ''' <summary>Listado de Productos: a code range ordered by description lists the products of the range, with a product type and without.</summary>
+    <Fact>
+    Public Sub ListadoDeProductos_RangoOrdenadoPorDescripcionListaElRango()
+        NuevaEmpresa()
+        Ejecutar("INSERT INTO PRODUCTO (COD_ARTI, TIPO_PRO, DES_ARTI, PVP_ARTI, IMPUESTO, VTAS_GRAV, INVENTARIO, CAN_EXIS, CAN_RESE, STATUS) VALUES ('0000001', 1, 'LENTE DE SOL', 100, 16, 'S', 'I', 10, 0, 'A')")
+        Dim menu = Entrar(Cajas)
+        Dim filas As New List(Of Integer)
+        Imprimir(Of BRIMETIA.frmListaArticulo)(menu, menu.rbtRepArticulo,
+            Sub(f)
+                f.Option2.Checked = True
+                f.cmbGrupo.SelectedItem = "Con rango"
+                f.Text1.Text = "0000001"
+                f.Text2.Text = "0000009"
+                f.btImprimir.PerformClick()
+                MsgBoxes.Pump()
+                f.Combo1.SelectedIndex = 0
+                f.btImprimir.PerformClick()
+            End Sub,
+            Sub(rp) filas.Add(CType(rp, BRIMETIA.rpListadoArticulo).dsListadoArticulo.Articulo.Rows.Count))
+        Assert.Empty(Cajas.Textos)
+        Assert.Equal({1, 1}, filas)
+    End Sub
+
+    ''' <summary>Listado de Productos: back from the description search to a code range, the stock condition can be chosen again and the range reads as such; the valued view keeps the grouping hidden.</summary>
+    <Fact>
+    Public Sub ListadoDeProductos_TrasLaBusquedaPorDescripcionVuelveAlRangoDeCodigos()
+        NuevaEmpresa()
+        Dim menu = Entrar(Cajas)
+        Dim condicion = False, hasta As String = Nothing, grupo = True
+        Imprimir(Of BRIMETIA.frmListaArticulo)(menu, menu.rbtRepArticulo,
+            Sub(f)
+                f.cmbGrupo.SelectedItem = "Descripción"
+                f.cmbGrupo.SelectedItem = "Con rango"
+                condicion = f.Combo2.Enabled
+                hasta = f.Label13.Text
+                f.cmbPresenta.SelectedItem = "Valorizado"
+                f.Combo2.SelectedItem = "Mayor a Cero   (>0)"
+                grupo = f.cmbGrupo.Visible
+            End Sub,
+            Sub(rp)
+            End Sub)
+        Assert.True(condicion)
+        Assert.Equal("Producto hasta", hasta)
+        Assert.False(grupo)
+    End Sub
+
     ''' <summary>A plain JPEG file of the given size, as a user's logo.</summary>
     Private Shared Function Jpg(ancho As Integer, alto As Integer) As String
         Dim archivo = IO.Path.Combine(IO.Path.GetTempPath(), "logo-" & Guid.NewGuid().ToString("N") & ".jpg")
@@ -328,4 +421,17 @@ Public Class ReportesTests
         Return archivo
     End Function
 
+    ''' <summary>Ingreso en caja (resumido): a cash payment after a card payment carries none of the card's commission.</summary>
+    <Fact>
+    Public Sub IngresoCaja_ElEfectivoNoLlevaLaComisionDeLaTarjeta()
+        NuevaEmpresa()
+        Dim menu = Entrar(Cajas)
+        Ejecutar("INSERT INTO SUTAR (NOM_TARJ, POR_RETENC, POR_IMPUES) VALUES ('VISA', 3, 16)",
+                 "INSERT INTO PAGOS (TIPO_VENTA, NRO_DOCU, MON_PAGO, FEC_PAGO, COD_PAGO, LITERAL) VALUES ('1', 1, 1000, '" & Today & "', '3', 'VISA')",
+                 "INSERT INTO PAGOS (TIPO_VENTA, NRO_DOCU, MON_PAGO, FEC_PAGO, COD_PAGO, LITERAL) VALUES ('1', 2, 500, '" & Today & "', '1', 'Efectivo')")
+        Clic(menu.rbtIngreso)
+        BRIMETIA.My.MyProject.Forms.frmIngresoCajaResumen.btImprimir.PerformClick()
+        Assert.Equal(30.0, CDbl(Valor("SELECT BS_COMI FROM PAGTE1 WHERE COD_PAGO = '3'")))
+        Assert.Equal(0.0, CDbl(Valor("SELECT BS_COMI FROM PAGTE1 WHERE COD_PAGO = '1'")))
+    End Sub
 End Class
