@@ -131,21 +131,24 @@ Partial Public Class frmListaArticulo
     Private Sub Combo2_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Combo2.SelectedIndexChanged
         ' The controls are shown first, following the range and presentation modes, so that moving
         ' away from the consolidated option restores the controls it hid.
+        Dim xPrecioCosto As Boolean = (cmbPresenta.Text = "Precio" OrElse cmbPresenta.Text = "Costo")
+        Dim xRango As Boolean = xPrecioCosto AndAlso (cmbGrupo.Text = "Con rango" OrElse cmbGrupo.Text = "Descripción")
+        Dim xDesde As Boolean = xRango OrElse (xPrecioCosto AndAlso cmbGrupo.Text = "Ubicación")
         Label2.Visible = True
         Label5.Visible = True
         Label6.Visible = True
         Label8.Visible = True
         Label9.Visible = True
-        Label10.Visible = (cmbPresenta.Text = "Precio" OrElse cmbPresenta.Text = "Costo")
-        Label11.Visible = (cmbGrupo.Text = "Con rango" OrElse cmbGrupo.Text = "Ubicación" OrElse cmbGrupo.Text = "Descripción") AndAlso (cmbPresenta.Text = "Precio" OrElse cmbPresenta.Text = "Costo")
+        Label10.Visible = xPrecioCosto
+        Label11.Visible = xDesde
         Label2.Visible = True
         Label3.Visible = True
 
         Label14.Visible = (cmbPresenta.Text = "Valorizado")
         Label15.Visible = (cmbPresenta.Text = "Valorizado")
 
-        Text1.Visible = (cmbGrupo.Text = "Con rango" OrElse cmbGrupo.Text = "Ubicación" OrElse cmbGrupo.Text = "Descripción") AndAlso (cmbPresenta.Text = "Precio" OrElse cmbPresenta.Text = "Costo")
-        Text2.Visible = (cmbGrupo.Text = "Con rango" OrElse cmbGrupo.Text = "Descripción") AndAlso (cmbPresenta.Text = "Precio" OrElse cmbPresenta.Text = "Costo")
+        Text1.Visible = xDesde
+        Text2.Visible = xRango
         Combo10.Visible = True
         cmbPresenta.Visible = True
         Combo1.Visible = True
@@ -153,7 +156,7 @@ Partial Public Class frmListaArticulo
 
         Combo5.Visible = (cmbPresenta.Text = "Valorizado")
         Combo4.Visible = (cmbPresenta.Text = "Valorizado")
-        cmbGrupo.Visible = (cmbPresenta.Text = "Precio" OrElse cmbPresenta.Text = "Costo")
+        cmbGrupo.Visible = xPrecioCosto
 
         ' Ord_2 codes the stock condition 1 to 7. Option 7 is the consolidated summary and hides
         ' every other filter, because that report ignores them.

@@ -254,7 +254,6 @@ Partial Public Class frmPedidoTaller
         Dim xSubTot As Double
         Dim xDesc As Double
         Dim Montot As Double
-        Dim xNomOptome As String = Nothing
         Try
             ' The typed password is passed through ENCRIPTAR, and the Clave table is searched for
             ' the resulting Encripta1 value.
@@ -353,13 +352,6 @@ Partial Public Class frmPedidoTaller
                             xCodMedico = .Fields("COD_EMP").Value
                         Else
                             xCodMedico = Nothing
-                        End If
-                        If Not IsDBNull(.Fields("NOMBRE").Value) Then
-                            ' The name read for the optometrist goes into its own local value,
-                            ' apart from the advisor name.
-                            xNomOptome = .Fields("NOMBRE").Value
-                        Else
-                            xNomOptome = Nothing
                         End If
                     End If
                     .Close()
