@@ -559,10 +559,10 @@ Public Class frmItemFacCred
                 ' catalogue price is taken as tax-inclusive at the rate in column 8. Example: at
                 ' 16%, 116.00 / 1.16 = 100.00.
                 If Globalvariables.sPVPMonImp = "x" And xValueExFi = "S" And Not xCelPrecio_bd = CDbl(nPvpArti) Then
-                    Dim Impuesto16 As Double
+                    Dim FactorImpuesto As Double
 
-                    Impuesto16 = 1 + Convert.ToDouble(DataGridView1.Rows(nRowIndex).Cells(8).Value) / 100
-                    nPvpArti = CStr(CDbl(nPvpArti) / Impuesto16)
+                    FactorImpuesto = 1 + Convert.ToDouble(DataGridView1.Rows(nRowIndex).Cells(8).Value) / 100
+                    nPvpArti = CStr(CDbl(nPvpArti) / FactorImpuesto)
 
                     nPvpArti = Math.Round(Convert.ToDouble(nPvpArti), 2)
 
