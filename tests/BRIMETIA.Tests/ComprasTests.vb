@@ -3,7 +3,7 @@ Imports Xunit
 Imports BRIMETIA
 
 ''' <summary>
-''' Compras (issues 19 and 20): a goods receipt in local currency, saved and recalled, a new product typed
+''' Compras: a goods receipt in local currency, saved and recalled, a new product typed
 ''' in its grid, the receipt in dollars, the supplier form, and the services receipt with foreign-currency
 ''' prices, saved and recalled.
 ''' </summary>

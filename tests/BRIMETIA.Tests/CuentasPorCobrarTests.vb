@@ -2,7 +2,7 @@ Imports Xunit
 Imports BRIMETIA
 
 ''' <summary>
-''' Cuentas por Cobrar under Mono (issue 19): Estado de Cuenta switches lists and Dev. Pedidos reverses an
+''' Cuentas por Cobrar under Mono: Estado de Cuenta switches lists and Dev. Pedidos reverses an
 ''' order, on an order saved in Facturar pedidos (one LENTE DE SOL at 100 + IVA 16, nothing paid, one unit
 ''' reserved).
 ''' </summary>
@@ -21,7 +21,7 @@ Public Class CuentasPorCobrarTests
 
     ''' <summary>
     ''' Estado de Cuenta opens on the pending payments and switches to the orders pending invoice, with their columns;
-    ''' under Mono (issue 25) one click takes an order for Dezglose de pagos and Esc closes the form.
+    ''' under Mono one click takes an order for Dezglose de pagos and Esc closes the form.
     ''' </summary>
     <Fact>
     Public Sub EstadoDeCuenta_CambiaALasOrdenesPendientesPorFacturar()

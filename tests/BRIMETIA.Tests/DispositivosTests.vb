@@ -127,7 +127,7 @@ Public Class DispositivosTests
 
         Clic(menu.rbtEtiqueta)
         Dim etiquetas = BRIMETIA.My.MyProject.Forms.frmEtiquetar
-        ' Under Mono (issue 25): Refrescar, then a code with no product and another, lists that one.
+        ' Under Mono: Refrescar, then a code with no product and another, lists that one.
         etiquetas.btRefresh.PerformClick()
         etiquetas.txtCodArti.Text = "999"
         etiquetas.txtCodArti.Text = "1"

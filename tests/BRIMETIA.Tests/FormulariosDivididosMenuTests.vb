@@ -2,7 +2,7 @@ Imports Xunit
 Imports BRIMETIA
 
 ''' <summary>
-''' The split forms (issue 11) open from their ribbon items: as MDI tabs, or modally for Orden de Pago and
+''' The split forms open from their ribbon items: as MDI tabs, or modally for Orden de Pago and
 ''' Listado de Productos. Also the budget's salesperson choice.
 ''' </summary>
 Public Class FormulariosDivididosMenuTests

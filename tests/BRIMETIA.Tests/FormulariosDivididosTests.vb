@@ -3,7 +3,7 @@ Imports Xunit
 Imports BRIMETIA
 
 ''' <summary>
-''' The jobs of the split forms (issue 11): the pre-load of a goods receipt, the workshop order sent to
+''' The jobs of the split forms: the pre-load of a goods receipt, the workshop order sent to
 ''' payment, the budget in another currency, the customer form's keys and a new customer added from an order.
 ''' </summary>
 Public Class FormulariosDivididosTests

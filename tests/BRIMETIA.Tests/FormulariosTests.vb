@@ -3,7 +3,7 @@ Imports Xunit
 Imports BRIMETIA
 
 ''' <summary>
-''' The forms of issues 13 and 14: exchange rate, refund, cheque layout, bank reconciliation,
+''' Assorted forms: exchange rate, refund, cheque layout, bank reconciliation,
 ''' cheque and transfer listings, card and supplier-invoice lookups, inventory book, commission
 ''' and write-off listings, quotation lookup, Excel import, the licence form and the attendance
 ''' register, each opened from the ribbon the way a user does.

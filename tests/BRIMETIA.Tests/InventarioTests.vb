@@ -3,7 +3,7 @@ Imports Xunit
 Imports BRIMETIA
 
 ''' <summary>
-''' Inventario (issues 19 and 20): adjustments, exits (Salidas, of a product made in Productos) and
+''' Inventario: adjustments, exits (Salidas, of a product made in Productos) and
 ''' entries from the depot (Almacén > Ingreso a Tienda) saved and recalled by number, selling prices
 ''' changed by Cambio Global, the product lookup's filter and the month close's INVHIS rows, each from its ribbon item as a user works them.
 ''' </summary>

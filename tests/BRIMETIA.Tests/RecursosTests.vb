@@ -1,7 +1,7 @@
 Imports System.Reflection
 Imports Xunit
 
-''' <summary>Issue 12: every form opens with its resources; the quotation, supplier-invoice and price forms do their jobs.</summary>
+''' <summary>Every form opens with its resources; the quotation, supplier-invoice and price forms do their jobs.</summary>
 Public Class RecursosTests
     Inherits PruebaPrograma
 

@@ -47,7 +47,7 @@ Public Class RegistroTests
 End Class
 
 ''' <summary>
-''' Issue 22: the jobs of 002 that read a table, a column or a row that the setup makes, on a fresh install
+''' The jobs of 002 that read a table, a column or a row that the setup makes, on a fresh install
 ''' (001 run as a user would, then 002 from its start).
 ''' </summary>
 Public Class InstalacionNuevaTests
@@ -56,7 +56,7 @@ Public Class InstalacionNuevaTests
     Private Const Lente = "INSERT INTO PRODUCTO (COD_ARTI, TIPO_PRO, DES_ARTI, PVP_ARTI, IMPUESTO, VTAS_GRAV, INVENTARIO, CAN_EXIS, CAN_VTAS, STA_INV, COST_PROM, FABRI_CASA, COD_PROV) VALUES ('0000001', 1, 'LENTE DE SOL', 100, 16, 'S', 'I', 10, 1, 'A', 40, '01', '00001')"
     Private Const Cliente = "INSERT INTO DATOCLIE (CODIGO, CED_CLIE, NOMB_CLIE, APEL_CLIE, TIPO_CLIE, COD_EMP, TIPO_PRECIO, NOMB_RESP, CED_RESP, DIAS_CREDITO) VALUES ('000000001', 'J123456789', 'OPTICA', 'CENTRO', 'J', '00002', 0, 'ANA PEREZ', 'V12345678', 30)"
 
-    ''' <summary>Issue 29: an order with a taxable and an exempt line paid in cash; the cash audit row keeps the tax alone.</summary>
+    ''' <summary>An order with a taxable and an exempt line paid in cash; the cash audit row keeps the tax alone.</summary>
     <Fact>
     Public Sub Caja_AuditoriaDelIngresoGuardaSoloElImpuesto()
         NuevaEmpresa()
@@ -73,7 +73,7 @@ Public Class InstalacionNuevaTests
         Assert.Equal(16.0, CDbl(Valor("SELECT IMPUESTO FROM AUDITORIA WHERE TIPO = 'Ingreso en Caja'")))
     End Sub
 
-    ''' <summary>Issue 29: after a part paid in foreign currency, the cheque panel takes the cheque number.</summary>
+    ''' <summary>After a part paid in foreign currency, the cheque panel takes the cheque number.</summary>
     <Fact>
     Public Sub Caja_TrasLaDivisaElChequeTomaSuNumero()
         NuevaEmpresa()
@@ -178,7 +178,7 @@ Public Class InstalacionNuevaTests
         Assert.Equal("RAYBAN", Valor("SELECT MARCA FROM D317668553 WHERE NRO_ORDEN = 1 AND COD_ARTI = '0000001'"))
         Assert.Equal(1, facturas)
         Assert.Equal(116.0, CDbl(Valor("SELECT PVP_NETO FROM VENHIS WHERE NRO_DOC = 1")))
-        ' Issue 26.7: one history row per line, one payment and one audit row per sale.
+        ' One history row per line, one payment and one audit row per sale.
         Assert.Equal(2, CInt(Valor("SELECT COUNT(*) FROM VENHIS WHERE NRO_DOC = 1")))
         Assert.Equal(232.0, CDbl(Valor("SELECT SUM(MON_PAGO) FROM PAGOS WHERE NRO_DOCU = 1 AND COD_PAGO = '5'")))
         Assert.Equal(1, CInt(Valor("SELECT COUNT(*) FROM AUDITORIA WHERE TIPO = 'Factura a Crédito'")))
@@ -283,7 +283,7 @@ Public Class InstalacionNuevaTests
         Esperar(Function() cerrado)
     End Sub
 
-    ''' <summary>Issue 29: 1.5 units invoiced on the HKA80 printer reach it as 1.500, not rounded to 2.</summary>
+    ''' <summary>1.5 units invoiced on the HKA80 printer reach it as 1.500, not rounded to 2.</summary>
     <Fact>
     Public Sub FacturarFiscal_LaCantidadFraccionariaLlegaALaImpresora()
         NuevaEmpresa()
@@ -300,7 +300,7 @@ Public Class InstalacionNuevaTests
         Assert.Contains("!0000010000" & "00001500" & "0000001 LENTE DE SOL", Bitacora("Tfhka.log").Substring(log))
     End Sub
 
-    ''' <summary>Issue 29: with the fiscal printer's port not set, Facturar says so and the invoice counter stays as it was.</summary>
+    ''' <summary>With the fiscal printer's port not set, Facturar says so and the invoice counter stays as it was.</summary>
     <Fact>
     Public Sub FacturarFiscal_SinPuertoNoAvanzaElContadorDeFacturas()
         NuevaEmpresa()
@@ -316,7 +316,7 @@ Public Class InstalacionNuevaTests
         Assert.Equal(antes, Valor("SELECT ULT_FACT FROM CONTROL"))
     End Sub
 
-    ''' <summary>Issue 29: a credit note for 1.5 units of an HKA80 invoice (customer with an address) reaches the printer as 1.500, not rounded to 2.</summary>
+    ''' <summary>A credit note for 1.5 units of an HKA80 invoice (customer with an address) reaches the printer as 1.500, not rounded to 2.</summary>
     <Fact>
     Public Sub NotaDeCreditoFiscal_LaCantidadFraccionariaLlegaALaImpresora()
         NuevaEmpresa()

@@ -4,9 +4,9 @@ Imports Xunit
 Imports BRIMETIA
 
 ''' <summary>
-''' Ventas → Facturar pedidos (issue 10): an order entered in frmPedido goes to Form1 (F9), where it
-''' is paid and invoiced on the fiscal printer (issue 7: the invoice number comes from the printer).
-''' Under Mono (issue 19): a saved order reopens for an instalment, NC Factura and NC Abonos list the
+''' Ventas → Facturar pedidos: an order entered in frmPedido goes to Form1 (F9), where it
+''' is paid and invoiced on the fiscal printer (the invoice number comes from the printer).
+''' Under Mono: a saved order reopens for an instalment, NC Factura and NC Abonos list the
 ''' document's lines, and the product search opens from Presupuesto and the customer's credit items.
 ''' </summary>
 Public Class VentasTests
@@ -235,7 +235,7 @@ Public Class VentasTests
 
     ''' <summary>
     ''' With the workshop mode switched on in Configuración, its order form saves and prints an order (F10), the
-    ''' customer typed again reopens it (issue 26.6) and F2 clears it (issue 25.3).
+    ''' customer typed again reopens it and F2 clears it.
     ''' </summary>
     <Fact>
     Public Sub FacturarPedidoTaller_PedidoGuardadoSeReabre()
