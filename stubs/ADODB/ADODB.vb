@@ -77,7 +77,7 @@ Namespace ADODB
         ''' <summary>0 = adStateClosed, 1 = adStateOpen.</summary>
         Public ReadOnly Property State As Integer
             Get
-                Return If(_session IsNot Nothing AndAlso _session.IsOpen, 1, 0)
+                Return If(_session IsNot Nothing AndAlso _session.IsOpen, ObjectStateEnum.adStateOpen, ObjectStateEnum.adStateClosed)
             End Get
         End Property
 
@@ -91,7 +91,7 @@ Namespace ADODB
         End Property
 
         Public Sub Open()
-            If State = 1 Then Throw AdoError.AlreadyOpen()
+            If State = ObjectStateEnum.adStateOpen Then Throw AdoError.AlreadyOpen()
             Try
                 _session = SqlEngine.Connect(ConnectionString)
             Catch ex As SqlServerError
@@ -100,7 +100,7 @@ Namespace ADODB
         End Sub
 
         Public Sub Close()
-            If State = 0 Then Throw AdoError.Closed()
+            If State = ObjectStateEnum.adStateClosed Then Throw AdoError.Closed()
             _session.Dispose()
             _session = Nothing
         End Sub
@@ -114,7 +114,7 @@ Namespace ADODB
         End Function
 
         Public Sub BeginTrans()
-            If State = 0 Then Throw AdoError.NoConnection()
+            If State = ObjectStateEnum.adStateClosed Then Throw AdoError.NoConnection()
             _session.BeginTransaction()
         End Sub
 
@@ -127,7 +127,7 @@ Namespace ADODB
         End Sub
 
         Private Sub EndTrans(commit As Boolean)
-            If State = 0 Then Throw AdoError.NoConnection()
+            If State = ObjectStateEnum.adStateClosed Then Throw AdoError.NoConnection()
             Try
                 _session.EndTransaction(commit)
             Catch ex As SqlServerError
@@ -136,7 +136,7 @@ Namespace ADODB
         End Sub
 
         Friend Function Run(sql As String, values As IList(Of Object)) As SqlResult
-            If State = 0 Then Throw AdoError.NoConnection()
+            If State = ObjectStateEnum.adStateClosed Then Throw AdoError.NoConnection()
             Try
                 Return _session.Run(sql, values)
             Catch ex As SqlServerError
@@ -452,7 +452,7 @@ Namespace ADODB
 
         Public ReadOnly Property State As Integer
             Get
-                Return If(_open, 1, 0)
+                Return If(_open, ObjectStateEnum.adStateOpen, ObjectStateEnum.adStateClosed)
             End Get
         End Property
 
@@ -501,7 +501,7 @@ Namespace ADODB
                 If cn Is Nothing Then Throw AdoError.NoConnection()
                 _connection = cn
             End If
-            If _connection Is Nothing OrElse _connection.State = 0 Then Throw AdoError.NoConnection()
+            If _connection Is Nothing OrElse _connection.State = ObjectStateEnum.adStateClosed Then Throw AdoError.NoConnection()
             Load(_connection.Run(sql, values), _connection)
         End Sub
 
@@ -602,7 +602,7 @@ Namespace ADODB
         End Function
 
         Public Function Execute(Optional ByRef RecordsAffected As Object = Nothing, Optional Parameters As Object = Nothing, Optional Options As Integer = -1) As Recordset
-            If ActiveConnection Is Nothing OrElse ActiveConnection.State = 0 Then Throw AdoError.NoConnection()
+            If ActiveConnection Is Nothing OrElse ActiveConnection.State = ObjectStateEnum.adStateClosed Then Throw AdoError.NoConnection()
             Dim result = ActiveConnection.Run(CommandText, ParameterValues())
             RecordsAffected = result.RecordsAffected
             Dim rs As New Recordset()
