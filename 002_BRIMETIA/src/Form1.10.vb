@@ -111,8 +111,8 @@ Partial Public Class Form1
             Rep_Docum()
         Catch ex As Exception
             If xTrans Then Cn.RollbackTrans()
-            If Rs.State = 1 Then Rs.Close()
-            If Rx.State = 1 Then Rx.Close()
+            If Rs.State = ADODB.ObjectStateEnum.adStateOpen Then Rs.Close()
+            If Rx.State = ADODB.ObjectStateEnum.adStateOpen Then Rx.Close()
             MessageBox.Show(Err.Description)
         End Try
     End Sub

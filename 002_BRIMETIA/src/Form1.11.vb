@@ -305,7 +305,7 @@ Partial Public Class Form1
         Catch ex As Exception
             ' Nothing here runs in a transaction, so rows inserted before an error stay in the
             ' database.
-            If ConexionesBD.Rs.State = 1 Then ConexionesBD.Rs.Close()
+            If ConexionesBD.Rs.State = ADODB.ObjectStateEnum.adStateOpen Then ConexionesBD.Rs.Close()
             MessageBox.Show(Err.Description)
         End Try
     End Sub

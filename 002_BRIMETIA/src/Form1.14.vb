@@ -371,8 +371,8 @@ Partial Public Class Form1
             ' Errors are shown and not rethrown, so the form keeps whatever was filled in before
             ' the failure.
             MessageBox.Show(Err.Description)
-            If Rs.State <> 0 Then Rs.Close()
-            If Rc.State <> 0 Then Rc.Close()
+            If Rs.State <> ADODB.ObjectStateEnum.adStateClosed Then Rs.Close()
+            If Rc.State <> ADODB.ObjectStateEnum.adStateClosed Then Rc.Close()
         End Try
 
     End Sub

@@ -262,9 +262,9 @@ Partial Public Class Form1
             FTe.Dispose()
         Catch ex As Exception
             MessageBox.Show(Err.Description)
-            If Rs.State = 1 Then Rs.Close()
-            If Rx.State = 1 Then Rx.Close()
-            If Rc.State = 1 Then Rc.Close()
+            If Rs.State = ADODB.ObjectStateEnum.adStateOpen Then Rs.Close()
+            If Rx.State = ADODB.ObjectStateEnum.adStateOpen Then Rx.Close()
+            If Rc.State = ADODB.ObjectStateEnum.adStateOpen Then Rc.Close()
         End Try
     End Sub
     ''' <summary>

@@ -177,7 +177,7 @@ Public Class frmActDepositosINV
 
         Catch ex As Exception
             MessageBox.Show(Err.Description)
-            If Rs.State <> 0 Then Rs.Close()
+            If Rs.State <> ADODB.ObjectStateEnum.adStateClosed Then Rs.Close()
         End Try
 
     End Sub

@@ -141,7 +141,7 @@ Public Class frmActSeguro
             End If
         Catch ex As Exception
             MessageBox.Show(Err.Description)
-            If ConexionesBD.Rs.State <> 0 Then ConexionesBD.Rs.Close()
+            If ConexionesBD.Rs.State <> ADODB.ObjectStateEnum.adStateClosed Then ConexionesBD.Rs.Close()
         End Try
 
 

@@ -126,7 +126,7 @@ Public Class frmActbancos
             End If
         Catch ex As Exception
             MessageBox.Show(Err.Description)
-            If Rs.State <> 0 Then Rs.Close()
+            If Rs.State <> ADODB.ObjectStateEnum.adStateClosed Then Rs.Close()
         End Try
 
     End Sub

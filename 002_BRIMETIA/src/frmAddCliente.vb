@@ -613,7 +613,7 @@ habilita:
                 End If
             End If
         Catch ex As Exception
-            If Rs.State = 1 Then
+            If Rs.State = ADODB.ObjectStateEnum.adStateOpen Then
                 Rs.Close()
             End If
             MessageBox.Show(Err.Description)

@@ -306,8 +306,8 @@ Public Class frmAnalDeclaraIVA
             ' Any error ends both loops. Rows already inserted and the partial totals stay, but
             ' btAceptar_Click does not open the report.
             MessageBox.Show(Err.Description)
-            If Rs.State <> 0 Then Rs.Close()
-            If Rc.State <> 0 Then Rc.Close()
+            If Rs.State <> ADODB.ObjectStateEnum.adStateClosed Then Rs.Close()
+            If Rc.State <> ADODB.ObjectStateEnum.adStateClosed Then Rc.Close()
             xErrorReg = True
 
         End Try

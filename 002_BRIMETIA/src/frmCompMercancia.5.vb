@@ -63,8 +63,8 @@ Partial Public Class frmCompMercancia
                 End If
             End If
         Catch Err As Exception
-            If Rx.State <> 0 Then Rx.Close()
-            If Rs.State <> 0 Then Rs.Close()
+            If Rx.State <> ADODB.ObjectStateEnum.adStateClosed Then Rx.Close()
+            If Rs.State <> ADODB.ObjectStateEnum.adStateClosed Then Rs.Close()
             If EnTrans Then Cn.RollbackTrans()
             MessageBox.Show(Microsoft.VisualBasic.Err.Description)
         End Try
@@ -271,7 +271,7 @@ Partial Public Class frmCompMercancia
 
             End If
         Catch Err As Exception
-            If Rs.State <> 0 Then Rs.Close()
+            If Rs.State <> ADODB.ObjectStateEnum.adStateClosed Then Rs.Close()
             MessageBox.Show(Microsoft.VisualBasic.Err.Description)
         End Try
     End Sub
@@ -351,7 +351,7 @@ Partial Public Class frmCompMercancia
         Catch Err As Exception
             ' Configuración drops CONTROL.PVPMonExt while prices in foreign currency are off, so
             ' its read above fails then; that error is left silent.
-            If Rs.State <> 0 Then Rs.Close()
+            If Rs.State <> ADODB.ObjectStateEnum.adStateClosed Then Rs.Close()
         End Try
     End Sub
 End Class

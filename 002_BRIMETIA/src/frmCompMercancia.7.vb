@@ -423,8 +423,8 @@ Partial Public Class frmCompMercancia
 
             End If
         Catch ex As Exception
-            If Rc.State = 1 Then Rc.Close()
-            If Rs.State = 1 Then Rs.Close()
+            If Rc.State = ADODB.ObjectStateEnum.adStateOpen Then Rc.Close()
+            If Rs.State = ADODB.ObjectStateEnum.adStateOpen Then Rs.Close()
             MsgBox(ex.Message)
         End Try
         ' True consumes Enter, so the grid's default move to the next row does not also run.

@@ -190,7 +190,7 @@ Partial Public Class frmConfgurarSistema
                 Frame4.Visible = False
 
             Catch ex As Exception
-                If Rs.State <> 0 Then Rs.Close()
+                If Rs.State <> ADODB.ObjectStateEnum.adStateClosed Then Rs.Close()
                 Frame4.Visible = False
                 MessageBox.Show(Err.Description)
             End Try
@@ -277,7 +277,7 @@ Partial Public Class frmConfgurarSistema
                 ' above is reported in a message.
                 Frame4.Visible = False
             Catch ex As Exception
-                If Rs.State <> 0 Then Rs.Close()
+                If Rs.State <> ADODB.ObjectStateEnum.adStateClosed Then Rs.Close()
                 Frame4.Visible = False
                 MessageBox.Show(Err.Description)
             End Try

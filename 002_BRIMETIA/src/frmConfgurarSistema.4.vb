@@ -117,7 +117,7 @@ Partial Public Class frmConfgurarSistema
                 Frame4.Visible = False
             Catch ex As Exception
                 Frame4.Visible = False
-                If Rs.State <> 0 Then Rs.Close()
+                If Rs.State <> ADODB.ObjectStateEnum.adStateClosed Then Rs.Close()
                 If enTrans Then Cn.RollbackTrans()
                 MessageBox.Show(Err.Description)
             End Try
@@ -309,7 +309,7 @@ Partial Public Class frmConfgurarSistema
             End With
 
         Catch ex As Exception
-            If Rs.State <> 0 Then Rs.Close()
+            If Rs.State <> ADODB.ObjectStateEnum.adStateClosed Then Rs.Close()
             MessageBox.Show(Err.Description)
         End Try
     End Sub

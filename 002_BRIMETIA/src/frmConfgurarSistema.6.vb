@@ -101,8 +101,8 @@ Partial Public Class frmConfgurarSistema
                 .Close()
             End With
         Catch ex As Exception
-            If Rc IsNot Nothing AndAlso Rc.State <> 0 Then Rc.Close()
-            If Rs IsNot Nothing AndAlso Rs.State <> 0 Then Rs.Close()
+            If Rc IsNot Nothing AndAlso Rc.State <> ADODB.ObjectStateEnum.adStateClosed Then Rc.Close()
+            If Rs IsNot Nothing AndAlso Rs.State <> ADODB.ObjectStateEnum.adStateClosed Then Rs.Close()
             Dim faltaColumna As Boolean = False
             Try
                 Cn.Execute("SELECT stBackup FROM CONFIGFISCAL WHERE 1 = 0")
@@ -294,7 +294,7 @@ Partial Public Class frmConfgurarSistema
             If esNuevo Then rBtNuevo()
 
         Catch ex As Exception
-            If Rs IsNot Nothing AndAlso Rs.State <> 0 Then Rs.Close()
+            If Rs IsNot Nothing AndAlso Rs.State <> ADODB.ObjectStateEnum.adStateClosed Then Rs.Close()
         End Try
 
     End Sub

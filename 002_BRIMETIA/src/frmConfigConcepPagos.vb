@@ -65,7 +65,7 @@ Public Class frmConfigConcepPagos
                 Exit Sub
             End If
         Catch ex As Exception
-            If Rs.State = 1 Then Rs.Close()
+            If Rs.State = ADODB.ObjectStateEnum.adStateOpen Then Rs.Close()
             MessageBox.Show(Err.Description)
         End Try
     End Sub
@@ -145,7 +145,7 @@ Public Class frmConfigConcepPagos
 
             Limpiar()
         Catch ex As Exception
-            If Rs.State = 1 Then Rs.Close()
+            If Rs.State = ADODB.ObjectStateEnum.adStateOpen Then Rs.Close()
             MessageBox.Show(Err.Description)
         End Try
     End Sub
@@ -217,7 +217,7 @@ Public Class frmConfigConcepPagos
                 .Close()
             End With
         Catch ex As Exception
-            If Rs.State = 1 Then Rs.Close()
+            If Rs.State = ADODB.ObjectStateEnum.adStateOpen Then Rs.Close()
             MessageBox.Show(Err.Description)
         End Try
     End Sub

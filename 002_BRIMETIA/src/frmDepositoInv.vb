@@ -161,7 +161,7 @@ Public Class frmDepositoInv
                 Call Limpiar()
             End If
         Catch ex As Exception
-            If Rs.State <> 0 Then Rs.Close()
+            If Rs.State <> ADODB.ObjectStateEnum.adStateClosed Then Rs.Close()
             MessageBox.Show(Err.Description)
         End Try
     End Sub

@@ -246,9 +246,9 @@ Public Class frmDepurarArchivos
             ' Any error ends the recalculation for the remaining orders, but the table drops below
             ' still run.
             MessageBox.Show(Err.Description)
-            If rc.State <> 0 Then rc.Close()
-            If rx.State <> 0 Then rx.Close()
-            If Rs.State <> 0 Then Rs.Close()
+            If rc.State <> ADODB.ObjectStateEnum.adStateClosed Then rc.Close()
+            If rx.State <> ADODB.ObjectStateEnum.adStateClosed Then rx.Close()
+            If Rs.State <> ADODB.ObjectStateEnum.adStateClosed Then Rs.Close()
             If ProgressBar1.Maximum < ProgressBar1.Value + 47 Then ProgressBar1.Maximum = ProgressBar1.Value + 47
         End Try
 

@@ -278,7 +278,7 @@ Partial Public Class frmDevVtas
                 Exit Sub
             End If
         Catch ex As Exception
-            If Rs.State <> 0 Then Rs.Close()
+            If Rs.State <> ADODB.ObjectStateEnum.adStateClosed Then Rs.Close()
             MessageBox.Show(Err.Description)
         End Try
     End Sub
@@ -329,7 +329,7 @@ Partial Public Class frmDevVtas
             End If
             Rx.Close()
         Catch ex As Exception
-            If Rx.State <> 0 Then Rx.Close()
+            If Rx.State <> ADODB.ObjectStateEnum.adStateClosed Then Rx.Close()
             MessageBox.Show(Err.Description)
         End Try
 

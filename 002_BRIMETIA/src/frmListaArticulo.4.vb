@@ -503,7 +503,7 @@ Partial Public Class frmListaArticulo
             Rs.Close()
 
         Catch ex As Exception
-            If Rs.State <> 0 Then Rs.Close()
+            If Rs.State <> ADODB.ObjectStateEnum.adStateClosed Then Rs.Close()
             ' Inside a Catch, Err holds the caught exception, so this shows the same message as
             ' ex.
             MessageBox.Show(Err.Description)

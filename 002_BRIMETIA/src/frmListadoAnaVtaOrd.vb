@@ -174,8 +174,8 @@ Public Class frmListadoAnaVtaOrd
         Catch ex As Exception
             ' Any failure ends the fill here, and the report still opens with the rows already
             ' written.
-            If Rc.State <> 0 Then Rc.Close()
-            If Rs.State <> 0 Then Rs.Close()
+            If Rc.State <> ADODB.ObjectStateEnum.adStateClosed Then Rc.Close()
+            If Rs.State <> ADODB.ObjectStateEnum.adStateClosed Then Rs.Close()
             MessageBox.Show(Err.Description)
         End Try
     End Sub

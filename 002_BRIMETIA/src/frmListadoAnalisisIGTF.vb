@@ -101,7 +101,7 @@ Public Class frmListadoAnalisisIGTF
             Rs.Close()
 
         Catch ex As Exception
-            If Rs.State = 1 Then Rs.Close()
+            If Rs.State = ADODB.ObjectStateEnum.adStateOpen Then Rs.Close()
             MessageBox.Show(Err.Description)
         End Try
 

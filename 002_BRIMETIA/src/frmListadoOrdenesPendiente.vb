@@ -190,8 +190,8 @@ Public Class frmListadoOrdenesPendiente
         Catch ex As Exception
             ' Any error stops the fill, and rows already inserted stay in SobTemp1.
             MessageBox.Show(Err.Description)
-            If Rc.State <> 0 Then Rc.Close()
-            If Rs.State <> 0 Then Rs.Close()
+            If Rc.State <> ADODB.ObjectStateEnum.adStateClosed Then Rc.Close()
+            If Rs.State <> ADODB.ObjectStateEnum.adStateClosed Then Rs.Close()
         End Try
     End Sub
     Sub Limpiar()

@@ -459,7 +459,7 @@ Partial Public Class frmPedido
             End If
 
         Catch ex As Exception
-            If Rs.State <> 0 Then Rs.Close()
+            If Rs.State <> ADODB.ObjectStateEnum.adStateClosed Then Rs.Close()
             MsgBox(ex.Message)
         End Try
 

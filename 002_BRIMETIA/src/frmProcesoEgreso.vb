@@ -78,7 +78,7 @@ Public Class frmProcesoEgreso
                 .Close()
             End With
         Catch ex As Exception
-            If Rc.State = 1 Then Rc.Close()
+            If Rc.State = ADODB.ObjectStateEnum.adStateOpen Then Rc.Close()
             MessageBox.Show(Err.Description)
         End Try
     End Sub
@@ -287,7 +287,7 @@ Public Class frmProcesoEgreso
                 End If
             End With
         Catch ex As Exception
-            If Rs.State = 1 Then Rs.Close()
+            If Rs.State = ADODB.ObjectStateEnum.adStateOpen Then Rs.Close()
             MessageBox.Show(Err.Description)
         End Try
     End Sub
@@ -336,7 +336,7 @@ Salta:
                 Call Limpiar()
             End With
         Catch ex As Exception
-            If Rs.State = 1 Then Rs.Close()
+            If Rs.State = ADODB.ObjectStateEnum.adStateOpen Then Rs.Close()
             MessageBox.Show(Err.Description)
         End Try
     End Sub

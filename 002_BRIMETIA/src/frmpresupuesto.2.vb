@@ -159,7 +159,7 @@ Partial Public Class frmpresupuesto
 
         Catch ex As Exception
             If xEnTrans Then CN.RollbackTrans()
-            If RS.State <> 0 Then RS.Close()
+            If RS.State <> ADODB.ObjectStateEnum.adStateClosed Then RS.Close()
             MessageBox.Show(Err.Description)
         End Try
 

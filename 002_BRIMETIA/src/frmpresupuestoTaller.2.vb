@@ -313,7 +313,7 @@ Partial Public Class frmpresupuestoTaller
 
         Catch ex As Exception
             If xEnTrans Then Cn.RollbackTrans()
-            If Rs.State <> 0 Then Rs.Close()
+            If Rs.State <> ADODB.ObjectStateEnum.adStateClosed Then Rs.Close()
             MessageBox.Show(Err.Description)
 
         End Try

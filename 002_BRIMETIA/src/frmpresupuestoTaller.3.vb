@@ -66,7 +66,7 @@ Partial Public Class frmpresupuestoTaller
         Catch ex As Exception
             ' Closes the shared recordset on failure so the next Open on Rs does not find it still
             ' open.
-            If Rs.State <> 0 Then Rs.Close()
+            If Rs.State <> ADODB.ObjectStateEnum.adStateClosed Then Rs.Close()
         End Try
 
     End Sub

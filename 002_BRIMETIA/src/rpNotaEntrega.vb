@@ -337,13 +337,13 @@ Public Class rpNotaEntrega
                 Rs.Close()
 
             Catch ex As Exception
-                If Rc.State <> 0 Then Rc.Close()
-                If Rs.State <> 0 Then Rs.Close()
+                If Rc.State <> ADODB.ObjectStateEnum.adStateClosed Then Rc.Close()
+                If Rs.State <> ADODB.ObjectStateEnum.adStateClosed Then Rs.Close()
                 MessageBox.Show(ex.Message)
             End Try
 
         Catch ex As Exception
-            If Rs.State <> 0 Then Rs.Close()
+            If Rs.State <> ADODB.ObjectStateEnum.adStateClosed Then Rs.Close()
             MessageBox.Show(ex.Message)
         End Try
 
