@@ -536,7 +536,7 @@ Public Class frmListadoEntradas
 
                             End If
                         End If
-                        If Err.Number <> 0 Then MsgBox(Err.Description, 16 + 0)
+                        If Err.Number <> 0 Then MsgBox(Err.Description, MsgBoxStyle.Critical)
                         Rs.MoveNext()
                     End While
                     Rs.Close()
