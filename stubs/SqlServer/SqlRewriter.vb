@@ -470,8 +470,7 @@ Namespace SqlServerStandIn
             For i = 0 To t.Count - 1
                 If t(i).Kind = TK.Param OrElse t(i).Kind = TK.NamedParam Then
                     st.Params.Add(t(i))
-                    Dim q = New Tok(TK.Param, "?") With {.Conv = t(i).Conv, .Name = t(i).Name}
-                    t(i) = q
+                    t(i) = New Tok(TK.Param, "?") With {.Conv = t(i).Conv, .Name = t(i).Name}
                 End If
             Next
             st.Sql = Join(t) & If(limit IsNot Nothing, " LIMIT " & limit, "")
