@@ -1,4 +1,4 @@
-' Stand-in for FacturaElectronicaHKA (The Factory HKA's electronic-invoice library): Form1.11 only imports
+' Stand-in for FacturaElectronicaHKA (The Factory HKA's electronic-invoice library): Form1.ActPagos only imports
 ' FacturaElectronicaHKA.HKADemoFE and calls nothing in it.
 Namespace FacturaElectronicaHKA.HKADemoFE
     Friend Module Importado
