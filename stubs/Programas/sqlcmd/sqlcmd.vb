@@ -1,4 +1,4 @@
-' Stand-in for SQL Server's sqlcmd command-line tool, as 002's scheduled backup (frmMenu.2 rsBackup) runs it
+' Stand-in for SQL Server's sqlcmd command-line tool, as 002's scheduled backup (frmMenu.Backup rsBackup) runs it
 ' through cmd: sqlcmd -S server -E -Q "BACKUP DATABASE name TO DISK='file'". The query runs on the SQL Server
 ' stand-in (stubs/SqlServer) on the database named by -d (master when not given), and its rows are printed;
 ' BACKUP DATABASE .. TO DISK, which the stand-in's engine does not take, writes a copy of that database's
