@@ -7,13 +7,13 @@ Public Class frmPresentacion
 #Region "LIBRERIA DE FUNCIONES"
     Public Sub AbreDNSConexin()
         Dim CadLinea As String = ""
-        Dim nLen As Long, fSobreEscritura As Boolean, nPosi As Long
+        Dim nLen As Long, flagPass As Boolean, nPosi As Long
 
-        Dim flagInstancia As Boolean, flagUser As Boolean, flagPass As Boolean
+        Dim flagServidor As Boolean, flagInstancia As Boolean, flagUser As Boolean
+        flagServidor = True
         flagInstancia = True
         flagUser = True
         flagPass = True
-        fSobreEscritura = True
         Dim nTamServer As Long = 0
 
         Try
@@ -25,7 +25,7 @@ Public Class frmPresentacion
                 ''SI LEE UNA LINEA VACIA (ENTER) NO HACE NADA, PASA A SIGUIENTE LECTURA'''''
                 If String.IsNullOrEmpty(CadLinea) Then
                 Else
-                    If flagInstancia Then
+                    If flagServidor Then
                         nLen = Len(CadLinea)
                         ' Until a WSID line is found, NomServer holds the first four characters of
                         ' whatever line was read last.
@@ -36,10 +36,10 @@ Public Class frmPresentacion
                             For nPosi = 1 To nLen
                                 NomServer = Mid(CadLinea, 6, nPosi)
                             Next
-                            flagInstancia = False
+                            flagServidor = False
                         End If
                     End If
-                    If flagUser Then
+                    If flagInstancia Then
                         nLen = Len(CadLinea)
                         cInstanciaSQL = Mid(CadLinea, 1, 6)
                         If cInstanciaSQL = "SERVER" Then
@@ -52,20 +52,20 @@ Public Class frmPresentacion
                             For nPosi = 1 To nLen
                                 cInstanciaSQL = Mid(CadLinea, nTamServer, nPosi)
                             Next
-                            flagUser = False
+                            flagInstancia = False
                         End If
                     End If
-                    If flagPass Then
+                    If flagUser Then
                         nLen = Len(CadLinea)
                         cUserConexion = Mid(CadLinea, 1, 3)
                         If cUserConexion = "UID" Then
                             For nPosi = 1 To nLen
                                 cUserConexion = Mid(CadLinea, 5, nPosi)
                             Next
-                            flagPass = False
+                            flagUser = False
                         End If
                     End If
-                    If fSobreEscritura Then
+                    If flagPass Then
                         nLen = Len(CadLinea)
                         cUserPassword = Mid(CadLinea, 1, 3)
                         ' The key match is case sensitive, so the file must spell it exactly
@@ -74,7 +74,7 @@ Public Class frmPresentacion
                             For nPosi = 1 To nLen
                                 cUserPassword = Mid(CadLinea, 5, nPosi)
                             Next
-                            fSobreEscritura = False
+                            flagPass = False
                         End If
                     End If
                 End If
