@@ -5,7 +5,7 @@ Imports System.IO
 Public Class frmPresentacion
 
 #Region "LIBRERIA DE FUNCIONES"
-    Public Sub AbreDNSConexin()
+    Public Sub AbreDSNConexin()
         Dim CadLinea As String = ""
         Dim nLen As Long, flagPass As Boolean, nPosi As Long
 
@@ -168,7 +168,7 @@ Public Class frmPresentacion
     Private Sub frmPresentacion_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
 
         ' The settings must be read before ConectADO, and Security needs the open connection.
-        Call AbreDNSConexin()
+        Call AbreDSNConexin()
         ConectADO()
         Text = My.Application.Info.ProductName
         Call Security()
