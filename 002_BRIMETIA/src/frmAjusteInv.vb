@@ -596,12 +596,12 @@ Public Class frmAjusteInv
         Dim Exis_Ant As Double
         Dim TotStk, ExiArt, RetArt, costo, Exho, ImpAnt_ As Double
         Dim Ub_Art, Grava_Imp, Inventario As String
-        Dim Total As DataGridViewRow
+        Dim Fila As DataGridViewRow
         Dim ImpuestoProducto As Double
         Dim Impuesto As Double
         Dim XFecha As String
         Dim PvpArt, Costop, XcosPro As Double
-        Dim isrice As Integer
+        Dim TipoPro As Integer
         Dim psDes_art, psCod_Alter As String
 
 
@@ -640,11 +640,11 @@ Public Class frmAjusteInv
 
                     ' Each statement runs on its own. If a row throws, rows already written stay,
                     ' and the audit entry and the Control number update are skipped.
-                    For Each Total In Me.DataGridView1.Rows
-                        Cod_Art = Convert.ToString(Total.Cells(0).Value)
-                        Des_art = Convert.ToString(Total.Cells(2).Value)
-                        Stk_Act = Convert.ToDouble(Total.Cells(3).Value)
-                        PvpArt = Convert.ToDouble(Total.Cells(4).Value)
+                    For Each Fila In Me.DataGridView1.Rows
+                        Cod_Art = Convert.ToString(Fila.Cells(0).Value)
+                        Des_art = Convert.ToString(Fila.Cells(2).Value)
+                        Stk_Act = Convert.ToDouble(Fila.Cells(3).Value)
+                        PvpArt = Convert.ToDouble(Fila.Cells(4).Value)
                         Can_All0 = Stk_Act
 
                         If Cod_Art <> Nothing Then
@@ -666,7 +666,7 @@ Public Class frmAjusteInv
                                     Stk_Act = Rs_Art.Fields("CAN_EXIS").Value + Stk_Act
                                     CrearComando("Update PRODUCTO set Can_Exis = ? where Cod_arti = ?", Stk_Act, Cod_Art).Execute()
                                 End If
-                                isrice = Rs_Art.Fields("TIPO_PRO").Value
+                                TipoPro = Rs_Art.Fields("TIPO_PRO").Value
 
                                 Costop = Rs_Art.Fields("PVP_ARTI").Value
 
@@ -689,7 +689,7 @@ Public Class frmAjusteInv
 
                             Else
                                 Exis_Ant = 0
-                                isrice = 0
+                                TipoPro = 0
                                 Costop = 0
                                 Fecha = Today
                                 Cod_Alter = Nothing
@@ -764,7 +764,7 @@ Public Class frmAjusteInv
 
                                     psFecha = FechaDocumento1.ToString("yyyy-MM-dd")
 
-                                    xTxtCadena1 = Uri.EscapeDataString(Cod_Art) & ";" & isrice & ";" & psDes_art & ";" & Costop & ";" & XcosPro & ";" & Costo & ";" & ImpuestoProducto & ";" & Globalvariables.innCod_Suc & ";" & "NA" & ";" & "NA" & ";" & "NA" & ";" & "NA" & ";" & "NA" & ";" & "1" & ";" & "NA" & ";" & "NA" & ";" & "NA" & ";" & psFecha & ";" & psFecha & ";" & psFecha & ";" & Costo & ";" & Uri.EscapeDataString(If(Cod_prov, "")) & ";" & "NA" & ";" & Costop & ";" & 0 & ";S;S;" & psCod_Alter & ";I;" & 1 & ";" & 0 & ";" & "NA" & ";" & 0
+                                    xTxtCadena1 = Uri.EscapeDataString(Cod_Art) & ";" & TipoPro & ";" & psDes_art & ";" & Costop & ";" & XcosPro & ";" & Costo & ";" & ImpuestoProducto & ";" & Globalvariables.innCod_Suc & ";" & "NA" & ";" & "NA" & ";" & "NA" & ";" & "NA" & ";" & "NA" & ";" & "1" & ";" & "NA" & ";" & "NA" & ";" & "NA" & ";" & psFecha & ";" & psFecha & ";" & psFecha & ";" & Costo & ";" & Uri.EscapeDataString(If(Cod_prov, "")) & ";" & "NA" & ";" & Costop & ";" & 0 & ";S;S;" & psCod_Alter & ";I;" & 1 & ";" & 0 & ";" & "NA" & ";" & 0
                                     xUrl1 = Globalvariables.xUrlProtocol + Globalvariables.xUrlDomain + "/ligajusticiaproducto/" + xTxtCadena1
                                     xResult1 = leerPaginaWeb(xUrl1)
 
