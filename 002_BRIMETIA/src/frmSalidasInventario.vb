@@ -331,7 +331,7 @@ Public Class frmSalidasInventario
         Dim xFuente As Font
         Dim Cantidad As Double
         Dim xCodProducto As String
-        Dim Amp As String
+        Dim Simbolo As String
         Dim ValCostoInv As Double
         Dim xTotalGen As Double
         Dim ListX As Long
@@ -365,7 +365,7 @@ Public Class frmSalidasInventario
             xImagen = Nothing
             xLogo = Nothing
             ValImg1 = True
-            Amp = Nothing
+            Simbolo = Nothing
 
             For ICopi = 1 To xCopiDoc
                 Rs.Open("SELECT *FROM CONFIGFISCAL where COD_SUC = '" & innCod_Suc & "'", Cn)
@@ -562,13 +562,13 @@ Public Class frmSalidasInventario
                     If sPVP_MonEXT = "x" Then
                         Rc.Open("SELECT *FROM SUMON WHERE MONEDA_PREDO = 'x'", Cn)
                         If Not Rc.EOF Then
-                            Amp = Rc.Fields("SIMBOLO").Value
+                            Simbolo = Rc.Fields("SIMBOLO").Value
                         End If
                         Rc.Close()
                     Else
                         Rc.Open("SELECT *FROM SUMON WHERE MONEDA_LOCAL = 'x'", Cn)
                         If Not Rc.EOF Then
-                            Amp = Rc.Fields("SIMBOLO").Value
+                            Simbolo = Rc.Fields("SIMBOLO").Value
                         End If
                         Rc.Close()
                     End If
@@ -586,7 +586,7 @@ Public Class frmSalidasInventario
                     ListX = 0
                     ListX1 = 50
                     e.Graphics.DrawString("Total..........", xFuente, System.Drawing.Brushes.Black, ListX, ListY)
-                    e.Graphics.DrawString(Amp & xCostoMon, xFuente, System.Drawing.Brushes.Black, ListX1, ListY)
+                    e.Graphics.DrawString(Simbolo & xCostoMon, xFuente, System.Drawing.Brushes.Black, ListX1, ListY)
 
                     Rs.MoveNext()
                 Loop
@@ -602,7 +602,7 @@ Public Class frmSalidasInventario
                 ListX1 = 100
                 xTotalGen = FormatNumber(xTotalGen, 2)
                 e.Graphics.DrawString("TOTAL ... ", xFuente, System.Drawing.Brushes.Black, ListX, ListY)
-                e.Graphics.DrawString(Amp & xTotalGen, xFuente, System.Drawing.Brushes.Black, ListX1, ListY)
+                e.Graphics.DrawString(Simbolo & xTotalGen, xFuente, System.Drawing.Brushes.Black, ListX1, ListY)
 
                 ListY = ListY + 15
                 ListX = 0
@@ -739,7 +739,7 @@ Public Class frmSalidasInventario
     Public Sub CalTotaliza()
         Dim xTotal As Double
         Dim xCant As Double
-        Dim Ltre As Double
+        Dim TotalLinea As Double
         Dim Ca As Double
 
         Try
@@ -751,11 +751,11 @@ Public Class frmSalidasInventario
 
             For Each Fila As DataGridViewRow In DataGridView1.Rows
                 'Separamos los datos de la fila 
-                Ltre = Convert.ToDouble(Fila.Cells(7).Value)
+                TotalLinea = Convert.ToDouble(Fila.Cells(7).Value)
                 Ca = Convert.ToDouble(Fila.Cells(3).Value)
 
                 xCant = xCant + Ca
-                xTotal = xTotal + Ltre
+                xTotal = xTotal + TotalLinea
 
             Next
             txtTotItems.Text = FormatNumber(xCant, 2)
@@ -859,7 +859,7 @@ Public Class frmSalidasInventario
         Dim xCantOrg As Double
         Dim xginv As Boolean = False
         Dim Exi As Double
-        Dim Try1 As Boolean
+        Dim ProductoExiste As Boolean
         Dim Costo As String
         Dim Precio As Double
         Dim xImpuesto As String
@@ -903,7 +903,7 @@ Public Class frmSalidasInventario
                             ' reserved leaves 6.
                             Rs.Open("Select *From Producto Where Cod_arti = '" & SqlTexto(CodProducto) & "'", Cn)
                             If Not Rs.EOF Then
-                                Try1 = True
+                                ProductoExiste = True
                                 If IsDBNull(Rs!COSTO.Value) = False Then
                                     Costo = Rs!COSTO
                                 Else
@@ -967,7 +967,7 @@ Public Class frmSalidasInventario
                                 xImpuesto = Nothing
                                 xInv = Nothing
                                 xStaInv = Nothing
-                                Try1 = False
+                                ProductoExiste = False
                             End If
 
                             With Rs
@@ -1002,7 +1002,7 @@ Public Class frmSalidasInventario
                                 cell = Me.DataGridView1.Rows(RowIndex).Cells(0)
                                 xginv = False
 
-                            ElseIf Try1 = False Then
+                            ElseIf ProductoExiste = False Then
                                 MsgBox("No Existe Código de Producto ó el campo esta en blanco...", MsgBoxStyle.Information)
                                 Me.DataGridView1.Rows(RowIndex).Cells(0).Value = vbNullString
                                 Me.DataGridView1.Rows(RowIndex).Cells(2).Value = vbNullString
