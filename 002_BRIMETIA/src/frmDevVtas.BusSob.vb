@@ -104,8 +104,8 @@ Partial Public Class frmDevVtas
             Dim NewColumnIndex As Integer = CurrentCellPosition.ColumnIndex
             Dim NewRowIndex As Integer = CurrentCellPosition.RowIndex
 
-            Dim Catta As Double
-            Dim desGloAnul As Double
+            Dim MontoCant As Double
+            Dim MontoNeto As Double
             Dim Despa As Boolean = True
 
             Dim rsAdicional As ADODB.Recordset
@@ -271,29 +271,29 @@ Partial Public Class frmDevVtas
                     End If
 
                     ' Montos
-                    Catta = Preneto * rsbusORD_1.Fields("Can_Arti").Value  'Monto segun cantidad 
-                    ' Worked example: Catta 200 with P_Desc 10 gives descu 20; with P_Impuesto 16,
-                    ' bimpo is (180 * 16) / 100 = 28.8, so desGloAnul is 208.8. A null Can_Arti,
+                    MontoCant = Preneto * rsbusORD_1.Fields("Can_Arti").Value  'Monto segun cantidad 
+                    ' Worked example: MontoCant 200 with P_Desc 10 gives descu 20; with P_Impuesto 16,
+                    ' bimpo is (180 * 16) / 100 = 28.8, so MontoNeto is 208.8. A null Can_Arti,
                     ' P_Desc or P_Impuesto throws here and ends the load through the Catch.
-                    descu = (Catta * rsbusORD_1.Fields("P_Desc").Value) / 100 'Monto de Descuento 
-                    bimpo = ((Catta - descu) * rsbusORD_1.Fields("P_Impuesto").Value) / 100
+                    descu = (MontoCant * rsbusORD_1.Fields("P_Desc").Value) / 100 'Monto de Descuento 
+                    bimpo = ((MontoCant - descu) * rsbusORD_1.Fields("P_Impuesto").Value) / 100
 
-                    desGloAnul = ((Catta - descu) + bimpo)
+                    MontoNeto = ((MontoCant - descu) + bimpo)
 
                     ' FormatNumber returns text, so assigning it back to a Double rounds to 2
                     ' decimals.
                     Preneto = FormatNumber(Preneto, 2)
                     descu = FormatNumber(descu, 2)
-                    desGloAnul = FormatNumber(desGloAnul, 2)
+                    MontoNeto = FormatNumber(MontoNeto, 2)
 
                     calculo()
 
                     ' The amounts are reset so the next line starts from zero.
                     Preneto = 0
                     descu = 0 ' Monto Descuento
-                    desGloAnul = 0 ' Monto Neto 
+                    MontoNeto = 0 ' Monto Neto 
                     bimpo = 0 ' Monto Impuesto
-                    Catta = 0  ' Monto Segun Cantidad
+                    MontoCant = 0  ' Monto Segun Cantidad
                     rsbusORD_1.MoveNext()
                 Loop
 
