@@ -225,14 +225,14 @@ Public Class frmActCuentasBancarias
                     con = True
                 End If
 
-                Dim velho As String
+                Dim ChequeFila As String
                 ' The current cell is blanked before the scan so the row being entered does not
                 ' match itself. The value is written back only if every check passed.
                 DataGridView1.Rows(actualRowIndex).Cells(0).Value = Nothing
 
                 For Each fila As DataGridViewRow In DataGridView1.Rows
-                    velho = Convert.ToString(fila.Cells(0).Value)
-                    If cheque = velho Then
+                    ChequeFila = Convert.ToString(fila.Cells(0).Value)
+                    If cheque = ChequeFila Then
                         MsgBox("Número de cheque ya seleccionado...", MsgBoxStyle.Information)
                         DataGridView1.Rows.Item(actualRowIndex).Cells(0).Value = Nothing
                         DataGridView1.Rows.Item(actualRowIndex).Cells(2).Value = Nothing
