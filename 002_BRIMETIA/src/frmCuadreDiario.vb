@@ -725,7 +725,7 @@ Public Class frmCuadreDiario
     Public Sub ActAjuste()
         Dim Item_Pago As String
         Dim NroCheq As String
-        Dim RefCochu As String
+        Dim NotaCons As String
         Dim CodBanco As String
         Dim Nro_Tajeta As String
         Dim NroDoc As Integer
@@ -735,7 +735,7 @@ Public Class frmCuadreDiario
             NroDoc = Convert.ToInt32(rOrden.Value)
             NroPag = Convert.ToInt32(rNroPago.Value)
             Item_Pago = Nothing
-            RefCochu = Nothing
+            NotaCons = Nothing
             NroCheq = 0
             CodBanco = Nothing
             Nro_Tajeta = Nothing
@@ -750,9 +750,9 @@ Public Class frmCuadreDiario
                     Item_Pago = ComboBox1.Text & " " & ComboBox2.Text
                 End If
                 If TextBox3.Text = Nothing Then
-                    RefCochu = 0
+                    NotaCons = 0
                 Else
-                    RefCochu = TextBox3.Text
+                    NotaCons = TextBox3.Text
                 End If
                 If TextBox1.Text = Nothing Then
                     NroCheq = 0
@@ -769,9 +769,9 @@ Public Class frmCuadreDiario
                     Item_Pago = ComboBox2.Text
                 End If
                 If TextBox3.Text = Nothing Then
-                    RefCochu = 0
+                    NotaCons = 0
                 Else
-                    RefCochu = TextBox3.Text
+                    NotaCons = TextBox3.Text
                 End If
                 Nro_Tajeta = TextBox1.Text
             ElseIf xCodPago = "4" Then ' en dolar
@@ -784,13 +784,13 @@ Public Class frmCuadreDiario
                     Item_Pago = ComboBox2.Text
                 End If
                 If TextBox3.Text = Nothing Then
-                    RefCochu = 0
+                    NotaCons = 0
                 Else
-                    RefCochu = TextBox3.Text
+                    NotaCons = TextBox3.Text
                 End If
                 CodBanco = xCodBanco
             End If
-            Cn.Execute("UPDATE PAGOS SET MON_PAGO = '" & MonPago & "', COD_PAGO = '" & xCodPago & "', LITERAL = '" & SqlTexto(Item_Pago) & "', NRO_CHEQ = '" & SqlTexto(NroCheq) & "', NRO_TARJ = '" & SqlTexto(Nro_Tajeta) & "', COD_BANCO = '" & SqlTexto(CodBanco) & "', NOTA_CONS = '" & SqlTexto(RefCochu) & "' WHERE FEC_PAGO = '" & xFecCierre & "' and  NRO_DOCU = '" & NroDoc & "' and NRO_PAGO = '" & NroPag & "'")
+            Cn.Execute("UPDATE PAGOS SET MON_PAGO = '" & MonPago & "', COD_PAGO = '" & xCodPago & "', LITERAL = '" & SqlTexto(Item_Pago) & "', NRO_CHEQ = '" & SqlTexto(NroCheq) & "', NRO_TARJ = '" & SqlTexto(Nro_Tajeta) & "', COD_BANCO = '" & SqlTexto(CodBanco) & "', NOTA_CONS = '" & SqlTexto(NotaCons) & "' WHERE FEC_PAGO = '" & xFecCierre & "' and  NRO_DOCU = '" & NroDoc & "' and NRO_PAGO = '" & NroPag & "'")
             Call Mostrar()
             Call Limpiar()
         Catch
