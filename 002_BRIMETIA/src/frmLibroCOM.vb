@@ -1,7 +1,7 @@
 Public Class frmLibroCOM
     Dim xFACT As String, xCONT As String, xPEDI As String, xTIPO As String, xNOMB As String, xRIF1 As String
     Dim xTOTA As Double, xExen As Double, xGrab As Double, xPimp As Double, xBimp As Double
-    Dim xFECH As String, xFeFa As String, xNrRe As String, xMore As Double, xFecReten As String, A As String, xCProv As String, xPerF As String
+    Dim xFECH As String, xFeFa As String, xNrRe As String, xIvaRet As Double, xFecReten As String, A As String, xCProv As String, xPerF As String
     Dim xOrden As Long, xMes As String
     Dim xProcede As Boolean
 
@@ -193,7 +193,7 @@ Public Class frmLibroCOM
                         .Close()
                     End With
                     xTOTA = .Fields("Neto").Value
-                    If Not IsDBNull(.Fields("IVA_RETENIDO").Value) Then xMore = .Fields("IVA_RETENIDO").Value Else xMore = 0
+                    If Not IsDBNull(.Fields("IVA_RETENIDO").Value) Then xIvaRet = .Fields("IVA_RETENIDO").Value Else xIvaRet = 0
                     xGrab = .Fields("monto").Value
                     xExen = .Fields("EXENTO").Value
                     xPimp = .Fields("iva").Value
@@ -202,10 +202,10 @@ Public Class frmLibroCOM
                     ' B_DESC takes Impuesto, NRO_DEV takes iva, NRO_ORDEN takes the withholding
                     ' number, TASA_CAMB takes IVA_RETENIDO, COD_ARTI takes the withholding date
                     ' and DES_ARTI takes the period text. The report reads them under these names.
-                    cn.Execute("Insert Into SIPTEMP (NRO_NC,COD_SUC, NOM_SUC,FECHA,FEC_FAC,NRO_FACT,CONTROL,NRO_PEDI,TP,NOM_PROV,NRO_RIF,MONTO,EXENTO,GRAVABLE,B_DESC,NRO_DEV,NRO_ORDEN,TASA_CAMB,COD_ARTI,DES_ARTI) values ('" & SqlTxt(innCod_Usu) & "', '" & SqlTxt(xCProv) & "','" & SqlTxt(Combo1.Text) & "','" & SqlTxt(xFECH) & "', '" & SqlTxt(xFeFa) & "', '" & SqlTxt(xFACT) & "', '" & SqlTxt(xCONT) & "', '" & SqlTxt(xPEDI) & "', '" & SqlTxt(xTIPO) & "', '" & SqlTxt(xNOMB) & "', '" & SqlTxt(xRIF1) & "', '" & xTOTA & "', '" & xExen & "', '" & xGrab & "', '" & xBimp & "', '" & xPimp & "', '" & SqlTxt(xNrRe) & "', '" & xMore & "', '" & SqlTxt(xFecReten) & "', '" & SqlTxt(xPerF) & "')")
+                    cn.Execute("Insert Into SIPTEMP (NRO_NC,COD_SUC, NOM_SUC,FECHA,FEC_FAC,NRO_FACT,CONTROL,NRO_PEDI,TP,NOM_PROV,NRO_RIF,MONTO,EXENTO,GRAVABLE,B_DESC,NRO_DEV,NRO_ORDEN,TASA_CAMB,COD_ARTI,DES_ARTI) values ('" & SqlTxt(innCod_Usu) & "', '" & SqlTxt(xCProv) & "','" & SqlTxt(Combo1.Text) & "','" & SqlTxt(xFECH) & "', '" & SqlTxt(xFeFa) & "', '" & SqlTxt(xFACT) & "', '" & SqlTxt(xCONT) & "', '" & SqlTxt(xPEDI) & "', '" & SqlTxt(xTIPO) & "', '" & SqlTxt(xNOMB) & "', '" & SqlTxt(xRIF1) & "', '" & xTOTA & "', '" & xExen & "', '" & xGrab & "', '" & xBimp & "', '" & xPimp & "', '" & SqlTxt(xNrRe) & "', '" & xIvaRet & "', '" & SqlTxt(xFecReten) & "', '" & SqlTxt(xPerF) & "')")
                     ' Amounts are cleared after each row so a failing read cannot reuse the
                     ' previous row's figures.
-                    xTOTA = 0 : xMore = 0 : xGrab = 0 : xExen = 0 : xPimp = 0 : xBimp = 0 : xNrRe = 0
+                    xTOTA = 0 : xIvaRet = 0 : xGrab = 0 : xExen = 0 : xPimp = 0 : xBimp = 0 : xNrRe = 0
                     .MoveNext()
                 Loop
                 .Close()
@@ -241,13 +241,13 @@ Public Class frmLibroCOM
                     ' Credit notes are stored with negative amounts so they subtract in the ledger
                     ' totals. For example, Neto 250 becomes -250. The rate in iva stays positive.
                     xTOTA = .Fields("Neto").Value * -1
-                    If Not IsDBNull(.Fields("IVA_RETENIDO").Value) Then xMore = .Fields("IVA_RETENIDO").Value * -1 Else xMore = 0
+                    If Not IsDBNull(.Fields("IVA_RETENIDO").Value) Then xIvaRet = .Fields("IVA_RETENIDO").Value * -1 Else xIvaRet = 0
                     xGrab = .Fields("monto").Value * -1
                     If Not IsDBNull(.Fields("iva").Value) Then xPimp = .Fields("iva").Value Else xPimp = 0
                     xExen = .Fields("EXENTO").Value * -1
                     xBimp = .Fields("Impuesto").Value * -1
-                    cn.Execute("Insert Into SIPTEMP (NRO_NC,COD_SUC,NOM_SUC,FECHA,FEC_FAC,NRO_FACT,CONTROL,NRO_PEDI,TP,NOM_PROV,NRO_RIF,MONTO,EXENTO,GRAVABLE,B_DESC,NRO_DEV,NRO_ORDEN,TASA_CAMB,COD_ARTI) values ('" & SqlTxt(innCod_Usu) & "', '" & SqlTxt(xCProv) & "','" & SqlTxt(Combo1.Text) & "','" & SqlTxt(xFECH) & "', '" & SqlTxt(xFeFa) & "', '" & SqlTxt(xFACT) & "', '" & SqlTxt(xCONT) & "', '" & SqlTxt(xPEDI) & "', '" & SqlTxt(xTIPO) & "', '" & SqlTxt(xNOMB) & "', '" & SqlTxt(xRIF1) & "', '" & xTOTA & "', '" & xExen & "', '" & xGrab & "', '" & xBimp & "', '" & xPimp & "', '" & SqlTxt(xNrRe) & "', '" & xMore & "', '" & SqlTxt(xFecReten) & "')")
-                    xTOTA = 0 : xMore = 0 : xGrab = 0 : xExen = 0 : xPimp = 0 : xBimp = 0 : xNrRe = 0
+                    cn.Execute("Insert Into SIPTEMP (NRO_NC,COD_SUC,NOM_SUC,FECHA,FEC_FAC,NRO_FACT,CONTROL,NRO_PEDI,TP,NOM_PROV,NRO_RIF,MONTO,EXENTO,GRAVABLE,B_DESC,NRO_DEV,NRO_ORDEN,TASA_CAMB,COD_ARTI) values ('" & SqlTxt(innCod_Usu) & "', '" & SqlTxt(xCProv) & "','" & SqlTxt(Combo1.Text) & "','" & SqlTxt(xFECH) & "', '" & SqlTxt(xFeFa) & "', '" & SqlTxt(xFACT) & "', '" & SqlTxt(xCONT) & "', '" & SqlTxt(xPEDI) & "', '" & SqlTxt(xTIPO) & "', '" & SqlTxt(xNOMB) & "', '" & SqlTxt(xRIF1) & "', '" & xTOTA & "', '" & xExen & "', '" & xGrab & "', '" & xBimp & "', '" & xPimp & "', '" & SqlTxt(xNrRe) & "', '" & xIvaRet & "', '" & SqlTxt(xFecReten) & "')")
+                    xTOTA = 0 : xIvaRet = 0 : xGrab = 0 : xExen = 0 : xPimp = 0 : xBimp = 0 : xNrRe = 0
                     .MoveNext()
                 Loop
                 .Close()
