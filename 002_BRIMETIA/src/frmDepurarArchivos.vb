@@ -153,8 +153,8 @@ Public Class frmDepurarArchivos
                     ' Dropping the time of day lets the TASACAM lookups match the payment by date
                     ' alone.
                     Fecha = FormatDateTime(rx.Fields("FEC_PAGO").Value, DateFormat.ShortDate)
-                    Dim TSAP As Integer
-                    TSAP = rx.Fields("NRO_PAGO").Value
+                    Dim NroPago As Integer
+                    NroPago = rx.Fields("NRO_PAGO").Value
                     TASA_STOC = 0.0#
 
                     rc.Open("Select FEC_CAMBIO, DIVISOR, ID from TASACAM Where FEC_CAMBIO = '" & Fecha & "' order by ID desc", cn)
