@@ -143,8 +143,8 @@ Public Class rpNotaEntrega
             dsFacturaSerieOT.VEHICULO.Clear()
             odVEHICULO.Fill(dsFacturaSerieOT, "VEHICULO")
 
-            Dim XPSConfig As New Printing.PageSettings
-            With XPSConfig
+            Dim iPageSetup As New Printing.PageSettings
+            With iPageSetup
                 .Margins.Top = xMargTop
                 .Margins.Bottom = xMargBot
                 .Margins.Left = xMargLef
@@ -166,7 +166,7 @@ Public Class rpNotaEntrega
             End With
 
             With ReportViewer1
-                .SetPageSettings(XPSConfig)
+                .SetPageSettings(iPageSetup)
                 .RefreshReport()
             End With
         Catch ex As Exception
