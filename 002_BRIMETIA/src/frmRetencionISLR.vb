@@ -257,7 +257,7 @@ Public Class frmRetencionISLR
     ''' KeyPreview is set on the form, so Esc is caught here from any control.
     ''' </summary>
     Private Sub frmRetencionISLR_KeyUp(sender As Object, e As KeyEventArgs) Handles Me.KeyUp
-        If e.KeyCode = 27 Then 'SI EL USUARIO PRESIONA TECLA ESC
+        If e.KeyCode = Keys.Escape Then 'SI EL USUARIO PRESIONA TECLA ESC
             Limpiar()
             Me.Close() 'CERRAMOS FORMULARIO
         End If

@@ -247,7 +247,7 @@ Public Class frmTxtDeclaraIVA
     End Sub
     Private Sub frmTxtDeclaraIVA_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyUp
         ' 27 is Escape. KeyPreview lets the form see the key before the focused control does.
-        If e.KeyCode = 27 Then
+        If e.KeyCode = Keys.Escape Then
             Me.Close()
         End If
     End Sub

@@ -5,7 +5,7 @@ Partial Public Class rpListadoDepartamento
     Dim CnOleDB As OleDbConnection
 
     Private Sub rpListadoDepartamento_KeyUp(sender As Object, e As KeyEventArgs) Handles Me.KeyUp
-        If e.KeyCode = 27 Then SalirReporte()
+        If e.KeyCode = Keys.Escape Then SalirReporte()
     End Sub
 
     Private Sub rpListadoDepartamento_Load(sender As Object, e As EventArgs) Handles Me.Load

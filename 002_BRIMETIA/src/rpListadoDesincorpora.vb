@@ -3,7 +3,7 @@ Imports Microsoft.Reporting
 
 Partial Public Class rpListadoDesincorpora
     Private Sub rpListadoDesincorpora_KeyUp(sender As Object, e As KeyEventArgs) Handles Me.KeyUp
-        If e.KeyCode = 27 Then SalirReporte()
+        If e.KeyCode = Keys.Escape Then SalirReporte()
     End Sub
     Dim CnOleDB As OleDbConnection
     Private Sub rpListadoDesincorpora_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
