@@ -38,7 +38,7 @@ Public Class rpAbonos
         Finally
             ' State 1 is Open. Closing here is safe because the report reads the rows already
             ' filled into dsAbonos.
-            If CnOleDB.State = 1 Then CnOleDB.Close()
+            If CnOleDB.State = ConnectionState.Open Then CnOleDB.Close()
         End Try
     End Sub
 

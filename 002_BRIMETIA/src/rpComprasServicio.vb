@@ -28,7 +28,7 @@ Public Class rpComprasServicio
         Finally
             ' A value of 1 is ConnectionState.Open. The report reads from dsCompras, so closing
             ' here does not empty it.
-            If CnOleDB.State = 1 Then
+            If CnOleDB.State = ConnectionState.Open Then
                 CnOleDB.Close()
             End If
         End Try

@@ -20,7 +20,7 @@ Public Class rpListadoSalidas
             MessageBox.Show(Err.Description)
         Finally
             ' State 1 is Open; the connection closes whether or not Mostrar succeeded.
-            If CnOleDB.State = 1 Then CnOleDB.Close()
+            If CnOleDB.State = ConnectionState.Open Then CnOleDB.Close()
         End Try
     End Sub
     Public Sub Mostrar()

@@ -21,7 +21,7 @@ Public Class rpListadoSalidasEnvio
         Finally
             ' Value 1 is ConnectionState.Open; closing here covers both success and failure of
             ' Mostrar.
-            If CnOleDB.State = 1 Then CnOleDB.Close()
+            If CnOleDB.State = ConnectionState.Open Then CnOleDB.Close()
         End Try
     End Sub
     Public Sub Mostrar()

@@ -22,7 +22,7 @@ Public Class rpNCParcial
             MessageBox.Show(Err.Description)
         Finally
             ' 1 is ConnectionState.Open; the connection closes once both fills finish or fail.
-            If CnOleDB.State = 1 Then CnOleDB.Close()
+            If CnOleDB.State = ConnectionState.Open Then CnOleDB.Close()
 
         End Try
     End Sub
