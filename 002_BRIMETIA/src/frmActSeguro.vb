@@ -89,7 +89,7 @@ Public Class frmActSeguro
         Dim Guardado As Boolean = False
         Try
             If txtCodigo.Text = Nothing Then
-                MsgBox("Debes Seleccionar un Registro", 64)
+                MsgBox("Debes Seleccionar un Registro", MsgBoxStyle.Information)
                 txtCodigo.Focus()
             Else
                 With ConexionesBD.Rs
@@ -105,7 +105,7 @@ Public Class frmActSeguro
                             MsgBox("Registro actualizado satisfactoriamente")
                             Guardado = True
                         ElseIf PrivINC = "N" Then
-                            MsgBox("Acción denegada, usuario sin privilegio, comuníquese con el administrador del sistema...", 64)
+                            MsgBox("Acción denegada, usuario sin privilegio, comuníquese con el administrador del sistema...", MsgBoxStyle.Information)
                         End If
                     ElseIf Not .EOF Then
                         If PrivMOD = "Y" Then
@@ -113,7 +113,7 @@ Public Class frmActSeguro
                             MsgBox("Registro actualizado satisfactoriamente")
 
                         ElseIf PrivMOD = "N" Then
-                            MsgBox("Acción denegada, usuario sin privilegio, comuníquese con el administrador del sistema...", 64)
+                            MsgBox("Acción denegada, usuario sin privilegio, comuníquese con el administrador del sistema...", MsgBoxStyle.Information)
                         End If
 
                     End If
@@ -159,7 +159,7 @@ Public Class frmActSeguro
                     Cn.Execute("Delete FROM SUSEG WHERE COD_SEG = '" & Replace(txtCodigo.Text, "'", "''") & "'")
                 End If
             ElseIf PrivELI = "N" Then
-                MsgBox("Acción denegada, usuario sin privilegio, comuníquese con el administrador del sistema...", 64)
+                MsgBox("Acción denegada, usuario sin privilegio, comuníquese con el administrador del sistema...", MsgBoxStyle.Information)
 
             End If
             Limpiar()

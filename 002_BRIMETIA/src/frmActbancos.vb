@@ -105,7 +105,7 @@ Public Class frmActbancos
             ' The warning appears only when ValidateChildren returns True and a box is empty. Any
             ' other outcome goes on to save.
             If ValidateChildren() = True And (txtCodigo.Text = Nothing Or txtDescripcion.Text = Nothing) Then
-                MsgBox("Existen errores de carga, favor verifique los iconos en rojo", 64)
+                MsgBox("Existen errores de carga, favor verifique los iconos en rojo", MsgBoxStyle.Information)
             Else
                 With Rs
                     .Open("SELECT *FROM SUBAN WHERE COD_BANC = '" & SqlTexto(txtCodigo.Text) & "'", Cn)
@@ -147,7 +147,7 @@ Public Class frmActbancos
 
             End If
         ElseIf PrivELI = "N" Then
-            MsgBox("Acción denegada, usuario sin privilegio, comuníquese con el administrador del sistema...", 64)
+            MsgBox("Acción denegada, usuario sin privilegio, comuníquese con el administrador del sistema...", MsgBoxStyle.Information)
             Call Limpiar()
         End If
     End Sub

@@ -585,7 +585,7 @@ Public Class frmListadoEntradas
 
         ' An inverted range is refused, and Hasta is reset to today before the user retries.
         If Me.DateTimePicker2.Value < Me.DateTimePicker1.Value Then
-            MsgBox("Fecha <Hasta> debe ser mayor a la fecha <Desde>", 64 + 0)
+            MsgBox("Fecha <Hasta> debe ser mayor a la fecha <Desde>", MsgBoxStyle.Information)
             Me.DateTimePicker2.Value = Today
             Exit Sub
         End If
@@ -667,7 +667,7 @@ Public Class frmListadoEntradas
             Else
                 ' An unknown code leaves any previously shown supplier name in place.
                 If R.EOF Then
-                    MsgBox("No existe proveedor", 64 + 0)
+                    MsgBox("No existe proveedor", MsgBoxStyle.Information)
                 End If
             End If
             R.Close()

@@ -219,7 +219,7 @@ Public Class frmRetencionIVA
                     txtCodProv.Enabled = False
                     xP_Rete = .Fields("PORC_RET").Value
                 ElseIf .EOF Then
-                    MsgBox("No existe proveedor", 64)
+                    MsgBox("No existe proveedor", MsgBoxStyle.Information)
                     txtCodProv.Enabled = True
                 End If
                 .Close()
@@ -272,15 +272,15 @@ Public Class frmRetencionIVA
                     lblRetenG.Text = FormatNumber(Convert.ToDouble(lblRetenG.Text), 2)
                     lblTransacci.Text = "01 Registro"
                     If Status = "B" Then
-                        MsgBox("Factura Anulada", 64)
+                        MsgBox("Factura Anulada", MsgBoxStyle.Information)
                         valor = False
                     End If
                     If Convert.ToDouble(lblGrabableG.Text = 0) <> 0 Then
-                        MsgBox("Factura no aplica para retención, no posee base gravable", 64)
+                        MsgBox("Factura no aplica para retención, no posee base gravable", MsgBoxStyle.Information)
                         valor = False
                     End If
                 ElseIf .EOF Then
-                    MsgBox("Factura no cargada", 64)
+                    MsgBox("Factura no cargada", MsgBoxStyle.Information)
                     valor = False
                     xValIVA = False
                 End If
@@ -332,11 +332,11 @@ Public Class frmRetencionIVA
                     lblRetenG.Text = FormatNumber(Convert.ToDouble(lblRetenG.Text), 2)
                     lblTransacci.Text = "03 Registro"
                     If Convert.ToDouble(lblGrabableG.Text = 0) <> 0 Then
-                        MsgBox("N/Crédito no aplica para retención, no posee base gravable", 64)
+                        MsgBox("N/Crédito no aplica para retención, no posee base gravable", MsgBoxStyle.Information)
                         valor = False
                     End If
                 ElseIf .EOF Then
-                    MsgBox("Nota de crédito no cargada", 64)
+                    MsgBox("Nota de crédito no cargada", MsgBoxStyle.Information)
                     valor = False
                     xValIVA = False
                 End If
