@@ -2411,7 +2411,7 @@ Public Class Form1
 
     Private Sub TABLESIPEDPRE()
         Try
-            ' As Configuración's Pre-Carga setting creates it (frmConfgurarSistema.2), which then fails quietly.
+            ' As Configuración's Pre-Carga setting creates it (frmConfgurarSistema.GestionControl), which then fails quietly.
             MiBase.Execute("CREATE TABLE SIPEDPRE (COD_SUC nvarchar(3) null,NRO_PEDI nvarchar(7) NULL,COD_ARTI nvarchar(7) NULL,DES_ARTI nvarchar(250) NULL,CAN_ARTI float NULL,PVP_ARTI float NULL,COST_UNI float NULL,COST_TOT float NULL,P_IMPUESTO float NULL,B_IMPUESTO float NULL,CAN_ANTE float NULL,COD_PROV nvarchar(5) NULL,NRO_FACT nvarchar(20) NULL,NRO_ORDEN nvarchar(20) NULL,FECHA smalldatetime NULL,FECHREG smalldatetime NULL,TIPO_SUC nvarchar(1) NULL,TIPO_DIVI nvarchar(3) NULL,TASA_CAMB float NULL,COST_MON float NULL,COST_PRO float NULL,CONTROL nvarchar(20) NULL,NOM_PROV nvarchar(200) NULL,P_DESC float NULL,B_DESC float NULL,CD_PAGO float NULL,STATUS nvarchar(1) NULL,USUARIO nvarchar(30) NULL,Sta_Pedi nvarchar(1) NULL,Cons_Reg float NULL,STA_ENTRADA nvarchar(1) NULL,Nota_Entrega nvarchar(15) NULL,NRO_RETENCION float NULL,IVA_RETENIDO float NULL,FECHA_FACT smalldatetime NULL,FECHA_RETEN smalldatetime NULL)")
         Catch ex As Exception
         End Try
@@ -2419,7 +2419,7 @@ Public Class Form1
 
     Private Sub TABLESUVEHI()
         Try
-            ' As Configuración's workshop setting creates it (frmConfgurarSistema.2), which then fails quietly.
+            ' As Configuración's workshop setting creates it (frmConfgurarSistema.GestionControl), which then fails quietly.
             MiBase.Execute("CREATE TABLE SUVEHI (PLACA VARCHAR(15) ,SERIAL VARCHAR(50) ,MODELO VARCHAR(50) ,MARCA VARCHAR(50) ,AÑO VARCHAR(5) ,COLOR VARCHAR(50) ,kmh VARCHAR(30) ,CONDUCTOR VARCHAR(100) )")
         Catch ex As Exception
         End Try
