@@ -1,4 +1,0 @@
-Partial Class frmConfgurarSistema
-    Inherits System.Windows.Forms.Form
-
-End Class
