@@ -98,9 +98,9 @@ Partial Public Class frmCompMercancia
             Rs.Close()
             If Valor = True Then
                 Confirm = MessageBox.Show("Importante..! Deseas dejar abierta la recepción actual y proseguir en otro momento? ", " Salir", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
-                ' 7 is DialogResult.No. Answering No to "leave it open for later" deletes the
+                ' Answering No to "leave it open for later" deletes the
                 ' draft rows; Yes keeps them in SIPEDC so the receipt can be resumed.
-                If Confirm = 7 Then
+                If Confirm = DialogResult.No Then
                     Cn.Execute("DELETE FROM SIPEDC WHERE Cod_Prov = '" & Replace(txtCodProv.Text, "'", "''") & "' and nro_fact = '" & Replace(txtFactura.Text, "'", "''") & "'")
                 End If
             End If
