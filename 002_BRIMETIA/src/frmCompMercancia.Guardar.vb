@@ -22,7 +22,7 @@ Partial Public Class frmCompMercancia
         Dim Iva_Arti As Double
         Dim Exi_Ini As Double
         Dim Maximo As String
-        Dim Maxis As Integer
+        Dim NroOrden As Integer
         Dim Artis As String
         Dim Motivo As String
         Dim Modelo As String
@@ -153,7 +153,7 @@ Partial Public Class frmCompMercancia
                                 .Close()
                             End With
                             Exi_Ini = Stock ' existencia anterior
-                            Maxis = Convert.ToDouble(txtOrden.Text)
+                            NroOrden = Convert.ToDouble(txtOrden.Text)
                             F_Venc = Convert.ToDouble(txtDiaVence.Text)
 
 
@@ -166,7 +166,7 @@ Partial Public Class frmCompMercancia
                                      SqlTexto(lblUlt_Recep.Text) & "', '" & SqlTexto(Cod_Arti) & "', '" & SqlTexto(DesArti) & "', '" & Can_Arti & "', '" & Pev &
                                      "', '" & Cos_Uni & "', '" &
                                      Cos_Tot & "', '" & Iva_Arti & "', '" & MtoIva & "', '" & Exi_Ini & "', '" & SqlTexto(txtCodProv.Text) &
-                                     "', '" & SqlTexto(txtFactura.Text) & "', '" & Maxis & "', '" & Today & "', '" & Maximo & "', '" & xCodDivisa &
+                                     "', '" & SqlTexto(txtFactura.Text) & "', '" & NroOrden & "', '" & Today & "', '" & Maximo & "', '" & xCodDivisa &
                                      "', '" & xTasaVigen & "', '" & Cos_Pun & "', '" & Cos_Uni & "', '" & SqlTexto(txtControl.Text) & "', '" &
                                      SqlTexto(txtProveedor.Text) & "', '" & Des_PvpArti & "', '" & Cant_Desc & "', '" & F_Venc & "', '" & Artis &
                                      "', '" & SqlTexto(innCod_Usu) & "', '" & Sta_Entra & "', '" & SqlTexto(txtFactura.Text) & "', '" & fecha & "', '" & SqlTexto(Usuario) & "')")
@@ -179,7 +179,7 @@ Partial Public Class frmCompMercancia
                                      SqlTexto(lblUlt_Recep.Text) & "', '" & SqlTexto(Cod_Arti) & "', '" & SqlTexto(DesArti) & "', '" & Can_Arti & "', '" & Pev & "', '" & Cos_Uni &
                                      "', '" &
                                      Cos_Tot & "', '" & Iva_Arti & "', '" & MtoIva & "', '" & Exi_Ini & "', '" & SqlTexto(txtCodProv.Text) & "', '" & SqlTexto(txtFactura.Text) &
-                                     "', '" & Maxis & "', '" & Today & "', '" & Maximo & "', '" & xCodDivisa & "', '" & xTasaVigen & "', '" & Cos_Pun & "', '" & Cos_Uni & "', '" &
+                                     "', '" & NroOrden & "', '" & Today & "', '" & Maximo & "', '" & xCodDivisa & "', '" & xTasaVigen & "', '" & Cos_Pun & "', '" & Cos_Uni & "', '" &
                                      SqlTexto(txtControl.Text) & "', '" & SqlTexto(txtProveedor.Text) & "', '" & Des_PvpArti & "', '" & Cant_Desc & "', '" & F_Venc & "', '" & Artis & "', '" &
                                      SqlTexto(innCod_Usu) & "', '" & Sta_Entra & "', '" & SqlTexto(txtFactura.Text) & "', '" & fecha & "')")
                             End If
@@ -204,7 +204,7 @@ Partial Public Class frmCompMercancia
                                                            lblUlt_Recep.Text & ";" & Cod_Arti & ";" & DescripAux2 & ";" & Can_Arti & ";" &
                                                            Pev &
                                                            ";" & Cos_Uni & ";" & Cos_Tot & ";" & Iva_Arti & ";" & MtoIva &
-                                                           ";" & Exi_Ini & ";" & txtCodProv.Text & ";" & TextoRuta(txtFactura.Text) & ";" & Maxis & ";" &
+                                                           ";" & Exi_Ini & ";" & txtCodProv.Text & ";" & TextoRuta(txtFactura.Text) & ";" & NroOrden & ";" &
                                                            Fecha_American & ";null;" &
                                                            "" & xCodDivisa & ";" & xTasaVigen & ";" & Cos_Pun & ";" & Cos_Uni & ";" &
                                                            TextoRuta(txtControl.Text) &
