@@ -70,7 +70,7 @@ Public Class Form1
             ' 0 is adStateClosed. Checking the state rather than relying on the exception alone
             ' sets Procede to False whenever Cn did not end up open, even if an earlier click left
             ' it True.
-            If Cn.State = 0 Then
+            If Cn.State = ADODB.ObjectStateEnum.adStateClosed Then
                 Procede = False
             End If
         End Try
@@ -115,7 +115,7 @@ Public Class Form1
                 MessageBox.Show(ex.Message)
                 Label7.Visible = False
             Finally
-                If Cn.State = 0 Then
+                If Cn.State = ADODB.ObjectStateEnum.adStateClosed Then
                     Procede = False
                 End If
             End Try

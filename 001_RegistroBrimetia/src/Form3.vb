@@ -100,7 +100,7 @@ Public Class Form3
         Panel5.Visible = True
         Try
             ' Probes for forma_serie. Any failure of this SELECT leads to adding the four
-            ' free-form columns. State 1 is ADO's adStateOpen.
+            ' free-form columns.
             Rc.Open("select forma_serie from configfiscal", Cn)
             Rc.Close()
         Catch ex As Exception
@@ -108,7 +108,7 @@ Public Class Form3
             Cn.Execute("Alter Table configfiscal add control_desde float")
             Cn.Execute("Alter Table configfiscal add control_hasta float")
             Cn.Execute("Alter Table configfiscal add control_inicial float")
-            If Rc.State = 1 Then Rc.Close()
+            If Rc.State = ADODB.ObjectStateEnum.adStateOpen Then Rc.Close()
         End Try
         Try
             With Rc
@@ -124,7 +124,7 @@ Public Class Form3
                 .Close()
             End With
         Catch ex As Exception
-            If Rc.State = 1 Then Rc.Close()
+            If Rc.State = ADODB.ObjectStateEnum.adStateOpen Then Rc.Close()
         End Try
     End Sub
     Sub Maquina_Fiscal()
@@ -162,7 +162,7 @@ Public Class Form3
                 .Close()
             End With
         Catch ex As Exception
-            If Rc.State = 1 Then Rc.Close()
+            If Rc.State = ADODB.ObjectStateEnum.adStateOpen Then Rc.Close()
         End Try
     End Sub
     ''' <summary>

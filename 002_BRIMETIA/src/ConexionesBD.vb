@@ -17,7 +17,7 @@ Module ConexionesBD
         Try
 
             ' The previous Sec is closed first so a reconnect does not leave it open.
-            If Sec.State = 1 Then
+            If Sec.State = ADODB.ObjectStateEnum.adStateOpen Then
                 Sec.Close()
             End If
             Cn = New ADODB.Connection
@@ -48,11 +48,11 @@ Module ConexionesBD
     Public Function DesconectADO()
         'en modulo ConexionesBD -------------------------------
         Try
-            ' State 1 is adStateOpen. Sec is closed as well. False means Cn was not open.
-            If Sec.State = 1 Then
+            ' Sec is closed as well. False means Cn was not open.
+            If Sec.State = ADODB.ObjectStateEnum.adStateOpen Then
                 Sec.Close()
             End If
-            If Cn.State = 1 Then
+            If Cn.State = ADODB.ObjectStateEnum.adStateOpen Then
                 Cn.Close()
                 Return True
             Else
@@ -72,21 +72,21 @@ Module ConexionesBD
         'en modulo ConexionesBD -------------------------------
         Try
 
-            If Rs.State = 1 Then
+            If Rs.State = ADODB.ObjectStateEnum.adStateOpen Then
                 Rs.Close()
             End If
-            If Rc.State = 1 Then
+            If Rc.State = ADODB.ObjectStateEnum.adStateOpen Then
                 Rc.Close()
             End If
-            If Rx.State = 1 Then
+            If Rx.State = ADODB.ObjectStateEnum.adStateOpen Then
                 Rx.Close()
             End If
 
-            If Rt.State = 1 Then
+            If Rt.State = ADODB.ObjectStateEnum.adStateOpen Then
                 Rt.Close()
             End If
 
-            If Rd.State = 1 Then
+            If Rd.State = ADODB.ObjectStateEnum.adStateOpen Then
                 Rd.Close()
             End If
 

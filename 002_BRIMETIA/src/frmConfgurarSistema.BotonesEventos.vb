@@ -104,7 +104,7 @@ Partial Public Class frmConfgurarSistema
         Catch ex As Exception
             ' A State of 1 means the shared recordset is still open. Closing it here lets later
             ' Opens on Rs work, and the save then continues without the range check.
-            If Rs.State = 1 Then Rs.Close()
+            If Rs.State = ADODB.ObjectStateEnum.adStateOpen Then Rs.Close()
         End Try
 
         ' Panel6 is enabled only while automatic backup is checked, so a path is required only in

@@ -124,7 +124,7 @@ Partial Public Class frmConfgurarSistema
                 Rs.Close()
 
             Catch EX As Exception
-                If Rs.State = 1 Then Rs.Close()
+                If Rs.State = ADODB.ObjectStateEnum.adStateOpen Then Rs.Close()
             End Try
 
             sTaller = Nothing
@@ -274,7 +274,7 @@ Partial Public Class frmConfgurarSistema
 
                 ' The close happens only when State is 1, so a probe that failed before opening is
                 ' not closed a second time, and the next probe starts from a closed state.
-                If Rs.State = 1 Then Rs.Close()
+                If Rs.State = ADODB.ObjectStateEnum.adStateOpen Then Rs.Close()
 
                 Cn.Execute("Alter Table CONTROL add urlprotocol nvarchar(10)")
                 Cn.Execute("Update CONTROL set urlprotocol = '" & Replace(xUrlProtocol, "'", "''") & "'")
@@ -295,7 +295,7 @@ Partial Public Class frmConfgurarSistema
 
             Catch ex As Exception
 
-                If Rs.State = 1 Then Rs.Close()
+                If Rs.State = ADODB.ObjectStateEnum.adStateOpen Then Rs.Close()
 
                 Cn.Execute("Alter Table CONTROL add urldomain nvarchar(100)")
                 Cn.Execute("Update CONTROL set urldomain = '" & Replace(xUrlDomain, "'", "''") & "'")
@@ -317,7 +317,7 @@ Partial Public Class frmConfgurarSistema
 
             Catch ex As Exception
 
-                If Rs.State = 1 Then Rs.Close()
+                If Rs.State = ADODB.ObjectStateEnum.adStateOpen Then Rs.Close()
 
                 Cn.Execute("Alter Table CONTROL add urlsecurity float")
                 Cn.Execute("Update CONTROL set urlsecurity = '" & xUrlSecurity & "'")
@@ -338,7 +338,7 @@ Partial Public Class frmConfgurarSistema
 
             Catch ex As Exception
 
-                If Rs.State = 1 Then Rs.Close()
+                If Rs.State = ADODB.ObjectStateEnum.adStateOpen Then Rs.Close()
 
                 Cn.Execute("Alter Table CONTROL add stcloud nvarchar(1)")
                 ' This writes the same 'x' that xStCloud holds at this point.
