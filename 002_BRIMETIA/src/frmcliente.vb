@@ -915,58 +915,58 @@ Public Class frmcliente
     End Sub
 
     Private Sub txtNombre_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtNombre.Validated
-        Dim Issue As TextBox = sender
-        If Not Issue.Text = Nothing Then
-            ErrorIco.SetError(Issue, "")
+        Dim Campo As TextBox = sender
+        If Not Campo.Text = Nothing Then
+            ErrorIco.SetError(Campo, "")
         Else
-            ErrorIco.SetError(Issue, "Ingrese Nombre de cliente, este datos es obligatorio")
+            ErrorIco.SetError(Campo, "Ingrese Nombre de cliente, este datos es obligatorio")
         End If
     End Sub
 
     Private Sub txtApellido_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtApellido.Validated
-        Dim Issue As TextBox = sender
-        If Not Issue.Text = Nothing Then
-            ErrorIco.SetError(Issue, "")
+        Dim Campo As TextBox = sender
+        If Not Campo.Text = Nothing Then
+            ErrorIco.SetError(Campo, "")
         Else
-            ErrorIco.SetError(Issue, "Ingrese Apellido de cliente, este datos es obligatorio")
+            ErrorIco.SetError(Campo, "Ingrese Apellido de cliente, este datos es obligatorio")
         End If
     End Sub
 
     Private Sub txtDireccion_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtDireccion.Validated
-        Dim Issue As TextBox = sender
-        If Not Issue.Text = Nothing Then
-            ErrorIco.SetError(Issue, "")
+        Dim Campo As TextBox = sender
+        If Not Campo.Text = Nothing Then
+            ErrorIco.SetError(Campo, "")
         Else
-            ErrorIco.SetError(Issue, "Ingrese dirección de cliente, este datos es obligatorio")
+            ErrorIco.SetError(Campo, "Ingrese dirección de cliente, este datos es obligatorio")
         End If
     End Sub
 
     Private Sub txtCedula_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtCedula.Validated
-        Dim Issue As TextBox = sender
-        If Not Issue.Text = Nothing Then
-            ErrorIco.SetError(Issue, "")
+        Dim Campo As TextBox = sender
+        If Not Campo.Text = Nothing Then
+            ErrorIco.SetError(Campo, "")
         Else
-            ErrorIco.SetError(Issue, "Ingrese cédula de cliente, este datos es obligatorio")
+            ErrorIco.SetError(Campo, "Ingrese cédula de cliente, este datos es obligatorio")
         End If
     End Sub
 
     Private Sub txtTelefono_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtTelefono.Validated
-        Dim Issue As MaskedTextBox = sender
+        Dim Campo As MaskedTextBox = sender
         ' An empty phone box still shows the mask literals, so emptiness is tested against "(    )
         ' -" rather than Nothing.
-        If Not Issue.Text = "(    )   -" Then
-            ErrorIco.SetError(Issue, "")
+        If Not Campo.Text = "(    )   -" Then
+            ErrorIco.SetError(Campo, "")
         Else
-            ErrorIco.SetError(Issue, "Ingrese teléfono de cliente, este datos es obligatorio")
+            ErrorIco.SetError(Campo, "Ingrese teléfono de cliente, este datos es obligatorio")
         End If
     End Sub
 
     Private Sub cmbGenero_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbGenero.Validated
-        Dim Issue As ComboBox = sender
-        If Not Issue.Text = Nothing Then
-            ErrorIco.SetError(Issue, "")
+        Dim Campo As ComboBox = sender
+        If Not Campo.Text = Nothing Then
+            ErrorIco.SetError(Campo, "")
         Else
-            ErrorIco.SetError(Issue, "Ingrese genero de cliente, este datos es obligatorio")
+            ErrorIco.SetError(Campo, "Ingrese genero de cliente, este datos es obligatorio")
         End If
     End Sub
 
