@@ -400,6 +400,11 @@ Public Class frmProveedor
     Private Sub btEliminar_Click(sender As System.Object, e As System.EventArgs) Handles btEliminar.Click
         Dim Opc As DialogResult
         Try
+            ' Deleting needs PrivELI = "Y", as inserting and updating need PrivINC and PrivMOD.
+            If PrivELI <> "Y" Then
+                MsgBox("Acción denegada, usuario sin privilegio, comuníquese con el administrador del sistema...", MsgBoxStyle.Information)
+                Exit Sub
+            End If
             Opc = MessageBox.Show("Realmente desea eliminar el registro?", " Eliminando registro", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
             If Opc = Windows.Forms.DialogResult.Yes Then
                 ' The audit row is written before the delete, while the name and code are still on

@@ -147,6 +147,18 @@ Public Class ComprasTests
     End Sub
 
     <Fact>
+    Public Sub Proveedores_EliminarSinPrivilegioNoBorra()
+        NuevaEmpresa()
+        Ejecutar(Laboratorio, "UPDATE CLAVE SET ELIMINAR = 'N' WHERE USUARIO = '00002'")
+        Clic(Entrar(Cajas).rbtproveedor)
+        Dim p = BRIMETIA.My.MyProject.Forms.frmProveedor
+        Escribir(p.txtCodigo, "1")
+        p.btEliminar.PerformClick()
+        Assert.Equal({"Acción denegada, usuario sin privilegio, comuníquese con el administrador del sistema..."}, Cajas.Textos)
+        Assert.Equal(1, CInt(Valor("SELECT COUNT(*) FROM PROVEEDO WHERE COD_PROV = '00001'")))
+    End Sub
+
+    <Fact>
     Public Sub CompraServicios_ConPreciosEnDivisaSeGuardaEnMonedaLocalYSeBusca()
         NuevaEmpresa()
         Ejecutar(Laboratorio, "INSERT INTO PRODUCTO (COD_ARTI, TIPO_PRO, DES_ARTI, PVP_ARTI, COSTO, IMPUESTO, VTAS_GRAV, COMP_GRAV, INVENTARIO, CAN_EXIS, CAN_VTAS, STA_INV) VALUES ('9000001', 9, 'MONTAJE', 20, 5, 16, 'S', 'S', 'S', 0, 1, 'A')",
