@@ -124,11 +124,12 @@ Public Class frmProveedor
             txtTelefono2.Text = ""
             txtVendedor.Text = Nothing
 
-            ' These are cleared before the combos are set below, so the combo handlers refill them
-            ' whenever the selection actually changes.
-            Exp_Fisc = Nothing
+            ' The fiscal and person-type codes take those of the default texts set on the combos
+            ' below, as a combo already showing its default fires no handler. Tpo_Div is refilled
+            ' by its handler once the currency list is rebuilt.
+            Exp_Fisc = "V"
             Tpo_Div = Nothing
-            Tpo_Clie = Nothing
+            Tpo_Clie = "J"
             xCodProv = Nothing
             xImpNaci = Nothing
 

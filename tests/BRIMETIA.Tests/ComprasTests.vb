@@ -147,6 +147,20 @@ Public Class ComprasTests
     End Sub
 
     <Fact>
+    Public Sub Proveedores_NuevoGuardaTipoYExpresionFiscal()
+        NuevaEmpresa()
+        Clic(Entrar(Cajas).rbtproveedor)
+        Dim p = BRIMETIA.My.MyProject.Forms.frmProveedor
+        p.btNuevo.PerformClick()
+        p.txtNomProv.Text = "LABORATORIO ÓPTICO"
+        p.txtCedPro.Text = "J123456789"
+        p.txtDirProv.Text = "AV. BOLÍVAR"
+        p.btAddProv.PerformClick()
+        Assert.Equal("J", Valor("SELECT TIPO_CLIE FROM PROVEEDO WHERE COD_PROV = '00001'"))
+        Assert.Equal("V", Valor("SELECT EXP_FISCAL FROM PROVEEDO WHERE COD_PROV = '00001'"))
+    End Sub
+
+    <Fact>
     Public Sub Proveedores_EliminarSinPrivilegioNoBorra()
         NuevaEmpresa()
         Ejecutar(Laboratorio, "UPDATE CLAVE SET ELIMINAR = 'N' WHERE USUARIO = '00002'")
