@@ -1,7 +1,7 @@
 Public Class frmActTransBancaria
     ''' <summary>
     ''' Holds the account's closing balance, loaded when an account is picked in Combo1. Saving
-    ''' computes the new balance from this value, not from a fresh read.
+    ''' does not use it: the amount is added to the balance stored at that moment.
     ''' </summary>
     Dim xMonFinCta As Double
     Dim xMonIniCta As Double
@@ -137,18 +137,18 @@ Public Class frmActTransBancaria
                 ' Debits raise the closing balance and credits lower it. For example, a balance of
                 ' 1000 with 250 becomes 1250 as a debit or 750 as a credit.
                 If Combo2.Text = "Débitos" Then
-                    xMonto = xMonFinCta + Convert.ToDouble(Text3.Text)
+                    xMonto = Convert.ToDouble(Text3.Text)
                 End If
 
 
                 If Combo2.Text = "Créditos" Then
-                    xMonto = xMonFinCta - Convert.ToDouble(Text3.Text)
+                    xMonto = -Convert.ToDouble(Text3.Text)
                 End If
 
                 Cn.Execute("Insert Into ITTRANS (ID,COD_EMPR,NRO_CTA,TTRANSA,TIPO,REF,MONTO,FECHA) Values ('" & SqlTexto(Text1.Text) & "', '" & SqlTexto(xCod_Tit) & "', '" & SqlTexto(Combo1.Text) & "', '" & SqlTexto(Combo2.Text) & "', '" & SqlTexto(Combo3.Text) & "', '" & SqlTexto(Text2.Text) & "', '" & Convert.ToDouble(Text3.Text) & "', '" & DateTimePicker1.Value & "')")
-                ' Writes the absolute new balance computed above, based on the value read when the
-                ' account was selected.
-                Cn.Execute("Update SUCTA Set SAL_FIN = '" & xMonto & "' Where nro_CTA = '" & SqlTexto(Combo1.Text) & "'")
+                ' Adds the signed amount to the balance as stored now, so a posting made since the
+                ' account was selected is kept.
+                Cn.Execute("Update SUCTA Set SAL_FIN = SAL_FIN + '" & xMonto & "' Where nro_CTA = '" & SqlTexto(Combo1.Text) & "'")
 
                 ' MONTO and TOTAL both receive the amount as typed, NRO_VENTA receives the
                 ' reference, and USUARIO is written as code-name.
@@ -236,7 +236,7 @@ Public Class frmActTransBancaria
     End Sub
 
     ''' <summary>
-    ''' Caches the account's opening and closing balances for the save.
+    ''' Caches the account's opening and closing balances.
     ''' </summary>
     Private Sub Combo1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Combo1.SelectedIndexChanged
         Try

@@ -129,6 +129,31 @@ Public Class FormulariosTests
         Assert.Equal(1300.0, CDbl(Valor("SELECT SaldoLib FROM EdoCtaLBan")))
     End Sub
 
+    ''' <summary>
+    ''' Transacciones bancarias adds a debit to the balance as it stands at the save, so a posting made
+    ''' after the account was picked stays.
+    ''' </summary>
+    <Fact>
+    Public Sub TransaccionBancaria_SumaAlSaldoDelMomento()
+        NuevaEmpresa()
+        BancoYCuenta()
+        Ejecutar("INSERT INTO GEMPRESA (COD_EMP,NOM_EMP) VALUES ('001','ÓPTICA DEMO C.A.')")
+        Dim menu = Entrar(Cajas)
+        AlAbrir(Sub(f)
+                            Dim t = CType(f, frmActTransBancaria)
+                            t.Combo5.SelectedIndex = 0
+                            t.Combo1.SelectedIndex = 0
+                            Ejecutar("UPDATE SUCTA SET SAL_FIN = 1500")
+                            t.Text2.Text = "111"
+                            t.Text3.Text = "250"
+                            t.btProceder.PerformClick()
+                            t.Close()
+                        End Sub)
+        Clic(menu.rbtTrasaccion)
+        Assert.Contains("Registro actualizado satisfactoriamente", Cajas.Textos)
+        Assert.Equal(1750.0, CDbl(Valor("SELECT SAL_FIN FROM SUCTA")))
+    End Sub
+
     <Fact>
     Public Sub RelacionDeChequesYTransferencias_LlenanTeEdoP()
         NuevaEmpresa()
