@@ -310,6 +310,9 @@ Public Class frmEdoCtaCobrar
     End Sub
 
     Private Sub cmbTransaccion_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbTransaccion.SelectedIndexChanged
+        ' The new list has no row picked yet, so the previous list's document and condition go.
+        xDocumento = Nothing
+        xCondicion = Nothing
         Mostrar()
     End Sub
 

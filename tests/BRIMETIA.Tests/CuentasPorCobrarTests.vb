@@ -55,6 +55,23 @@ Public Class CuentasPorCobrarTests
         Assert.Single(Cajas.Textos)
     End Sub
 
+    ''' <summary>
+    ''' Estado de Cuenta forgets the order taken in one list when another is chosen: Dezglose de pagos on the
+    ''' credit notes, with no row clicked there, only says the list takes no payments.
+    ''' </summary>
+    <Fact>
+    Public Sub EstadoDeCuenta_OtraListaOlvidaElPedidoTomado()
+        Clic(Pedido().rbtEdoCta)
+        Dim estado = BRIMETIA.My.MyProject.Forms.frmEdoCtaCobrar
+        estado.cmbTransaccion.Text = "Ordenes Pendiente por Facturas"
+        Dim celda = estado.Datalista.GetCellDisplayRectangle(2, 0, False)
+        Evento(estado.Datalista, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, celda.X + 5, celda.Y + 5, 0))
+        Evento(estado.Datalista, "OnMouseUp", New MouseEventArgs(MouseButtons.Left, 1, celda.X + 5, celda.Y + 5, 0))
+        estado.cmbTransaccion.Text = "Notas de Crédito"
+        estado.btDezglose.PerformClick()
+        Assert.Equal({"Transacción no aplicable para efectuar pagos"}, Cajas.Textos)
+    End Sub
+
     ''' <summary>Estado de Cuenta's client filter takes a typed bracket as text: no error box, and no order matches it.</summary>
     <Fact>
     Public Sub EstadoDeCuenta_FiltraElClienteConCorchete()
