@@ -951,6 +951,7 @@ Public Class frmPerfilesAcceso
         Text2.Text = Nothing
         Text3.Text = Nothing
         Text4.Text = Nothing
+        Text5.Text = Nothing
         Check1.Checked = False
         Check2.Checked = False
         Check3.Checked = False

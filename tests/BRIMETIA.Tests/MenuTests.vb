@@ -92,6 +92,33 @@ Public Class MenuTests
     End Sub
 
     <Fact>
+    Public Sub Perfiles_TrasLimpiarElNuevoUsuarioNoHeredaLaClaveDelAnterior()
+        NuevaEmpresa()
+        Ejecutar("INSERT INTO EMPL (COD_EMP, NOMBRE, COD_CAR, FEC_ING, STATUS) VALUES ('00005', 'ANA RUIZ', 'INF', '20200110', 'A')",
+                 "INSERT INTO EMPL (COD_EMP, NOMBRE, COD_CAR, FEC_ING, STATUS) VALUES ('00006', 'LUIS PEREZ', 'INF', '20200110', 'A')",
+                 "INSERT INTO CLAVE (CLAVE, NIVEL, USUARIO, INCLUIR, MODIFICAR, ELIMINAR) VALUES ('0443', '55', '00005', 'N', 'N', 'N')")
+        Dim menu = Entrar(Cajas)
+        Dim listo = False
+        Cajas.Dialogo = Sub(f)
+                            Dim p = TryCast(f, BRIMETIA.frmPerfilesAcceso)
+                            If p IsNot Nothing Then p.BeginInvoke(New MethodInvoker(Sub()
+                                                                                      p.Text1.Text = "00005"
+                                                                                      p.Bus_Emp_Niv()
+                                                                                      p.Limpiar()
+                                                                                      p.Text1.Text = "00006"
+                                                                                      p.Bus_Emp_Niv()
+                                                                                      p.btActualizar.PerformClick()
+                                                                                      listo = True
+                                                                                      p.Close()
+                                                                                  End Sub))
+                        End Sub
+        Clic(menu.rbtPerfiles)
+        Esperar(Function() listo)
+        Assert.Contains("Perfil de Usuario Actualizado satisfactoriamente", Cajas.Textos)
+        Assert.Equal("", Valor("SELECT CLAVE FROM CLAVE WHERE USUARIO = '00006'"))
+    End Sub
+
+    <Fact>
     Public Sub AnalisisIGTF_AbreSoloConIGTF()
         Dim abiertos As New List(Of Form)
         Cajas.Dialogo = Sub(f As Form)
