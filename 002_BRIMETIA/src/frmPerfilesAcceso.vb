@@ -947,6 +947,8 @@ Public Class frmPerfilesAcceso
     End Sub
     Public Sub Limpiar()
         Text1.Enabled = True
+        Text4.Enabled = True
+        Text5.Enabled = True
         Text1.Text = Nothing
         Text2.Text = Nothing
         Text3.Text = Nothing

@@ -119,6 +119,29 @@ Public Class MenuTests
     End Sub
 
     <Fact>
+    Public Sub Perfiles_TrasLimpiarElAdministradorElNuevoUsuarioPuedeEscribirSuClave()
+        NuevaEmpresa()
+        Ejecutar("INSERT INTO EMPL (COD_EMP, NOMBRE, COD_CAR, FEC_ING, STATUS) VALUES ('00006', 'LUIS PEREZ', 'INF', '20200110', 'A')")
+        Dim menu = Entrar(Cajas)
+        Dim habilitada As Boolean? = Nothing
+        Cajas.Dialogo = Sub(f)
+                            Dim p = TryCast(f, BRIMETIA.frmPerfilesAcceso)
+                            If p IsNot Nothing Then p.BeginInvoke(New MethodInvoker(Sub()
+                                                                                      p.Text1.Text = "00001"
+                                                                                      p.Bus_Emp_Niv()
+                                                                                      p.Limpiar()
+                                                                                      p.Text1.Text = "00006"
+                                                                                      p.Bus_Emp_Niv()
+                                                                                      habilitada = p.Text4.Enabled AndAlso p.Text5.Enabled
+                                                                                      p.Close()
+                                                                                  End Sub))
+                        End Sub
+        Clic(menu.rbtPerfiles)
+        Esperar(Function() habilitada.HasValue)
+        Assert.True(habilitada.Value)
+    End Sub
+
+    <Fact>
     Public Sub AnalisisIGTF_AbreSoloConIGTF()
         Dim abiertos As New List(Of Form)
         Cajas.Dialogo = Sub(f As Form)
