@@ -357,6 +357,30 @@ Public Class FormulariosTests
     End Sub
 
     <Fact>
+    Public Sub Importar_FilaEnCeroNoDejaLosProductosNuevos()
+        NuevaEmpresa()
+        Dim menu = Entrar(Cajas)
+        Dim ruta = IO.Path.Combine(IO.Path.GetTempPath(), "plantilla-" & Guid.NewGuid().ToString("N") & ".xlsx")
+        AlAbrir(Sub(f) Elegir(f, ruta))
+        Clic(menu.rbtMercancia)
+        Dim c = BRIMETIA.My.MyProject.Forms.frmCompMercancia
+        c.btPlantilla.PerformClick()
+        ' Two products not yet in PRODUCTO; the first comes with quantity 0, so the import is refused.
+        Using libro As New ClosedXML.Excel.XLWorkbook(ruta)
+            Dim hoja = libro.Worksheet(1)
+            hoja.Cell(2, 1).Value = "LEN-01" : hoja.Cell(2, 2).Value = "LENTE DE SOL" : hoja.Cell(2, 3).Value = 0 : hoja.Cell(2, 4).Value = 12.5
+            hoja.Cell(2, 5).Value = "G" : hoja.Cell(2, 6).Value = 16 : hoja.Cell(2, 7).Value = 0 : hoja.Cell(2, 8).Value = 0
+            hoja.Cell(3, 1).Value = "LEN-02" : hoja.Cell(3, 2).Value = "LENTE DE CONTACTO" : hoja.Cell(3, 3).Value = 2 : hoja.Cell(3, 4).Value = 10
+            hoja.Cell(3, 5).Value = "G" : hoja.Cell(3, 6).Value = 16 : hoja.Cell(3, 7).Value = 0 : hoja.Cell(3, 8).Value = 20
+            libro.Save()
+        End Using
+        c.btImportXML.PerformClick()
+        Assert.Contains("Existen errores al importar el archivo: la fila 2 de la columna cantidad no puede estar en 0", Cajas.Textos)
+        Assert.Equal(0, c.DataGridView1.Rows.Cast(Of DataGridViewRow)().Count(Function(r) Not r.IsNewRow))
+        Assert.Equal(0, CInt(Valor("SELECT COUNT(*) FROM PRODUCTO")))
+    End Sub
+
+    <Fact>
     Public Sub Licencia_MuestraLosNumerosYRechazaElCodigo()
         NuevaEmpresa()
         Dim menu = Entrar(Cajas)
