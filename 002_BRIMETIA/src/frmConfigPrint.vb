@@ -428,11 +428,11 @@ Public Class frmConfigPrint
 
     Sub Upd_Act()
 
-        ' Text2 must hold a whole number. Convert.ToInt32 throws on empty or non-numeric text, and
-        ' then nothing is saved.
+        ' Text2 should hold a whole number. Val reads empty or non-numeric text as 0 copies, so the
+        ' other settings are still saved.
         EjecutarSQL("Update CONTROL set copias = ?, Impresora = ?, CONFIG_IMP= ?, ZEBRA = ?, PORT = ?, SERIAL = ? " & _
-                   "Where Cod_Suc = ?", CStr(Convert.ToInt32(Text2.Text)), Tpo_Imp, CONFIG_IMP, ValidZebra, Combo1.Text, Text1.Text, innCod_Suc)
-        xCopiDoc = Convert.ToInt32(Text2.Text)
+                   "Where Cod_Suc = ?", CStr(CInt(Val(Text2.Text))), Tpo_Imp, CONFIG_IMP, ValidZebra, Combo1.Text, Text1.Text, innCod_Suc)
+        xCopiDoc = CInt(Val(Text2.Text))
 
     End Sub
 

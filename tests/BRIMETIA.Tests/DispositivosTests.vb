@@ -87,6 +87,18 @@ Public Class DispositivosTests
     End Sub
 
     <Fact>
+    Public Sub ConfigImpresora_SinCopiasGuardaElPuertoAlCerrar()
+        NuevaEmpresa()
+        Dim menu = Entrar(Cajas)
+        Clic(menu.rbtPrintFiscal)
+        Dim config = BRIMETIA.My.MyProject.Forms.frmConfigPrint
+        config.Combo1.Text = "COM3"
+        config.Text2.Text = ""
+        config.Close()
+        Assert.Equal("COM3", Valor("SELECT PORT FROM CONTROL WHERE COD_SUC = '001'"))
+    End Sub
+
+    <Fact>
     Public Sub Respaldos_ArrancaElProgramaDeRespaldoYLoAudita()
         NuevaEmpresa()
         Dim menu = Entrar(Cajas)
