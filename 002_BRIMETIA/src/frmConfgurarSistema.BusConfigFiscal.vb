@@ -93,7 +93,7 @@ Partial Public Class frmConfgurarSistema
                         ElseIf stPrograma = "quincenal" Then
                             Me.RadioButton3.Checked = True
                         ElseIf stPrograma = "mensual" Then
-                            Me.RadioButton3.Checked = True
+                            Me.RadioButton4.Checked = True
                         End If
                     End If
                 End If

@@ -344,6 +344,24 @@ Public Class ReportesTests
     End Sub
 
     <Fact>
+    Public Sub Configuracion_RespaldoMensualSeMuestraYSeGuardaMensual()
+        NuevaEmpresa()
+        ' A monthly schedule for this branch as an earlier save left it, next due tomorrow.
+        Ejecutar("ALTER TABLE CONFIGFISCAL ADD stBackup float",
+                 "ALTER TABLE DBBACKUP ADD FEC_INI_PROGRAMA smalldatetime",
+                 "ALTER TABLE DBBACKUP ADD PROGRAMA NVARCHAR(10)",
+                 "UPDATE CONFIGFISCAL SET stBackup = 1 WHERE COD_SUC = '001'",
+                 "UPDATE DBBACKUP SET FEC_BACKUP = '" & Today.AddDays(1).ToString("yyyyMMdd") & "', FEC_INI_PROGRAMA = '" & Today.ToString("yyyyMMdd") & "', PROGRAMA = 'mensual' WHERE COD_SUC = '001'")
+        Dim menu = Entrar(Cajas)
+        Clic(menu.rbtConfiguracion)
+        Dim config = Application.OpenForms.OfType(Of BRIMETIA.frmConfgurarSistema)().Single()
+        Assert.True(config.RadioButton4.Checked)
+        config.btGuarda.PerformClick()
+        Assert.Contains("Actualización finalizada", Cajas.Textos)
+        Assert.Equal("mensual", Valor("SELECT PROGRAMA FROM DBBACKUP WHERE COD_SUC = '001'"))
+    End Sub
+
+    <Fact>
     Public Sub DeclaracionIVA_ProveedorSinRifNoTomaElRifDelAnterior()
         NuevaEmpresa()
         Dim menu = Entrar(Cajas)
