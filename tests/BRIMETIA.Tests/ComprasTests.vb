@@ -221,6 +221,18 @@ Public Class ComprasTests
     End Sub
 
     <Fact>
+    Public Sub CompraServicios_F9PideAnularLaRecepcion()
+        NuevaEmpresa()
+        Clic(Entrar(Cajas).rbtServicio)
+        Dim s = BRIMETIA.My.MyProject.Forms.frmCompServicios
+        Cajas.Textos.Clear()
+        ' [F9] as the button says; the question is answered No.
+        Cajas.Respuestas.Enqueue(DialogResult.No)
+        Soltar(s, Keys.F9)
+        Assert.Equal({"ADVERTENCIA... Estas seguro de anular la compra del proveedor? "}, Cajas.Textos)
+    End Sub
+
+    <Fact>
     Public Sub CompraServicios_ServicioNuevoSeAceptaEnLaEntrada()
         NuevaEmpresa()
         Ejecutar(Laboratorio)
