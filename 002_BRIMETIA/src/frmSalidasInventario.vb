@@ -1391,11 +1391,11 @@ Public Class frmSalidasInventario
                                         sFechReg = Today
                                     End If
 
-                                    xTipo_Pro = Rs.Fields("TIPO_PRO").Value
-                                    xPVP = Rs.Fields("PVP_ARTI").Value
-                                    ValConvert = Rs.Fields("COSTO").Value
-                                    xImpuest = Rs.Fields("IMPUESTO").Value
-                                    xCodProve = Rs.Fields("COD_PROV").Value
+                                    xTipo_Pro = If(IsDBNull(Rs.Fields("TIPO_PRO").Value), 0, Rs.Fields("TIPO_PRO").Value)
+                                    xPVP = If(IsDBNull(Rs.Fields("PVP_ARTI").Value), 0, Rs.Fields("PVP_ARTI").Value)
+                                    ValConvert = If(IsDBNull(Rs.Fields("COSTO").Value), 0, Rs.Fields("COSTO").Value)
+                                    xImpuest = If(IsDBNull(Rs.Fields("IMPUESTO").Value), 0, Rs.Fields("IMPUESTO").Value)
+                                    xCodProve = Rs.Fields("COD_PROV").Value & ""
 
                                 End If
 

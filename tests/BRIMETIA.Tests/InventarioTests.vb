@@ -90,6 +90,25 @@ Public Class InventarioTests
         Assert.Equal(1.0, CDbl(Valor("SELECT CAN_EXIS FROM DEPOSITOS WHERE COD_ALMACEN = '10'")))
     End Sub
 
+    ''' <summary>Salidas of a product with no supplier, price or tax: the exit is saved whole, its header too.</summary>
+    <Fact>
+    Public Sub Salidas_DeUnProductoSinProveedorNiPrecioGuardaLaSalida()
+        NuevaEmpresa()
+        Ejecutar("INSERT INTO PRODUCTO (COD_ARTI, TIPO_PRO, DES_ARTI, COSTO, INVENTARIO, CAN_EXIS, CAN_RESE, CAN_VTAS, STA_INV) VALUES ('0000001', 1, 'LENTE DE SOL', 20, 'I', 10, 0, 1, 'A')")
+        Dim menu = Entrar(Cajas)
+        Cajas.Dialogo = Sub(f) f.BeginInvoke(New Action(AddressOf f.Close))
+        Clic(menu.rbtSalidas)
+        Dim s = BRIMETIA.My.MyProject.Forms.frmSalidasInventario
+        Dim numero = s.txtDocumen.Text
+        s.cmbMotivo.SelectedIndex = s.cmbMotivo.FindStringExact("OBSEQUIO")
+        Celda(s, s.DataGridView1, 0, 0, "0000001")
+        Celda(s, s.DataGridView1, 0, 3, "3")
+        s.btGuarda.PerformClick()
+        Assert.Empty(Cajas.Textos)
+        Assert.Equal(7.0, CDbl(Valor("SELECT CAN_EXIS FROM PRODUCTO WHERE COD_ARTI = '0000001'")))
+        Assert.Equal(1, CInt(Valor("SELECT COUNT(*) FROM SALIDA WHERE NRO_DOC = '" & numero & "'")))
+    End Sub
+
     <Fact>
     Public Sub IngresoATienda_PasaDelDepositoALaTiendaYRecuperaLaEntrada()
         NuevaEmpresa()
