@@ -1632,7 +1632,9 @@ Public Class frmSalidasInventario
                 CanDoc = Convert.ToDouble(Fila.Cells(3).Value)
                 If ValCod <> vbNullString Then
                     Rs.Open("Select *FROM Salida_1 Where Nro_doc = '" & SqlTexto(txtDocumen.Text) & "' and cod_arti = '" & SqlTexto(ValCod) & "'", Cn)
-                    If Not Rs.EOF Then
+                    ' Only a line saved with the document gives its quantity back to stock.
+                    Dim LineaGuardada As Boolean = Not Rs.EOF
+                    If LineaGuardada Then
                         Cn.Execute("Update Salida_1 set Cantidad = '" & 0 & "' where Cod_arti = '" & SqlTexto(ValCod) & "' and Nro_doc = '" & SqlTexto(txtDocumen.Text) & "'")
                     End If
                     With Rs
@@ -1640,7 +1642,7 @@ Public Class frmSalidasInventario
                     End With
 
                     Rs.Open("Select *From Producto Where Cod_arti = '" & SqlTexto(ValCod) & "'", Cn)
-                    If Not Rs.EOF Then
+                    If Not Rs.EOF And LineaGuardada Then
                         If Rs!INVENTARIO = "I" Then
                             ' CanDoc is a String, and VB converts it to a number for the addition,
                             ' e.g. stock 7 plus 3 gives 10.

@@ -109,6 +109,22 @@ Public Class InventarioTests
         Assert.Equal(1, CInt(Valor("SELECT COUNT(*) FROM SALIDA WHERE NRO_DOC = '" & numero & "'")))
     End Sub
 
+    ''' <summary>Salidas: voiding a new document that was never saved gives no stock back.</summary>
+    <Fact>
+    Public Sub Salidas_AnularUnaSalidaSinGuardarNoDevuelveExistencia()
+        NuevaEmpresa()
+        Ejecutar(Producto)
+        Dim menu = Entrar(Cajas)
+        Cajas.Dialogo = Sub(f) f.BeginInvoke(New Action(AddressOf f.Close))
+        Clic(menu.rbtSalidas)
+        Dim s = BRIMETIA.My.MyProject.Forms.frmSalidasInventario
+        s.cmbMotivo.SelectedIndex = s.cmbMotivo.FindStringExact("OBSEQUIO")
+        Celda(s, s.DataGridView1, 0, 0, "0000001")
+        Celda(s, s.DataGridView1, 0, 3, "3")
+        s.btAnular.PerformClick()
+        Assert.Equal(10.0, CDbl(Valor("SELECT CAN_EXIS FROM PRODUCTO WHERE COD_ARTI = '0000001'")))
+    End Sub
+
     <Fact>
     Public Sub IngresoATienda_PasaDelDepositoALaTiendaYRecuperaLaEntrada()
         NuevaEmpresa()
