@@ -75,6 +75,9 @@ Partial Public Class frmPedidoTaller
                 SalMone = FormatNumber(txtTotal.Text, 2) - xSaldoOrd
 
                 If PrivMOD = "Y" Then
+                    ' A change to an order is saved whole or not at all, as a new one is.
+                    Cn.BeginTrans()
+                    xEnTrans = True
                     Cn.Execute("Update SUORD SET COD_EMP = '" & SqlText(xCodVended) & "', COD_OPT = '" & SqlText(xCodMedico) & "', TIPO_ORDEN = '" & xTpoLente & "', FEC_OFREC = '" & DateTimePicker1.Value _
                 & "', T_CLIENTE = '" & SqlText(xTpoClient) & "', MON_VEN = '" & MonVend & "', DES_VEN = '" & DesVend & "', IMPUESTO = '" & ImpVend & "', SALDO = '" & SalMone _
                 & "', CLIENTE = '" & SqlText(xCodClient) & "', USU_MODIFICA = '" & SqlText(innCod_Usu) & "' WHERE NRO_ORDEN = '" & SqlText(lblUlt_Orden.Text) & "' and CEDULA = '" & txtCedula.Text.Replace("'", "''") & "'")

@@ -256,6 +256,30 @@ Public Class VentasTests
         Refrescar(p, p.DataGridView1)
     End Sub
 
+    ''' <summary>A saved workshop order changed with a second article whose line fails to save keeps its saved total.</summary>
+    <Fact>
+    Public Sub FacturarPedidoTaller_CambioFallidoNoDejaElPedidoAMedias()
+        Dim menu = Empresa()
+        Configurar(menu, "28")
+        Ejecutar("INSERT INTO PRODUCTO (COD_ARTI, TIPO_PRO, DES_ARTI, PVP_ARTI, IMPUESTO, VTAS_GRAV, INVENTARIO, CAN_EXIS, CAN_VTAS, STA_INV) VALUES ('0000002', 1, 'ESTUCHE', 10, 16, 'S', 'I', 10, 1, 'A')")
+        Clic(menu.rbtOrdenes)
+        Dim p = BRIMETIA.My.MyProject.Forms.frmPedidoTaller
+        Escribir(p.txtCodigo, "1")
+        Celda(p, p.DataGridView1, 0, 0, "0000001")
+        p.CalTotaliza()
+        Cerrar()
+        Soltar(p, Keys.F10)
+        ' From here the database takes one line per order, so the second line's insert fails.
+        Ejecutar("CREATE UNIQUE INDEX SUORD_1_UNA ON SUORD_1 (NRO_ORDEN)")
+        Escribir(p.txtCodigo, "1")
+        p.cmbNroOrden.SelectedIndex = 0
+        Celda(p, p.DataGridView1, 1, 0, "0000002")
+        p.CalTotaliza()
+        Soltar(p, Keys.F10)
+        Assert.Equal(116.0, CDbl(Valor("SELECT MON_VEN FROM SUORD")))
+        Assert.Equal(0, CInt(Valor("SELECT COUNT(*) FROM AUDITORIA WHERE ACCION = 'REGISTRO MODIFICADO'")))
+    End Sub
+
     ''' <summary>
     ''' In the workshop order form the vehicle catalog filters by a driver's name with an apostrophe, and a click
     ''' on the row takes its plate.
