@@ -256,6 +256,22 @@ Public Class VentasTests
         Refrescar(p, p.DataGridView1)
     End Sub
 
+    ''' <summary>Workshop order: a quantity edited on an earlier line is checked against that line's own stock.</summary>
+    <Fact>
+    Public Sub FacturarPedidoTaller_CantidadSeComparaConLaExistenciaDeSuLinea()
+        Dim menu = Empresa()
+        Configurar(menu, "28")
+        Ejecutar("INSERT INTO PRODUCTO (COD_ARTI, TIPO_PRO, DES_ARTI, PVP_ARTI, IMPUESTO, VTAS_GRAV, INVENTARIO, CAN_EXIS, CAN_VTAS, STA_INV) VALUES ('0000002', 1, 'ESTUCHE', 10, 16, 'S', 'I', 100, 1, 'A')")
+        Clic(menu.rbtOrdenes)
+        Dim p = BRIMETIA.My.MyProject.Forms.frmPedidoTaller
+        Escribir(p.txtCodigo, "1")
+        Celda(p, p.DataGridView1, 0, 0, "0000001")
+        Celda(p, p.DataGridView1, 1, 0, "0000002")
+        Cajas.Textos.Clear()
+        Celda(p, p.DataGridView1, 0, 3, "50")
+        Assert.Equal({"La cantidad es superior a la existencia..."}, Cajas.Textos)
+    End Sub
+
     ''' <summary>A saved workshop order changed with a second article whose line fails to save keeps its saved total.</summary>
     <Fact>
     Public Sub FacturarPedidoTaller_CambioFallidoNoDejaElPedidoAMedias()
