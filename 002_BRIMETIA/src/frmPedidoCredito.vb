@@ -289,11 +289,13 @@ Public Class frmPedidoCredito
 
                         Dim mess As DialogResult = MessageBox.Show("Se generó correctamente el pedido Nro. " & gUlt_Orden & "?", " Facturas a créditos", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
                         ' Answering No clears FEC_FACT so the order is pending again for a later
-                        ' run. lect = False then makes the loop skip every remaining order.
+                        ' run, and leaves the loop before this order's history, payment and audit
+                        ' rows are written, so the remaining orders are not invoiced either.
                         If mess = DialogResult.No Then
                             MsgBox("Se interrumpirá el proceso", MsgBoxStyle.Information)
                             Cn.Execute("Update SUORD SET FEC_FACT = null WHERE NRO_ORDEN = '" & gUlt_Orden & "'")
                             lect = False
+                            Exit While
                         End If
 
                         'Inicia la carga de detalle para la factura
