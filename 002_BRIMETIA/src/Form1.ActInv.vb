@@ -69,6 +69,7 @@ Partial Public Class Form1
 
                     If Not Rc.EOF Then
                         If Not IsDBNull(Rc.Fields("FABRI_CASA").Value) Then xCod_Casa = Rc.Fields("FABRI_CASA").Value Else xCod_Casa = Nothing
+                        If Not IsDBNull(Rc.Fields("MODELO").Value) Then xParent1 = Rc.Fields("MODELO").Value Else xParent1 = Nothing
                         If Not IsDBNull(Rc.Fields("COLOR").Value) Then xCod_Marc = Rc.Fields("COLOR").Value Else xCod_Marc = Nothing
                         If Not IsDBNull(Rc.Fields("LINEA").Value) Then xCod_Linea = Rc.Fields("LINEA").Value Else xCod_Linea = Nothing
                         If Not IsDBNull(Rc.Fields("SUB_LINEA").Value) Then xSubLinea = Rc.Fields("SUB_LINEA").Value Else xSubLinea = Nothing

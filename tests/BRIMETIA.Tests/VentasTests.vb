@@ -131,6 +131,17 @@ Public Class VentasTests
         Assert.Equal(impresas + 1, CInt(Valor("SELECT CONTROL FROM SUORD")))
     End Sub
 
+    ''' <summary>The sale's history row takes the article's model along with its other data.</summary>
+    <Fact>
+    Public Sub FacturarPedido_HistoriaDeVentasGuardaElModeloDelArticulo()
+        Facturar(Sub(f)
+                     Ejecutar("UPDATE PRODUCTO SET MODELO = 'AVIATOR'")
+                     f.txtEfe.Text = "116.00"
+                     f.btActualiza.PerformClick()
+                 End Sub)
+        Assert.Equal("AVIATOR", Valor("SELECT MODELO FROM VENHIS"))
+    End Sub
+
     <Fact>
     Public Sub Caja_RechazaTarjetaMayorYPagoMayorAlSaldo_YEscCierraSinPagar()
         Dim cerrado = False
