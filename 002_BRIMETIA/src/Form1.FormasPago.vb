@@ -9,16 +9,16 @@ Partial Public Class Form1
     Sub Cal_Dif()
         Try
             Dim NewCheque As Double, NewDeposito As Double, NewTarjeta As Double, NewEfectivo As Double, NewNota As Double, NewRetencion As Double, NewDivisa As Double
-            ' Any value other than "x" divides the local fields by the rate and takes txtNot and
-            ' txtDiv as they are. With "x" the reverse holds, so txtNot and txtDiv are always in
-            ' the other currency from the rest. With a rate of 40, 400 in txtEfe counts as 10, or
-            ' 10 in txtDiv counts as 400.
+            ' Any value other than "x" divides the local fields by the rate and takes txtDiv as
+            ' it is. With "x" the reverse holds, so txtDiv is always in the other currency from
+            ' the rest, and the credit note in txtNot is local like the others. With a rate of
+            ' 40, 400 in txtEfe or txtNot counts as 10, or 10 in txtDiv counts as 400.
             If xTipoMenda <> "x" Then
                 NewEfectivo = FormatNumber(txtEfe.Text / xTasaVigen, 2)
                 NewCheque = FormatNumber(txtChe.Text / xTasaVigen, 2)
                 NewTarjeta = FormatNumber(txtTar.Text / xTasaVigen, 2)
                 NewDeposito = FormatNumber(txtDep.Text / xTasaVigen, 2)
-                NewNota = FormatNumber(txtNot.Text, 2)
+                NewNota = FormatNumber(txtNot.Text / xTasaVigen, 2)
                 NewRetencion = FormatNumber(txtRet.Text / xTasaVigen, 2)
                 NewDivisa = FormatNumber(txtDiv.Text, 2)
             Else
@@ -26,7 +26,7 @@ Partial Public Class Form1
                 NewCheque = FormatNumber(txtChe.Text, 2)
                 NewTarjeta = FormatNumber(txtTar.Text, 2)
                 NewDeposito = FormatNumber(txtDep.Text, 2)
-                NewNota = FormatNumber(txtNot.Text * xTasaVigen, 2)
+                NewNota = FormatNumber(txtNot.Text, 2)
                 NewRetencion = FormatNumber(txtRet.Text, 2)
                 NewDivisa = FormatNumber(txtDiv.Text * xTasaVigen, 2)
             End If

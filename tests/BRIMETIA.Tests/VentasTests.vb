@@ -162,6 +162,38 @@ Public Class VentasTests
     End Sub
 
     ''' <summary>
+    ''' A saved order priced in dollars (rate 40) reopened in the cash form: a credit note of Bs. 40 takes 1 off
+    ''' the balance, as the other amounts in bolívares do.
+    ''' </summary>
+    <Fact>
+    Public Sub Caja_NotaDeCreditoEnBolivaresSeConviertePorLaTasa()
+        Guardar()
+        Ejecutar("UPDATE TASACAM SET DIVISOR = 40", "UPDATE SUORD_1 SET TIPO_DIVI = 'USD'")
+        Dim p = BRIMETIA.My.MyProject.Forms.frmPedido
+        Refrescar(p, p.DataGridView1)
+        Escribir(p.txtCodigo, "1")
+        p.cmbNroOrden.SelectedIndex = 0
+        Dim saldo As String = Nothing
+        Cajas.Dialogo = Sub(f)
+                            If TypeOf f Is Form1 Then
+                                Caja = CType(f, Form1)
+                                f.BeginInvoke(New MethodInvoker(Sub()
+                                                                    Caja.txtDiv.Text = "0.00"
+                                                                    Caja.txtNot.Text = "40.00"
+                                                                    Caja.Cal_Dif()
+                                                                    saldo = Caja.Label21.Text
+                                                                    Soltar(Caja, Keys.Escape)
+                                                                End Sub))
+                            Else
+                                f.BeginInvoke(New Action(AddressOf f.Close))
+                            End If
+                        End Sub
+        Soltar(p, Keys.F9)
+        Esperar(Function() saldo IsNot Nothing)
+        Assert.Equal("115.00", saldo)
+    End Sub
+
+    ''' <summary>
     ''' A saved order chosen in the order list reopens with its line, and F9 takes an instalment of 50 in
     ''' cash ("Abonar"); its receipt is closed and Form1 left with Esc.
     ''' </summary>
