@@ -384,6 +384,32 @@ Public Class VentasTests
         Assert.Equal({"0000001 LENTE DE SOL 1 100 116"}, Lineas(nota))
     End Sub
 
+    ''' <summary>
+    ''' With the Windows printer, NC Factura on an invoice of 2 units with 1 typed as the quantity returned: the
+    ''' note's line keeps the tax of that unit, as its net does.
+    ''' </summary>
+    <Fact>
+    Public Sub NCFactura_CantidadParcialGuardaElImpuestoDeLoDevuelto()
+        Dim menu = Empresa()
+        Clic(menu.rbtPrintFiscal)
+        BRIMETIA.My.MyProject.Forms.frmConfigPrint.Combo2.Text = "Impresora predeterminada de Windows"
+        BRIMETIA.My.MyProject.Forms.frmConfigPrint.Close()
+        Ejecutar("INSERT INTO SUFAC (COD_SUC, NRO_FAC, FEC_FAC, T_CLIENTE, CEDULA, NOM_CLIE, MON_VEN, DES_VEN, IMPUESTO, COD_EMP, COD_OPT, CONTROL) VALUES ('001', 7, '" & Today.ToString("yyyy-MM-dd") & "', 'N', 'V12345678', 'ANA PEREZ', 232, 0, 32, '00002', '00002', 1)",
+                 "INSERT INTO SUFAC_1 (COD_SUC, NRO_FAC, COD_ARTI, DES_ARTI, TIPO_PRO, CAN_ARTI, PRE_ARTI, P_IMPUESTO, B_IMPUESTO, TIPO_DESC, B_DESC, P_DESC, PVP_BRUTO, PVP_NETO, DESC_ADIC, B_DESC_ADI, TOTAL_NETO, TIPO_DIVI, TASA_CAMB) VALUES ('001', 7, '0000001', 'LENTE DE SOL', 1, 2, 100, 16, 32, 0, 0, 0, 200, 232, 0, 0, 232, 'VEB', 1)")
+        Clic(menu.rbtNCFactura)
+        Dim nota = BRIMETIA.My.MyProject.Forms.frmDevVtas
+        Escribir(nota.Text1, "7")
+        nota.Combo1.SelectedIndex = 0
+        Evento(Controles(nota.DataGridView1).OfType(Of CheckBox)().First(), "OnClick", EventArgs.Empty)
+        ' The quantity typed in its cell: Mono keeps the cell read-only that calculo makes writable in a read-only column.
+        nota.DataGridView1(3, 0).Value = 1
+        nota.DataGridView1.CurrentCell = nota.DataGridView1(3, 0)
+        GetType(frmDevVtas).GetMethod("ProcessCmdKey", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(nota, {New Message(), Keys.Enter})
+        nota.cmdaceptar.PerformClick()
+        Assert.Equal(116.0, CDbl(Valor("SELECT PVP_NETO FROM SUNOC_1")))
+        Assert.Equal(16.0, CDbl(Valor("SELECT B_IMPUESTO FROM SUNOC_1")))
+    End Sub
+
     ''' <summary>NC Abonos: the saved order's number and Enter list its line and total.</summary>
     <Fact>
     Public Sub NCAbonos_ListaLasLineasDelPedido()
