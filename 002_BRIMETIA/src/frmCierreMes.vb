@@ -256,6 +256,8 @@ Public Class frmCierreMes
             Cn.Execute("Insert Into Cab_Ord1 (Cod_suc,Nom_Suc,Desde,Hasta,Des_Arti,Cod_Arti,Can_Exis,Orden,Resu_Dedu,Resu_Ingr,Tota_InDe) Values ('" & innCod_Suc & "', '" & SqlTexto(innNom_Suc) & "', '" & SqlTexto(nMes) & "', '" & SqlTexto(nAnio) & "', '" & xMes & "', '" & Nothing & "', '" & Nothing & "', '" & Nothing & "', '" & xMon_BsPagos & "', '" & xTOT_CAJA & "', '" & xTOT_CAJA - xMon_BsPagos & "')")
         Catch ex As Exception
             MessageBox.Show(Err.Description)
+            xProcede = False
+            StaRecorset()
         End Try
     End Sub
     ''' <summary>
@@ -325,6 +327,8 @@ Public Class frmCierreMes
             Rs.Close()
         Catch ex As Exception
             MessageBox.Show(Err.Description)
+            xProcede = False
+            StaRecorset()
         End Try
 
     End Sub
@@ -467,6 +471,8 @@ Public Class frmCierreMes
             Rs.Close()
         Catch ex As Exception
             MessageBox.Show(Err.Description)
+            xProcede = False
+            StaRecorset()
         End Try
     End Sub
 
@@ -692,8 +698,8 @@ Public Class frmCierreMes
             If Val(nMes) = 10 Then xMes = "OCTUBRE"
             If Val(nMes) = 11 Then xMes = "NOVIEMBRE"
             If Val(nMes) = 12 Then xMes = "DICIEMBRE"
-            ' Each pass catches its own errors and only shows a message, so the steps after it,
-            ' including the period change, still run.
+            ' Each pass catches its own errors, shows a message and clears xProcede. The passes
+            ' after it still run, but the period stays open so the close can be run again.
             Actual_Ing_Click()
             Application.DoEvents()
 
@@ -703,6 +709,12 @@ Public Class frmCierreMes
 
             Label3.Text = "Favor Espere... Procesando Libro de Inventario"
             Actual_Inv()
+            If xProcede = False Then
+                btAceptar.Enabled = True
+                btSalir.Enabled = True
+                Label3.Text = Nothing
+                Exit Sub
+            End If
 
             ' Moves the open period on, e.g. "09"/2024 becomes "10"/2024 and "12"/2024 becomes
             ' "01"/2025.

@@ -255,6 +255,28 @@ Public Class InventarioTests
     End Sub
 
     <Fact>
+    Public Sub CierreDeMes_UnPasoQueFallaDejaElMesAbierto()
+        NuevaEmpresa()
+        ' A sale line without its product type stops the sales and inventory passes.
+        Ejecutar(Producto, "UPDATE PRODUCTO SET COST_PROM = 20",
+                 "INSERT INTO VENHIS (COD_SUC, NRO_DOC, NRO_FAC, TRANSAC, FEC_FAC, COD_ARTI, DES_ARTI, CAN_ARTI, PVP_BRUTO, B_DESC, P_IMPUESTO, B_IMPUESTO, PVP_NETO) " &
+                 "VALUES ('001', 1, 1, 201, '" & Today.ToString("yyyyMMdd") & "', '0000001', 'LENTE DE SOL', 1, 100, 0, 16, 16, 116)")
+        Dim menu = Entrar(Cajas)
+        Dim hecho = False
+        Cajas.Dialogo = Sub(f)
+                            If TypeOf f Is frmCierreMes Then f.BeginInvoke(Sub()
+                                                                                 CType(f, frmCierreMes).btAceptar.PerformClick()
+                                                                                 f.Close()
+                                                                                 hecho = True
+                                                                             End Sub)
+                        End Sub
+        Clic(menu.rbtCierreMes)
+        Esperar(Function() hecho)
+        Assert.DoesNotContain("Proceso culminado de forma satisfactorio", Cajas.Textos)
+        Assert.Equal(Today.ToString("MM"), Valor("SELECT MES_PROC FROM FECHA WHERE COD_SUC = '001'"))
+    End Sub
+
+    <Fact>
     Public Sub TiposDeProducto_UnCodigoQueNoExisteAvisaYLaPantallaSigueBuscando()
         NuevaEmpresa()
         Dim menu = Entrar(Cajas)
