@@ -61,6 +61,8 @@ Public Class frmCierreMes
             ' A month with no rows still gets a maximum of 1.
             If xMaximoProgr = 0 Then xMaximoProgr = 1
 
+            ' A close already run on this screen left the bar full, so it starts again from 0.
+            ProgressBar1.Value = 0
             ProgressBar1.Maximum = xMaximoProgr
         Catch ex As Exception
             MessageBox.Show(Err.Description)

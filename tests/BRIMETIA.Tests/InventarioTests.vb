@@ -255,6 +255,28 @@ Public Class InventarioTests
     End Sub
 
     <Fact>
+    Public Sub CierreDeMes_DosMesesSeguidosEnLaMismaPantallaLlevanLaExistenciaAlSegundo()
+        NuevaEmpresa()
+        Ejecutar(Producto, "UPDATE PRODUCTO SET COST_PROM = 20")
+        Dim menu = Entrar(Cajas)
+        Dim hecho = False
+        Cajas.Dialogo = Sub(f)
+                            If TypeOf f Is frmCierreMes Then f.BeginInvoke(Sub()
+                                                                                 Dim c = CType(f, frmCierreMes)
+                                                                                 c.btAceptar.PerformClick()
+                                                                                 c.Text1.Text = Today.AddMonths(1).ToString("MM/yyyy")
+                                                                                 c.btAceptar.PerformClick()
+                                                                                 f.Close()
+                                                                                 hecho = True
+                                                                             End Sub)
+                        End Sub
+        Clic(menu.rbtCierreMes)
+        Esperar(Function() hecho)
+        Assert.Equal({"Proceso culminado de forma satisfactorio", "Proceso culminado de forma satisfactorio"}, Cajas.Textos)
+        Assert.Equal(10.0, CDbl(Valor("SELECT CAN_INICI FROM INVHIS WHERE COD_ARTI = '0000001' AND DatePart(Month, FECHA) = " & Today.AddMonths(1).Month)))
+    End Sub
+
+    <Fact>
     Public Sub CierreDeMes_UnPasoQueFallaDejaElMesAbierto()
         NuevaEmpresa()
         ' A sale line without its product type stops the sales and inventory passes.
