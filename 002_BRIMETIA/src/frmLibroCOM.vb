@@ -147,7 +147,8 @@ Public Class frmLibroCOM
 
 
             ' One header row per run: Desde is the month name or start date, and Hasta is the year
-            ' or end date.
+            ' or end date. This user's header from an earlier print is cleared first.
+            cn.Execute("Delete From Cabecera where cod_usu = '" & SqlTxt(innCod_Usu) & "'")
             cn.Execute("Insert Into Cabecera (Rif_Suc,Cod_Usu,Cod_suc,Nom_Suc,Desde,Hasta,Des_Arti,Orden) Values ('" & SqlTxt(innRif_Suc) & "', '" & SqlTxt(innCod_Usu) & "', '" & SqlTxt(innCod_Suc) & "', '" & SqlTxt(innNom_Suc) & "', '" & SqlTxt(xMes) & "', '" & SqlTxt(nAnio) & "', '" & Nothing & "', '" & xOrden & "')")
 
 

@@ -177,6 +177,23 @@ Public Class ReportesTests
     End Sub
 
     <Fact>
+    Public Sub LibroDeCompras_ImpresoDosVecesLlevaUnaSolaCabecera()
+        NuevaEmpresa()
+        Dim menu = Entrar(Cajas)
+        Ejecutar("INSERT INTO GEMPRESA (COD_EMP, NOM_EMP, RIF_EMP, COD_SUC) VALUES ('00001', 'ÓPTICA DEMO C.A.', 'J-12345678-9', '001')")
+        Dim cabeceras As New List(Of Integer)
+        Imprimir(Of BRIMETIA.frmLibroCOM)(menu, menu.rbtLibroCOM,
+            Sub(f)
+                f.btImprimir.PerformClick()
+                ' Lets the message-box watcher see the first report closed before it opens again.
+                MsgBoxes.Pump()
+                f.btImprimir.PerformClick()
+            End Sub,
+            Sub(rp) cabeceras.Add(CType(rp, BRIMETIA.rpLibroCOM).dsLibros.Cabecera.Rows.Count))
+        Assert.Equal({1, 1}, cabeceras)
+    End Sub
+
+    <Fact>
     Public Sub DetalleDeVentas_PorTransaccionYCostoDeVenta_ListanLaVentaDelDia()
         NuevaEmpresa()
         Ejecutar("INSERT INTO VENCOM (COD_SUC, NRO_DOC, NRO_FAC, TRANSAC, FEC_FAC, TIPO_PRO, COD_ARTI, DES_ARTI, CAN_ARTI, COD_EMP, CEDULA, NOM_CLIE) " &
