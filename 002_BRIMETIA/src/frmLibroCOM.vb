@@ -317,6 +317,7 @@ Public Class frmLibroCOM
             xComp_Even = 0 : xComp_gene = 0 : Maxi = 0 : xComp_rete = 0
         Catch ex As Exception
             MessageBox.Show(Err.Description)
+            xProcede = False
         End Try
 
     End Sub
