@@ -85,6 +85,8 @@ Public Class frmTxtDeclaraIVA
                     End If
                     TipoOpera = "C"
                     TipoTrans = "01" ''Cta por pagar
+                    ' A supplier missing or without NRO_RIF goes out with an empty RIF.
+                    RifProve = Nothing
                     ' Inside this With, ! reads PROVEEDO fields. After End With it reads CTAPAG
                     ' again.
                     With Rc
@@ -153,6 +155,8 @@ Public Class frmTxtDeclaraIVA
                     End If
                     TipoOpera = "C"
                     TipoTrans = "03" ''Nota de Credito
+                    ' A supplier missing or without NRO_RIF goes out with an empty RIF.
+                    RifProve = Nothing
                     With Rc
                         .Open(CrearComando("Select *FROM PROVEEDO Where cod_Prov = ?", CodigoProveedo))
                         If .EOF = False Then
