@@ -20,6 +20,27 @@ Public Class RegistroTests
         Assert.Contains("SERVER=" & Environment.MachineName & "\" & Instancia, dsn)
     End Sub
 
+    ''' <summary>A new data folder for the SQL Server stand-in, used by this process.</summary>
+    Private Shared Sub NuevaCarpeta()
+        Dim datos = Path.Combine(Path.GetTempPath(), "brimetia-" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(datos)
+        Environment.SetEnvironmentVariable("SQLSERVER_DATA", datos)
+    End Sub
+
+    ''' <summary>Form1 with Windows Authentication chosen: both connections ask the server for the Windows login, not for the user and password boxes.</summary>
+    <Fact>
+    Public Sub Conectar_ConAutenticacionDeWindowsPideLaConexionDeConfianza()
+        NuevaCarpeta()
+        Using cajas As New MsgBoxes, f1 As New RegistroBrimetia.Form1
+            f1.ComboBox2.Text = "Windows Authentication"
+            f1.TextBox2.Text = Environment.MachineName : f1.TextBox4.Text = Instancia : f1.TextBox5.Text = "RALLELIA"
+            f1.ConectionSTRING()
+            Assert.True(f1.Procede)
+            Assert.Contains(";Trusted_Connection=yes", f1.Cn.ConnectionString)
+            Assert.Contains(";Trusted_Connection=yes", f1.MiBase.ConnectionString)
+        End Using
+    End Sub
+
     <Fact>
     Public Sub Instalar_ConIGTF_GuardaLaTasaYLaMarcaYCreaDepositos()
         NuevaEmpresa(conIGTF:=True)
