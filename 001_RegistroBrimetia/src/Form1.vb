@@ -93,10 +93,16 @@ Public Class Form1
                 ' A failed open of MiBase is taken to mean the database does not exist yet. The
                 ' name goes in square brackets with each ] doubled, so Ventas]2 becomes
                 ' [Ventas]]2] and stays one identifier. The statement runs on Cn because there is
-                ' no database yet to connect to. An exception from it is not caught here and
-                ' propagates to the caller.
-                Cn.Execute("CREATE DATABASE [" & TextBox5.Text.Replace("]", "]]") & "]")
-                NewBase = True
+                ' no database yet to connect to. If it fails too, as when the database exists but
+                ' the login cannot open it, both errors are shown and the attempt ends as failed.
+                Try
+                    Cn.Execute("CREATE DATABASE [" & TextBox5.Text.Replace("]", "]]") & "]")
+                    NewBase = True
+                Catch exc As Exception
+                    MessageBox.Show(ex.Message & vbCrLf & exc.Message)
+                    Label7.Visible = False
+                    Procede = False
+                End Try
             End Try
         End If
 

@@ -41,6 +41,22 @@ Public Class RegistroTests
         End Using
     End Sub
 
+    ''' <summary>The company database is there but the login cannot open it: Form1 says why and stays, for the user to try again.</summary>
+    <Fact>
+    Public Sub Conectar_BaseQueElUsuarioNoPuedeAbrirLoDiceYSeQueda()
+        NuevaCarpeta()
+        ' The server lists RALLELIA, but its file cannot be opened.
+        Process.Start("ln", "-s /nonexistent/RALLELIA.sqlite """ & Path.Combine(Environment.GetEnvironmentVariable("SQLSERVER_DATA"), "RALLELIA.sqlite") & """").WaitForExit()
+        Using cajas As New MsgBoxes, f1 As New RegistroBrimetia.Form1
+            f1.TextBox1.Text = "sa" : f1.TextBox3.Text = "clave"
+            f1.TextBox2.Text = Environment.MachineName : f1.TextBox4.Text = Instancia : f1.TextBox5.Text = "RALLELIA"
+            Evento(f1.Button1, "OnClick", EventArgs.Empty)
+            Assert.False(f1.Procede)
+            Assert.Contains(cajas.Textos, Function(t) t.Contains("RALLELIA"))
+            Assert.False(RegistroBrimetia.My.MyProject.Forms.Form2.Visible)
+        End Using
+    End Sub
+
     <Fact>
     Public Sub Instalar_ConIGTF_GuardaLaTasaYLaMarcaYCreaDepositos()
         NuevaEmpresa(conIGTF:=True)
