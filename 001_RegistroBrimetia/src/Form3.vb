@@ -46,11 +46,10 @@ Public Class Form3
             .Open("Select *FROM CONTROL", Cn)
             If Not .EOF Then
                 Try
-                    ' Impresora holds "F" for a fiscal printer and "N" for free-form invoices. If
-                    ' Impresora is NULL, the comparison throws before the branch fields are read,
-                    ' so xCod_Suc stays unset for every later WHERE clause.
-                    If .Fields("Impresora").Value = "F" Then RadioButton1.Checked = True : Call Maquina_Fiscal()
-                    If .Fields("Impresora").Value = "N" Then RadioButton2.Checked = True : Call Forma_Libre()
+                    ' Impresora holds "F" for a fiscal printer and "N" for free-form invoices. A NULL
+                    ' Impresora reads as "" and checks neither mode; the branch fields are still read.
+                    If .Fields("Impresora").Value.ToString = "F" Then RadioButton1.Checked = True : Call Maquina_Fiscal()
+                    If .Fields("Impresora").Value.ToString = "N" Then RadioButton2.Checked = True : Call Forma_Libre()
                     xNom_Suc = .Fields("NOM_SUC").Value
                     xCod_Suc = .Fields("COD_Suc").Value
                     xRif_Suc = .Fields("RIF_Suc").Value

@@ -67,6 +67,21 @@ Public Class RegistroTests
         Assert.Equal(0, CInt(Valor("SELECT COUNT(*) FROM DEPOSITOS WHERE MODELO = '' OR COD_PROV = ''")))
     End Sub
 
+    ''' <summary>The user picks Maquina Fiscal in Form3.</summary>
+    Public Shared Sub ImpresoraFiscal(f As RegistroBrimetia.Form3)
+        f.RadioButton1.PerformClick()
+    End Sub
+
+    ''' <summary>A CONTROL row without a printer mode: the fiscal printer chosen in Form3 is saved on that branch, with no row for an empty branch.</summary>
+    <Fact>
+    Public Sub Fiscal_SinModoDeImpresoraGuardaElElegidoEnLaSucursal()
+        NuevaEmpresa()
+        Ejecutar("UPDATE CONTROL SET IMPRESORA = NULL")
+        Fiscal(NameOf(ImpresoraFiscal))
+        Assert.Equal("F", Valor("SELECT IMPRESORA FROM CONTROL WHERE COD_SUC = '001'"))
+        Assert.Equal(0, CInt(Valor("SELECT COUNT(*) FROM configfiscal WHERE COD_SUC = ''")))
+    End Sub
+
     <Fact>
     Public Sub Instalar_CreaLasTablasYLosDatosQueLeenLosTrabajos()
         NuevaEmpresa()
