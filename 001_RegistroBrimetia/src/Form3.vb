@@ -128,6 +128,8 @@ Public Class Form3
     End Sub
     Sub Maquina_Fiscal()
         Tpo_Imp = "F"
+        ' Forma_Libre empties CONFIG_IMP; it takes again the code of the printer Combo2 shows.
+        Combo2_SelectedIndexChanged(Combo2, EventArgs.Empty)
         Panel4.Visible = True
         Panel5.Visible = False
         Try

@@ -72,6 +72,16 @@ Public Class RegistroTests
         f.RadioButton1.PerformClick()
     End Sub
 
+    ''' <summary>A branch stored as free-form switched to the fiscal printer Form3 shows (PNP PF-220): that printer is saved.</summary>
+    <Fact>
+    Public Sub Fiscal_DeFormaLibreAImpresoraFiscalGuardaLaImpresoraMostrada()
+        NuevaEmpresa()
+        Ejecutar("UPDATE CONTROL SET IMPRESORA = 'N', CONFIG_IMP = ''")
+        Fiscal(NameOf(ImpresoraFiscal))
+        Assert.Equal("F", Valor("SELECT IMPRESORA FROM CONTROL"))
+        Assert.Equal("PF220", Valor("SELECT CONFIG_IMP FROM CONTROL"))
+    End Sub
+
     ''' <summary>A CONTROL row without a printer mode: the fiscal printer chosen in Form3 is saved on that branch, with no row for an empty branch.</summary>
     <Fact>
     Public Sub Fiscal_SinModoDeImpresoraGuardaElElegidoEnLaSucursal()
