@@ -432,15 +432,16 @@ Public Class Form3
         If Len(xT_ImpG) = 2 Then xT_ImpG = xT_ImpG + "00"
         If Len(xT_ImpG) = 1 Then xT_ImpG = "0" & xT_ImpG & "00"
         ' All writes are keyed by the branch code read in Inicio. FirmVer takes Firmware, which
-        ' only a Combo3 selection sets.
-        Cn.Execute("UPDATE CONTROL SET ULT_CREABO = '" & SqlTexto(TextBox4.Text) & "', IMPRESORA = '" & Tpo_Imp & "', CONFIG_IMP = '" & CONFIG_IMP & "', FirmVer = '" & SqlTexto(Firmware) & "', IMPUESTO = '" & SqlTexto(xConfigImpG) & "' WHERE COD_SUC = '" & SqlTexto(xCod_Suc) & "'")
+        ' only a Combo3 selection sets. The free-form boxes are loaded only by Forma_Libre, so
+        ' ULT_CREABO takes TextBox4 only in free-form mode and otherwise keeps its value.
+        Cn.Execute("UPDATE CONTROL SET ULT_CREABO = " & If(Tpo_Imp = "N", "'" & SqlTexto(TextBox4.Text) & "'", "ULT_CREABO") & ", IMPRESORA = '" & Tpo_Imp & "', CONFIG_IMP = '" & CONFIG_IMP & "', FirmVer = '" & SqlTexto(Firmware) & "', IMPUESTO = '" & SqlTexto(xConfigImpG) & "' WHERE COD_SUC = '" & SqlTexto(xCod_Suc) & "'")
         With Rs
             ' Inserts the free-form numbering for this branch if it has no row, otherwise updates
-            ' it.
+            ' it in free-form mode, the only one that loads and checks the boxes.
             .Open("SELECT *FROM configfiscal WHERE COD_SUC = '" & SqlTexto(xCod_Suc) & "'", Cn)
             If .EOF = True Then
                 Cn.Execute("INSERT INTO configfiscal (COD_SUC,forma_serie,control_desde,control_hasta,control_inicial) values ('" & SqlTexto(xCod_Suc) & "','" & SqlTexto(TextBox1.Text) & "', '" & SqlTexto(TextBox2.Text) & "', '" & SqlTexto(TextBox3.Text) & "', '" & SqlTexto(TextBox4.Text) & "')")
-            ElseIf .EOF = False Then
+            ElseIf .EOF = False And Tpo_Imp = "N" Then
                 Cn.Execute("UPDATE configfiscal SET forma_serie = '" & SqlTexto(TextBox1.Text) & "', control_desde = '" & SqlTexto(TextBox2.Text) & "', control_hasta = '" & SqlTexto(TextBox3.Text) & "', control_inicial = '" & SqlTexto(TextBox4.Text) & "' WHERE COD_SUC = '" & SqlTexto(xCod_Suc) & "'")
             End If
             .Close()

@@ -82,6 +82,19 @@ Public Class RegistroTests
         Assert.Equal("PF220", Valor("SELECT CONFIG_IMP FROM CONTROL"))
     End Sub
 
+    ''' <summary>Form3 saved again in fiscal printer mode keeps the branch's free-form numbering and its last control number.</summary>
+    <Fact>
+    Public Sub Fiscal_GuardarConImpresoraFiscalConservaElCorrelativoDeFormaLibre()
+        NuevaEmpresa()
+        Ejecutar("UPDATE configfiscal SET forma_serie = 'B', control_desde = 1, control_hasta = 5000, control_inicial = 100", "UPDATE CONTROL SET ULT_CREABO = 250")
+        Fiscal()
+        Assert.Equal("HKA80", Valor("SELECT CONFIG_IMP FROM CONTROL"))
+        Assert.Equal("B", Valor("SELECT forma_serie FROM configfiscal"))
+        Assert.Equal(5000.0, CDbl(Valor("SELECT control_hasta FROM configfiscal")))
+        Assert.Equal(100.0, CDbl(Valor("SELECT control_inicial FROM configfiscal")))
+        Assert.Equal(250.0, CDbl(Valor("SELECT ULT_CREABO FROM CONTROL")))
+    End Sub
+
     ''' <summary>A CONTROL row without a printer mode: the fiscal printer chosen in Form3 is saved on that branch, with no row for an empty branch.</summary>
     <Fact>
     Public Sub Fiscal_SinModoDeImpresoraGuardaElElegidoEnLaSucursal()
