@@ -1364,10 +1364,14 @@ Public Class frmSalidasInventario
 
                                     If IsDBNull(Rs.Fields("FABRI_CASA").Value) = False Then
                                         xCasaFabri = Rs.Fields("FABRI_CASA").Value
+                                    Else
+                                        xCasaFabri = vbNullString
                                     End If
 
                                     If IsDBNull(Rs.Fields("COD_ALTER").Value) = False Then
                                         xCodAlter = Rs.Fields("COD_ALTER").Value
+                                    Else
+                                        xCodAlter = vbNullString
                                     End If
 
                                     ' Lines are inserted before the header. These statements run

@@ -109,6 +109,30 @@ Public Class InventarioTests
         Assert.Equal(1, CInt(Valor("SELECT COUNT(*) FROM SALIDA WHERE NRO_DOC = '" & numero & "'")))
     End Sub
 
+    ''' <summary>Salidas to a depot: a product with no maker or alternate code after one that has them keeps its own, empty.</summary>
+    <Fact>
+    Public Sub Salidas_ProductoSinCasaNiCodigoAlternoNoTomaLosDelAnterior()
+        NuevaEmpresa()
+        Ejecutar("INSERT INTO PRODUCTO (COD_ARTI, TIPO_PRO, DES_ARTI, COSTO, INVENTARIO, CAN_EXIS, CAN_RESE, CAN_VTAS, STA_INV, FABRI_CASA, COD_ALTER) VALUES ('0000001', 1, 'LENTE DE SOL', 20, 'I', 10, 0, 1, 'A', 'ZEISS', 'ALT-1')",
+                 "INSERT INTO PRODUCTO (COD_ARTI, TIPO_PRO, DES_ARTI, COSTO, INVENTARIO, CAN_EXIS, CAN_RESE, CAN_VTAS, STA_INV) VALUES ('0000002', 1, 'ESTUCHE', 5, 'I', 10, 0, 1, 'A')",
+                 "INSERT INTO NOM_CATE (COD_USO, COD_DEFI, DESCRIPCIO) VALUES ('08', '1', 'DEPOSITO CENTRAL')")
+        Dim menu = Entrar(Cajas)
+        Cajas.Dialogo = Sub(f) f.BeginInvoke(New Action(AddressOf f.Close))
+        Clic(menu.rbtSalidas)
+        Dim s = BRIMETIA.My.MyProject.Forms.frmSalidasInventario
+        Escribir(s.txtCodOpcMot, "1")
+        Celda(s, s.DataGridView1, 0, 0, "0000001")
+        Celda(s, s.DataGridView1, 0, 3, "1")
+        Celda(s, s.DataGridView1, 1, 0, "0000002")
+        Celda(s, s.DataGridView1, 1, 3, "1")
+        s.btGuarda.PerformClick()
+        Assert.Empty(Cajas.Textos)
+        Assert.Equal("ZEISS", Valor("SELECT CASA FROM INVTRA WHERE COD_ARTI = '0000001'"))
+        Assert.Equal("", Valor("SELECT CASA FROM INVTRA WHERE COD_ARTI = '0000002'"))
+        Assert.Equal("", Valor("SELECT FABRI_CASA FROM DEPOSITOS WHERE COD_ARTI = '0000002'"))
+        Assert.Equal("", Valor("SELECT COD_ALTER FROM DEPOSITOS WHERE COD_ARTI = '0000002'"))
+    End Sub
+
     ''' <summary>Salidas: voiding a new document that was never saved gives no stock back.</summary>
     <Fact>
     Public Sub Salidas_AnularUnaSalidaSinGuardarNoDevuelveExistencia()
