@@ -142,6 +142,30 @@ Public Class MenuTests
     End Sub
 
     <Fact>
+    Public Sub Perfiles_NuevoUsuarioGuardadoConLasListasInicialesNoQuedaConPermisosEnBlanco()
+        NuevaEmpresa()
+        Ejecutar("INSERT INTO EMPL (COD_EMP, NOMBRE, COD_CAR, FEC_ING, STATUS) VALUES ('00006', 'LUIS PEREZ', 'INF', '20200110', 'A')")
+        Dim menu = Entrar(Cajas)
+        Dim listo = False
+        Cajas.Dialogo = Sub(f)
+                            Dim p = TryCast(f, BRIMETIA.frmPerfilesAcceso)
+                            If p IsNot Nothing Then p.BeginInvoke(New MethodInvoker(Sub()
+                                                                                      p.Text1.Text = "00006"
+                                                                                      p.Bus_Emp_Niv()
+                                                                                      p.btActualizar.PerformClick()
+                                                                                      listo = True
+                                                                                      p.Close()
+                                                                                  End Sub))
+                        End Sub
+        Clic(menu.rbtPerfiles)
+        Esperar(Function() listo)
+        Assert.Contains("Perfil de Usuario Actualizado satisfactoriamente", Cajas.Textos)
+        For Each columna In {"REGEXAM", "ASIGSOB", "VTAORD", "VTADIR", "IMPROTAVTA", "MANMONE"}
+            Assert.Equal(columna & "=R", columna & "=" & CStr(Valor("SELECT " & columna & " FROM ACCESO WHERE USUARIO = '00006'")))
+        Next
+    End Sub
+
+    <Fact>
     Public Sub AnalisisIGTF_AbreSoloConIGTF()
         Dim abiertos As New List(Of Form)
         Cajas.Dialogo = Sub(f As Form)
