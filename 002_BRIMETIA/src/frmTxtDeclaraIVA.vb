@@ -103,10 +103,14 @@ Public Class frmTxtDeclaraIVA
                     End With
                     If IsDBNull(!Factura.Value) = False Then
                         NumeroFact = !Factura.Value
+                    Else
+                        NumeroFact = Nothing
                     End If
 
                     If IsDBNull(!Control.Value) = False Then
                         NumeroContro = !Control.Value
+                    Else
+                        NumeroContro = Nothing
                     End If
                     If IsDBNull(!NRO_RETENCION.Value) = False Then
                         NumeroNota = !NRO_RETENCION.Value

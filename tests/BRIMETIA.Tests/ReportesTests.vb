@@ -419,6 +419,25 @@ Public Class ReportesTests
         Assert.Equal({"J-99999999-0", ""}, lineas.Select(Function(l) l.Split(ChrW(9))(5)).ToArray())
     End Sub
 
+    <Fact>
+    Public Sub TxtDeclaracionIVA_CuentaSinFacturaNiControlNoTomaLosDeLaAnterior()
+        NuevaEmpresa()
+        Dim menu = Entrar(Cajas)
+        Dim hoy = "'" & Today.ToString("yyyyMMdd") & "'"
+        Ejecutar("INSERT INTO GEMPRESA (COD_EMP, NOM_EMP, RIF_EMP, COD_SUC) VALUES ('00001', 'ÓPTICA DEMO C.A.', 'J-12345678-9', '001')")
+        Ejecutar("INSERT INTO PROVEEDO (COD_PROV, NOM_PROV, NRO_RIF) VALUES ('P0001', 'LENTES DEL SUR', 'J-99999999-0')")
+        For Each f In {"1, 'F-100', '00-1', 2026120001", "2, NULL, NULL, 2026120002"}
+            Ejecutar("INSERT INTO CTAPAG (ID, FACTURA, CONTROL, NRO_RETENCION, COD_PRO, FECHA, COD_EMP, COND, EXENTO, MONTO, IMPUESTO, IVA, NETO, IVA_RETENIDO, FEC_FACT, FECHA_RETEN, Status) " &
+                     "VALUES (" & f & ", 'P0001', " & hoy & ", '00001', 'C', 0, 200, 32, 16, 232, 24, " & hoy & ", " & hoy & ", 'A')")
+        Next
+        Imprimir(Of BRIMETIA.frmTxtDeclaraIVA)(menu, menu.rbtTxTProve, Sub(f) f.btAceptar.PerformClick(), Sub(rp)
+                                                                                                   End Sub)
+        Dim archivo = IO.Path.Combine(Bin, "del" & Today.ToString("dd") & "al" & Today.ToString("dd") & "_Per" & Today.ToString("MMyyyy") & ".txt")
+        Dim lineas = IO.File.ReadAllLines(archivo)
+        IO.File.Delete(archivo)
+        Assert.Equal({"F-100 00-1", " "}, lineas.Select(Function(l) l.Split(ChrW(9))(6) & " " & l.Split(ChrW(9))(7)).ToArray())
+    End Sub
+
     ''' <summary>Listado de Productos: a code range ordered by description lists the products of the range, with a product type and without.</summary>
     <Fact>
     Public Sub ListadoDeProductos_RangoOrdenadoPorDescripcionListaElRango()
