@@ -185,6 +185,7 @@ Public Class frmLibroCOM
 
                     If Not IsDBNull(.Fields("NRO_RETENCION").Value) Then xNrRe = .Fields("NRO_RETENCION").Value Else xNrRe = vbNullString
 
+                    xRIF1 = vbNullString
                     With Rc
                         .Open("Select *From PROVEEDO Where Cod_prov = '" & SqlTxt(xNOMB) & "'", cn)
                         If Not .EOF Then
@@ -229,6 +230,7 @@ Public Class frmLibroCOM
                     xNOMB = .Fields("Cod_Pro").Value
                     If Not IsDBNull(.Fields("FECHA_RETEN").Value) Then xFecReten = .Fields("FECHA_RETEN").Value Else xFecReten = vbNullString
                     If Not IsDBNull(.Fields("NRO_RETENCION").Value) Then xNrRe = .Fields("NRO_RETENCION").Value Else xNrRe = vbNullString
+                    xRIF1 = vbNullString
                     With Rc
                         .Open("Select *From PROVEEDO Where Cod_prov = '" & SqlTxt(xNOMB) & "'", cn)
                         If Not .EOF Then

@@ -177,6 +177,24 @@ Public Class ReportesTests
     End Sub
 
     <Fact>
+    Public Sub LibroDeCompras_ProveedorSinRifNoTomaElRifDelAnterior()
+        NuevaEmpresa()
+        Dim menu = Entrar(Cajas)
+        Ejecutar("INSERT INTO GEMPRESA (COD_EMP, NOM_EMP, RIF_EMP, COD_SUC) VALUES ('00001', 'ÓPTICA DEMO C.A.', 'J-12345678-9', '001')")
+        Ejecutar("INSERT INTO PROVEEDO (COD_PROV, NOM_PROV, NRO_RIF) VALUES ('P0001', 'LENTES DEL SUR', 'J-99999999-0')")
+        For Each f In {"1, '" & Today.ToString("yyyyMM") & "01', 'P0001', 'F-100'", "2, '" & Today.ToString("yyyyMMdd") & "', 'P0002', 'F-200'"}
+            Ejecutar("INSERT INTO CTAPAG (ID, FECHA, COD_PRO, FACTURA, COD_EMP, COND, CONTROL, EXENTO, MONTO, IMPUESTO, IVA, NETO, FEC_FACT, Status) " &
+                     "VALUES (" & f & ", '00001', 'C', '00-100', 0, 200, 32, 16, 232, '" & Today.ToString("yyyyMMdd") & "', 'A')")
+        Next
+        Dim compras As DataTable = Nothing
+        Imprimir(Of BRIMETIA.frmLibroCOM)(menu, menu.rbtLibroCOM,
+            Sub(f) f.btImprimir.PerformClick(),
+            Sub(rp) compras = CType(rp, BRIMETIA.rpLibroCOM).dsLibros.SIPTEMP.Copy())
+        Assert.Equal("J-99999999-0", compras.Rows.Cast(Of DataRow)().Single(Function(r) CStr(r("NRO_FACT")) = "F-100")("NRO_RIF"))
+        Assert.Equal("", compras.Rows.Cast(Of DataRow)().Single(Function(r) CStr(r("NRO_FACT")) = "F-200")("NRO_RIF"))
+    End Sub
+
+    <Fact>
     Public Sub LibroDeCompras_ImpresoDosVecesLlevaUnaSolaCabecera()
         NuevaEmpresa()
         Dim menu = Entrar(Cajas)
