@@ -282,6 +282,7 @@ Public Class frmPedidoCredito
                         gCodEmpl = rsPed.Fields("Cod_Emp").Value
                         gUlt_Contr = rsPed.Fields("Control").Value
                         gUlt_Factu = rsPed.Fields("NRO_FACT").Value
+                        gCod_Cli = Convert.ToString(rsPed.Fields("Cliente").Value)
 
                         ' GenFactu stamps FEC_FACT and opens the invoice report modally, so the
                         ' loop waits here until the report is closed.

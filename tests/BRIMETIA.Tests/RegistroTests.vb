@@ -291,6 +291,35 @@ Public Class InstalacionNuevaTests
         Assert.Equal(0, CInt(Valor("SELECT COUNT(*) FROM AUDITORIA WHERE TIPO = 'Factura a Crédito'")))
     End Sub
 
+    ''' <summary>Facturar a crédito for two clients: each order's sales history rows keep that order's client.</summary>
+    <Fact>
+    Public Sub FacturarACredito_HistoriaGuardaElClienteDeCadaPedido()
+        NuevaEmpresa()
+        Ejecutar(Lente, Cliente, Cliente.Replace("000000001", "000000002").Replace("J123456789", "J987654321"),
+                 "INSERT INTO CARGO_1 (CODIGO, COD_SUC, COD_ARTI, TIPO_ORDEN, CAN_ARTI, TIP_ARTI, PVP_ARTI, P_IMPUESTO, B_IMPUESTO, TIPO_DESC, B_DESC, P_DESC, PVP_BRUTO, PVP_NETO, TIPO_PRO, DES_ARTI, MARCA) " &
+                 "VALUES ('000000001', '001', '0000001', 1, 1, 'A', 100, 16, 16, 0, 0, 0, 100, 116, 1, 'LENTE DE SOL', 'RAYBAN'), ('000000002', '001', '0000001', 1, 1, 'A', 100, 16, 16, 0, 0, 0, 100, 116, 1, 'LENTE DE SOL', 'RAYBAN')")
+        Dim menu = Entrar(Cajas)
+        Dim hecho = False
+        Cajas.Dialogo = Sub(f)
+                            If TypeOf f Is BRIMETIA.frmPedidoCredito Then
+                                Dim credito = CType(f, BRIMETIA.frmPedidoCredito)
+                                f.BeginInvoke(New MethodInvoker(Sub()
+                                                                    credito.CheckBox1.Checked = True
+                                                                    credito.btGenera.PerformClick()
+                                                                    f.Close()
+                                                                    hecho = True
+                                                                End Sub))
+                            Else
+                                f.BeginInvoke(New Action(AddressOf f.Close))
+                            End If
+                        End Sub
+        Clic(menu.rbtFacturar)
+        Esperar(Function() hecho)
+        Assert.Equal("J123456789", Valor("SELECT CEDULA FROM VENHIS WHERE NRO_DOC = 1"))
+        Assert.Equal("000000001", Valor("SELECT COD_CLI FROM VENHIS WHERE NRO_DOC = 1"))
+        Assert.Equal("000000002", Valor("SELECT COD_CLI FROM VENHIS WHERE NRO_DOC = 2"))
+    End Sub
+
     <Fact>
     Public Sub Presupuesto_GuardadoSeImprimeConSusDatos()
         NuevaEmpresa()
