@@ -66,9 +66,14 @@ Public Class frmPedidoCredito
             MessageBox.Show(Err.Description)
         End Try
 
+        Dim xEnTrans As Boolean = False
         Try
             ' Counts the orders created, for the final message.
             gCan_Reg = 0  'Para hacer el control vs items seleccionados
+            ' The batch and its counters are saved in one transaction, so an order that fails
+            ' leaves no order of the batch behind with numbers Control does not hold.
+            Cn.BeginTrans()
+            xEnTrans = True
             'Comienza ciclo para generar ordenes de pedidos a crédito
             For Each row As DataGridViewRow In DataGridView1.Rows
                 If row.Cells(4).Value = Nothing Then
@@ -237,11 +242,17 @@ Public Class frmPedidoCredito
                 ' Counters are saved once, after the loop, and only when at least one order was
                 ' created in this form's lifetime.
                 Cn.Execute("Update Control set Ult_Orden = '" & gUlt_Orden & "', Ult_Fact = '" & gUlt_Factu & "', Ult_CreAbo = '" & gUlt_Contr & "'  where Cod_Suc = '" & innCod_Suc & "'")
+                Cn.CommitTrans()
+                xEnTrans = False
                 MsgBox("Generación finalizada satisfactoriamente... Cantidad de pedidos generados = " & Str(gCan_Reg))
             ElseIf gAct_Reg = False Then
+                Cn.CommitTrans()
+                xEnTrans = False
                 MsgBox("No selecciono ningún cliente, generación de pedido fallida")
             End If
         Catch ex As Exception
+            If Rs.State = ObjectStateEnum.adStateOpen Then Rs.Close()
+            If xEnTrans = True Then Cn.RollbackTrans()
             MessageBox.Show(Err.Description)
         End Try
 

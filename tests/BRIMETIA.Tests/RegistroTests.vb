@@ -320,6 +320,41 @@ Public Class InstalacionNuevaTests
         Assert.Equal("000000002", Valor("SELECT COD_CLI FROM VENHIS WHERE NRO_DOC = 2"))
     End Sub
 
+    ''' <summary>
+    ''' Facturar a crédito for two clients where a line of the second order fails to save: no order is left
+    ''' with a number the counters do not hold, so the next batch takes new numbers.
+    ''' </summary>
+    <Fact>
+    Public Sub FacturarACredito_LoteFallidoNoDejaNumerosSinGuardar()
+        NuevaEmpresa()
+        Ejecutar(Lente, Cliente, Cliente.Replace("000000001", "000000002").Replace("J123456789", "J987654321"),
+                 "INSERT INTO CARGO_1 (CODIGO, COD_SUC, COD_ARTI, TIPO_ORDEN, CAN_ARTI, TIP_ARTI, PVP_ARTI, P_IMPUESTO, B_IMPUESTO, TIPO_DESC, B_DESC, P_DESC, PVP_BRUTO, PVP_NETO, TIPO_PRO, DES_ARTI, MARCA) " &
+                 "VALUES ('000000001', '001', '0000001', 1, 1, 'A', 100, 16, 16, 0, 0, 0, 100, 116, 1, 'LENTE DE SOL', 'RAYBAN'), ('000000002', '001', '0000001', 1, 1, 'A', 100, 16, 16, 0, 0, 0, 100, 116, 1, 'LENTE DE SOL', 'RAYBAN'), ('000000002', '001', '0000002', 1, 1, 'A', 50, 16, 8, 0, 0, 0, 50, 58, 1, 'ESTUCHE', 'RAYBAN')")
+        ' From here the database takes one line per order, so the second order's second line fails to save.
+        Ejecutar("CREATE UNIQUE INDEX SUORD_1_UNA ON SUORD_1 (NRO_ORDEN)")
+        Dim menu = Entrar(Cajas)
+        Dim hecho = False
+        Cajas.Dialogo = Sub(f)
+                            If TypeOf f Is BRIMETIA.frmPedidoCredito Then
+                                Dim credito = CType(f, BRIMETIA.frmPedidoCredito)
+                                f.BeginInvoke(New MethodInvoker(Sub()
+                                                                    credito.CheckBox1.Checked = True
+                                                                    credito.btGenera.PerformClick()
+                                                                    f.Close()
+                                                                    hecho = True
+                                                                End Sub))
+                            Else
+                                f.BeginInvoke(New Action(AddressOf f.Close))
+                            End If
+                        End Sub
+        Clic(menu.rbtFacturar)
+        Esperar(Function() hecho)
+        Assert.DoesNotContain(Cajas.Textos, Function(t) t.StartsWith("Generación finalizada satisfactoriamente"))
+        ' The failure is shown once: the invoicing step after it still runs.
+        Assert.DoesNotContain("Operation is not allowed when the object is open.", Cajas.Textos)
+        Assert.Equal(0, CInt(Valor("SELECT COUNT(*) FROM SUORD WHERE NRO_ORDEN > (SELECT ULT_ORDEN FROM CONTROL) OR NRO_FACT > (SELECT ULT_FACT FROM CONTROL)")))
+    End Sub
+
     <Fact>
     Public Sub Presupuesto_GuardadoSeImprimeConSusDatos()
         NuevaEmpresa()
