@@ -615,6 +615,7 @@ Partial Public Class frmPedidoTaller
     End Sub
 
     Private Sub RadioButton2_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles RadioButton2.CheckedChanged
+        If RadioButton2.Checked = False Then Exit Sub
         BusVehiculo()
         BusSeguro()
         RadioButton2.Checked = False

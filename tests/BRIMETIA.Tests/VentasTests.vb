@@ -370,6 +370,29 @@ Public Class VentasTests
         Assert.Equal("AB123CD", placa)
     End Sub
 
+    ''' <summary>A saved workshop order with a vehicle, reopened: the vehicle is looked up once and shows its make and model.</summary>
+    <Fact>
+    Public Sub FacturarPedidoTaller_PedidoReabiertoBuscaElVehiculoUnaVez()
+        Dim menu = Empresa()
+        Configurar(menu, "28")
+        Ejecutar("INSERT INTO SUVEHI (PLACA, MODELO, MARCA, CONDUCTOR) VALUES ('AB123CD', 'COROLLA', 'TOYOTA', 'ANA PEREZ')")
+        Clic(menu.rbtOrdenes)
+        Dim p = BRIMETIA.My.MyProject.Forms.frmPedidoTaller
+        Escribir(p.txtCodigo, "1")
+        p.txtCodPlaca.Text = "AB123CD"
+        Celda(p, p.DataGridView1, 0, 0, "0000001")
+        p.CalTotaliza()
+        Cerrar()
+        Soltar(p, Keys.F10)
+        Escribir(p.txtCodigo, "1")
+        Dim cambios = 0
+        AddHandler p.txtPlaca.TextChanged, Sub() cambios += 1
+        p.cmbNroOrden.SelectedIndex = 0
+        Assert.Equal("TOYOTA COROLLA", p.txtPlaca.Text)
+        ' Once: the make, then the model after it.
+        Assert.Equal(2, cambios)
+    End Sub
+
     ''' <summary>NC Factura: the paid order's invoice number and Enter list the invoice's line.</summary>
     <Fact>
     Public Sub NCFactura_ListaLasLineasDeLaFactura()
