@@ -164,6 +164,8 @@ Partial Public Class frmActualizaPrecio
             End If
 
         Next
+        ' With all ten program tables holding rows there is none free, so nothing is written.
+        If Swcreacion = False Then MsgBox("No existe programa libre, elimine un programa", MsgBoxStyle.Information) : Panel4.Visible = False : Exit Sub
         'Si no existe la creamos
         If Swcreacion = True And Swexiste = True Then
             Try

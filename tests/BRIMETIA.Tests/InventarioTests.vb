@@ -243,6 +243,25 @@ Public Class InventarioTests
         Assert.Equal(110.0, CDbl(a.Datalista.Rows(0).Cells(2).Value))
     End Sub
 
+    ''' <summary>Programar with all ten price programs saved: the user is told there is no free one and program ten keeps only its own rows.</summary>
+    <Fact>
+    Public Sub PrecioDeVenta_ConLosDiezProgramasOcupadosNoMezclaElNuevoConElDecimo()
+        NuevaEmpresa()
+        Ejecutar(Producto)
+        For i = 1 To 10
+            Ejecutar("CREATE TABLE tmpPreci" & i & " (COD_SUC nvarchar(5) null, FECHA smalldatetime NULL, COD_ARTI nvarchar(7) NULL, DES_ARTI nvarchar(250) NULL, PVP_ARTI float NULL, PVP_ARTI1 float NULL, PVP_ARTI2 float NULL, PVP_ARTI3 float NULL, TIPO_PRO float NULL, FABRI_CASA nvarchar(10) NULL, COD_PROV nvarchar(5) NULL)",
+                     "INSERT INTO tmpPreci" & i & " (COD_SUC, COD_ARTI, DES_ARTI, PVP_ARTI) VALUES ('DEMO', '0000001', 'LENTE DE SOL', " & (100 + i) & ")")
+        Next
+        Dim menu = Entrar(Cajas)
+        Clic(menu.rbtPrecio)
+        Dim a = BRIMETIA.My.MyProject.Forms.frmActualizaPrecio
+        Assert.Equal("0000001", a.Datalista.Rows(0).Cells(0).Value)
+        a.btPrograma.PerformClick()
+        MsgBoxes.Pump()
+        Assert.Equal({"No existe programa libre, elimine un programa"}, Cajas.Textos)
+        Assert.Equal(1, CInt(Valor("SELECT COUNT(*) FROM tmpPreci10")))
+    End Sub
+
     <Fact>
     Public Sub ConsultaInventario_TrasUnFiltroSinFilasVuelveALlenarseYMuestraElProducto()
         NuevaEmpresa()
