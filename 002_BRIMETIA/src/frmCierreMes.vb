@@ -458,11 +458,12 @@ Public Class frmCierreMes
             End While
             Rs.Close()
             ' Rows with a null opening quantity (added from PRODUCTO) count all their closing
-            ' stock as entries. Rows inserted above have opening 0, not null, so they are not
-            ' touched.
-            Rs.Open("Select Cod_Suc,Cod_Arti,Des_Arti,Tipo_Pro,Can_Inici,CAN_FINAL,Cost_Prom,Fecha,Cos_Pro_in FROM INVHIS Where Fecha = '" & xFecha & "' and CAN_INICI IS NULL", Cn)
+            ' stock, plus what the VENHIS loop put in CAN_SALE, as entries. Rows inserted above
+            ' have opening 0, not null, so they are not touched.
+            Rs.Open("Select Cod_Suc,Cod_Arti,Des_Arti,Tipo_Pro,Can_Inici,CAN_FINAL,Cost_Prom,Fecha,Cos_Pro_in,CAN_SALE FROM INVHIS Where Fecha = '" & xFecha & "' and CAN_INICI IS NULL", Cn)
             While Rs.EOF = False
                 xFac_Fina = Rs.Fields("CAN_FINAL").Value
+                If IsDBNull(Rs.Fields("CAN_SALE").Value) = False Then xFac_Fina = xFac_Fina - Rs.Fields("CAN_SALE").Value
                 xCod_Arti = Rs.Fields("Cod_Arti").Value
                 Cn.Execute("Update INVHIS set Can_ENTRA = '" & xFac_Fina & "' Where Cod_Arti = '" & SqlTexto(xCod_Arti) & "' and Fecha = '" & xFecha & "'")
                 xCos_Pro = 0

@@ -297,6 +297,30 @@ Public Class InventarioTests
         Assert.Equal(10.0, CDbl(Valor("SELECT CAN_ENTRA FROM INVHIS WHERE COD_ARTI = '0000001'")))
     End Sub
 
+    ''' <summary>Cierre de Mes of a product with stock and a sale this month but no row last month: opening plus entries minus sales equals the closing stock.</summary>
+    <Fact>
+    Public Sub CierreDeMes_UnProductoConVentasYSinMesAnteriorCuadraEntradasConExistencia()
+        NuevaEmpresa()
+        Ejecutar(Producto, "UPDATE PRODUCTO SET COST_PROM = 20",
+                 "INSERT INTO VENHIS (COD_SUC, NRO_DOC, NRO_FAC, TRANSAC, FEC_FAC, TIPO_PRO, COD_ARTI, DES_ARTI, CAN_ARTI, PVP_BRUTO, B_DESC, P_IMPUESTO, B_IMPUESTO, PVP_NETO) " &
+                 "VALUES ('001', 1, 1, 201, '" & Today.ToString("yyyyMMdd") & "', 1, '0000001', 'LENTE DE SOL', 3, 300, 0, 16, 48, 348)")
+        Dim menu = Entrar(Cajas)
+        Dim hecho = False
+        Cajas.Dialogo = Sub(f)
+                            If TypeOf f Is frmCierreMes Then f.BeginInvoke(Sub()
+                                                                                 CType(f, frmCierreMes).btAceptar.PerformClick()
+                                                                                 f.Close()
+                                                                                 hecho = True
+                                                                             End Sub)
+                        End Sub
+        Clic(menu.rbtCierreMes)
+        Esperar(Function() hecho)
+        Assert.Equal({"Proceso culminado de forma satisfactorio"}, Cajas.Textos)
+        Assert.Equal(13.0, CDbl(Valor("SELECT CAN_ENTRA FROM INVHIS WHERE COD_ARTI = '0000001'")))
+        Assert.Equal(-3.0, CDbl(Valor("SELECT CAN_SALE FROM INVHIS WHERE COD_ARTI = '0000001'")))
+        Assert.Equal(10.0, CDbl(Valor("SELECT CAN_FINAL FROM INVHIS WHERE COD_ARTI = '0000001'")))
+    End Sub
+
     <Fact>
     Public Sub CierreDeMes_DosMesesSeguidosEnLaMismaPantallaLlevanLaExistenciaAlSegundo()
         NuevaEmpresa()
