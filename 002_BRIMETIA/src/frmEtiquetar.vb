@@ -23,6 +23,10 @@ Public Class frmEtiquetar
     ''' True while the grid shows a goods receipt from tmpRece. False while it shows PRODUCTO.
     ''' </summary>
     Dim xSelRecepc As Boolean = False
+    ''' <summary>
+    ''' Labels print_PrintPage has drawn on the earlier pages of the current Windows print.
+    ''' </summary>
+    Dim xEtiqHechas As Long
 
     ''' <summary>
     ''' Writes a raw printer command file, Etiq.txt, in the startup folder and then runs Etiq.bat
@@ -301,20 +305,21 @@ Public Class frmEtiquetar
     End Sub
 
     ''' <summary>
-    ''' Prints through the default Windows printer. Everything is drawn in one PrintPage call.
+    ''' Prints through the default Windows printer. Each PrintPage call draws one page of labels.
     ''' </summary>
     Sub EtiqWindows()
 
         Dim print As New System.Drawing.Printing.PrintDocument
         AddHandler print.PrintPage, AddressOf print_PrintPage
+        xEtiqHechas = 0
         print.Print()
 
     End Sub
 
     ''' <summary>
     ''' Lays out labels four per row, 200 units apart, with rows 36 units apart, starting at 20,20.
-    ''' Default page units are hundredths of an inch. HasMorePages is False, so all labels go on a
-    ''' single page.
+    ''' Default page units are hundredths of an inch. A row that would pass the bottom margin is
+    ''' left, with the labels after it, for the next page (HasMorePages).
     ''' </summary>
     Private Sub print_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs)
 
@@ -341,6 +346,8 @@ Public Class frmEtiquetar
         Dim coordz As Long = 32
 
         Dim ev As Long = 0
+        Dim n As Long = 0
+        Dim xMasPaginas As Boolean = False
 
         Dim row As DataGridViewRow
         Dim Rps As ADODB.Recordset
@@ -385,6 +392,11 @@ Public Class frmEtiquetar
                 End If
 
                 For i = 1 To cantidad
+                    ' n numbers the labels: those drawn on an earlier page, or left for the next, are
+                    ' passed over.
+                    n = n + 1
+                    If n <= xEtiqHechas Or xMasPaginas Then Continue For
+                    If ev = 0 And coordY > 20 And coordY + 36 > e.MarginBounds.Bottom Then xMasPaginas = True : xEtiqHechas = n - 1 : Continue For
                     ' ev counts labels in the current row. After the fourth, the position moves
                     ' back to x=20 and down 36, so the fifth label starts at 20,56.
                     If ev <= 4 Then
@@ -411,7 +423,7 @@ Public Class frmEtiquetar
             Rps.Close()
             Rps = Nothing
         Next
-        e.HasMorePages = False
+        e.HasMorePages = xMasPaginas
     End Sub
 
     ''' <summary>

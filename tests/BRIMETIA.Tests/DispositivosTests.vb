@@ -151,6 +151,35 @@ Public Class DispositivosTests
         If tipo = "Z" Then Assert.Equal(2, File.ReadAllLines(Path.Combine(Bin, "Etiq.txt")).Count(Function(l) l = "P1"))
     End Sub
 
+    ''' <summary>Etiquetar on the Windows printer with more labels than one page holds: the rest come out on a second page.</summary>
+    <Fact>
+    Public Sub Etiquetar_EnLaImpresoraDeWindowsLasEtiquetasQueNoCabenSalenEnOtraPagina()
+        NuevaEmpresa()
+        Ejecutar("INSERT INTO PRODUCTO (COD_ARTI, TIPO_PRO, DES_ARTI, PVP_ARTI, CAN_EXIS, IMPUESTO, INVENTARIO, VTAS_GRAV, FABRI_CASA) VALUES ('0000001', 1, 'LENTE DE SOL', 100, 200, 16, 'I', 'S', '01')")
+        Dim menu = Entrar(Cajas)
+        Clic(menu.rbtPrintFiscal)
+        Dim config = BRIMETIA.My.MyProject.Forms.frmConfigPrint
+        config.OPC_Eti1.Checked = True
+        config.Close()
+        Dim antes = Impresos()
+
+        Clic(menu.rbtEtiqueta)
+        Dim etiquetas = BRIMETIA.My.MyProject.Forms.frmEtiquetar
+        etiquetas.btRefresh.PerformClick()
+        etiquetas.txtCodArti.Text = "999"
+        etiquetas.txtCodArti.Text = "1"
+        MsgBoxes.Pump()
+        etiquetas.btEtiquetar.PerformClick()
+
+        ' 200 labels four to a row, 36 hundredths of an inch per row, do not fit on one sheet.
+        Dim pdf As String = Nothing
+        Esperar(Function()
+                    pdf = Impresos().Except(antes).FirstOrDefault()
+                    Return pdf IsNot Nothing AndAlso File.ReadAllText(pdf).TrimEnd().EndsWith("%%EOF")
+                End Function)
+        Assert.Equal(2, Text.RegularExpressions.Regex.Matches(File.ReadAllText(pdf), "/Type\s*/Page\b").Count)
+    End Sub
+
     <Fact>
     Public Sub Etiquetar_EnModoGodexLlenaZebraYAbreElDiseno()
         NuevaEmpresa()
