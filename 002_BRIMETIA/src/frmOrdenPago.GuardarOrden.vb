@@ -64,6 +64,7 @@ Partial Public Class frmOrdenPago
 		Dim Band As Boolean
 		Dim n As MsgBoxResult
 		Dim enTrans As Boolean
+		Dim nFacSel, nFacVista As Integer
 		
 		Try
 			'Definiendo variable Bandera
@@ -197,6 +198,9 @@ Partial Public Class frmOrdenPago
 				End If
 			Next 
 			
+			For Each xRow2 In MSFlexGrid1.Rows
+				If CStr(xRow2.Cells(0).Value) = "SI" Then nFacSel = nFacSel + 1
+			Next
 			
 			Cn.BeginTrans()
 			enTrans = True
@@ -265,7 +269,10 @@ Partial Public Class frmOrdenPago
 					End If
 					
 					'Aqui el ajuste
-					If xAjusimpo <> 0 And Band = True Then
+					' The adjustment is the whole order's difference, so it is written once, on the
+					' last selected invoice: the instruments, spent in grid order, leave that one short.
+					nFacVista = nFacVista + 1
+					If xAjusimpo <> 0 And Band = True And nFacVista = nFacSel Then
 						xNroPaCTA = xNroPaCTA + 1
 						Cn.Execute("Insert Into CTAPAG_1 (ID,FECHA,NOTA,FACTURA,CONTROL,REF_PAGO,NCTA_BANC,COD_CTABAN,TIPO_PAGO,NRO_PAGO,MONTO,PAGO,SALDO) Values ('" & SqlTexto(Text1.Text) & "', '" & FecComp & "', '" & SqlTexto(Comprobante.Text) & "', '" & SqlTexto(Factura.Text) & "', '" & SqlTexto(xConFactu) & "', '" & Nothing & "', '" & Nothing & "', '" & Nothing & "', '" & 9 & "', '" & xNroPaCTA & "', '" & CDbl(Total.Text) & "', '" & xAjusimpo & "', '" & CDbl(Total.Text) - (xAjusimpo) & "')")
 					End If

@@ -102,6 +102,33 @@ Public Class CuentasPorPagarTests
     End Sub
 
     <Fact>
+    Public Sub OrdenDePago_PorLoteConAjusteLoAsientaUnaVezEnLaFacturaQueQuedaCorta()
+        NuevaEmpresa()
+        Dim menu = Entrar(Cajas)
+        Ejecutar("INSERT INTO GEMPRESA (COD_EMP,NOM_EMP,RIF_EMP,COD_SUC,CIUDAD) VALUES ('00001','ÓPTICA DEMO C.A.','J-12345678-9','001','CARACAS')",
+              "INSERT INTO PROVEEDO (COD_PROV,NOM_PROV) VALUES ('00001','LENTES DEL SUR')",
+              "INSERT INTO SUPAG (COD_PAGO,NOM_PAGO,COD_DEFI) VALUES ('00001','MERCANCIA',1)",
+              "INSERT INTO CTAPAG (ID,FECHA,COD_EMP,COD_PRO,COD_PAG,COND,FACTURA,CONTROL,DIAS,EXENTO,MONTO,IMPUESTO,NETO,FEC_FACT,Status) VALUES (1,GETDATE(),'00001','00001','00001','C','F-100','00-100',30,0,500,80,580,GETDATE(),'A')",
+              "INSERT INTO CTAPAG (ID,FECHA,COD_EMP,COD_PRO,COD_PAG,COND,FACTURA,CONTROL,DIAS,EXENTO,MONTO,IMPUESTO,NETO,FEC_FACT,Status) VALUES (2,GETDATE(),'00001','00001','00001','C','F-200','00-200',30,0,362.07,57.93,420,GETDATE(),'A')")
+        ' Both invoices (1,000.00) paid by lot with 990.00 in cash; the user accepts the 10.00 adjustment.
+        AlAbrir(Of frmOrdenPago)(
+            Sub(f)
+                Escribir(f.Text1, "1")
+                f.PagMulti.PerformClick()
+                f.CheckBox1.Checked = True
+                f.Command6.PerformClick()
+                Escribir(f.Text2, "990")
+                f.Command2.PerformClick()
+            End Sub)
+        Clic(menu.rbtOPago)
+        Assert.Contains("Registro actualizado satisfactoriamente", Cajas.Textos)
+        ' The cash pays F-100 whole and leaves F-200 10.00 short, so the adjustment goes there, once.
+        Assert.Equal(1, CInt(Valor("SELECT COUNT(*) FROM CTAPAG_1 WHERE TIPO_PAGO = 9")))
+        Assert.Equal(580.0, CDbl(Valor("SELECT SUM(PAGO) FROM CTAPAG_1 WHERE ID = 1")))
+        Assert.Equal(420.0, CDbl(Valor("SELECT SUM(PAGO) FROM CTAPAG_1 WHERE ID = 2")))
+    End Sub
+
+    <Fact>
     Public Sub FacturaProveedor_ConComprobanteDePagoNoSeAnula()
         NuevaEmpresa()
         Dim menu = Entrar(Cajas)
