@@ -2,7 +2,10 @@ Partial Public Class frmDevVtas
     Inherits System.Windows.Forms.Form
 
     Private Sub ActProcNormal()
+        Dim EnTrans As Boolean = False
         Try
+            Cn.BeginTrans()
+            EnTrans = True
 
             Dim xPrecio, xCantidad, xDesc, xImp, NETO, Dev_Bruta As Double
             Dim Codigo2 As String
@@ -247,6 +250,8 @@ Partial Public Class frmDevVtas
             End If
 
             Cn.Execute("Update CONTROL set ULT_CRED = '" & (Ult_Cred) & "', Ult_CreAbo = '" & (Nro_Ref_Con) & "' where Cod_Suc = '" & innCod_Suc & "'")
+            Cn.CommitTrans()
+            EnTrans = False
 
             Select Case OPC_DEV
                 Case 1 'Ventas
@@ -293,6 +298,7 @@ Partial Public Class frmDevVtas
             cmdcancelar.Enabled = True
 
         Catch ex As Exception
+            If EnTrans Then Cn.RollbackTrans()
             MessageBox.Show(Err.Description)
         End Try
     End Sub
