@@ -9,7 +9,7 @@ Partial Public Class frmDevVtas
 
     ''' <summary>
     ''' Prints the return document in one printer session. It sends header lines, then one command
-    ''' per checked grid row, then the closing commands. Any exception is swallowed, and Timer1 is
+    ''' per checked grid row, then the closing commands. Any exception is shown, and Timer1 is
     ''' started in every case.
     ''' </summary>
     Private Sub PrintFiscal0()
@@ -503,6 +503,7 @@ Partial Public Class frmDevVtas
             Impresora.CloseFpCtrl()
         Catch ex As Exception
             Impresora.CloseFpCtrl()
+            MessageBox.Show(Err.Description)
         End Try
         ' Timer1 fires 3 seconds after this method, whether or not printing succeeded.
         Timer1.Interval = 3000
