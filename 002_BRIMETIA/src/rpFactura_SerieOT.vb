@@ -326,7 +326,7 @@ Public Class rpFactura_SerieOT
             ' P_IGTF receives the rate, B_IGTF the Bs amount, D_IGTF the dollar amount, and
             ' ActIGTF the sIGTF flag. Clave gets "Taller" or "", and "Taller" is exactly the six
             ' characters Clave allows. If any text box is not numeric, the whole block is skipped
-            ' and Totaliza stays empty.
+            ' and Totaliza stays empty; the error is shown.
             cn.Execute("Insert Into Totaliza(DOCUMENTO,EXENTO,EXENTO2,GRAVABLE,GRAVABLE2,DESCUENTO,DESCUENTO2,IMPUESTO,IMPUESTO2,Total,Total2,P_IGTF,B_IGTF,Clave,PAGO_IGTF,D_IGTF,PAGO_IGTFDola,ActIGTF) " & _
                        "Values ('" & Convert.ToDouble(txtOrden.Text) & "','" & Convert.ToDouble(txtExen.Text) & "','" & Convert.ToDouble(txtExen2.Text) & "','" & Convert.ToDouble(txtGrab.Text) & "','" & Convert.ToDouble(txtGrab2.Text) & _
                                                          "','" & Convert.ToDouble(txtDscto.Text) & "','" & Convert.ToDouble(txtDscto2.Text) & "','" & Convert.ToDouble(txtImpu.Text) & "','" & Convert.ToDouble(txtImpu2.Text) & _
@@ -335,6 +335,7 @@ Public Class rpFactura_SerieOT
                                                          "','" & CDbl(pIGTF_Dolar) & "','" & Convert.ToDouble(txtPagoIGTFDolar.Text) & "','" & sIGTF & "')")
 
         Catch ex As Exception
+            MessageBox.Show(Err.Description)
         End Try
 
 
