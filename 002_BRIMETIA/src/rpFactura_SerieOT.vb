@@ -307,13 +307,13 @@ Public Class rpFactura_SerieOT
             Dim pIGTF_Dolar As Double
 
             ' When sIGTF is not "x", the IGTF rate and both IGTF amounts stay 0 and are stored as
-            ' 0. An empty IVA table also leaves the rate at 0.
+            ' 0. An empty IVA table or a rate not yet set also leaves the rate at 0.
             If sIGTF = "x" Then
                 Dim rsIVA As ADODB.Recordset = Rs
 
                 rsIVA.Open("Select *From IVA", cn)
 
-                If Not rsIVA.EOF Then Imp_IGTF = CDbl(rsIVA.Fields("IMP_IGTF").Value)
+                If Not rsIVA.EOF AndAlso Not IsDBNull(rsIVA.Fields("IMP_IGTF").Value) Then Imp_IGTF = CDbl(rsIVA.Fields("IMP_IGTF").Value)
                 rsIVA.Close()
                 rsIVA = Nothing
                 pIGTF_Bs = CDbl(txtIGTF.Text)

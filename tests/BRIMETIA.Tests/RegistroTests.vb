@@ -259,6 +259,40 @@ Public Class InstalacionNuevaTests
         Assert.Equal(1, CInt(Valor("SELECT COUNT(*) FROM AUDITORIA WHERE TIPO = 'Factura a Crédito'")))
     End Sub
 
+    ''' <summary>
+    ''' With IGTF enabled in the system settings but its rate not yet set in the printer settings, the credit
+    ''' invoice's report still gets its totals row.
+    ''' </summary>
+    <Fact>
+    Public Sub FacturarACredito_SinTasaIGTFLaFacturaLlevaSusTotales()
+        NuevaEmpresa()
+        Ejecutar(Lente, Cliente,
+                 "INSERT INTO CARGO_1 (CODIGO, COD_SUC, COD_ARTI, TIPO_ORDEN, CAN_ARTI, TIP_ARTI, PVP_ARTI, P_IMPUESTO, B_IMPUESTO, TIPO_DESC, B_DESC, P_DESC, PVP_BRUTO, PVP_NETO, TIPO_PRO, DES_ARTI, MARCA) " &
+                 "VALUES ('000000001', '001', '0000001', 1, 1, 'A', 100, 16, 16, 0, 0, 0, 100, 116, 1, 'LENTE DE SOL', 'RAYBAN')",
+                 "ALTER TABLE CONTROL ADD IGTF nvarchar(1)", "UPDATE CONTROL SET IGTF = 'x'",
+                 "ALTER TABLE IVA ADD T_IGTF nvarchar(4), IMP_IGTF float")
+        Dim menu = Entrar(Cajas)
+        Dim hecho = False
+        Dim total As Object = Nothing
+        Cajas.Dialogo = Sub(f)
+                            If TypeOf f Is BRIMETIA.frmPedidoCredito Then
+                                Dim credito = CType(f, BRIMETIA.frmPedidoCredito)
+                                f.BeginInvoke(New MethodInvoker(Sub()
+                                                                    credito.CheckBox1.Checked = True
+                                                                    credito.btGenera.PerformClick()
+                                                                    f.Close()
+                                                                    hecho = True
+                                                                End Sub))
+                            Else
+                                If TypeOf f Is BRIMETIA.rpFactura_SerieOT Then total = Valor("SELECT Total FROM Totaliza")
+                                f.BeginInvoke(New Action(AddressOf f.Close))
+                            End If
+                        End Sub
+        Clic(menu.rbtFacturar)
+        Esperar(Function() hecho)
+        Assert.Equal(116.0, CDbl(total))
+    End Sub
+
     ''' <summary>Facturar a crédito with No to "Se generó correctamente el pedido": the order stays pending and nothing of its invoice is written.</summary>
     <Fact>
     Public Sub FacturarACredito_NoAlConfirmarNoEscribeLaFactura()
