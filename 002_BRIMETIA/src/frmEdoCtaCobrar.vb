@@ -187,6 +187,7 @@ Public Class frmEdoCtaCobrar
     Private Sub btEdoCta_Click(sender As Object, e As EventArgs) Handles btEdoCta.Click
         ' The detail forms receive the current selection. Without a clicked row the ID and
         ' document are empty.
+        If frmDetalleEdoCtaCobrar.Visible Then frmDetalleEdoCtaCobrar.Close()
         With frmDetalleEdoCtaCobrar
             .lblCedula.Text = xCedCliente
             .RadioButton1.Checked = True
@@ -195,6 +196,7 @@ Public Class frmEdoCtaCobrar
     End Sub
 
     Private Sub btVentas_Click(sender As Object, e As EventArgs) Handles btVentas.Click
+        If frmDetalleVentas.Visible Then frmDetalleVentas.Close()
         With frmDetalleVentas
             .lblCliente.Text = xCedCliente
             .lblDocumento.Text = xDocumento
@@ -205,6 +207,7 @@ Public Class frmEdoCtaCobrar
     End Sub
 
     Private Sub btPagos_Click(sender As Object, e As EventArgs) Handles btPagos.Click
+        If frmDetallePagos.Visible Then frmDetallePagos.Close()
         With frmDetallePagos
             .lblDocumento.Text = xDocumento
             .lblCedula.Text = xCedCliente

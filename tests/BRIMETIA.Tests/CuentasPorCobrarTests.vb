@@ -106,6 +106,30 @@ Public Class CuentasPorCobrarTests
         Assert.Equal(116.0, CDbl(Valor("SELECT SALDO FROM S081122 WHERE NRO_DOCU = 1")))
     End Sub
 
+    ''' <summary>
+    ''' With the detail of one customer still open, Edo. Cta on another customer's order shows that customer's
+    ''' name, order and count, not the first customer's.
+    ''' </summary>
+    <Fact>
+    Public Sub DetalleEdoCta_AbiertoMuestraElOtroCliente()
+        Dim menu = Pedido()
+        Ejecutar("INSERT INTO DATOCLIE (CODIGO, CED_CLIE, NOMB_CLIE, APEL_CLIE, TELE_HAB, TIPO_CLIE) VALUES ('000000001', 'V12345678', 'ANA', 'PEREZ', '0212', 'N')",
+                 "INSERT INTO DATOCLIE (CODIGO, CED_CLIE, NOMB_CLIE, APEL_CLIE, TELE_HAB, TIPO_CLIE) VALUES ('000000002', 'V87654321', 'LUIS', 'DIAZ', '0212', 'N')",
+                 "INSERT INTO SUORD (COD_SUC, NRO_ORDEN, TIPO_ORDEN, FEC_ORDEN, FEC_OFREC, T_CLIENTE, NOM_CLIE, CEDULA, MON_VEN, DES_VEN, IMPUESTO, SALDO, COD_EMP, CON_VENT, NRO_CARGA, STATUS_VTAS, CLIENTE) VALUES ('001', 2, 1, GETDATE(), GETDATE(), 'N', 'LUIS DIAZ', 'V87654321', 58, 0, 8, 58, '00002', 'A', 0, 'A', '000000002')")
+        Clic(menu.rbtEdoCta)
+        Dim estado = BRIMETIA.My.MyProject.Forms.frmEdoCtaCobrar
+        estado.cmbTransaccion.Text = "Ordenes Pendiente por Facturas"
+        For Each fila In {0, 1}
+            Dim celda = estado.Datalista.GetCellDisplayRectangle(2, fila, False)
+            Evento(estado.Datalista, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, celda.X + 5, celda.Y + 5, 0))
+            Evento(estado.Datalista, "OnMouseUp", New MouseEventArgs(MouseButtons.Left, 1, celda.X + 5, celda.Y + 5, 0))
+            estado.btEdoCta.PerformClick()
+        Next
+        Dim detalle = BRIMETIA.My.MyProject.Forms.frmDetalleEdoCtaCobrar
+        Assert.Empty(Cajas.Textos)
+        Assert.Equal({"V87654321", "LUIS DIAZ", "2", "1"}, {detalle.lblCedula.Text, detalle.lblNombre.Text, CStr(detalle.DataGridView1(0, 0).Value), detalle.lbltems.Text})
+    End Sub
+
     ''' <summary>Dev. Pedidos: the order number and Enter list its line; Aceptar records it and frees its reservation.</summary>
     <Fact>
     Public Sub DevPedidos_ListaYDesincorporaElPedido()
