@@ -35,6 +35,9 @@ Public Class Form1
         ' True only when this call had to create the database. It decides whether the second open
         ' and the "Conexion Creada" message run.
         Dim NewBase As Boolean = False
+        ' With Windows Authentication, Trusted_Connection=yes has the driver log in as the Windows
+        ' user and ignore the user and password written into each string.
+        Dim Trusted As String = If(ComboBox2.Text = "Windows Authentication", ";Trusted_Connection=yes", "")
         ' New Connection objects are built on every call, so after a retry Cn and MiBase refer
         ' only to the objects of the latest attempt.
         Cn = New Connection
@@ -51,10 +54,8 @@ Public Class Form1
         Try
             ' ODBC connection through the {SQL Server} driver. The server part joins host and
             ' instance with a backslash, so TextBox2 = PC01 and instance INST1 give
-            ' server=PC01\INST1. The user and password are always written into the string. With
-            ' Windows Authentication, Trusted_Connection=yes has the driver log in as the Windows
-            ' user and ignore them.
-            Cn.ConnectionString = "driver={SQL Server};server=" & TextBox2.Text & "\" & vGlobal.Instance & ";uid=" & TextBox1.Text & ";pwd=" & TextBox3.Text & ";database=master" & If(ComboBox2.Text = "Windows Authentication", ";Trusted_Connection=yes", "")
+            ' server=PC01\INST1. The user and password are always written into the string.
+            Cn.ConnectionString = "driver={SQL Server};server=" & TextBox2.Text & "\" & vGlobal.Instance & ";uid=" & TextBox1.Text & ";pwd=" & TextBox3.Text & ";database=master" & Trusted
             ' Maximum number of seconds a command on Cn may run, including the CREATE DATABASE
             ' below; a longer command ends with an error. Thirty is also the ADO default.
             Cn.CommandTimeout = 30
@@ -85,7 +86,7 @@ Public Class Form1
                 ' TextBox5 is disabled in the designer, so the database name is its designer text
                 ' unless code changes it. This string differs from the one for Cn only in the
                 ' database attribute.
-                MiBase.ConnectionString = "driver={SQL Server};server=" & TextBox2.Text & "\" & vGlobal.Instance & ";uid=" & TextBox1.Text & ";pwd=" & TextBox3.Text & ";database=" & TextBox5.Text & If(ComboBox2.Text = "Windows Authentication", ";Trusted_Connection=yes", "")
+                MiBase.ConnectionString = "driver={SQL Server};server=" & TextBox2.Text & "\" & vGlobal.Instance & ";uid=" & TextBox1.Text & ";pwd=" & TextBox3.Text & ";database=" & TextBox5.Text & Trusted
                 MiBase.CommandTimeout = 30
                 MiBase.Open()
                 NewBase = False
@@ -113,7 +114,7 @@ Public Class Form1
         ' already existed was opened in the Try above and skips this block.
         If NewBase = True Then
             Try
-                MiBase.ConnectionString = "driver={SQL Server};server=" & TextBox2.Text & "\" & vGlobal.Instance & ";uid=" & TextBox1.Text & ";pwd=" & TextBox3.Text & ";database=" & TextBox5.Text & If(ComboBox2.Text = "Windows Authentication", ";Trusted_Connection=yes", "")
+                MiBase.ConnectionString = "driver={SQL Server};server=" & TextBox2.Text & "\" & vGlobal.Instance & ";uid=" & TextBox1.Text & ";pwd=" & TextBox3.Text & ";database=" & TextBox5.Text & Trusted
                 MiBase.CommandTimeout = 30
                 MiBase.Open()
                 ' Shown only when a new database was created and then opened.
