@@ -12,6 +12,23 @@ Public Class InventarioTests
 
     Private Const Producto As String = "INSERT INTO PRODUCTO (COD_ARTI, TIPO_PRO, DES_ARTI, COSTO, PVP_ARTI, PVP_ARTI1, PVP_ARTI2, PVP_ARTI3, IMPUESTO, VTAS_GRAV, INVENTARIO, CAN_EXIS, CAN_RESE, CAN_VTAS, STA_INV, COD_PROV) VALUES ('0000001', 1, 'LENTE DE SOL', 20, 100, 100, 100, 100, 16, 'S', 'I', 10, 0, 1, 'A', '00001')"
 
+    ''' <summary>Cierre de Mes from the menu: Aceptar, then luego if given, then the screen closed.</summary>
+    Private Sub CerrarMes(Optional luego As Action(Of frmCierreMes) = Nothing)
+        Dim menu = Entrar(Cajas)
+        Dim hecho = False
+        Cajas.Dialogo = Sub(f)
+                            If TypeOf f Is frmCierreMes Then f.BeginInvoke(Sub()
+                                                                                 Dim c = CType(f, frmCierreMes)
+                                                                                 c.btAceptar.PerformClick()
+                                                                                 If luego IsNot Nothing Then luego(c)
+                                                                                 f.Close()
+                                                                                 hecho = True
+                                                                             End Sub)
+                        End Sub
+        Clic(menu.rbtCierreMes)
+        Esperar(Function() hecho)
+    End Sub
+
     <Fact>
     Public Sub Ajustes_GuardaElAjusteYLoRecuperaPorSuNumero()
         NuevaEmpresa()
@@ -282,17 +299,7 @@ Public Class InventarioTests
     Public Sub CierreDeMes_LlevaAlHistoricoLaEntradaDelProductoConExistencia()
         NuevaEmpresa()
         Ejecutar(Producto, "UPDATE PRODUCTO SET COST_PROM = 20")
-        Dim menu = Entrar(Cajas)
-        Dim hecho = False
-        Cajas.Dialogo = Sub(f)
-                            If TypeOf f Is frmCierreMes Then f.BeginInvoke(Sub()
-                                                                                 CType(f, frmCierreMes).btAceptar.PerformClick()
-                                                                                 f.Close()
-                                                                                 hecho = True
-                                                                             End Sub)
-                        End Sub
-        Clic(menu.rbtCierreMes)
-        Esperar(Function() hecho)
+        CerrarMes()
         Assert.Equal({"Proceso culminado de forma satisfactorio"}, Cajas.Textos)
         Assert.Equal(10.0, CDbl(Valor("SELECT CAN_ENTRA FROM INVHIS WHERE COD_ARTI = '0000001'")))
     End Sub
@@ -304,17 +311,7 @@ Public Class InventarioTests
         Ejecutar(Producto, "UPDATE PRODUCTO SET COST_PROM = 20",
                  "INSERT INTO VENHIS (COD_SUC, NRO_DOC, NRO_FAC, TRANSAC, FEC_FAC, TIPO_PRO, COD_ARTI, DES_ARTI, CAN_ARTI, PVP_BRUTO, B_DESC, P_IMPUESTO, B_IMPUESTO, PVP_NETO) " &
                  "VALUES ('001', 1, 1, 201, '" & Today.ToString("yyyyMMdd") & "', 1, '0000001', 'LENTE DE SOL', 3, 300, 0, 16, 48, 348)")
-        Dim menu = Entrar(Cajas)
-        Dim hecho = False
-        Cajas.Dialogo = Sub(f)
-                            If TypeOf f Is frmCierreMes Then f.BeginInvoke(Sub()
-                                                                                 CType(f, frmCierreMes).btAceptar.PerformClick()
-                                                                                 f.Close()
-                                                                                 hecho = True
-                                                                             End Sub)
-                        End Sub
-        Clic(menu.rbtCierreMes)
-        Esperar(Function() hecho)
+        CerrarMes()
         Assert.Equal({"Proceso culminado de forma satisfactorio"}, Cajas.Textos)
         Assert.Equal(13.0, CDbl(Valor("SELECT CAN_ENTRA FROM INVHIS WHERE COD_ARTI = '0000001'")))
         Assert.Equal(-3.0, CDbl(Valor("SELECT CAN_SALE FROM INVHIS WHERE COD_ARTI = '0000001'")))
@@ -325,20 +322,10 @@ Public Class InventarioTests
     Public Sub CierreDeMes_DosMesesSeguidosEnLaMismaPantallaLlevanLaExistenciaAlSegundo()
         NuevaEmpresa()
         Ejecutar(Producto, "UPDATE PRODUCTO SET COST_PROM = 20")
-        Dim menu = Entrar(Cajas)
-        Dim hecho = False
-        Cajas.Dialogo = Sub(f)
-                            If TypeOf f Is frmCierreMes Then f.BeginInvoke(Sub()
-                                                                                 Dim c = CType(f, frmCierreMes)
-                                                                                 c.btAceptar.PerformClick()
-                                                                                 c.Text1.Text = Today.AddMonths(1).ToString("MM/yyyy")
-                                                                                 c.btAceptar.PerformClick()
-                                                                                 f.Close()
-                                                                                 hecho = True
-                                                                             End Sub)
-                        End Sub
-        Clic(menu.rbtCierreMes)
-        Esperar(Function() hecho)
+        CerrarMes(Sub(c)
+                      c.Text1.Text = Today.AddMonths(1).ToString("MM/yyyy")
+                      c.btAceptar.PerformClick()
+                  End Sub)
         Assert.Equal({"Proceso culminado de forma satisfactorio", "Proceso culminado de forma satisfactorio"}, Cajas.Textos)
         Assert.Equal(10.0, CDbl(Valor("SELECT CAN_INICI FROM INVHIS WHERE COD_ARTI = '0000001' AND DatePart(Month, FECHA) = " & Today.AddMonths(1).Month)))
     End Sub
@@ -350,17 +337,7 @@ Public Class InventarioTests
         Ejecutar(Producto, "UPDATE PRODUCTO SET COST_PROM = 20",
                  "INSERT INTO VENHIS (COD_SUC, NRO_DOC, NRO_FAC, TRANSAC, FEC_FAC, COD_ARTI, DES_ARTI, CAN_ARTI, PVP_BRUTO, B_DESC, P_IMPUESTO, B_IMPUESTO, PVP_NETO) " &
                  "VALUES ('001', 1, 1, 201, '" & Today.ToString("yyyyMMdd") & "', '0000001', 'LENTE DE SOL', 1, 100, 0, 16, 16, 116)")
-        Dim menu = Entrar(Cajas)
-        Dim hecho = False
-        Cajas.Dialogo = Sub(f)
-                            If TypeOf f Is frmCierreMes Then f.BeginInvoke(Sub()
-                                                                                 CType(f, frmCierreMes).btAceptar.PerformClick()
-                                                                                 f.Close()
-                                                                                 hecho = True
-                                                                             End Sub)
-                        End Sub
-        Clic(menu.rbtCierreMes)
-        Esperar(Function() hecho)
+        CerrarMes()
         Assert.DoesNotContain("Proceso culminado de forma satisfactorio", Cajas.Textos)
         Assert.Equal(Today.ToString("MM"), Valor("SELECT MES_PROC FROM FECHA WHERE COD_SUC = '001'"))
     End Sub

@@ -11,6 +11,22 @@ Public Class MenuTests
         Return Application.OpenForms.OfType(Of T)().Any(Function(f) f.Visible)
     End Function
 
+    ''' <summary>Perfil del Usuario from the menu: the user's steps on the screen, then the screen closed.</summary>
+    Private Sub EnPerfiles(pasos As Action(Of BRIMETIA.frmPerfilesAcceso))
+        Dim menu = Entrar(Cajas)
+        Dim hecho = False
+        Cajas.Dialogo = Sub(f)
+                            Dim p = TryCast(f, BRIMETIA.frmPerfilesAcceso)
+                            If p IsNot Nothing Then p.BeginInvoke(New MethodInvoker(Sub()
+                                                                                      pasos(p)
+                                                                                      p.Close()
+                                                                                      hecho = True
+                                                                                  End Sub))
+                        End Sub
+        Clic(menu.rbtPerfiles)
+        Esperar(Function() hecho)
+    End Sub
+
     <Fact>
     Public Sub Productos_AbreLaFichaSoloConAccesoManprodu()
         NuevaEmpresa()
@@ -97,23 +113,14 @@ Public Class MenuTests
         Ejecutar("INSERT INTO EMPL (COD_EMP, NOMBRE, COD_CAR, FEC_ING, STATUS) VALUES ('00005', 'ANA RUIZ', 'INF', '20200110', 'A')",
                  "INSERT INTO EMPL (COD_EMP, NOMBRE, COD_CAR, FEC_ING, STATUS) VALUES ('00006', 'LUIS PEREZ', 'INF', '20200110', 'A')",
                  "INSERT INTO CLAVE (CLAVE, NIVEL, USUARIO, INCLUIR, MODIFICAR, ELIMINAR) VALUES ('0443', '55', '00005', 'N', 'N', 'N')")
-        Dim menu = Entrar(Cajas)
-        Dim listo = False
-        Cajas.Dialogo = Sub(f)
-                            Dim p = TryCast(f, BRIMETIA.frmPerfilesAcceso)
-                            If p IsNot Nothing Then p.BeginInvoke(New MethodInvoker(Sub()
-                                                                                      p.Text1.Text = "00005"
-                                                                                      p.Bus_Emp_Niv()
-                                                                                      p.Limpiar()
-                                                                                      p.Text1.Text = "00006"
-                                                                                      p.Bus_Emp_Niv()
-                                                                                      p.btActualizar.PerformClick()
-                                                                                      listo = True
-                                                                                      p.Close()
-                                                                                  End Sub))
-                        End Sub
-        Clic(menu.rbtPerfiles)
-        Esperar(Function() listo)
+        EnPerfiles(Sub(p)
+                       p.Text1.Text = "00005"
+                       p.Bus_Emp_Niv()
+                       p.Limpiar()
+                       p.Text1.Text = "00006"
+                       p.Bus_Emp_Niv()
+                       p.btActualizar.PerformClick()
+                   End Sub)
         Assert.Contains("Perfil de Usuario Actualizado satisfactoriamente", Cajas.Textos)
         Assert.Equal("", Valor("SELECT CLAVE FROM CLAVE WHERE USUARIO = '00006'"))
     End Sub
@@ -122,43 +129,27 @@ Public Class MenuTests
     Public Sub Perfiles_TrasLimpiarElAdministradorElNuevoUsuarioPuedeEscribirSuClave()
         NuevaEmpresa()
         Ejecutar("INSERT INTO EMPL (COD_EMP, NOMBRE, COD_CAR, FEC_ING, STATUS) VALUES ('00006', 'LUIS PEREZ', 'INF', '20200110', 'A')")
-        Dim menu = Entrar(Cajas)
-        Dim habilitada As Boolean? = Nothing
-        Cajas.Dialogo = Sub(f)
-                            Dim p = TryCast(f, BRIMETIA.frmPerfilesAcceso)
-                            If p IsNot Nothing Then p.BeginInvoke(New MethodInvoker(Sub()
-                                                                                      p.Text1.Text = "00001"
-                                                                                      p.Bus_Emp_Niv()
-                                                                                      p.Limpiar()
-                                                                                      p.Text1.Text = "00006"
-                                                                                      p.Bus_Emp_Niv()
-                                                                                      habilitada = p.Text4.Enabled AndAlso p.Text5.Enabled
-                                                                                      p.Close()
-                                                                                  End Sub))
-                        End Sub
-        Clic(menu.rbtPerfiles)
-        Esperar(Function() habilitada.HasValue)
-        Assert.True(habilitada.Value)
+        Dim habilitada = False
+        EnPerfiles(Sub(p)
+                       p.Text1.Text = "00001"
+                       p.Bus_Emp_Niv()
+                       p.Limpiar()
+                       p.Text1.Text = "00006"
+                       p.Bus_Emp_Niv()
+                       habilitada = p.Text4.Enabled AndAlso p.Text5.Enabled
+                   End Sub)
+        Assert.True(habilitada)
     End Sub
 
     <Fact>
     Public Sub Perfiles_NuevoUsuarioGuardadoConLasListasInicialesNoQuedaConPermisosEnBlanco()
         NuevaEmpresa()
         Ejecutar("INSERT INTO EMPL (COD_EMP, NOMBRE, COD_CAR, FEC_ING, STATUS) VALUES ('00006', 'LUIS PEREZ', 'INF', '20200110', 'A')")
-        Dim menu = Entrar(Cajas)
-        Dim listo = False
-        Cajas.Dialogo = Sub(f)
-                            Dim p = TryCast(f, BRIMETIA.frmPerfilesAcceso)
-                            If p IsNot Nothing Then p.BeginInvoke(New MethodInvoker(Sub()
-                                                                                      p.Text1.Text = "00006"
-                                                                                      p.Bus_Emp_Niv()
-                                                                                      p.btActualizar.PerformClick()
-                                                                                      listo = True
-                                                                                      p.Close()
-                                                                                  End Sub))
-                        End Sub
-        Clic(menu.rbtPerfiles)
-        Esperar(Function() listo)
+        EnPerfiles(Sub(p)
+                       p.Text1.Text = "00006"
+                       p.Bus_Emp_Niv()
+                       p.btActualizar.PerformClick()
+                   End Sub)
         Assert.Contains("Perfil de Usuario Actualizado satisfactoriamente", Cajas.Textos)
         For Each columna In {"REGEXAM", "ASIGSOB", "VTAORD", "VTADIR", "IMPROTAVTA", "MANMONE"}
             Assert.Equal(columna & "=R", columna & "=" & CStr(Valor("SELECT " & columna & " FROM ACCESO WHERE USUARIO = '00006'")))

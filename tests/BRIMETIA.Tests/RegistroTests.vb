@@ -130,6 +130,33 @@ Public Class InstalacionNuevaTests
 
     Private Const Lente = "INSERT INTO PRODUCTO (COD_ARTI, TIPO_PRO, DES_ARTI, PVP_ARTI, IMPUESTO, VTAS_GRAV, INVENTARIO, CAN_EXIS, CAN_VTAS, STA_INV, COST_PROM, FABRI_CASA, COD_PROV) VALUES ('0000001', 1, 'LENTE DE SOL', 100, 16, 'S', 'I', 10, 1, 'A', 40, '01', '00001')"
     Private Const Cliente = "INSERT INTO DATOCLIE (CODIGO, CED_CLIE, NOMB_CLIE, APEL_CLIE, TIPO_CLIE, COD_EMP, TIPO_PRECIO, NOMB_RESP, CED_RESP, DIAS_CREDITO) VALUES ('000000001', 'J123456789', 'OPTICA', 'CENTRO', 'J', '00002', 0, 'ANA PEREZ', 'V12345678', 30)"
+    ''' <summary>The pending charges Facturar a crédito turns into orders; the rows follow.</summary>
+    Private Const Cargo = "INSERT INTO CARGO_1 (CODIGO, COD_SUC, COD_ARTI, TIPO_ORDEN, CAN_ARTI, TIP_ARTI, PVP_ARTI, P_IMPUESTO, B_IMPUESTO, TIPO_DESC, B_DESC, P_DESC, PVP_BRUTO, PVP_NETO, TIPO_PRO, DES_ARTI, MARCA) VALUES "
+
+    ''' <summary>
+    ''' Facturar a crédito from the menu: every client ticked, Generar, then the form closed. Each other dialog
+    ''' (the invoice report) is handed to enReporte, then closed.
+    ''' </summary>
+    Private Sub FacturarACredito(Optional enReporte As Action(Of Form) = Nothing)
+        Dim menu = Entrar(Cajas)
+        Dim hecho = False
+        Cajas.Dialogo = Sub(f)
+                            If TypeOf f Is BRIMETIA.frmPedidoCredito Then
+                                Dim credito = CType(f, BRIMETIA.frmPedidoCredito)
+                                f.BeginInvoke(New MethodInvoker(Sub()
+                                                                    credito.CheckBox1.Checked = True
+                                                                    credito.btGenera.PerformClick()
+                                                                    f.Close()
+                                                                    hecho = True
+                                                                End Sub))
+                            Else
+                                If enReporte IsNot Nothing Then enReporte(f)
+                                f.BeginInvoke(New Action(AddressOf f.Close))
+                            End If
+                        End Sub
+        Clic(menu.rbtFacturar)
+        Esperar(Function() hecho)
+    End Sub
 
     ''' <summary>An order with a taxable and an exempt line paid in cash; the cash audit row keeps the tax alone.</summary>
     <Fact>
@@ -228,26 +255,9 @@ Public Class InstalacionNuevaTests
     Public Sub FacturarACredito_GuardaElPedidoConSusLineas()
         NuevaEmpresa()
         Ejecutar(Lente, Cliente,
-                 "INSERT INTO CARGO_1 (CODIGO, COD_SUC, COD_ARTI, TIPO_ORDEN, CAN_ARTI, TIP_ARTI, PVP_ARTI, P_IMPUESTO, B_IMPUESTO, TIPO_DESC, B_DESC, P_DESC, PVP_BRUTO, PVP_NETO, TIPO_PRO, DES_ARTI, MARCA) " &
-                 "VALUES ('000000001', '001', '0000001', 1, 1, 'A', 100, 16, 16, 0, 0, 0, 100, 116, 1, 'LENTE DE SOL', 'RAYBAN'), ('000000001', '001', '0000002', 1, 1, 'A', 100, 16, 16, 0, 0, 0, 100, 116, 1, 'ESTUCHE', 'RAYBAN')")
-        Dim menu = Entrar(Cajas)
-        Dim hecho = False, facturas = 0
-        Cajas.Dialogo = Sub(f)
-                            If TypeOf f Is BRIMETIA.frmPedidoCredito Then
-                                Dim credito = CType(f, BRIMETIA.frmPedidoCredito)
-                                f.BeginInvoke(New MethodInvoker(Sub()
-                                                                    credito.CheckBox1.Checked = True
-                                                                    credito.btGenera.PerformClick()
-                                                                    f.Close()
-                                                                    hecho = True
-                                                                End Sub))
-                            Else
-                                If TypeOf f Is BRIMETIA.rpFactura_SerieOT Then facturas += 1
-                                f.BeginInvoke(New Action(AddressOf f.Close))
-                            End If
-                        End Sub
-        Clic(menu.rbtFacturar)
-        Esperar(Function() hecho)
+                 Cargo & "('000000001', '001', '0000001', 1, 1, 'A', 100, 16, 16, 0, 0, 0, 100, 116, 1, 'LENTE DE SOL', 'RAYBAN'), ('000000001', '001', '0000002', 1, 1, 'A', 100, 16, 16, 0, 0, 0, 100, 116, 1, 'ESTUCHE', 'RAYBAN')")
+        Dim facturas = 0
+        FacturarACredito(Sub(f) If TypeOf f Is BRIMETIA.rpFactura_SerieOT Then facturas += 1)
         Assert.Contains("Generación finalizada satisfactoriamente... Cantidad de pedidos generados =  1", Cajas.Textos)
         Assert.Equal("RAYBAN", Valor("SELECT MARCA FROM SUORD_1 WHERE NRO_ORDEN = 1 AND COD_ARTI = '0000001'"))
         Assert.Equal("RAYBAN", Valor("SELECT MARCA FROM D317668553 WHERE NRO_ORDEN = 1 AND COD_ARTI = '0000001'"))
@@ -267,29 +277,11 @@ Public Class InstalacionNuevaTests
     Public Sub FacturarACredito_SinTasaIGTFLaFacturaLlevaSusTotales()
         NuevaEmpresa()
         Ejecutar(Lente, Cliente,
-                 "INSERT INTO CARGO_1 (CODIGO, COD_SUC, COD_ARTI, TIPO_ORDEN, CAN_ARTI, TIP_ARTI, PVP_ARTI, P_IMPUESTO, B_IMPUESTO, TIPO_DESC, B_DESC, P_DESC, PVP_BRUTO, PVP_NETO, TIPO_PRO, DES_ARTI, MARCA) " &
-                 "VALUES ('000000001', '001', '0000001', 1, 1, 'A', 100, 16, 16, 0, 0, 0, 100, 116, 1, 'LENTE DE SOL', 'RAYBAN')",
+                 Cargo & "('000000001', '001', '0000001', 1, 1, 'A', 100, 16, 16, 0, 0, 0, 100, 116, 1, 'LENTE DE SOL', 'RAYBAN')",
                  "ALTER TABLE CONTROL ADD IGTF nvarchar(1)", "UPDATE CONTROL SET IGTF = 'x'",
                  "ALTER TABLE IVA ADD T_IGTF nvarchar(4), IMP_IGTF float")
-        Dim menu = Entrar(Cajas)
-        Dim hecho = False
         Dim total As Object = Nothing
-        Cajas.Dialogo = Sub(f)
-                            If TypeOf f Is BRIMETIA.frmPedidoCredito Then
-                                Dim credito = CType(f, BRIMETIA.frmPedidoCredito)
-                                f.BeginInvoke(New MethodInvoker(Sub()
-                                                                    credito.CheckBox1.Checked = True
-                                                                    credito.btGenera.PerformClick()
-                                                                    f.Close()
-                                                                    hecho = True
-                                                                End Sub))
-                            Else
-                                If TypeOf f Is BRIMETIA.rpFactura_SerieOT Then total = Valor("SELECT Total FROM Totaliza")
-                                f.BeginInvoke(New Action(AddressOf f.Close))
-                            End If
-                        End Sub
-        Clic(menu.rbtFacturar)
-        Esperar(Function() hecho)
+        FacturarACredito(Sub(f) If TypeOf f Is BRIMETIA.rpFactura_SerieOT Then total = Valor("SELECT Total FROM Totaliza"))
         Assert.Equal(116.0, CDbl(total))
     End Sub
 
@@ -298,26 +290,8 @@ Public Class InstalacionNuevaTests
     Public Sub FacturarACredito_NoAlConfirmarNoEscribeLaFactura()
         NuevaEmpresa()
         Ejecutar(Lente, Cliente,
-                 "INSERT INTO CARGO_1 (CODIGO, COD_SUC, COD_ARTI, TIPO_ORDEN, CAN_ARTI, TIP_ARTI, PVP_ARTI, P_IMPUESTO, B_IMPUESTO, TIPO_DESC, B_DESC, P_DESC, PVP_BRUTO, PVP_NETO, TIPO_PRO, DES_ARTI, MARCA) " &
-                 "VALUES ('000000001', '001', '0000001', 1, 1, 'A', 100, 16, 16, 0, 0, 0, 100, 116, 1, 'LENTE DE SOL', 'RAYBAN')")
-        Dim menu = Entrar(Cajas)
-        Dim hecho = False
-        Cajas.Dialogo = Sub(f)
-                            If TypeOf f Is BRIMETIA.frmPedidoCredito Then
-                                Dim credito = CType(f, BRIMETIA.frmPedidoCredito)
-                                f.BeginInvoke(New MethodInvoker(Sub()
-                                                                    credito.CheckBox1.Checked = True
-                                                                    credito.btGenera.PerformClick()
-                                                                    f.Close()
-                                                                    hecho = True
-                                                                End Sub))
-                            Else
-                                If TypeOf f Is BRIMETIA.rpFactura_SerieOT Then Cajas.Respuestas.Enqueue(DialogResult.No)
-                                f.BeginInvoke(New Action(AddressOf f.Close))
-                            End If
-                        End Sub
-        Clic(menu.rbtFacturar)
-        Esperar(Function() hecho)
+                 Cargo & "('000000001', '001', '0000001', 1, 1, 'A', 100, 16, 16, 0, 0, 0, 100, 116, 1, 'LENTE DE SOL', 'RAYBAN')")
+        FacturarACredito(Sub(f) If TypeOf f Is BRIMETIA.rpFactura_SerieOT Then Cajas.Respuestas.Enqueue(DialogResult.No))
         Assert.Contains("Se interrumpirá el proceso", Cajas.Textos)
         Assert.Equal(1, CInt(Valor("SELECT COUNT(*) FROM SUORD WHERE NRO_ORDEN = 1 AND FEC_FACT IS NULL")))
         Assert.Equal(0, CInt(Valor("SELECT COUNT(*) FROM VENHIS")))
@@ -330,25 +304,8 @@ Public Class InstalacionNuevaTests
     Public Sub FacturarACredito_HistoriaGuardaElClienteDeCadaPedido()
         NuevaEmpresa()
         Ejecutar(Lente, Cliente, Cliente.Replace("000000001", "000000002").Replace("J123456789", "J987654321"),
-                 "INSERT INTO CARGO_1 (CODIGO, COD_SUC, COD_ARTI, TIPO_ORDEN, CAN_ARTI, TIP_ARTI, PVP_ARTI, P_IMPUESTO, B_IMPUESTO, TIPO_DESC, B_DESC, P_DESC, PVP_BRUTO, PVP_NETO, TIPO_PRO, DES_ARTI, MARCA) " &
-                 "VALUES ('000000001', '001', '0000001', 1, 1, 'A', 100, 16, 16, 0, 0, 0, 100, 116, 1, 'LENTE DE SOL', 'RAYBAN'), ('000000002', '001', '0000001', 1, 1, 'A', 100, 16, 16, 0, 0, 0, 100, 116, 1, 'LENTE DE SOL', 'RAYBAN')")
-        Dim menu = Entrar(Cajas)
-        Dim hecho = False
-        Cajas.Dialogo = Sub(f)
-                            If TypeOf f Is BRIMETIA.frmPedidoCredito Then
-                                Dim credito = CType(f, BRIMETIA.frmPedidoCredito)
-                                f.BeginInvoke(New MethodInvoker(Sub()
-                                                                    credito.CheckBox1.Checked = True
-                                                                    credito.btGenera.PerformClick()
-                                                                    f.Close()
-                                                                    hecho = True
-                                                                End Sub))
-                            Else
-                                f.BeginInvoke(New Action(AddressOf f.Close))
-                            End If
-                        End Sub
-        Clic(menu.rbtFacturar)
-        Esperar(Function() hecho)
+                 Cargo & "('000000001', '001', '0000001', 1, 1, 'A', 100, 16, 16, 0, 0, 0, 100, 116, 1, 'LENTE DE SOL', 'RAYBAN'), ('000000002', '001', '0000001', 1, 1, 'A', 100, 16, 16, 0, 0, 0, 100, 116, 1, 'LENTE DE SOL', 'RAYBAN')")
+        FacturarACredito()
         Assert.Equal("J123456789", Valor("SELECT CEDULA FROM VENHIS WHERE NRO_DOC = 1"))
         Assert.Equal("000000001", Valor("SELECT COD_CLI FROM VENHIS WHERE NRO_DOC = 1"))
         Assert.Equal("000000002", Valor("SELECT COD_CLI FROM VENHIS WHERE NRO_DOC = 2"))
@@ -362,27 +319,10 @@ Public Class InstalacionNuevaTests
     Public Sub FacturarACredito_LoteFallidoNoDejaNumerosSinGuardar()
         NuevaEmpresa()
         Ejecutar(Lente, Cliente, Cliente.Replace("000000001", "000000002").Replace("J123456789", "J987654321"),
-                 "INSERT INTO CARGO_1 (CODIGO, COD_SUC, COD_ARTI, TIPO_ORDEN, CAN_ARTI, TIP_ARTI, PVP_ARTI, P_IMPUESTO, B_IMPUESTO, TIPO_DESC, B_DESC, P_DESC, PVP_BRUTO, PVP_NETO, TIPO_PRO, DES_ARTI, MARCA) " &
-                 "VALUES ('000000001', '001', '0000001', 1, 1, 'A', 100, 16, 16, 0, 0, 0, 100, 116, 1, 'LENTE DE SOL', 'RAYBAN'), ('000000002', '001', '0000001', 1, 1, 'A', 100, 16, 16, 0, 0, 0, 100, 116, 1, 'LENTE DE SOL', 'RAYBAN'), ('000000002', '001', '0000002', 1, 1, 'A', 50, 16, 8, 0, 0, 0, 50, 58, 1, 'ESTUCHE', 'RAYBAN')")
+                 Cargo & "('000000001', '001', '0000001', 1, 1, 'A', 100, 16, 16, 0, 0, 0, 100, 116, 1, 'LENTE DE SOL', 'RAYBAN'), ('000000002', '001', '0000001', 1, 1, 'A', 100, 16, 16, 0, 0, 0, 100, 116, 1, 'LENTE DE SOL', 'RAYBAN'), ('000000002', '001', '0000002', 1, 1, 'A', 50, 16, 8, 0, 0, 0, 50, 58, 1, 'ESTUCHE', 'RAYBAN')")
         ' From here the database takes one line per order, so the second order's second line fails to save.
         Ejecutar("CREATE UNIQUE INDEX SUORD_1_UNA ON SUORD_1 (NRO_ORDEN)")
-        Dim menu = Entrar(Cajas)
-        Dim hecho = False
-        Cajas.Dialogo = Sub(f)
-                            If TypeOf f Is BRIMETIA.frmPedidoCredito Then
-                                Dim credito = CType(f, BRIMETIA.frmPedidoCredito)
-                                f.BeginInvoke(New MethodInvoker(Sub()
-                                                                    credito.CheckBox1.Checked = True
-                                                                    credito.btGenera.PerformClick()
-                                                                    f.Close()
-                                                                    hecho = True
-                                                                End Sub))
-                            Else
-                                f.BeginInvoke(New Action(AddressOf f.Close))
-                            End If
-                        End Sub
-        Clic(menu.rbtFacturar)
-        Esperar(Function() hecho)
+        FacturarACredito()
         Assert.DoesNotContain(Cajas.Textos, Function(t) t.StartsWith("Generación finalizada satisfactoriamente"))
         ' The failure is shown once: the invoicing step after it still runs.
         Assert.DoesNotContain("Operation is not allowed when the object is open.", Cajas.Textos)

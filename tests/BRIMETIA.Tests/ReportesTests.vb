@@ -64,6 +64,16 @@ Public Class ReportesTests
         Esperar(Function() hecho)
     End Sub
 
+    ''' <summary>Txt Proveedor (IVA) of today from the menu: the tab-separated columns of each line of the file it writes.</summary>
+    Private Function TxtProveedores(menu As BRIMETIA.frmMenu) As String()()
+        Imprimir(Of BRIMETIA.frmTxtDeclaraIVA)(menu, menu.rbtTxTProve, Sub(f) f.btAceptar.PerformClick(), Sub(rp)
+                                                                                                   End Sub)
+        Dim archivo = IO.Path.Combine(Bin, "del" & Today.ToString("dd") & "al" & Today.ToString("dd") & "_Per" & Today.ToString("MMyyyy") & ".txt")
+        Dim lineas = IO.File.ReadAllLines(archivo)
+        IO.File.Delete(archivo)
+        Return lineas.Select(Function(l) l.Split(ChrW(9))).ToArray()
+    End Function
+
     <Fact>
     Public Sub ListadoDepartamentos_DesdeElMenuMuestraLosDepartamentosDe001()
         NuevaEmpresa()
@@ -429,12 +439,7 @@ Public Class ReportesTests
             Ejecutar("INSERT INTO CTAPAG (ID, COD_PRO, FACTURA, NRO_RETENCION, FECHA, COD_EMP, COND, CONTROL, EXENTO, MONTO, IMPUESTO, IVA, NETO, IVA_RETENIDO, FEC_FACT, FECHA_RETEN, Status) " &
                      "VALUES (" & f & ", " & hoy & ", '00001', 'C', '00-1', 0, 200, 32, 16, 232, 24, " & hoy & ", " & hoy & ", 'A')")
         Next
-        Imprimir(Of BRIMETIA.frmTxtDeclaraIVA)(menu, menu.rbtTxTProve, Sub(f) f.btAceptar.PerformClick(), Sub(rp)
-                                                                                                   End Sub)
-        Dim archivo = IO.Path.Combine(Bin, "del" & Today.ToString("dd") & "al" & Today.ToString("dd") & "_Per" & Today.ToString("MMyyyy") & ".txt")
-        Dim lineas = IO.File.ReadAllLines(archivo)
-        IO.File.Delete(archivo)
-        Assert.Equal({"J-99999999-0", ""}, lineas.Select(Function(l) l.Split(ChrW(9))(5)).ToArray())
+        Assert.Equal({"J-99999999-0", ""}, TxtProveedores(menu).Select(Function(c) c(5)).ToArray())
     End Sub
 
     <Fact>
@@ -448,12 +453,7 @@ Public Class ReportesTests
             Ejecutar("INSERT INTO CTAPAG (ID, FACTURA, CONTROL, NRO_RETENCION, COD_PRO, FECHA, COD_EMP, COND, EXENTO, MONTO, IMPUESTO, IVA, NETO, IVA_RETENIDO, FEC_FACT, FECHA_RETEN, Status) " &
                      "VALUES (" & f & ", 'P0001', " & hoy & ", '00001', 'C', 0, 200, 32, 16, 232, 24, " & hoy & ", " & hoy & ", 'A')")
         Next
-        Imprimir(Of BRIMETIA.frmTxtDeclaraIVA)(menu, menu.rbtTxTProve, Sub(f) f.btAceptar.PerformClick(), Sub(rp)
-                                                                                                   End Sub)
-        Dim archivo = IO.Path.Combine(Bin, "del" & Today.ToString("dd") & "al" & Today.ToString("dd") & "_Per" & Today.ToString("MMyyyy") & ".txt")
-        Dim lineas = IO.File.ReadAllLines(archivo)
-        IO.File.Delete(archivo)
-        Assert.Equal({"F-100 00-1", " "}, lineas.Select(Function(l) l.Split(ChrW(9))(6) & " " & l.Split(ChrW(9))(7)).ToArray())
+        Assert.Equal({"F-100 00-1", " "}, TxtProveedores(menu).Select(Function(c) c(6) & " " & c(7)).ToArray())
     End Sub
 
     ''' <summary>Listado de Productos: a code range ordered by description lists the products of the range, with a product type and without.</summary>

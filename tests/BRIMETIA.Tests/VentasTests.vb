@@ -39,6 +39,24 @@ Public Class VentasTests
         Return menu
     End Function
 
+    ''' <summary>
+    ''' With the Windows printer, NC Factura opened on invoice 7 (2 units of the article, 232 in all) with its line
+    ''' ticked; returns the screen.
+    ''' </summary>
+    Private Function NotaDeFacturaConImpresoraWindows(menu As frmMenu) As frmDevVtas
+        Clic(menu.rbtPrintFiscal)
+        BRIMETIA.My.MyProject.Forms.frmConfigPrint.Combo2.Text = "Impresora predeterminada de Windows"
+        BRIMETIA.My.MyProject.Forms.frmConfigPrint.Close()
+        Ejecutar("INSERT INTO SUFAC (COD_SUC, NRO_FAC, FEC_FAC, T_CLIENTE, CEDULA, NOM_CLIE, MON_VEN, DES_VEN, IMPUESTO, COD_EMP, COD_OPT, CONTROL) VALUES ('001', 7, '" & Today.ToString("yyyy-MM-dd") & "', 'N', 'V12345678', 'ANA PEREZ', 232, 0, 32, '00002', '00002', 1)",
+                 "INSERT INTO SUFAC_1 (COD_SUC, NRO_FAC, COD_ARTI, DES_ARTI, TIPO_PRO, CAN_ARTI, PRE_ARTI, P_IMPUESTO, B_IMPUESTO, TIPO_DESC, B_DESC, P_DESC, PVP_BRUTO, PVP_NETO, DESC_ADIC, B_DESC_ADI, TOTAL_NETO, TIPO_DIVI, TASA_CAMB) VALUES ('001', 7, '0000001', 'LENTE DE SOL', 1, 2, 100, 16, 32, 0, 0, 0, 200, 232, 0, 0, 232, 'VEB', 1)")
+        Clic(menu.rbtNCFactura)
+        Dim nota = BRIMETIA.My.MyProject.Forms.frmDevVtas
+        Escribir(nota.Text1, "7")
+        nota.Combo1.SelectedIndex = 0
+        Evento(Controles(nota.DataGridView1).OfType(Of CheckBox)().First(), "OnClick", EventArgs.Empty)
+        Return nota
+    End Function
+
     ''' <summary>Facturar pedidos with an order for the customer and the article entered, not yet saved.</summary>
     Private Function Pedir(menu As frmMenu) As frmPedido
         Clic(menu.rbtOrdenes)
@@ -414,16 +432,7 @@ Public Class VentasTests
     <Fact>
     Public Sub NCFactura_CantidadParcialGuardaElImpuestoDeLoDevuelto()
         Dim menu = Empresa()
-        Clic(menu.rbtPrintFiscal)
-        BRIMETIA.My.MyProject.Forms.frmConfigPrint.Combo2.Text = "Impresora predeterminada de Windows"
-        BRIMETIA.My.MyProject.Forms.frmConfigPrint.Close()
-        Ejecutar("INSERT INTO SUFAC (COD_SUC, NRO_FAC, FEC_FAC, T_CLIENTE, CEDULA, NOM_CLIE, MON_VEN, DES_VEN, IMPUESTO, COD_EMP, COD_OPT, CONTROL) VALUES ('001', 7, '" & Today.ToString("yyyy-MM-dd") & "', 'N', 'V12345678', 'ANA PEREZ', 232, 0, 32, '00002', '00002', 1)",
-                 "INSERT INTO SUFAC_1 (COD_SUC, NRO_FAC, COD_ARTI, DES_ARTI, TIPO_PRO, CAN_ARTI, PRE_ARTI, P_IMPUESTO, B_IMPUESTO, TIPO_DESC, B_DESC, P_DESC, PVP_BRUTO, PVP_NETO, DESC_ADIC, B_DESC_ADI, TOTAL_NETO, TIPO_DIVI, TASA_CAMB) VALUES ('001', 7, '0000001', 'LENTE DE SOL', 1, 2, 100, 16, 32, 0, 0, 0, 200, 232, 0, 0, 232, 'VEB', 1)")
-        Clic(menu.rbtNCFactura)
-        Dim nota = BRIMETIA.My.MyProject.Forms.frmDevVtas
-        Escribir(nota.Text1, "7")
-        nota.Combo1.SelectedIndex = 0
-        Evento(Controles(nota.DataGridView1).OfType(Of CheckBox)().First(), "OnClick", EventArgs.Empty)
+        Dim nota = NotaDeFacturaConImpresoraWindows(menu)
         ' The quantity typed in its cell: Mono keeps the cell read-only that calculo makes writable in a read-only column.
         nota.DataGridView1(3, 0).Value = 1
         nota.DataGridView1.CurrentCell = nota.DataGridView1(3, 0)
@@ -444,16 +453,7 @@ Public Class VentasTests
                  "INSERT INTO PRODUCTO (COD_ARTI, TIPO_PRO, DES_ARTI, PVP_ARTI, IMPUESTO, VTAS_GRAV, INVENTARIO, CAN_EXIS, CAN_VTAS, STA_INV) VALUES ('0000001', 1, 'LENTE DE SOL', 100, 16, 'S', 'I', 10, 1, 'A')",
                  "INSERT INTO DATOCLIE (CODIGO, CED_CLIE, NOMB_CLIE, APEL_CLIE, DIRECC1, TIPO_CLIE, COD_EMP, TIPO_PRECIO) VALUES ('000000001', 'V12345678', 'ANA', 'PEREZ', 'LA CANDELARIA', 'N', '00002', 0)")
         Dim menu = Entrar(Cajas)
-        Clic(menu.rbtPrintFiscal)
-        BRIMETIA.My.MyProject.Forms.frmConfigPrint.Combo2.Text = "Impresora predeterminada de Windows"
-        BRIMETIA.My.MyProject.Forms.frmConfigPrint.Close()
-        Ejecutar("INSERT INTO SUFAC (COD_SUC, NRO_FAC, FEC_FAC, T_CLIENTE, CEDULA, NOM_CLIE, MON_VEN, DES_VEN, IMPUESTO, COD_EMP, COD_OPT, CONTROL) VALUES ('001', 7, '" & Today.ToString("yyyy-MM-dd") & "', 'N', 'V12345678', 'ANA PEREZ', 232, 0, 32, '00002', '00002', 1)",
-                 "INSERT INTO SUFAC_1 (COD_SUC, NRO_FAC, COD_ARTI, DES_ARTI, TIPO_PRO, CAN_ARTI, PRE_ARTI, P_IMPUESTO, B_IMPUESTO, TIPO_DESC, B_DESC, P_DESC, PVP_BRUTO, PVP_NETO, DESC_ADIC, B_DESC_ADI, TOTAL_NETO, TIPO_DIVI, TASA_CAMB) VALUES ('001', 7, '0000001', 'LENTE DE SOL', 1, 2, 100, 16, 32, 0, 0, 0, 200, 232, 0, 0, 232, 'VEB', 1)")
-        Clic(menu.rbtNCFactura)
-        Dim nota = BRIMETIA.My.MyProject.Forms.frmDevVtas
-        Escribir(nota.Text1, "7")
-        nota.Combo1.SelectedIndex = 0
-        Evento(Controles(nota.DataGridView1).OfType(Of CheckBox)().First(), "OnClick", EventArgs.Empty)
+        Dim nota = NotaDeFacturaConImpresoraWindows(menu)
         Cajas.Textos.Clear()
         nota.cmdaceptar.PerformClick()
         Assert.NotEmpty(Cajas.Textos.Where(Function(t) Not t.StartsWith("Se procede")))
