@@ -78,7 +78,10 @@ Partial Public Class frmDevVtas
     End Function
 
     Private Sub Reb_Inv()
+        Dim EnTrans As Boolean = False
         Try
+            Cn.BeginTrans()
+            EnTrans = True
             For Each fila As DataGridViewRow In DataGridView1.Rows
                 If fila.Cells(0).Value = True Then
                     xCod = Convert.ToString(fila.Cells(1).Value)
@@ -118,7 +121,12 @@ Partial Public Class frmDevVtas
                     Rs = Nothing
                 End If
             Next
+            Cn.CommitTrans()
+            EnTrans = False
         Catch ex As Exception
+            ' A row that fails undoes the stock already returned, and frees the recordset for Act_Comi.
+            If EnTrans Then Cn.RollbackTrans()
+            If ConexionesBD.Rs.State = ADODB.ObjectStateEnum.adStateOpen Then ConexionesBD.Rs.Close()
             MessageBox.Show(Err.Description)
         End Try
     End Sub
@@ -206,15 +214,16 @@ Partial Public Class frmDevVtas
             Rs_1.Close()
             Rs_1 = Nothing
 
-            ' Inventory is returned only for credit notes. Commissions are updated for every type.
-            If ComboBox1.Text = "Notas de Créditos" Then
+            ' Inventory is returned only for credit notes (251, the type the hidden ComboBox1 leaves).
+            ' Commissions are updated for every type.
+            If xTpoNotaGenera = 251 Then
                 Call Reb_Inv()
             End If
             Call Act_Comi()
 
             ' The counter is written last. An exception raised in this method before here skips it
             ' through the Catch, so the branch keeps its previous credit number. Reb_Inv handles
-            ' its own exceptions, so a failure there does not stop this update.
+            ' its own exceptions and returns all of the stock or none, so a failure there does not stop this update.
             Cn.Execute("Update CONTROL set ULT_CRED = '" & Ult_Cred & "' where Cod_Suc = '" & innCod_Suc & "'")
 
         Catch ex As Exception

@@ -427,7 +427,7 @@ Public Class VentasTests
 
     ''' <summary>
     ''' With the Windows printer, NC Factura on an invoice of 2 units with 1 typed as the quantity returned: the
-    ''' note's line keeps the tax of that unit, as its net does.
+    ''' note's line keeps the tax of that unit, as its net does, and the unit goes back to stock.
     ''' </summary>
     <Fact>
     Public Sub NCFactura_CantidadParcialGuardaElImpuestoDeLoDevuelto()
@@ -440,6 +440,7 @@ Public Class VentasTests
         nota.cmdaceptar.PerformClick()
         Assert.Equal(116.0, CDbl(Valor("SELECT PVP_NETO FROM SUNOC_1")))
         Assert.Equal(16.0, CDbl(Valor("SELECT B_IMPUESTO FROM SUNOC_1")))
+        Assert.Equal(11.0, CDbl(Valor("SELECT CAN_EXIS FROM PRODUCTO")))
     End Sub
 
     ''' <summary>
