@@ -145,7 +145,7 @@ Public Class frmEtiquetar
 
                     ' Desp2 takes up to 23 characters starting at the 14th character of the
                     ' description.
-                    Desp1 = Mid(Descripcion, 1, 14)
+                    Desp1 = Mid(Descripcion, 1, 13)
                     Desp2 = Mid(Descripcion, 14, 23)
 
                     ' The exact combo texts decide the layout. Any text other than "Descripción y
@@ -168,8 +168,9 @@ Public Class frmEtiquetar
                         sw.WriteLine("A250,45,0,2,1,1,N," + Chr(34) + Mid(innNom_Suc, 1, 28) & Chr(34))
                         sw.WriteLine("A250,65,0,2,1,1,N," + Chr(34) + ATipoPro & " | " & innCod_Usu & Chr(34)) 'Almacen
                     End If
-                    sw.WriteLine("A260,85,0,2,1,1,N," + Chr(34) + Desp2 & Chr(34))
-                    sw.WriteLine("A260,105,0,2,1,1,N," + Chr(34) + sFecha & Chr(34))
+                    sw.WriteLine("A260,85,0,2,1,1,N," + Chr(34) + Desp1 & Chr(34))
+                    sw.WriteLine("A260,105,0,2,1,1,N," + Chr(34) + Desp2 & Chr(34))
+                    sw.WriteLine("A260,125,0,2,1,1,N," + Chr(34) + sFecha & Chr(34))
 
                     sw.WriteLine("P1") 'fin etiqueta
 

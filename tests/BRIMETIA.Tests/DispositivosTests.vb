@@ -149,6 +149,8 @@ Public Class DispositivosTests
 
         Esperar(Function() Impresos().Except(antes).Any())
         If tipo = "Z" Then Assert.Equal(2, File.ReadAllLines(Path.Combine(Bin, "Etiq.txt")).Count(Function(l) l = "P1"))
+        ' The raw printer's label also carries the description's beginning, the whole of this short one.
+        If tipo = "Z" Then Assert.Contains("A260,85,0,2,1,1,N,""LENTE DE SOL""", File.ReadAllLines(Path.Combine(Bin, "Etiq.txt")))
     End Sub
 
     ''' <summary>Etiquetar on the Windows printer with more labels than one page holds: the rest come out on a second page.</summary>
