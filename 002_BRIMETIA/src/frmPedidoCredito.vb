@@ -592,7 +592,11 @@ Public Class frmPedidoCredito
 
             If GenFlag = True Then
                 gNomclieord = rsc!NOMB_CLIE & " " & rsc!APel_Clie
-                gCedclieord = rsc!Ced_Clie
+                If Not IsDBNull(rsc!Ced_Clie.Value) Then
+                    gCedclieord = rsc!Ced_Clie
+                Else
+                    gCedclieord = Nothing
+                End If
                 If Not IsDBNull(rsc!DIAS_CREDITO.Value) Then
                     gCondClient = rsc!DIAS_CREDITO
                 Else

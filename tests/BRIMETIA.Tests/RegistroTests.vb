@@ -329,6 +329,17 @@ Public Class InstalacionNuevaTests
         Assert.Equal(0, CInt(Valor("SELECT COUNT(*) FROM SUORD WHERE NRO_ORDEN > (SELECT ULT_ORDEN FROM CONTROL) OR NRO_FACT > (SELECT ULT_FACT FROM CONTROL)")))
     End Sub
 
+    ''' <summary>Facturar a crédito for a client with charges and no ID number: the client is listed and invoiced, with no error box.</summary>
+    <Fact>
+    Public Sub FacturarACredito_ClienteSinCedulaSeFactura()
+        NuevaEmpresa()
+        Ejecutar(Lente, Cliente.Replace("'J123456789'", "NULL"),
+                 Cargo & "('000000001', '001', '0000001', 1, 1, 'A', 100, 16, 16, 0, 0, 0, 100, 116, 1, 'LENTE DE SOL', 'RAYBAN')")
+        FacturarACredito()
+        Assert.Contains("Generación finalizada satisfactoriamente... Cantidad de pedidos generados =  1", Cajas.Textos)
+        Assert.Equal(1, CInt(Valor("SELECT COUNT(*) FROM SUORD WHERE NRO_ORDEN = 1 AND FEC_FACT IS NOT NULL")))
+    End Sub
+
     <Fact>
     Public Sub Presupuesto_GuardadoSeImprimeConSusDatos()
         NuevaEmpresa()
