@@ -241,7 +241,7 @@ Public Class frmAjusteInv
 
         If e.KeyCode = Keys.Escape Then
             Me.Close()
-        ElseIf e.KeyCode = Keys.Delete Then
+        ElseIf e.KeyCode = Keys.Delete AndAlso Not DataGridView1.IsCurrentCellInEditMode Then
             ' The grid does not let users delete rows, so this key is the only way to remove a
             ' line.
             DataGridView1.Rows.Remove(DataGridView1.CurrentRow)

@@ -295,7 +295,7 @@ Partial Public Class frmCompMercancia
             ElseIf e.KeyCode = Keys.F12 Then
                 Guardar()
 
-            ElseIf e.KeyCode = Keys.Delete Then
+            ElseIf e.KeyCode = Keys.Delete AndAlso Not DataGridView1.IsCurrentCellInEditMode Then
                 ' Totals are recalculated right after a line is removed. Any error in these
                 ' shortcuts is ignored without a message.
                 DataGridView1.Rows.Remove(DataGridView1.CurrentRow)

@@ -2,10 +2,10 @@ Partial Public Class frmCompMercancia
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' Handles only Return and Delete while the grid has focus or is in edit mode. Every other key
-    ''' goes to the base class. For handled keys the function returns True, so the grid does not
-    ''' also move its own cursor. Errors are shown in a message box and the key still counts as
-    ''' handled.
+    ''' Handles only Return and Delete while the grid has focus or is in edit mode; Delete only
+    ''' outside cell editing, where it erases a character. Every other key goes to the base class.
+    ''' For handled keys the function returns True, so the grid does not also move its own cursor.
+    ''' Errors are shown in a message box and the key still counts as handled.
     ''' </summary>
     Protected Overrides Function ProcessCmdKey(ByRef msg As Message,
                                                    ByVal keyData As Keys) As Boolean
@@ -34,7 +34,7 @@ Partial Public Class frmCompMercancia
             Else
                 Return MyBase.ProcessCmdKey(msg, keyData)
             End If
-            If keyData <> Keys.Return And keyData <> Keys.Delete Then
+            If keyData <> Keys.Return And (keyData <> Keys.Delete Or DataGridView1.IsCurrentCellInEditMode) Then
                 Return MyBase.ProcessCmdKey(msg, keyData)
             End If
             Dim CeldActual As System.Windows.Forms.DataGridViewCell = _

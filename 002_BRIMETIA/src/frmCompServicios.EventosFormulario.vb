@@ -44,7 +44,7 @@ Partial Public Class frmCompServicios
                 Anular()
             ElseIf e.KeyCode = Keys.F12 Then
                 Guardar()
-            ElseIf e.KeyCode = Keys.Delete Then
+            ElseIf e.KeyCode = Keys.Delete AndAlso Not DataGridView1.IsCurrentCellInEditMode Then
                 ' Totals are recalculated right after the row removal so they match the remaining
                 ' rows.
                 DataGridView1.Rows.Remove(DataGridView1.CurrentRow)

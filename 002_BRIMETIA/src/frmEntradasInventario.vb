@@ -202,7 +202,7 @@ Public Class frmEntradasInventario
         If e.KeyCode = Keys.Escape Then
             Me.Close()
         ElseIf e.KeyCode = Keys.Delete Then
-            If Me.DataGridView1.CurrentRow IsNot Nothing AndAlso Not Me.DataGridView1.CurrentRow.IsNewRow Then
+            If Me.DataGridView1.CurrentRow IsNot Nothing AndAlso Not Me.DataGridView1.CurrentRow.IsNewRow AndAlso Not Me.DataGridView1.IsCurrentCellInEditMode Then
                 DataGridView1.Rows.Remove(Me.DataGridView1.CurrentRow)
                 CalTotaliza()
             End If

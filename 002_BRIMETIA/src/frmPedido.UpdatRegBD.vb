@@ -365,7 +365,7 @@ Partial Public Class frmPedido
                 bTf10()
             ElseIf e.KeyCode = Keys.F11 Then
                 RepOrden()
-            ElseIf e.KeyCode = Keys.Delete Then 'Eliminar articuo
+            ElseIf e.KeyCode = Keys.Delete AndAlso Not DataGridView1.IsCurrentCellInEditMode Then 'Eliminar articuo
                 dgvCell = DataGridView1.CurrentCell
                 cellColumnIndex = dgvCell.ColumnIndex
                 cellRowIndex = dgvCell.RowIndex

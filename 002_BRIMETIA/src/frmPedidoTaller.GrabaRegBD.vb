@@ -349,7 +349,7 @@ Partial Public Class frmPedidoTaller
                 bTf10()
             ElseIf e.KeyCode = Keys.F11 Then 'Imprimir
                 RepOrden()
-            ElseIf e.KeyCode = Keys.Delete Then 'Eliminar articulo
+            ElseIf e.KeyCode = Keys.Delete AndAlso Not DataGridView1.IsCurrentCellInEditMode Then 'Eliminar articulo
                 cellRowIndex = DataGridView1.CurrentCell.RowIndex
                 If Modifica = False Then
                     DataGridView1.Rows.Remove(DataGridView1.CurrentRow)

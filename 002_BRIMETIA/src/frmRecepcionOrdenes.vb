@@ -14,7 +14,7 @@ Public Class frmRecepcionOrdenes
         Try
             If e.KeyCode = Keys.Escape Then
                 Me.Close()
-            ElseIf e.KeyCode = Keys.Delete Then
+            ElseIf e.KeyCode = Keys.Delete AndAlso Not DataGridView1.IsCurrentCellInEditMode Then
                 DataGridView1.Rows.Remove(DataGridView1.CurrentRow)
             End If
         Catch ex As Exception

@@ -542,9 +542,9 @@ Public Class frmSalidasInventario
                         Else
                             xCodTemp = xCodProducto
                         End If
-                        ' Cost is taken from the product's current COST_PROM, not the price saved
-                        ' in SALIDA_1, and FormatNumber rounds it to two decimals.
-                        xCostoMon = FormatNumber(Rc.Fields("COST_PROM").Value, 2)
+                        ' The line's cost is the product's current COST_PROM, not the price saved
+                        ' in SALIDA_1, times the quantity, and FormatNumber rounds it to two decimals.
+                        xCostoMon = FormatNumber(Rc.Fields("COST_PROM").Value * Cantidad, 2)
                     End If
                     With Rc
                         .Close()
@@ -797,14 +797,15 @@ Public Class frmSalidasInventario
     ''' <summary>
     ''' KeyPreview is on, so these keys reach the form even while the grid has focus. Delete is the
     ''' only way to remove rows, because the grid disallows user deletion. The uncommitted new row
-    ''' is excluded because removing it raises an error.
+    ''' is excluded because removing it raises an error, and so is a cell being edited, where
+    ''' Delete erases a character.
     ''' </summary>
     Private Sub frmSalidasInventario_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyUp
         ' Si presionó la tecla ESC
         If e.KeyCode = Keys.Escape Then
             Me.Close()
 
-        ElseIf e.KeyCode = Keys.Delete AndAlso Me.DataGridView1.CurrentRow IsNot Nothing AndAlso Not Me.DataGridView1.CurrentRow.IsNewRow Then
+        ElseIf e.KeyCode = Keys.Delete AndAlso Me.DataGridView1.CurrentRow IsNot Nothing AndAlso Not Me.DataGridView1.CurrentRow.IsNewRow AndAlso Not Me.DataGridView1.IsCurrentCellInEditMode Then
             Me.DataGridView1.Rows.Remove(Me.DataGridView1.CurrentRow)
             CalTotaliza()
         End If

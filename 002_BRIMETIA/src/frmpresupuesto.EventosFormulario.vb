@@ -142,7 +142,7 @@ Partial Public Class frmpresupuesto
                                     If e.KeyCode = Keys.F12 Then
                                         Actializa()
                                     Else
-                                        If e.KeyCode = Keys.Delete Then
+                                        If e.KeyCode = Keys.Delete AndAlso Not DataGridView1.IsCurrentCellInEditMode Then
                                             DataGridView1.Rows.Remove(DataGridView1.CurrentRow)
                                             ' Recalculated after the removal so the totals cover
                                             ' only the remaining lines.

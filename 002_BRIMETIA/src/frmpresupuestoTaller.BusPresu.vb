@@ -235,7 +235,7 @@ Partial Public Class frmpresupuestoTaller
             ElseIf e.KeyCode = Keys.F12 Then 'ACTUALIZA GRID
                 Actializa()
 
-            ElseIf e.KeyCode = Keys.Delete Then
+            ElseIf e.KeyCode = Keys.Delete AndAlso Not DataGridView1.IsCurrentCellInEditMode Then
 
                 ' After a line is removed, totals are recalculated so they never include it. A
                 ' Delete with no current row fails into the empty Catch below without a message.

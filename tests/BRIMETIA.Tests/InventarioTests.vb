@@ -166,6 +166,60 @@ Public Class InventarioTests
         Assert.Equal(10.0, CDbl(Valor("SELECT CAN_EXIS FROM PRODUCTO WHERE COD_ARTI = '0000001'")))
     End Sub
 
+    ''' <summary>Salidas: Delete pressed while a quantity is typed in its cell is for the text; the line stays.</summary>
+    <Fact>
+    Public Sub Salidas_SuprimirAlEscribirEnUnaCeldaNoBorraLaLinea()
+        NuevaEmpresa()
+        Ejecutar(Producto)
+        Dim menu = Entrar(Cajas)
+        Cajas.Dialogo = Sub(f) f.BeginInvoke(New Action(AddressOf f.Close))
+        Clic(menu.rbtSalidas)
+        Dim s = BRIMETIA.My.MyProject.Forms.frmSalidasInventario
+        Celda(s, s.DataGridView1, 0, 0, "0000001")
+        s.DataGridView1.CurrentCell = s.DataGridView1.Rows(0).Cells(3)
+        s.DataGridView1.BeginEdit(False)
+        s.DataGridView1.EditingControl.Text = "3"
+        Soltar(s, Keys.Delete)
+        Assert.Equal("0000001", s.DataGridView1.Rows(0).Cells(0).Value)
+    End Sub
+
+    ''' <summary>
+    ''' Salidas to a branch reprinted on the 80 mm ticket: a line of 3 units of cost 20 prints 3x20, its amount 60
+    ''' and a total of 60.
+    ''' </summary>
+    <Fact>
+    Public Sub Salidas_TicketDeTresUnidadesImprimeElCostoUnitarioYElTotal()
+        NuevaEmpresa()
+        Ejecutar(Producto, "UPDATE PRODUCTO SET COST_PROM = 20", "INSERT INTO SISUC (COD_SUC, NOM_SUC) VALUES ('002', 'SUCURSAL ESTE')")
+        Dim menu = Entrar(Cajas)
+        Cajas.Dialogo = Sub(f) f.BeginInvoke(New Action(AddressOf f.Close))
+        Clic(menu.rbtSalidas)
+        Dim s = BRIMETIA.My.MyProject.Forms.frmSalidasInventario
+        Dim numero = s.txtDocumen.Text
+        s.cmbMotivo.SelectedIndex = s.cmbMotivo.FindStringExact("ENVIO ENTRE SUCURSAL")
+        Escribir(s.txtCodOpcMot, "002")
+        Celda(s, s.DataGridView1, 0, 0, "0000001")
+        Celda(s, s.DataGridView1, 0, 3, "3")
+        s.btGuarda.PerformClick()
+        Escribir(s.txtDocumen, numero)
+        ' The 80 mm ticket setting; the form keeps it only with a POS default printer, and this machine's is cups-pdf.
+        xConfTick = "80"
+        Dim carpeta = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
+        Dim antes = If(IO.Directory.Exists(carpeta), IO.Directory.GetFiles(carpeta, "*.pdf"), {})
+        s.btImprimir.PerformClick()
+
+        Dim pdf As String = Nothing
+        Esperar(Function()
+                    pdf = If(IO.Directory.Exists(carpeta), IO.Directory.GetFiles(carpeta, "*.pdf"), {}).Except(antes).FirstOrDefault()
+                    Return pdf IsNot Nothing AndAlso IO.File.ReadAllText(pdf).TrimEnd().EndsWith("%%EOF")
+                End Function)
+        Dim texto = Process.Start(New ProcessStartInfo("pdftotext", "-layout """ & pdf & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True}).StandardOutput.ReadToEnd()
+        Assert.Empty(Cajas.Textos)
+        Assert.Matches("(?m)^3x20$", texto)
+        Assert.Matches("(?m)^Total\.+Bs\.60$", texto)
+        Assert.Matches("(?m)^TOTAL \.\.\. +Bs\.60$", texto)
+    End Sub
+
     <Fact>
     Public Sub IngresoATienda_PasaDelDepositoALaTiendaYRecuperaLaEntrada()
         NuevaEmpresa()
