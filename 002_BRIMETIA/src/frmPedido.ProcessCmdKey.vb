@@ -398,6 +398,16 @@ Partial Public Class frmPedido
                     DataGridView1.CurrentCell = dgvCell
                     xDescuentoAc = Convert.ToDouble(DataGridView1.Rows(rowIndex).Cells(colIndex).Value)
 
+                    ' The limit is read again for this row's code: another product may have been
+                    ' loaded since.
+                    Rs.Open(CreaComando("Select DESCUENTO From Producto Where Cod_arti = ?", Convert.ToString(DataGridView1.Rows(rowIndex).Cells(0).Value)))
+                    If Not Rs.EOF AndAlso Not IsDBNull(Rs.Fields("DESCUENTO").Value) Then
+                        xDescuento = Rs.Fields("DESCUENTO").Value
+                    Else
+                        xDescuento = 0
+                    End If
+                    Rs.Close()
+
                     ' Discounts are percentages, so anything over 100 would make the line
                     ' negative. The discount is cleared and the cursor moves to the next row.
                     If xDescuentoAc > 100 Then

@@ -417,6 +417,18 @@ Partial Public Class frmPedidoTaller
 
                     xValorIVA = Convert.ToDouble(DataGridView1.Rows(Fil1).Cells(Col1).Value)
 
+                    ' The limit is read again for this row's code: another product may have been
+                    ' loaded since.
+                    rs = ConexionesBD.Rs
+                    rs.Open(CreaComando("Select DESCUENTO From Producto Where Cod_arti = ?", Convert.ToString(DataGridView1.Rows(Fil1).Cells(0).Value)))
+                    If Not rs.EOF AndAlso Not IsDBNull(rs.Fields("DESCUENTO").Value) Then
+                        xDescuento = CDbl(rs.Fields("DESCUENTO").Value)
+                    Else
+                        xDescuento = 0.0
+                    End If
+                    rs.Close()
+                    rs = Nothing
+
                     ' A discount over 100% is cleared. A discount above the product's DESCUENTO
                     ' opens the password panel. The line total is not recalculated on that path
                     ' because xInventa stays False.

@@ -333,6 +333,25 @@ Public Class VentasTests
         Assert.Equal({"La cantidad es superior a la existencia..."}, Cajas.Textos)
     End Sub
 
+    ''' <summary>Workshop order: a discount edited on an earlier line is checked against that line's own product limit.</summary>
+    <Fact>
+    Public Sub FacturarPedidoTaller_DescuentoSeComparaConElLimiteDeSuLinea()
+        Dim menu = Empresa()
+        Configurar(menu, "28")
+        Ejecutar("UPDATE PRODUCTO SET DESCUENTO = 20",
+                 "INSERT INTO PRODUCTO (COD_ARTI, TIPO_PRO, DES_ARTI, PVP_ARTI, IMPUESTO, VTAS_GRAV, INVENTARIO, CAN_EXIS, CAN_VTAS, STA_INV, DESCUENTO) VALUES ('0000002', 1, 'ESTUCHE', 10, 16, 'S', 'I', 100, 1, 'A', 0)")
+        ' Mono opens the menu unmaximized, so low that the grid shows no line and Mono's grid fails to move to the next.
+        menu.Height = 1024
+        Clic(menu.rbtOrdenes)
+        Dim p = BRIMETIA.My.MyProject.Forms.frmPedidoTaller
+        Escribir(p.txtCodigo, "1")
+        Celda(p, p.DataGridView1, 0, 0, "0000001")
+        Celda(p, p.DataGridView1, 1, 0, "0000002")
+        Celda(p, p.DataGridView1, 0, 6, "10")
+        ' 100 less 10% plus 16%: taken without the supervisor's password.
+        Assert.Equal(104.4, CDbl(p.DataGridView1(7, 0).Value))
+    End Sub
+
     ''' <summary>A saved workshop order changed with a second article whose line fails to save keeps its saved total.</summary>
     <Fact>
     Public Sub FacturarPedidoTaller_CambioFallidoNoDejaElPedidoAMedias()
