@@ -8,6 +8,8 @@ Public Module Programa
     ''' <summary>Starts 002 on the current data folder and logs in (the login offers DEMO); returns the menu.</summary>
     Public Function Entrar(cajas As MsgBoxes, Optional usuario As String = Nothing, Optional clave As String = Nothing) As BRIMETIA.frmMenu
         Mensajes = cajas.Textos
+        ' A new start: the company a former test's forms chose (Bancos keeps it for the books) is not remembered.
+        BRIMETIA.Globalvariables.xCod_Tit = Nothing
         Dim splash = BRIMETIA.My.MyProject.Forms.frmPresentacion
         splash.Show()
         Dim login As BRIMETIA.frmLoginAcceso = Nothing
