@@ -6,12 +6,6 @@ Imports Xunit
 Public Class DispositivosTests
     Inherits PruebaPrograma
 
-    ''' <summary>The PDF files the cups-pdf printer (this machine's default) has left.</summary>
-    Private Shared Function Impresos() As String()
-        Dim Carpeta = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
-        Return If(Directory.Exists(Carpeta), Directory.GetFiles(Carpeta, "*.pdf"), {})
-    End Function
-
     ''' <summary>Each table of a SQLite file with its row count; Nothing while the file cannot be read whole.</summary>
     Private Shared Function Contenido(archivo As String) As String
         Try
@@ -174,11 +168,7 @@ Public Class DispositivosTests
         etiquetas.btEtiquetar.PerformClick()
 
         ' 200 labels four to a row, 36 hundredths of an inch per row, do not fit on one sheet.
-        Dim pdf As String = Nothing
-        Esperar(Function()
-                    pdf = Impresos().Except(antes).FirstOrDefault()
-                    Return pdf IsNot Nothing AndAlso File.ReadAllText(pdf).TrimEnd().EndsWith("%%EOF")
-                End Function)
+        Dim pdf = Impreso(antes)
         Assert.Equal(2, Text.RegularExpressions.Regex.Matches(File.ReadAllText(pdf), "/Type\s*/Page\b").Count)
     End Sub
 

@@ -204,15 +204,9 @@ Public Class InventarioTests
         Escribir(s.txtDocumen, numero)
         ' The 80 mm ticket setting; the form keeps it only with a POS default printer, and this machine's is cups-pdf.
         xConfTick = "80"
-        Dim carpeta = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
-        Dim antes = If(IO.Directory.Exists(carpeta), IO.Directory.GetFiles(carpeta, "*.pdf"), {})
+        Dim antes = Impresos()
         s.btImprimir.PerformClick()
-
-        Dim pdf As String = Nothing
-        Esperar(Function()
-                    pdf = If(IO.Directory.Exists(carpeta), IO.Directory.GetFiles(carpeta, "*.pdf"), {}).Except(antes).FirstOrDefault()
-                    Return pdf IsNot Nothing AndAlso IO.File.ReadAllText(pdf).TrimEnd().EndsWith("%%EOF")
-                End Function)
+        Dim pdf = Impreso(antes)
         Dim texto = Process.Start(New ProcessStartInfo("pdftotext", "-layout """ & pdf & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True}).StandardOutput.ReadToEnd()
         Assert.Empty(Cajas.Textos)
         Assert.Matches("(?m)^3x20$", texto)

@@ -37,6 +37,22 @@ Public Module Programa
         Loop
     End Sub
 
+    ''' <summary>The PDF files the cups-pdf printer (this machine's default) has left.</summary>
+    Public Function Impresos() As String()
+        Dim Carpeta = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
+        Return If(IO.Directory.Exists(Carpeta), IO.Directory.GetFiles(Carpeta, "*.pdf"), {})
+    End Function
+
+    ''' <summary>Waits for the printer's next PDF, one not among those left before, to be written whole; returns its path.</summary>
+    Public Function Impreso(antes As String()) As String
+        Dim pdf As String = Nothing
+        Esperar(Function()
+                    pdf = Impresos().Except(antes).FirstOrDefault()
+                    Return pdf IsNot Nothing AndAlso IO.File.ReadAllText(pdf).TrimEnd().EndsWith("%%EOF")
+                End Function)
+        Return pdf
+    End Function
+
     ''' <summary>A click on a ribbon item as a user makes it: its page is selected and the button the ribbon shows for it pressed.</summary>
     Public Sub Clic(item As DevExpress.XtraBars.BarItem)
         Dim boton = Controles(BRIMETIA.My.MyProject.Forms.frmMenu).OfType(Of ToolStrip)().SelectMany(Function(t) t.Items.Cast(Of ToolStripItem)()).First(Function(b) b.Tag Is item)
